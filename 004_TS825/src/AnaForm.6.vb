@@ -1,0 +1,499 @@
+#Region "Imports"
+
+Imports System
+Imports System.ComponentModel 'Kullanıcı dan CloseForm kontrolu icin
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports System.Data
+Imports System.Data.SqlClient
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports System.Math
+Imports System.Data.OleDb
+Imports MalzemeVeriYonetimi
+
+Imports System.Drawing.Printing
+
+
+#End Region
+
+Partial Public Class AnaForm
+    Inherits System.Windows.Forms.Form
+
+#Region "Field"
+
+#Region "Formlar"
+
+#End Region
+
+#End Region
+
+#Region "Property"
+
+
+#End Region
+
+#Region "Gecici Veri Aktarimlari"
+
+    Public Sub KapiDataAktar()
+        If Not frmKapi Is Nothing Then
+            ' Only one of the two door datasets is written per call, chosen by kpdugumIndex. The
+            ' other keeps whatever it held before.
+            If Me.frmKapi.kpdugumIndex = 0 Then
+                Me._SaveFile.dsKapi = Me.frmKapi.dsKapi
+            Else
+                Me._SaveFile.dsIstKapi = Me.frmKapi.dsIstKapi
+            End If
+        End If
+        Try
+            ' The form reference is dropped after transfer, so a second call stores nothing until
+            ' frmKapi is set again.
+            frmKapi = Nothing
+        Catch ex As Exception
+            frmKapi = Nothing
+        End Try
+    End Sub
+
+    Public Sub PencereDataAktar()
+        If Not frmPencere Is Nothing Then
+            ' Only one of the two window datasets is written per call, chosen by pncdugumIndex.
+            ' The other keeps whatever it held before.
+            If Me.frmPencere.pncdugumIndex = 0 Then
+                Me._SaveFile.dsPencere = Me.frmPencere.dsPencere
+            Else
+                Me._SaveFile.dsIstPencere = Me.frmPencere.dsIstPencere
+            End If
+        End If
+        Try
+            ' The form reference is dropped after transfer, so a second call stores nothing until
+            ' frmPencere is set again.
+            frmPencere = Nothing
+        Catch ex As Exception
+            frmPencere = Nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Marks material rows with "(*)" when the user has changed or invented a material. Rows are
+    ''' checked in every table of frmMalzeme.dsVeri, so frmMalzeme must be set.
+    ''' </summary>
+    Public Sub MalzemeDataKontrolForUserValues()
+
+        Dim NotEditedByUserFields As DataTable
+        Dim chk_denk As Boolean
+        Dim temp_denk As DataTable
+        Dim val_editedthrdata As Double
+        Dim val_editedthcmb As Double
+        Dim txt_Ax As String
+
+        For Each NotEditedByUserFields In frmMalzeme.dsVeri.Tables
+            For i_ax As Integer = 0 To NotEditedByUserFields.Rows.Count - 1
+                chk_denk = False
+
+                ' Rows already holding "(*)" are skipped, so a second run adds no second marker.
+                ' InStr returns 0 when the text is not found.
+                If InStr(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, "(*)") = 0 Then
+
+                    'Kullanici denk malzeme girmemis ise
+
+                    'Esas olarak kontrol edilmesi gereken kisim: Malzeme Tanımı, malzeme kalinligi ve malzeme nem degerinin kullanici tarafindan hic degismemesi.
+                    If NotEditedByUserFields.Rows(i_ax).Item(2).ToString = "" Or Not IsNumeric(Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, 1, 1)) Then
+                        ' Without a leading digit there is no material number to look up, so the
+                        ' row is only marked and the lookup below is skipped.
+                        NotEditedByUserFields.Rows(i_ax).Item(2) = " (*) " & NotEditedByUserFields.Rows(i_ax).Item(2).ToString
+                        GoTo zortaklaZort
+                    End If
+
+                    'Get denk material name
+                    txt_Ax = Split(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, " ")(0)
+
+                    'UserValue of denk material
+                    val_editedthrdata = NotEditedByUserFields.Rows(i_ax).Item(3).ToString
+                    val_editedthcmb = NotEditedByUserFields.Rows(i_ax).Item(4).ToString
+
+
+                    'Get system denk material values
+                    temp_denk = IK_TNM.TanimFonksiyonlari.NumaraGetir(txt_Ax)
+
+                    'Malzeme orijinalmi kontrolu
+                    If temp_denk.Rows.Count = 0 Then
+                        ' A number with no stored material loses the number and keeps the rest.
+                        ' Example: "12 abc" becomes " (*)  abc".
+                        NotEditedByUserFields.Rows(i_ax).Item(2) = " (*) " & Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, Len(txt_Ax) + 1)
+                        GoTo zortaklaZort
+                    End If
+
+                    'check for Deger values
+                    Try
+                        ' The stored value has a dot replaced by a comma before it is compared
+                        ' with the Double. The string is then converted with the current culture,
+                        ' so under a comma-decimal culture "0.70" becomes "0,70" and reads as 0.7.
+                        ' If the conversion throws, the Catch leaves chk_denk unchanged and the
+                        ' row is not marked on this value.
+                        If val_editedthrdata <> Replace(temp_denk.Rows(0)(5), ".", ",") Then
+                            chk_denk = True
+                        End If
+                    Catch ex As Exception
+                    End Try
+
+
+                    'Check for Demet Values
+                    Try
+                        If val_editedthcmb <> Replace(temp_denk.Rows(0)(6), ".", ",") Then
+                            chk_denk = True
+                        End If
+                    Catch ex As Exception
+                    End Try
+
+                    ' Example: "12 abc" whose values differ from the stored ones becomes "12 (*)
+                    ' abc". The number stays in front, and Mid keeps the text after it, including
+                    ' its leading space.
+                    If chk_denk = True Then NotEditedByUserFields.Rows(i_ax).Item(2) = txt_Ax & " (*) " & Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, Len(txt_Ax) + 1)
+
+zortaklaZort:
+                End If
+
+            Next
+
+        Next
+
+    End Sub
+
+    Public Sub MalzemeDataAktar()
+        If Not frmMalzeme Is Nothing Then
+            ' Marking runs before the datasets are stored, so the saved project carries the "(*)"
+            ' markers. This line is reached only when frmMalzeme is set, which the loop below
+            ' requires.
+            MalzemeDataKontrolForUserValues()
+            ' The wall cases store dsVeri and dsVeriAU. Floor and ceiling cases also store
+            ' dsVeriASM. A YapiKismi matching no case stores nothing.
+            Select Case Me.frmMalzeme.YapiKismi
+                Case Malzeme.GirdiKisimlari.DuvarDisHavayaAcik
+                    Me._SaveFile.Malzeme_DuvarDisHavayaAcik = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_DuvarDisHavayaAcikAU = Me.frmMalzeme.dsVeriAU
+
+                Case Malzeme.GirdiKisimlari.DuvarIsitilmayanIcOrtamaBitisik
+                    Me._SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisik = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisikAU = Me.frmMalzeme.dsVeriAU
+
+                Case Malzeme.GirdiKisimlari.DuvarTopragaTemasEden
+                    Me._SaveFile.Malzeme_DuvarTopragaTemasEden = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_DuvarTopragaTemasEdenAU = Me.frmMalzeme.dsVeriAU
+
+                Case Malzeme.GirdiKisimlari.TabanAcikGecitUzeri
+                    Me._SaveFile.Malzeme_TabanAcikGecitUzeri = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TabanAcikGecitUzeriAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TabanAcikGecitUzeriASM = Me.frmMalzeme.dsVeriASM
+
+                Case Malzeme.GirdiKisimlari.TabanDisHavayaAcik
+                    Me._SaveFile.Malzeme_TabanDisHavayaAcik = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TabanDisHavayaAcikAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TabanDisHavayaAcikASM = Me.frmMalzeme.dsVeriASM
+
+                Case Malzeme.GirdiKisimlari.TabanIsitilmayanIcOrtamaBitisik
+                    Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisikAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisikASM = Me.frmMalzeme.dsVeriASM
+
+                Case Malzeme.GirdiKisimlari.TavanCatiliKullanilan
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilan = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilanAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilanASM = Me.frmMalzeme.dsVeriASM
+
+                Case Malzeme.GirdiKisimlari.TavanCatiliKullanilmayan
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilmayan = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilmayanAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TavanCatiliKullanilmayanASM = Me.frmMalzeme.dsVeriASM
+
+                Case Malzeme.GirdiKisimlari.TavanUzeriAcik
+                    Me._SaveFile.Malzeme_TavanUzeriAcik = Me.frmMalzeme.dsVeri
+                    Me._SaveFile.Malzeme_TavanUzeriAcikAU = Me.frmMalzeme.dsVeriAU
+                    Me._SaveFile.Malzeme_TavanUzeriAcikASM = Me.frmMalzeme.dsVeriASM
+            End Select
+        End If
+
+
+        Try
+            ' When frmMalzeme is already Nothing, this member access throws. The Catch still
+            ' clears the field.
+            If Not Me.frmMalzeme.dtKopyalananMlz Is Nothing Then
+                Me._SaveFile.MlzGridCopy = frmMalzeme.dtKopyalananMlz
+            End If
+            frmMalzeme = Nothing
+        Catch ex As Exception
+            frmMalzeme = Nothing
+        End Try
+    End Sub
+
+    Public Sub OdaYuksekligiDataAktar()
+
+    End Sub
+
+    Public Sub ParametreDataAktar()
+        If Not frmParametre Is Nothing Then
+            ' An empty text box is stored as 0, not as an empty string.
+            Me._SaveFile._YogusmaP_txtDSBYic = IIf(frmParametre.txtDSBYic.Text = "", 0, frmParametre.txtDSBYic.Text)
+            Me._SaveFile._YogusmaP_txtNemYIc = IIf(frmParametre.txtNemYIc.Text = "", 0, frmParametre.txtNemYIc.Text)
+            Me._SaveFile._YogusmaP_txtSBKBYic = IIf(frmParametre.txtSBKBYic.Text = "", 0, frmParametre.txtSBKBYic.Text)
+            Me._SaveFile._YogusmaP_txtTYic = IIf(frmParametre.txtTYic.Text = "", 0, frmParametre.txtTYic.Text)
+        End If
+        Try
+            frmParametre = Nothing
+        Catch ex As Exception
+            frmParametre = Nothing
+        End Try
+    End Sub
+
+    Public Sub YogusmaDataAktar()
+        If Not frmYogusma Is Nothing Then
+            Me._SaveFile.Yogusma_DuvarDisHavayaAcikSonuc = Me.frmYogusma.dsDuvarDisHavayaAcikSonuc
+            Me._SaveFile.Yogusma_DuvarTopragaTemasEdenSonuc = Me.frmYogusma.dsDuvarTopragaTemasEdenSonuc
+            Me._SaveFile.Yogusma_TavanCatiliKullanilanSonuc = Me.frmYogusma.dsTavanCatiliKullanilanSonuc
+            Me._SaveFile.Yogusma_TavanCatiliKullanilmayanSonuc = Me.frmYogusma.dsTavanCatiliKullanilmayanSonuc
+            Me._SaveFile.Yogusma_TavanUzeriAcikSonuc = Me.frmYogusma.dsTavanUzeriAcikSonuc
+            Me._SaveFile.Yogusma_TabanAcikGecitUzeriSonuc = Me.frmYogusma.dsTabanAcikGecitUzeriSonuc
+            Me._SaveFile.Yogusma_TabanDisHavayaAcikSonuc = Me.frmYogusma.dsTabanTopragaTemasEdenSonuc
+            Me._SaveFile.Yogusma_TabanIsitilmayanIcOrtamaBitisikSonuc = Me.frmYogusma.dsTabanIsititilmayanIcOrtamaBitisikSonuc
+        End If
+
+        Try
+            frmYogusma = Nothing
+        Catch ex As Exception
+            frmYogusma = Nothing
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Kontroller"
+
+    Private Sub AnaForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        Dim TestMessageBox As Integer
+        TestMessageBox = MessageBox.Show("Değişiklikleri kaydetip çıkmak istiyorsanız [Evet] e basınız." & vbCrLf & _
+        "Değişiklikleri kaydetmeden çıkmak istiyorsanız [Hayır] a basınız." & vbCrLf & _
+        "İşlemi iptal etmek istiyorsanız [İptal] tuşuna basınız.", "Dikkat", _
+        MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+
+        ' 6 is Yes: the project is saved and the form closes. 2 is Cancel: e.Cancel keeps the form
+        ' open. No (7) matches neither branch, so the form closes without saving.
+        If TestMessageBox = 6 Then
+            mnDosyayaYazSub()
+        ElseIf TestMessageBox = 2 Then
+            e.Cancel = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returns True as soon as any listed material dataset holds a table with at least one row. An
+    ''' exception, such as a dataset that is Nothing, is caught and the next dataset is tried. If
+    ''' all are empty, the result is False.
+    ''' </summary>
+    Public Function CheckDataSet() As Boolean
+        CheckDataSet = False
+        Try
+            If Me._SaveFile.Malzeme_DuvarDisHavayaAcik.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_DuvarDisHavayaAcik.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_DuvarDisHavayaAcik.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_DuvarTopragaTemasEden.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_DuvarTopragaTemasEden.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_DuvarTopragaTemasEden.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TavanCatiliKullanilan.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TavanCatiliKullanilan.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TavanCatiliKullanilan.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TavanCatiliKullanilmayan.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TavanCatiliKullanilmayan.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TavanCatiliKullanilmayan.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TavanUzeriAcik.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TavanUzeriAcik.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TavanUzeriAcik.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TabanAcikGecitUzeri.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TabanAcikGecitUzeri.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TabanAcikGecitUzeri.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TabanDisHavayaAcik.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TabanDisHavayaAcik.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TabanDisHavayaAcik.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+
+        Try
+            If Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik.Tables.Count = 0 Then
+                CheckDataSet = False
+            Else
+                For I As Integer = 0 To Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik.Tables.Count - 1
+                    If Me._SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik.Tables(I).Rows.Count > 0 Then
+                        Return True
+                    Else
+                        CheckDataSet = False
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            CheckDataSet = False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The checks run in this order and stop at the first failure, so later checks show no message.
+    ''' OdaYuksekligi_15 is called only when the room height check fails.
+    ''' </summary>
+    Public Function CheckForms() As Boolean
+        Dim retForm As Boolean = True
+        retForm = MalzemeCheck()
+        If retForm = False Then
+            Return False
+        Else
+            retForm = PencereCheck()
+            If retForm = False Then
+                Return False
+            Else
+                retForm = KapiCheck()
+                If retForm = False Then
+                    Return False
+                Else
+                    retForm = OdaYuksekligiCheck()
+                    If retForm = False Then
+                        OdaYuksekligi_15()
+                        Return False
+                    Else
+                        Return retForm
+                    End If
+                End If
+            End If
+        End If
+
+    End Function
+
+    Public Function PencereCheck() As Boolean
+        Dim AlanToplami As Double = 0
+        Dim GirilenToplam As Double = 0
+        If Me._SaveFile.dsPencere.Tables.Count > 0 Then
+            For z As Integer = 0 To Me._SaveFile.dsPencere.Tables.Count - 1
+                If Me._SaveFile.dsPencere.Tables(z).Rows.Count > 0 Then
+                    If Not Me._SaveFile.dsPencere.Tables(z).Rows(0).Item(0).ToString = "" Then
+                        ' Only cell (0,0) of each table counts toward the total area. The text is
+                        ' converted to Double with the current culture.
+                        AlanToplami = AlanToplami + Me._SaveFile.dsPencere.Tables(z).Rows(0).Item(0).ToString
+                    End If
+                End If
+            Next
+        End If
+
+        Dim strgirdi As String
+
+        ' Each dsGunesIsiKazanci table contributes its entered window areas to GirilenToplam.
+        For I As Integer = 0 To Me._SaveFile.dsGunesIsiKazanci.Tables.Count - 1
+            Try
+                strgirdi = Me._SaveFile.dsGunesIsiKazanci.Tables(I).Rows(0).Item(2).ToString()
+                ' The first nine "|"-separated fields of row 0, column 2 are added. Example:
+                ' "2|3|0|0|0|0|0|0|1" adds 6. A table with no rows, fewer than nine fields or a
+                ' non-numeric field throws before the assignment, so it adds nothing. Fields past
+                ' the ninth are ignored.
+                GirilenToplam = GirilenToplam + Split(strgirdi, "|")(0) + Split(strgirdi, "|")(1) + Split(strgirdi, "|")(2) + _
+                                Split(strgirdi, "|")(3) + Split(strgirdi, "|")(4) + Split(strgirdi, "|")(5) + Split(strgirdi, "|")(6) + _
+                                Split(strgirdi, "|")(7) + Split(strgirdi, "|")(8)
+            Catch ex As Exception
+            End Try
+        Next
+        ' Both sums are compared after rounding to two places, so 10.004 and 10.001 count as
+        ' equal. Any other mismatch shows an error and returns False. When both sums are 0, the
+        ' check passes.
+        If Round(AlanToplami, 2) > Round(GirilenToplam, 2) Then
+            MessageBox.Show("Toplam pencere alanı [Pencere Bilgileri] bölümünde girilen pencere alanları toplamından küçüktür. Lütfen girmiş olduğunuz değerleri kontrol ediniz...", "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        ElseIf Round(AlanToplami, 2) < Round(GirilenToplam, 2) Then
+            MessageBox.Show("Toplam pencere alanı [Pencere Bilgileri] bölümünde girilen pencere alanları toplamından büyüktür. Lütfen girmiş olduğunuz değerleri kontrol ediniz...", "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        Else
+            Return True
+        End If
+    End Function
+
+#End Region
+
+End Class

@@ -1,0 +1,88 @@
+Partial Public Class GunesDialog
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+    ''' <summary>
+    ''' The Windows Forms designer maintains this region and may overwrite hand edits when the form
+    ''' is saved in the designer. WithEvents lets event handlers attach through a Handles clause.
+    ''' Assigning a different Label to one of these fields moves those handlers to the new instance
+    ''' and detaches them from the old one.
+    ''' </summary>
+    Friend WithEvents lblD11 As System.Windows.Forms.Label
+    Friend WithEvents lblD9 As System.Windows.Forms.Label
+    Friend WithEvents lblD7 As System.Windows.Forms.Label
+    Friend WithEvents lblD6 As System.Windows.Forms.Label
+    Friend WithEvents lblD4 As System.Windows.Forms.Label
+    Friend WithEvents lblD2 As System.Windows.Forms.Label
+    Friend WithEvents lblD5 As System.Windows.Forms.Label
+    Friend WithEvents lblD3 As System.Windows.Forms.Label
+    Friend WithEvents lblD1 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' The numbered fields keep the designer's default names. Renaming one means renaming every
+    ''' reference to it, because Handles clauses and other code bind by field name.
+    ''' </summary>
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents lblC12 As System.Windows.Forms.Label
+    Friend WithEvents lblC9 As System.Windows.Forms.Label
+    Friend WithEvents lblC6 As System.Windows.Forms.Label
+    Friend WithEvents lblC3 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents lblC11 As System.Windows.Forms.Label
+    Friend WithEvents lblC8 As System.Windows.Forms.Label
+    Friend WithEvents lblC5 As System.Windows.Forms.Label
+    Friend WithEvents lblC2 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents lblC10 As System.Windows.Forms.Label
+    Friend WithEvents lblC7 As System.Windows.Forms.Label
+    Friend WithEvents lblC4 As System.Windows.Forms.Label
+    Friend WithEvents lblC1 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents lblB12 As System.Windows.Forms.Label
+    Friend WithEvents lblB9 As System.Windows.Forms.Label
+    Friend WithEvents lblB6 As System.Windows.Forms.Label
+    Friend WithEvents lblB3 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents lblB11 As System.Windows.Forms.Label
+    Friend WithEvents lblB8 As System.Windows.Forms.Label
+    Friend WithEvents lblB5 As System.Windows.Forms.Label
+    Friend WithEvents lblB2 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents lblB10 As System.Windows.Forms.Label
+    Friend WithEvents lblB7 As System.Windows.Forms.Label
+    Friend WithEvents lblB4 As System.Windows.Forms.Label
+    Friend WithEvents lblB1 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents lblA15 As System.Windows.Forms.Label
+    Friend WithEvents lblA12 As System.Windows.Forms.Label
+    Friend WithEvents lblA9 As System.Windows.Forms.Label
+    Friend WithEvents lblA6 As System.Windows.Forms.Label
+    Friend WithEvents lblA3 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents lblA14 As System.Windows.Forms.Label
+    Friend WithEvents lblA11 As System.Windows.Forms.Label
+    Friend WithEvents lblA8 As System.Windows.Forms.Label
+    Friend WithEvents lblA5 As System.Windows.Forms.Label
+    Friend WithEvents lblA2 As System.Windows.Forms.Label
+#End Region
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class SonucCizelgesiCift
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class SonucCizelgesiCift
+    Inherits System.Windows.Forms.Form
+
+
+End Class
