@@ -30,7 +30,7 @@ Public Class MalzemeFonksiyonlari
         Return Malzemeler
     End Function
     Public Shared Function MalzemeDoldur( _
-    ByVal MlzList, ByVal lwMlz As ListView, _
+    ByVal MlzList As Object, ByVal lwMlz As ListView, _
     ByVal ID As Integer, ByVal index As Integer, _
     ByVal dt As DataTable)
 

@@ -1,0 +1,13 @@
+Imports IK_TNM
+
+' Formulas and helpers of IK_TNM that the condensation and material pages rest on.
+Public Class TanimFonksiyonlariTests
+
+    <Fact>
+    Public Sub DSBFormul_UsesWaterFormulaAboveZeroAndIceFormulaBelow()
+        Assert.Equal(610, TanimFonksiyonlari.DSBFormul(0))
+        Assert.Equal(2337, TanimFonksiyonlari.DSBFormul(20))
+        Assert.Equal(259, TanimFonksiyonlari.DSBFormul(-10))
+    End Sub
+
+End Class
