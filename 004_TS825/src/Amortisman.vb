@@ -220,7 +220,7 @@ Public Class Amortisman
             GrafikVerileriKaydet(I, Ciro, Net)
         Next
     End Sub
-    Private Sub txtMYalitim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMYalitim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMYalitim.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
         Select Case keyascii
@@ -256,7 +256,7 @@ Public Class Amortisman
         End While
         Return s & ondalik & basamak
     End Function
-    Private Sub txtMYalitim_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMYalitim_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMYalitim.KeyUp
         txtMYalitim.Text = CheckBasamak(txtMYalitim.Text)
         txtMYalitim.SelectionStart = Len(txtMYalitim.Text)
         txtMYalitim.SelectionLength = 1

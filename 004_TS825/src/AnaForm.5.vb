@@ -107,7 +107,7 @@ Partial Public Class AnaForm
         Me.frmMalzeme.KesitGoruntuleriAyarla(Me.frmMalzeme.dsVeri.Tables(0))
         'Hesaplanan Değerler Yazı kutusuna yukarıda okunduğu için  dataTabloAU ve ASM dataTablolarını aktarmaya gerek yoktur. 
         Me.frmMalzeme.WindowState = FormWindowState.Maximized
-        DigerTablolardaDonatiliVarMi()
+        Me.frmMalzeme.DigerTablolardaDonatiliVarMi()
         ' The copied material grid is handed over only when it has exactly four columns. Otherwise
         ' dtKopyalananMlz keeps whatever the new form starts with. The ceiling and floor methods
         ' pass it with no check.

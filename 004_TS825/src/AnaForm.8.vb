@@ -196,8 +196,8 @@ Partial Public Class AnaForm
             Dim dblYMalzemesi As Double
             ' Both extra resistances come from the structure code of this component and are added
             ' to each path.
-            Dim ZY1 As Double = CType(Split(LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(0), Double)
-            Dim ZY2 As Double = CType(Split(LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(1), Double)
+            Dim ZY1 As Double = CType(Split(Malzeme.LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(0), Double)
+            Dim ZY2 As Double = CType(Split(Malzeme.LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(1), Double)
 
             dblYTaban = dblTekilDecimalKisim + ZY1 + ZY2
             dblYMalzemesi = dbltoplamTekilDecimalMinusBolgeninDec + ZY1 + ZY2

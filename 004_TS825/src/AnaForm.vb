@@ -209,6 +209,7 @@ Partial Public Class AnaForm
     Friend WithEvents tblMlzBilesenEkle As System.Windows.Forms.ToolBarButton
     Friend WithEvents tblMlzBilesenKaydet As System.Windows.Forms.ToolBarButton
     Public Event SplashOver As SplashOverEventHandler
+    Public Delegate Sub SplashOverEventHandler()
     Friend WithEvents tblBtnTumunuSil As System.Windows.Forms.ToolBarButton
     Friend WithEvents tblSeperator4 As System.Windows.Forms.ToolBarButton
     Friend WithEvents tblBtnVeriTGuncelle As System.Windows.Forms.ToolBarButton

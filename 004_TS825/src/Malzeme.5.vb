@@ -153,12 +153,12 @@ Partial Public Class Malzeme
 
 
             Try
-                dsVeriAU.Tables(CDbl(lblCount.Text) - 1).Rows.Clear()
-                Dim rw As DataRow = dsVeriAU.Tables(CDbl(lblCount.Text) - 1).NewRow()
+                dsVeriAU.Tables(CInt(lblCount.Text) - 1).Rows.Clear()
+                Dim rw As DataRow = dsVeriAU.Tables(CInt(lblCount.Text) - 1).NewRow()
                 rw("Alan") = txtAlan.Text
                 rw("HesaplananU") = Uhesap
-                dsVeriAU.Tables(CDbl(lblCount.Text) - 1).Clear()
-                dsVeriAU.Tables(CDbl(lblCount.Text) - 1).Rows.Add(rw)
+                dsVeriAU.Tables(CInt(lblCount.Text) - 1).Clear()
+                dsVeriAU.Tables(CInt(lblCount.Text) - 1).Rows.Add(rw)
                 rw = Nothing
 
                 If Uhesap < 1 Then

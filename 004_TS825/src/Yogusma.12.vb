@@ -145,7 +145,7 @@ Partial Public Class Yogusma
                     ' position 3, so Left takes 4 characters and gives "12,3". Only a comma counts
                     ' as the separator, so a value written with a point goes in whole. IIf
                     ' evaluates both branches, so TdGetir runs several times for each cell.
-                    dtCizelge3RPT4Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT4Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT4Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -160,7 +160,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To YogusmaBitisAyi + 1
                 Try
-                    dtCizelge3RPT4Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT4Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT4Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -291,7 +291,7 @@ Partial Public Class Yogusma
             For Ay1N = AyS1 To 11
                 Try
                     ' Same trimming as the 4-month table: one digit is kept after a decimal comma.
-                    dtCizelge3RPT3Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT3Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT3Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -303,7 +303,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To AyB1
                 Try
-                    dtCizelge3RPT3Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT3Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT3Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class Yogusma
             k = 1
             For Ay1N = YogusmaBaslangicAyi - 1 To 11
                 Try
-                    dtCizelge3RPT11Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT11Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT11Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -466,7 +466,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To YogusmaBitisAyi + 1
                 Try
-                    dtCizelge3RPT11Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT11Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT11Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try

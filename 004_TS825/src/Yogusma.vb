@@ -155,15 +155,6 @@ Partial Public Class Yogusma
     ''' </summary>
     Public qArr(11), TdArr(11) As Double, ArrBilesenler(1, 8) As String
     ''' <summary>
-    ''' Each monthly array has bound 1, so it holds exactly two values, at indices 0 and 1.
-    ''' </summary>
-    Public TdArrAylikHesaplananOcak(1), TdArrAylikHesaplananSubat(1), TdArrAylikHesaplananMart(1), TdArrAylikHesaplananNisan(1) As Double
-    Public TdArrAylikHesaplananMayis(1), TdArrAylikHesaplananHaziran(1), TdArrAylikHesaplananTemmuz(1), TdArrAylikHesaplananAgustos(1) As Double
-    Public TdArrAylikHesaplananEylul(1), TdArrAylikHesaplananEkim(1), TdArrAylikHesaplananKasim(1), TdArrAylikHesaplananAralik(1) As Double
-    Public PsArrAylikHesaplananOcak(1), PsArrAylikHesaplananSubat(1), PsArrAylikHesaplananMart(1), PsArrAylikHesaplananNisan(1) As Double
-    Public PsArrAylikHesaplananMayis(1), PsArrAylikHesaplananHaziran(1), PsArrAylikHesaplananTemmuz(1), PsArrAylikHesaplananAgustos(1) As Double
-    Public PsArrAylikHesaplananEylul(1), PsArrAylikHesaplananEkim(1), PsArrAylikHesaplananKasim(1), PsArrAylikHesaplananAralik(1) As Double
-    ''' <summary>
     ''' KumalatifSD holds two values. AylikSuKutlesiParametreleri has 12 rows, one per month index 0
     ''' to 11, and 7 columns, 0 to 6.
     ''' </summary>
