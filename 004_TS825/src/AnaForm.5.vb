@@ -226,7 +226,7 @@ Partial Public Class AnaForm
         'Question5'in VeriTablosuna ekleyecek
         Me.frmMalzeme.dsVeri = Me._SaveFile.Malzeme_TavanCatiliKullanilan
         Me.frmMalzeme.dsVeriAU = Me._SaveFile.Malzeme_TavanCatiliKullanilanAU
-        Me.frmMalzeme.dsVeriASM = Me._SaveFile.Malzeme_TavanCatiliKullanilanAU
+        Me.frmMalzeme.dsVeriASM = Me._SaveFile.Malzeme_TavanCatiliKullanilanASM
         Me.frmMalzeme.IlceID = Me._SaveFile._Proje_cmbilceID
         Me.frmMalzeme.IlceID = Me._SaveFile._Proje_cmbilceID
         'lblCount değeri  Olulşturulacak tabloyu gösterir..

@@ -107,8 +107,8 @@ Partial Public Class AnaForm
                 _SaveFile._Proje_txtAda = parcalanmis(13)
                 _SaveFile._Proje_txtParsel = parcalanmis(14)
                 _SaveFile._Proje_txtImza = parcalanmis(15)
-                _SaveFile.__Proje_ilceIDText = parcalanmis(16)
-                _SaveFile.__Proje_ilIDText = parcalanmis(17)
+                _SaveFile.__Proje_ilIDText = parcalanmis(16)
+                _SaveFile.__Proje_ilceIDText = parcalanmis(17)
                 _SaveFile._Proje_txtAmortismanUP = parcalanmis(18)
                 _SaveFile._Proje_EnerjiKazanciTipiP = parcalanmis(19)
             Else

@@ -163,13 +163,13 @@ Public Class Cizelge
     End Function
 
     ''' <summary>
-    ''' Linear scan of ImgIndeks rows 0 to 21 in order. The first row whose key equals str wins, and
+    ''' Linear scan of every ImgIndeks row in order. The first row whose key equals str wins, and
     ''' its image number string is converted to Integer. Returns 100 when nothing matches.
     ''' </summary>
     Function DiziIcindeResimAra(ByVal str As String) As Integer
         Dim i As Integer
 
-        For i = 0 To 21
+        For i = 0 To UBound(ImgIndeks, 1)
             If str = ImgIndeks(i, 0) Then
                 Return ImgIndeks(i, 1)
             End If

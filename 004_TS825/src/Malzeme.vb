@@ -502,12 +502,12 @@ Partial Public Class Malzeme
     End Function
 
     ''' <summary>
-    ''' ImgIndeks rows 0 to 21 are searched. Column 0 holds the code and column 1 the image index.
+    ''' Every ImgIndeks row is searched. Column 0 holds the code and column 1 the image index.
     ''' 100 means no match.
     ''' </summary>
     Public Function DiziIcindeResimAra(ByVal str As String) As Integer
         Dim Indeks As Integer
-        For Indeks = 0 To 21
+        For Indeks = 0 To UBound(ImgIndeks, 1)
             If str = ImgIndeks(Indeks, 0) Then
                 DiziIcindeResimAra = ImgIndeks(Indeks, 1)
                 Exit Function

@@ -50,12 +50,13 @@ Public Class Pencere
     Private Sub PencereBilgileri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lwPencereDoldur()
         DataTableOlustur(False)
-        ' Navigation and delete buttons are enabled from the table count of dsPencere.
-        If dsPencere.Tables.Count > 1 Then
+        ' Navigation and delete buttons are enabled from the table count of the chosen set.
+        Dim ds As DataSet = IIf(pncdugumIndex = 0, dsPencere, dsIstPencere)
+        If ds.Tables.Count > 1 Then
             btnIleri.Enabled = True
             btnGeri.Enabled = False
             btnSil.Enabled = True
-        ElseIf dsPencere.Tables.Count = 1 Then
+        ElseIf ds.Tables.Count = 1 Then
             btnIleri.Enabled = False
             btnGeri.Enabled = False
             btnSil.Enabled = True
@@ -407,7 +408,7 @@ Public Class Pencere
                     ' Image 3 marks a hand-entered U value whose Satir and Sutun were saved as 0.
                     ' A fixed column is passed here instead of the stored ones.
                     If CInt(dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString) = 3 Then
-                        Call AciklamaYaz(0, 0, 9, True)
+                        Call AciklamaYaz(0, 0, 10, True)
                     Else
                         Call AciklamaYaz(txtUDegeri.Text, dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Satir").ToString, dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Sutun").ToString, True)
                     End If
@@ -428,7 +429,7 @@ Public Class Pencere
                     imgDuvar.Image = imgList.Images(CInt(dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString))
 
                     If CInt(dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString) = 3 Then
-                        Call AciklamaYaz(0, 0, 9, True)
+                        Call AciklamaYaz(0, 0, 10, True)
                     Else
                         Call AciklamaYaz(txtUDegeri.Text, dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Satir").ToString, dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Sutun").ToString, True)
                     End If
@@ -459,7 +460,7 @@ Public Class Pencere
                 ' Image 3 marks a hand-entered U value whose Satir and Sutun were saved as 0. A
                 ' fixed column is passed here instead of the stored ones.
                 If CInt(dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString) = 3 Then
-                    Call AciklamaYaz(0, 0, 9, True)
+                    Call AciklamaYaz(0, 0, 10, True)
                 Else
                     Call AciklamaYaz(txtUDegeri.Text, dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Satir").ToString, dsPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Sutun").ToString, True)
                 End If
@@ -480,7 +481,7 @@ Public Class Pencere
                 imgDuvar.Image = imgList.Images(CInt(dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString))
 
                 If CInt(dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Image").ToString) = 3 Then
-                    Call AciklamaYaz(0, 0, 9, True)
+                    Call AciklamaYaz(0, 0, 10, True)
                 Else
                     Call AciklamaYaz(txtUDegeri.Text, dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Satir").ToString, dsIstPencere.Tables(CInt(lblCount.Text) - 1).Rows(0).Item("Sutun").ToString, True)
                 End If
@@ -496,9 +497,10 @@ Public Class Pencere
     End Sub
     Private Sub txtAlan_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAlan.Leave
         If Not txtUDegeri.Text = "" Then
-            ' Saves under the name "Temp" with image 0 and row and column 0. Passing sutun 0 with
-            ' durum False sets only lblPencere.
-            Call TabloyaEkle(txtAlan.Text, txtUDegeri.Text, 0, "Temp", 0, 0)
+            ' Saves the new area under the window's name, keeping its image, row and column.
+            ' Passing sutun 0 with durum False sets only lblPencere.
+            Dim rw As DataRow = IIf(pncdugumIndex = 0, dsPencere, dsIstPencere).Tables(CInt(lblCount.Text) - 1).Rows(0)
+            Call TabloyaEkle(txtAlan.Text, txtUDegeri.Text, rw.Item("Image"), txtAdi.Text, rw.Item("Satir"), rw.Item("Sutun"))
             Call AciklamaYaz(txtUDegeri.Text, 0, 0, False)
         End If
     End Sub
