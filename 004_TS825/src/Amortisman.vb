@@ -85,9 +85,9 @@ Public Class Amortisman
 
     End Sub
     Public Sub Logon()
-        ' Thousand-separator dots are removed and the decimal comma becomes a dot, so "1.234,5" is
-        ' passed as "1234.5".
-        txtmy.Text = "+" & Myhesapla(NKDegeri, HUDegeri, Replace(Replace(txtDQ.Text, ".", ""), ",", "."))
+        ' Thousand-separator dots are removed and the decimal comma stays, so "1.234,5" is
+        ' passed as "1234,5".
+        txtmy.Text = "+" & Myhesapla(NKDegeri, HUDegeri, Replace(txtDQ.Text, ".", ""))
         AmortismanHesabiYapildi = True
     End Sub
     Private Sub Amortisman_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
@@ -142,7 +142,7 @@ Public Class Amortisman
         Dim t As String
         If d <> 0 Then
             s = CStr(d)
-            s = Mid(s, 2)
+            If d < 0 Then s = Mid(s, 2)
             x = InStr(s, ",")
             If x <> 0 Then
                 ' This cuts to three digits after the comma, with no rounding. Text without a

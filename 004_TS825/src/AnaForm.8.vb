@@ -161,13 +161,13 @@ Partial Public Class AnaForm
 
             ' Layers marked "10." are kept out of the summed before and after parts and only count
             ' through the two fixed strip rows.
-            For row = 0 To dtSeritKayan.Rows.Count - 1
+            For row = dtSeritKayan.Rows.Count - 1 To 0 Step -1
                 If Mid(Trim(dtSeritKayan.Rows(row).Item(1).ToString), 1, 3) = "10." Then
                     dtSeritKayan.Rows(row).Delete()
                 End If
             Next
 
-            For row = 0 To dtbolgeninUstu.Rows.Count - 1
+            For row = dtbolgeninUstu.Rows.Count - 1 To 0 Step -1
                 If Mid(Trim(dtbolgeninUstu.Rows(row).Item(1).ToString), 1, 3) = "10." Then
                     dtbolgeninUstu.Rows(row).Delete()
                 End If
@@ -400,7 +400,6 @@ Partial Public Class AnaForm
             FormLoaded = False
             Dim Splash As New System.Threading.Thread(AddressOf SplashGoster)
             Splash.Start()
-            Me.hlpProvider1.HelpNamespace = sHelpFile
             Me.ProjeTuruNedir = 0       'Hiçbir Proje Formu Seçilmedi
             'Menü Resimlerini Ayarla
             OfficeMenuPictureAyarla()

@@ -219,13 +219,15 @@ Partial Public Class SonucCizelgesiCift
             Next
         End If
 
-        ' Row shading, including the second-interface cell, follows column 3 alone.
+        ' Row shading follows column 3; the second-interface cell follows column 4.
         For i = 0 To 11
             If CDbl(p_YogusmaSuKutlesi(i, 3)) > 0 Then
                 ArrAy(i).BackColor = Color.LightGray
                 ArrT(i).BackColor = Color.LightGray
                 ArrN(i).BackColor = Color.LightGray
                 ArrMy(i).BackColor = Color.LightGray
+            End If
+            If CDbl(p_YogusmaSuKutlesi(i, 4)) > 0 Then
                 ArrMy2(i).BackColor = Color.LightGray
             End If
         Next
@@ -331,14 +333,14 @@ Partial Public Class SonucCizelgesiCift
                     YogusmaAylariString = YogusmaAylariString + p_YogusmaSuKutlesi(i, 0) + ","
                 End If
             Next
-            YogusmaAylariString = YogusmaAylariString.Substring(0, YogusmaAylariString.Length - 1)
+            YogusmaAylariString = YogusmaAylariString.TrimEnd(","c)
         Else
             For i = 0 To 11
                 If CDbl(p_YogusmaSuKutlesi(i, 4)) > 0 Then
                     YogusmaAylariString = YogusmaAylariString + p_YogusmaSuKutlesi(i, 0) + ","
                 End If
             Next
-            YogusmaAylariString = YogusmaAylariString.Substring(0, YogusmaAylariString.Length - 1)
+            YogusmaAylariString = YogusmaAylariString.TrimEnd(","c)
 
         End If
         Return YogusmaAylariString
@@ -352,7 +354,7 @@ Partial Public Class SonucCizelgesiCift
         Dim ToplamYogusma As Double = 0
         Dim sonuc As Boolean = True
         Dim i As Integer
-        If Arayuz Then
+        If Arayuz = 1 Then
             For i = 0 To 11
                 ToplamYogusma += CDbl(p_YogusmaSuKutlesi(i, 3))
             Next

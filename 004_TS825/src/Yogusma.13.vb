@@ -8,38 +8,37 @@ Partial Public Class Yogusma
 
         Rapor.Ds_yogusma1.YogusmaIndex.Rows.Clear()
 
-        ' The row count comes from dtNoktalar2 but the values are read from dtNoktalar, so
-        ' dtNoktalar must have at least that many rows.
+        ' Every point of dtNoktalar2 is copied, the inner surface and the indoor air included.
         For i As Integer = 0 To dtNoktalar2.Rows.Count - 1
 
             drKayit = Rapor.Ds_yogusma1.YogusmaIndex.NewRow
             ' Columns 0 to 24 are copied in the same order. CDbl throws on DBNull or
             ' non-numeric text, which stops the whole report.
-            drKayit(0) = CDbl(dtNoktalar.Rows(i)(0))
-            drKayit(1) = CDbl(dtNoktalar.Rows(i)(1))
-            drKayit(2) = CDbl(dtNoktalar.Rows(i)(2))
-            drKayit(3) = CDbl(dtNoktalar.Rows(i)(3))
-            drKayit(4) = CDbl(dtNoktalar.Rows(i)(4))
-            drKayit(5) = CDbl(dtNoktalar.Rows(i)(5))
-            drKayit(6) = CDbl(dtNoktalar.Rows(i)(6))
-            drKayit(7) = CDbl(dtNoktalar.Rows(i)(7))
-            drKayit(8) = CDbl(dtNoktalar.Rows(i)(8))
-            drKayit(9) = CDbl(dtNoktalar.Rows(i)(9))
-            drKayit(10) = CDbl(dtNoktalar.Rows(i)(10))
-            drKayit(11) = CDbl(dtNoktalar.Rows(i)(11))
-            drKayit(12) = CDbl(dtNoktalar.Rows(i)(12))
-            drKayit(13) = CDbl(dtNoktalar.Rows(i)(13))
-            drKayit(14) = CDbl(dtNoktalar.Rows(i)(14))
-            drKayit(15) = CDbl(dtNoktalar.Rows(i)(15))
-            drKayit(16) = CDbl(dtNoktalar.Rows(i)(16))
-            drKayit(17) = CDbl(dtNoktalar.Rows(i)(17))
-            drKayit(18) = CDbl(dtNoktalar.Rows(i)(18))
-            drKayit(19) = CDbl(dtNoktalar.Rows(i)(19))
-            drKayit(20) = CDbl(dtNoktalar.Rows(i)(20))
-            drKayit(21) = CDbl(dtNoktalar.Rows(i)(21))
-            drKayit(22) = CDbl(dtNoktalar.Rows(i)(22))
-            drKayit(23) = CDbl(dtNoktalar.Rows(i)(23))
-            drKayit(24) = CDbl(dtNoktalar.Rows(i)(24))
+            drKayit(0) = CDbl(dtNoktalar2.Rows(i)(0))
+            drKayit(1) = CDbl(dtNoktalar2.Rows(i)(1))
+            drKayit(2) = CDbl(dtNoktalar2.Rows(i)(2))
+            drKayit(3) = CDbl(dtNoktalar2.Rows(i)(3))
+            drKayit(4) = CDbl(dtNoktalar2.Rows(i)(4))
+            drKayit(5) = CDbl(dtNoktalar2.Rows(i)(5))
+            drKayit(6) = CDbl(dtNoktalar2.Rows(i)(6))
+            drKayit(7) = CDbl(dtNoktalar2.Rows(i)(7))
+            drKayit(8) = CDbl(dtNoktalar2.Rows(i)(8))
+            drKayit(9) = CDbl(dtNoktalar2.Rows(i)(9))
+            drKayit(10) = CDbl(dtNoktalar2.Rows(i)(10))
+            drKayit(11) = CDbl(dtNoktalar2.Rows(i)(11))
+            drKayit(12) = CDbl(dtNoktalar2.Rows(i)(12))
+            drKayit(13) = CDbl(dtNoktalar2.Rows(i)(13))
+            drKayit(14) = CDbl(dtNoktalar2.Rows(i)(14))
+            drKayit(15) = CDbl(dtNoktalar2.Rows(i)(15))
+            drKayit(16) = CDbl(dtNoktalar2.Rows(i)(16))
+            drKayit(17) = CDbl(dtNoktalar2.Rows(i)(17))
+            drKayit(18) = CDbl(dtNoktalar2.Rows(i)(18))
+            drKayit(19) = CDbl(dtNoktalar2.Rows(i)(19))
+            drKayit(20) = CDbl(dtNoktalar2.Rows(i)(20))
+            drKayit(21) = CDbl(dtNoktalar2.Rows(i)(21))
+            drKayit(22) = CDbl(dtNoktalar2.Rows(i)(22))
+            drKayit(23) = CDbl(dtNoktalar2.Rows(i)(23))
+            drKayit(24) = CDbl(dtNoktalar2.Rows(i)(24))
 
             Rapor.Ds_yogusma1.YogusmaIndex.Rows.Add(drKayit)
             drKayit = Nothing

@@ -540,6 +540,8 @@ Partial Public Class Yogusma
         dtCizelge3RPT12Ay.Columns.Add("AySatir20", Type.GetType("System.String"))
         dtCizelge3RPT12Ay.Columns.Add("AySatir21", Type.GetType("System.String"))
         dtCizelge3RPT12Ay.Columns.Add("AySatir22", Type.GetType("System.String"))
+        dtCizelge3RPT12Ay.Columns.Add("AySatir23", Type.GetType("System.String"))
+        dtCizelge3RPT12Ay.Columns.Add("AySatir24", Type.GetType("System.String"))
     End Sub
 
 
