@@ -29,6 +29,8 @@ Partial Public Class AnaForm
         Dim alanAdi As String
         ' File.CreateText creates the file or overwrites an existing one, and writes UTF-8.
         Dim sw As System.IO.TextWriter = System.IO.File.CreateText(projeadi)
+        ' DosyadanOku splits on CR LF, so every line ends with it on any system.
+        sw.NewLine = vbNewLine
 
         ' Write file header.
         sw.WriteLine(Replace(projeadi, IK_TNM.TanimFonksiyonlari.AppPath, "") & "::valtevan")
