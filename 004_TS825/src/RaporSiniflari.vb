@@ -52,12 +52,8 @@ End Class
 Public Class CizelgeRaporu
     Inherits ReportDocument
 
-    Public Sub New()
-        MyBase.New(Split("Msj Mesaj Ay1 Ay2 Ay3 Ay4 Ay5 Ay6 Ay7 Ay8 Ay9 Ay10"))
-    End Sub
-
-    Protected Sub New(ByVal ParamArray FormulAdlari() As String)
-        MyBase.New(FormulAdlari)
+    Public Sub New(Optional ByVal FormulAdlari As String = "Msj Mesaj Ay1 Ay2 Ay3 Ay4 Ay5 Ay6 Ay7 Ay8 Ay9 Ay10")
+        MyBase.New(Split(FormulAdlari))
     End Sub
 End Class
 
@@ -97,7 +93,7 @@ End Class
 Public Class RptCizelge11Ay
     Inherits CizelgeRaporu
     Public Sub New()
-        MyBase.New(Split("Msj Mesaj Ay1 Ay2 Ay3 Ay4 Ay5 Ay6 Ay7 Ay8 Ay9 Ay10 Ay11 Ay12"))
+        MyBase.New("Msj Mesaj Ay1 Ay2 Ay3 Ay4 Ay5 Ay6 Ay7 Ay8 Ay9 Ay10 Ay11 Ay12")
     End Sub
 End Class
 

@@ -10,8 +10,6 @@ namespace CrystalDecisions.CrystalReports.Engine
     {
         private readonly DataDefinition dataDefinition = new DataDefinition();
 
-        public ReportDocument() { }
-
         // A report class declares its formula fields by name.
         protected ReportDocument(params string[] formulaNames)
         {
