@@ -51,13 +51,22 @@ namespace CrystalDecisions.Windows.Forms
                 return;
             var lines = new System.Collections.Generic.List<string>();
             foreach (FormulaFieldDefinition field in report.DataDefinition.FormulaFields)
-                lines.Add(field.Name + ": " + field.Text);
+            {
+                // A quoted formula is a string literal: its value is the text inside the quotes.
+                string text = field.Text;
+                if (text.Length >= 2 && text.StartsWith("\"") && text.EndsWith("\""))
+                    text = text.Substring(1, text.Length - 2);
+                lines.Add(field.Name + ": " + text);
+            }
             formulas.Lines = lines.ToArray();
+            // Of a data set, the first table that holds rows.
+            DataTable table = report.DataSource as DataTable;
             DataSet dataSet = report.DataSource as DataSet;
-            if (dataSet != null && dataSet.Tables.Count > 0)
-                rows.DataSource = dataSet.Tables[0];
-            else
-                rows.DataSource = report.DataSource as DataTable;
+            if (dataSet != null)
+                foreach (DataTable t in dataSet.Tables)
+                    if (table == null || table.Rows.Count == 0)
+                        table = t;
+            rows.DataSource = table;
         }
     }
 }
