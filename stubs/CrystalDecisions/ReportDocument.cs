@@ -11,7 +11,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         private readonly DataDefinition dataDefinition = new DataDefinition();
 
         // A report class declares its formula fields by name.
-        protected ReportDocument(params string[] formulaNames)
+        public ReportDocument(params string[] formulaNames)
         {
             foreach (string name in formulaNames)
                 dataDefinition.FormulaFields.Add(new FormulaFieldDefinition(name));
