@@ -102,7 +102,7 @@ End Class
 Public Class DSCizelge12Ay
     Inherits CizelgeVeriSeti
     Public Sub New()
-        MyBase.New("Cizelge12Ay", 22)
+        MyBase.New("Cizelge12Ay", 24)
     End Sub
 End Class
 
