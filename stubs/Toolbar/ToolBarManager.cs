@@ -1,5 +1,5 @@
 // Stand-in for XPToolsControl.rpaulo.toolbar.ToolBarManager (AnaForm's toolbar holder): AddControl
-// docks the toolbar on the given edge of the holder. Only the members TS825 calls.
+// docks the toolbar along the whole given edge of the holder. Only the members TS825 calls.
 using System.Windows.Forms;
 
 namespace XPToolsControl.rpaulo.toolbar
@@ -14,6 +14,7 @@ namespace XPToolsControl.rpaulo.toolbar
         {
             control.Dock = dock;
             holder.Controls.Add(control);
+            control.SendToBack(); // docked first, so it spans the whole edge
         }
     }
 }
