@@ -25,6 +25,8 @@ Partial Public Class AnaForm
 
 #Region "Formlar"
 
+    Dim frmOdaYuksekligi As OdaYuksekligi
+
 #End Region
 
 #End Region
@@ -227,7 +229,140 @@ zortaklaZort:
     End Sub
 
     Public Sub OdaYuksekligiDataAktar()
+        If Not frmOdaYuksekligi Is Nothing Then
+            If frmOdaYuksekligi.cmbBinalar.SelectedIndex >= 0 Then
+                Me._SaveFile.__OzgulDegerler_cmbBinalar = frmOdaYuksekligi.cmbBinalar.SelectedIndex
+                Me._SaveFile.__OzgulDegerler_cmbBinalarText = frmOdaYuksekligi.cmbBinalar.Text
+            End If
+            Me._SaveFile.__OzgulDegerler_rdbBuyukYukseklik = IIf(frmOdaYuksekligi.rdbBuyukYukseklik.Checked, 1, 0)
+            Me._SaveFile.__OzgulDegerler_rdbDogal = IIf(frmOdaYuksekligi.rdbDogal.Checked, 1, 0)
+            ' An empty text box is stored as 0, as in ParametreDataAktar.
+            Me._SaveFile.__OzgulDegerler_txtAToplam = IIf(frmOdaYuksekligi.txtAToplam.Text = "", 0, frmOdaYuksekligi.txtAToplam.Text)
+            Me._SaveFile.__OzgulDegerler_txtVBrut = IIf(frmOdaYuksekligi.txtVBrut.Text = "", 0, frmOdaYuksekligi.txtVBrut.Text)
+            Me._SaveFile.__OzgulDegerler_txtAV = IIf(frmOdaYuksekligi.txtAV.Text = "", 0, frmOdaYuksekligi.txtAV.Text)
+            Me._SaveFile.__OzgulDegerler_txtTi = IIf(frmOdaYuksekligi.txtTi.Text = "", 0, frmOdaYuksekligi.txtTi.Text)
+            Me._SaveFile.__OzgulDegerler_txtHi = IIf(frmOdaYuksekligi.txtHi.Text = "", 0, frmOdaYuksekligi.txtHi.Text)
+            Me._SaveFile.__OzgulDegerler_txtNh = IIf(frmOdaYuksekligi.txtNh.Text = "", 0, frmOdaYuksekligi.txtNh.Text)
+            Me._SaveFile.__OzgulDegerler_txtHh = IIf(frmOdaYuksekligi.txtHh.Text = "", 0, frmOdaYuksekligi.txtHh.Text)
+            Me._SaveFile.__OzgulDegerler_txtH = IIf(frmOdaYuksekligi.txtH.Text = "", 0, frmOdaYuksekligi.txtH.Text)
+            Me._SaveFile.__OzgulDegerler_txtHesaplananQ = IIf(frmOdaYuksekligi.txtHesaplananQ.Text = "", 0, frmOdaYuksekligi.txtHesaplananQ.Text)
+        End If
+        frmOdaYuksekligi = Nothing
+    End Sub
 
+    ''' <summary>
+    ''' The district is kept in _Proje_cmbilceID, which every other page takes as its IlceID and
+    ''' the calculation turns into the climate region with BolgeGetir.
+    ''' </summary>
+    Public Sub ProjeDataAktar()
+        If Not frmProje Is Nothing Then
+            Me._SaveFile._Proje_txtSahibi = frmProje.txtSahibi.Text
+            Me._SaveFile._Proje_txtKullanimAmaci = frmProje.txtKullanimAmaci.Text
+            ' The building's use is its building type, which page 15 and the calculation read.
+            If frmProje.txtKullanimAmaci.SelectedIndex >= 0 Then
+                Me._SaveFile.__OzgulDegerler_cmbBinalar = frmProje.txtKullanimAmaci.SelectedIndex
+                Me._SaveFile.__OzgulDegerler_cmbBinalarText = frmProje.txtKullanimAmaci.Text
+            End If
+            Me._SaveFile._Proje_txtKatAdedi = frmProje.txtKatAdedi.Text
+            If IsNumeric(frmProje.cmbilID.SelectedValue) Then
+                Me._SaveFile._Proje_cmbilID = frmProje.cmbilID.SelectedValue
+                Me._SaveFile.__Proje_ilIDText = frmProje.cmbilID.Text
+            End If
+            If IsNumeric(frmProje.cmbilceID.SelectedValue) Then
+                Me._SaveFile._Proje_cmbilceID = frmProje.cmbilceID.SelectedValue
+                Me._SaveFile.__Proje_ilceIDText = frmProje.cmbilceID.Text
+            End If
+            Me._SaveFile._Proje_txtMahalle = frmProje.txtMahalle.Text
+            Me._SaveFile._Proje_txtSokak = frmProje.txtSokak.Text
+            Me._SaveFile._Proje_txtPafta = frmProje.txtPafta.Text
+            Me._SaveFile._Proje_txtAda = frmProje.txtAda.Text
+            Me._SaveFile._Proje_txtParsel = frmProje.txtParsel.Text
+            Me._SaveFile._Proje_txtAdiSoyadi = frmProje.txtAdiSoyadi.Text
+            Me._SaveFile._Proje_txtUnvani = frmProje.txtUnvani.Text
+            Me._SaveFile._Proje_txtSicilNo = frmProje.txtSicilNo.Text
+            Me._SaveFile._Proje_txtKurulusu = frmProje.txtKurulusu.Text
+            Me._SaveFile._Proje_txtImza = frmProje.txtImza.Text
+            Me._SaveFile._Proje_txtAmortismanUP = IIf(IsNumeric(frmProje.txtAmortismanUP.Text), frmProje.txtAmortismanUP.Text, 0)
+            Me._SaveFile._Proje_EnerjiKazanciTipiP = IIf(frmProje.rdbNormal.Checked, "Normal", "Yüksek")
+        End If
+        frmProje = Nothing
+    End Sub
+
+    Public Sub IsiKoprusuDataAktar()
+        If Not frmIsiKoprusu Is Nothing Then
+            Me._SaveFile.__IsiKoprusu_ListBoxString = frmIsiKoprusu.ListBoxStringGetir()
+            Me._SaveFile.__IsiKoprusu_OtherString = frmIsiKoprusu.OtherStringGetir()
+            Me._SaveFile.__IsiKoprusu_IsiKoprusuGetir = frmIsiKoprusu.IsiKoprusuGetir()
+        End If
+        frmIsiKoprusu = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Page 1, project information.
+    ''' </summary>
+    Public Sub Proj_1()
+        __Page = 1
+        frmProje = New Proje
+        frmProje.MdiParent = Me
+        frmProje.BinaGetir()
+        frmProje.txtSahibi.Text = _SaveFile._Proje_txtSahibi
+        frmProje.txtKullanimAmaci.SelectedIndex = frmProje.txtKullanimAmaci.FindStringExact(_SaveFile.__OzgulDegerler_cmbBinalarText)
+        frmProje.txtKatAdedi.Text = _SaveFile._Proje_txtKatAdedi
+        frmProje.cmbilID.SelectedValue = _SaveFile._Proje_cmbilID
+        frmProje.cmbilceID.SelectedValue = _SaveFile._Proje_cmbilceID
+        frmProje.txtMahalle.Text = _SaveFile._Proje_txtMahalle
+        frmProje.txtSokak.Text = _SaveFile._Proje_txtSokak
+        frmProje.txtPafta.Text = _SaveFile._Proje_txtPafta
+        frmProje.txtAda.Text = _SaveFile._Proje_txtAda
+        frmProje.txtParsel.Text = _SaveFile._Proje_txtParsel
+        frmProje.txtAdiSoyadi.Text = _SaveFile._Proje_txtAdiSoyadi
+        frmProje.txtUnvani.Text = _SaveFile._Proje_txtUnvani
+        frmProje.txtSicilNo.Text = _SaveFile._Proje_txtSicilNo
+        frmProje.txtKurulusu.Text = _SaveFile._Proje_txtKurulusu
+        frmProje.txtImza.Text = _SaveFile._Proje_txtImza
+        frmProje.txtAmortismanUP.Text = _SaveFile._Proje_txtAmortismanUP
+        frmProje.rdbYuksek.Checked = (_SaveFile._Proje_EnerjiKazanciTipiP <> "Normal")
+        frmProje.WindowState = FormWindowState.Maximized
+        frmProje.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Page 15. A toplam and Hi are taken anew from the entered components, Ti follows the
+    ''' building type, and the rest is computed again when V brüt is known.
+    ''' </summary>
+    Public Sub OdaYuksekligi_15()
+        __Page = 15
+        frmOdaYuksekligi = New OdaYuksekligi
+        frmOdaYuksekligi.MdiParent = Me
+        frmOdaYuksekligi.IlceID = _SaveFile._Proje_cmbilceID
+        Try
+            _SaveFile.__OzgulDegerler_txtAToplam = Split(ParametreleriGetir(), "|")(0)
+            _SaveFile.__OzgulDegerler_txtHi = HiGetir()
+        Catch ex As Exception
+        End Try
+        frmOdaYuksekligi.cmbBinalar.SelectedIndex = frmOdaYuksekligi.cmbBinalar.FindStringExact(_SaveFile.__OzgulDegerler_cmbBinalarText)
+        frmOdaYuksekligi.rdbBuyukYukseklik.Checked = (_SaveFile.__OzgulDegerler_rdbBuyukYukseklik = 1)
+        frmOdaYuksekligi.rdbMekanik.Checked = (_SaveFile.__OzgulDegerler_rdbDogal <> 1)
+        frmOdaYuksekligi.txtAToplam.Text = _SaveFile.__OzgulDegerler_txtAToplam
+        frmOdaYuksekligi.txtHi.Text = _SaveFile.__OzgulDegerler_txtHi
+        If _SaveFile.__OzgulDegerler_txtVBrut <> 0 Then
+            frmOdaYuksekligi.txtVBrut.Text = _SaveFile.__OzgulDegerler_txtVBrut
+            frmOdaYuksekligi.Hesapla()
+        End If
+        frmOdaYuksekligi.WindowState = FormWindowState.Maximized
+        frmOdaYuksekligi.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Page 21, heat bridges.
+    ''' </summary>
+    Public Sub IsiKoprusu_21()
+        __Page = 21
+        frmIsiKoprusu = New IsiKoprusu
+        frmIsiKoprusu.MdiParent = Me
+        frmIsiKoprusu.DegerleriYukle(_SaveFile.__IsiKoprusu_ListBoxString, _SaveFile.__IsiKoprusu_OtherString)
+        frmIsiKoprusu.WindowState = FormWindowState.Maximized
+        frmIsiKoprusu.Show()
     End Sub
 
     Public Sub ParametreDataAktar()

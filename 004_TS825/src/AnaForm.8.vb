@@ -239,7 +239,7 @@ Partial Public Class AnaForm
     ''' Column order DM, MalzemeAdi, Lamda, µ must stay fixed, because rows are filled by position
     ''' from source columns 1-4.
     ''' </summary>
-    Public Function AsmolenTablosuOlustur() As DataTable
+    Public Shared Function AsmolenTablosuOlustur() As DataTable
         Dim dtSayfa As New DataTable
 
         Dim DM As New DataColumn("DM")

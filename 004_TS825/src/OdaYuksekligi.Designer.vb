@@ -191,6 +191,7 @@ Partial Class OdaYuksekligi
         Me.txtTi.Name = "txtTi"
         Me.txtTi.Size = New System.Drawing.Size(120, 20)
         Me.txtTi.Text = ""
+        Me.txtTi.ReadOnly = True
         '
         'lblHi
         '

@@ -58,6 +58,10 @@ Public Class OdaYuksekligi
     End Sub
 
     Private Sub btnHesapla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHesapla.Click
+        Hesapla()
+    End Sub
+
+    Public Sub Hesapla()
         If Not IsNumeric(txtVBrut.Text) OrElse CDbl(txtVBrut.Text) = 0 OrElse Not IsNumeric(txtNh.Text) Then
             MessageBox.Show("Lütfen V brüt ve nh değerlerini giriniz.", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -75,7 +79,7 @@ Public Class OdaYuksekligi
         End Try
     End Sub
 
-    Private Sub txtSayi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVBrut.KeyPress, txtTi.KeyPress, txtNh.KeyPress
+    Private Sub txtSayi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVBrut.KeyPress, txtNh.KeyPress
         ' Digits, backspace and one comma as the decimal separator.
         Select Case Asc(e.KeyChar)
             Case 48 To 57, 8
