@@ -107,7 +107,7 @@ Partial Public Class AnaForm
         Me.frmMalzeme.KesitGoruntuleriAyarla(Me.frmMalzeme.dsVeri.Tables(0))
         'Hesaplanan Değerler Yazı kutusuna yukarıda okunduğu için  dataTabloAU ve ASM dataTablolarını aktarmaya gerek yoktur. 
         Me.frmMalzeme.WindowState = FormWindowState.Maximized
-        DigerTablolardaDonatiliVarMi()
+        Me.frmMalzeme.DigerTablolardaDonatiliVarMi()
         ' The copied material grid is handed over only when it has exactly four columns. Otherwise
         ' dtKopyalananMlz keeps whatever the new form starts with. The ceiling and floor methods
         ' pass it with no check.
@@ -226,7 +226,7 @@ Partial Public Class AnaForm
         'Question5'in VeriTablosuna ekleyecek
         Me.frmMalzeme.dsVeri = Me._SaveFile.Malzeme_TavanCatiliKullanilan
         Me.frmMalzeme.dsVeriAU = Me._SaveFile.Malzeme_TavanCatiliKullanilanAU
-        Me.frmMalzeme.dsVeriASM = Me._SaveFile.Malzeme_TavanCatiliKullanilanAU
+        Me.frmMalzeme.dsVeriASM = Me._SaveFile.Malzeme_TavanCatiliKullanilanASM
         Me.frmMalzeme.IlceID = Me._SaveFile._Proje_cmbilceID
         Me.frmMalzeme.IlceID = Me._SaveFile._Proje_cmbilceID
         'lblCount değeri  Olulşturulacak tabloyu gösterir..
