@@ -31,4 +31,35 @@ Partial Class GunesDialog
     Friend WithEvents txtFc As System.Windows.Forms.TextBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents txtFf As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents lblD8 As System.Windows.Forms.Label
+    Friend WithEvents lblD10 As System.Windows.Forms.Label
+    Friend WithEvents lblD12 As System.Windows.Forms.Label
+    Friend WithEvents lblD13 As System.Windows.Forms.Label
+    Friend WithEvents lblD14 As System.Windows.Forms.Label
+    Friend WithEvents lblD15 As System.Windows.Forms.Label
+    Friend WithEvents lblD16 As System.Windows.Forms.Label
+    Friend WithEvents lblD17 As System.Windows.Forms.Label
+    Friend WithEvents lblD18 As System.Windows.Forms.Label
+    Friend WithEvents lblD19 As System.Windows.Forms.Label
+    Friend WithEvents lblD20 As System.Windows.Forms.Label
+    Friend WithEvents picBoxCikma As System.Windows.Forms.PictureBox
+    Friend WithEvents picBoxSove As System.Windows.Forms.PictureBox
+    Friend WithEvents picBoxUfuk As System.Windows.Forms.PictureBox
 End Class

@@ -85,4 +85,50 @@ Partial Public Class GunesDialog
     Friend WithEvents lblA2 As System.Windows.Forms.Label
 #End Region
 
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ' Çizelge 3a-3d: the clicked value goes to its factor box.
+    Private Sub lblA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblA1.Click, lblA2.Click, lblA3.Click, lblA4.Click, lblA5.Click, lblA6.Click, lblA7.Click, lblA8.Click, lblA9.Click, lblA10.Click, lblA11.Click, lblA12.Click, lblA13.Click, lblA14.Click, lblA15.Click
+        txtFh.Text = sender.Text
+    End Sub
+
+    Private Sub lblB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblB1.Click, lblB2.Click, lblB3.Click, lblB4.Click, lblB5.Click, lblB6.Click, lblB7.Click, lblB8.Click, lblB9.Click, lblB10.Click, lblB11.Click, lblB12.Click
+        txtFg.Text = sender.Text
+    End Sub
+
+    Private Sub lblC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblC1.Click, lblC2.Click, lblC3.Click, lblC4.Click, lblC5.Click, lblC6.Click, lblC7.Click, lblC8.Click, lblC9.Click, lblC10.Click, lblC11.Click, lblC12.Click
+        txtFf.Text = sender.Text
+    End Sub
+
+    Private Sub lblD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblD2.Click, lblD4.Click, lblD6.Click, lblD8.Click, lblD10.Click, lblD12.Click, lblD14.Click, lblD16.Click, lblD18.Click, lblD20.Click
+        txtFc.Text = sender.Text
+    End Sub
+
+    ' r = Fh x Fg x Ff x Fc
+    Private Sub btn_Hesapla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Hesapla.Click
+        txtRJAY.Text = Math.Round(CDbl(txtFh.Text) * CDbl(txtFg.Text) * CDbl(txtFf.Text) * CDbl(txtFc.Text), 2)
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.DialogResult = DialogResult.Cancel
+    End Sub
+
 End Class

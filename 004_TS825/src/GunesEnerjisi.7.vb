@@ -16,7 +16,7 @@ Partial Public Class GunesEnerjisi
     ''' no Try here, so an exception from either one escapes Load.
     ''' </summary>
     Private Sub GunesEnerjisi_Load(ByVal sender As System.Object, _
-                                ByVal e As System.EventArgs)
+                                ByVal e As System.EventArgs) Handles MyBase.Load
         GizliBilgiler()
         ToplamPencereAlanlari()
         GirilmisAlanDegerleri()
@@ -27,7 +27,7 @@ Partial Public Class GunesEnerjisi
     ''' entered values are recomputed on both.
     ''' </summary>
     Private Sub GunesEnerjisi_VisibleChanged(sender As Object, _
-        e As EventArgs)
+        e As EventArgs) Handles Me.VisibleChanged
         ' This call sits outside the Try, so an exception from positioning still propagates. Only
         ' the two refresh calls below are guarded.
         Call IK_TNM.TanimFonksiyonlari.SetFormPosition(Me)
@@ -156,70 +156,70 @@ Partial Public Class GunesEnerjisi
     ''' "0,8" under a comma-decimal culture.
     ''' </summary>
     Private Sub rdbDoguRAy080_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs)
+                ByVal e As System.EventArgs) Handles rdbDoguRAy080.CheckedChanged
         txtRDogu.Text = 0.8
     End Sub
 
     Private Sub rdbDoguRAy060_CheckedChanged(ByVal sender As System.Object, _
-                     ByVal e As System.EventArgs)
+                     ByVal e As System.EventArgs) Handles rdbDoguRAy060.CheckedChanged
         txtRDogu.Text = 0.6
     End Sub
 
 
     Private Sub rdbDoguRAy050_CheckedChanged(ByVal sender As System.Object, _
-                         ByVal e As System.EventArgs)
+                         ByVal e As System.EventArgs) Handles rdbDoguRAy050.CheckedChanged
         txtRDogu.Text = 0.5
     End Sub
 
     Private Sub rdbBatiRAy080_CheckedChanged(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles rdbBatiRAy080.CheckedChanged
         txtRBati.Text = 0.8
     End Sub
 
 
     Private Sub rdbBatiRAy060_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbBatiRAy060.CheckedChanged
         txtRBati.Text = 0.6
     End Sub
 
 
     Private Sub rdbBatiRAy050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbBatiRAy050.CheckedChanged
         txtRBati.Text = 0.5
     End Sub
 
     Private Sub rdbGuneyRAy080_CheckedChanged(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles rdbGuneyRAy080.CheckedChanged
         txtRGuney.Text = 0.8
     End Sub
 
 
     Private Sub rdbGuneyRAy060_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbGuneyRAy060.CheckedChanged
         txtRGuney.Text = 0.6
     End Sub
 
 
     Private Sub rdbGuneyRAy050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbGuneyRAy050.CheckedChanged
         txtRGuney.Text = 0.5
     End Sub
 
 
     Private Sub rdbKuzeyRAy080_CheckedChanged(ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles rdbKuzeyRAy080.CheckedChanged
         txtRKuzey.Text = 0.8
     End Sub
 
 
     Private Sub rdbKuzeyRAy060_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbKuzeyRAy060.CheckedChanged
         txtRKuzey.Text = 0.6
     End Sub
 
 
     Private Sub rdbKuzeyRAy050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbKuzeyRAy050.CheckedChanged
         txtRKuzey.Text = 0.5
     End Sub
 
@@ -320,70 +320,70 @@ Partial Public Class GunesEnerjisi
     ''' current culture.
     ''' </summary>
     Private Sub rdbDoguG085_CheckedChanged(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles rdbDoguG085.CheckedChanged
         txtGDogu.Text = 0.85
     End Sub
 
 
     Private Sub rdbDoguG075_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbDoguG075.CheckedChanged
         txtGDogu.Text = 0.75
     End Sub
 
     Private Sub rdbDoguG050_CheckedChanged(ByVal sender As System.Object, _
-                    ByVal e As System.EventArgs)
+                    ByVal e As System.EventArgs) Handles rdbDoguG050.CheckedChanged
         txtGDogu.Text = 0.5
     End Sub
 
     Private Sub rdbBatiG085_CheckedChanged(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles rdbBatiG085.CheckedChanged
         txtGBati.Text = 0.85
     End Sub
 
 
     Private Sub rdbBatiG075_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbBatiG075.CheckedChanged
         txtGBati.Text = 0.75
     End Sub
 
 
     Private Sub rdbBatiG050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbBatiG050.CheckedChanged
         txtGBati.Text = 0.5
     End Sub
 
     Private Sub rdbGuneyG085_CheckedChanged(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles rdbGuneyG085.CheckedChanged
         txtGGuney.Text = 0.85
     End Sub
 
 
     Private Sub rdbGuneyG075_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbGuneyG075.CheckedChanged
         txtGGuney.Text = 0.75
     End Sub
 
 
     Private Sub rdbGuneyG050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbGuneyG050.CheckedChanged
         txtGGuney.Text = 0.5
     End Sub
 
 
     Private Sub rdbKuzeyG085_CheckedChanged(ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles rdbKuzeyG085.CheckedChanged
         txtGKuzey.Text = 0.85
     End Sub
 
 
     Private Sub rdbKuzeyG075_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbKuzeyG075.CheckedChanged
         txtGKuzey.Text = 0.75
     End Sub
 
 
     Private Sub rdbKuzeyG050_CheckedChanged(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles rdbKuzeyG050.CheckedChanged
         txtGKuzey.Text = 0.5
     End Sub
 
@@ -487,7 +487,7 @@ Partial Public Class GunesEnerjisi
     ''' area boxes, not just the one that changed, so it stays right whichever box is edited.
     ''' </summary>
     Private Sub txtDoguAp_TextChanged(ByVal sender As System.Object, _
-                            ByVal e As System.EventArgs)
+                            ByVal e As System.EventArgs) Handles txtDoguAp.TextChanged
         grpDogu1.Enabled = True
         grpDogu2.Enabled = True
 

@@ -122,7 +122,7 @@ Partial Public Class GunesEnerjisi
     ''' <summary>
     ''' This key filter for a decimal input admits digits, Backspace, Enter and a single comma.
     ''' </summary>
-    Private Sub txtDoguAp_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDoguAp_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDoguAp.KeyPress
         ' Asc gives the character code. Any code outside the digits, Backspace, Enter and the
         ' comma matches no case above and is rejected.
         Dim karakter As Integer = Asc(e.KeyChar)
@@ -770,7 +770,7 @@ Partial Public Class GunesEnerjisi
     ''' When focus leaves the window area box, the text is normalised, and a zero area disables both
     ''' Dogu groups.
     ''' </summary>
-    Private Sub txtDoguAp_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtDoguAp_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDoguAp.Leave
         ' An empty or non-numeric area, such as pasted text that skipped the key filter, becomes
         ' "0" before the check below.
         If txtDoguAp.Text = "" Or IsNumeric(txtDoguAp.Text) = False Then txtDoguAp.Text = "0"
@@ -827,6 +827,11 @@ Partial Public Class GunesEnerjisi
     Private Sub txtGuneyBatiAp_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGuneyBatiAp.Leave
         If txtGuneyBatiAp.Text = "" Or IsNumeric(txtGuneyBatiAp.Text) = False Then txtGuneyBatiAp.Text = "0"
         If txtGuneyBatiAp.Text = "0" Then grpGuneyBati1.Enabled = False : grpGuneyBati2.Enabled = False
+    End Sub
+
+    Private Sub txtYatayAp_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYatayAp.Leave
+        If txtYatayAp.Text = "" Or IsNumeric(txtYatayAp.Text) = False Then txtYatayAp.Text = "0"
+        If txtYatayAp.Text = "0" Then grpYatay1.Enabled = False : grpYatay2.Enabled = False
     End Sub
 
 End Class

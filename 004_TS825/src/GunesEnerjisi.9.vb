@@ -741,4 +741,111 @@ Partial Public Class GunesEnerjisi
         txtToplam.Text = CStr(CDbl(txtDoguAp.Text) + CDbl(txtBatiAp.Text) + CDbl(txtKuzeyAp.Text) + CDbl(txtGuneyAp.Text) + CDbl(txtKuzeyDoguAp.Text) + CDbl(txtKuzeyBatiAp.Text) + CDbl(txtGuneyDoguAp.Text) + CDbl(txtGuneyBatiAp.Text) + CDbl(txtYatayAp.Text))
     End Sub
 
+    ''' <summary>
+    ''' _dizi holds the windows of the window pages as "Ad|Alan". They fill the list, and their areas
+    ''' add up to lblToplamA.
+    ''' </summary>
+    Public Sub ToplamPencereAlanlari()
+        Dim Toplam As Double = 0
+        cmbPencereList.Items.Clear()
+        If Not _dizi Is Nothing Then
+            For Each Pencere As String In _dizi
+                cmbPencereList.Items.Add(Split(Pencere, "|")(0))
+                Toplam = Toplam + Split(Pencere, "|")(1)
+            Next
+        End If
+        lblToplamA.Text = Toplam
+        If cmbPencereList.Items.Count > 0 Then cmbPencereList.SelectedIndex = 0
+    End Sub
+
+    ' The areas entered here for every window, as AnaForm.PencereCheck adds them.
+    Public Sub GirilmisAlanDegerleri()
+        Dim Toplam As Double = 0
+        If Not dsGunesIsiKazanci Is Nothing Then
+            For Each dt As DataTable In dsGunesIsiKazanci.Tables
+                For Each Alan As String In Split(dt.Rows(0).Item(2).ToString, "|")
+                    Toplam = Toplam + Alan
+                Next
+            Next
+        End If
+        lblEnterA.Text = Toplam
+    End Sub
+
+    Private Sub cmbPencereList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPencereList.SelectedIndexChanged
+        If dsGunesIsiKazanci.Tables.Contains(cmbPencereList.Text) Then
+            With dsGunesIsiKazanci.Tables(cmbPencereList.Text).Rows(0)
+                PencereElemanlariniDagitII(.Item(0).ToString, .Item(1).ToString, .Item(2).ToString)
+            End With
+        Else
+            PencereElemanlariniDagitII("1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8", _
+                                       "1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85", _
+                                       "0|0|0|0|0|0|0|0|0")
+        End If
+    End Sub
+
+    ' One entry of RDegeri/GDegeri as PencereElemanlariniDagitII reads it: three preset flags, the
+    ' custom flag and the value.
+    Private Function SecimDizisi(ByVal rdb1 As RadioButton, ByVal rdb2 As RadioButton, ByVal rdb3 As RadioButton, ByVal chk As CheckBox, ByVal txt As TextBox) As String
+        Return IIf(rdb1.Checked, 1, 0) & "|" & IIf(rdb2.Checked, 1, 0) & "|" & IIf(rdb3.Checked, 1, 0) & "|" & IIf(chk.Checked, 1, 0) & "|" & txt.Text
+    End Function
+
+    Private Sub btnDegerleriAta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDegerleriAta.Click
+        If cmbPencereList.SelectedIndex = -1 Then Exit Sub
+        If Not dsGunesIsiKazanci.Tables.Contains(cmbPencereList.Text) Then
+            Dim dt As New DataTable(cmbPencereList.Text)
+            dt.Columns.Add("RDegeri", Type.GetType("System.String"))
+            dt.Columns.Add("GDegeri", Type.GetType("System.String"))
+            dt.Columns.Add("APDegeri", Type.GetType("System.String"))
+            dt.Rows.Add(dt.NewRow)
+            dsGunesIsiKazanci.Tables.Add(dt)
+        End If
+        With dsGunesIsiKazanci.Tables(cmbPencereList.Text).Rows(0)
+            .Item(0) = SecimDizisi(rdbDoguRAy080, rdbDoguRAy060, rdbDoguRAy050, chkBoxRDogu, txtRDogu) & "##" & SecimDizisi(rdbBatiRAy080, rdbBatiRAy060, rdbBatiRAy050, chkBoxRBati, txtRBati) & "##" & SecimDizisi(rdbGuneyRAy080, rdbGuneyRAy060, rdbGuneyRAy050, chkBoxRGuney, txtRGuney) & "##" & _
+            SecimDizisi(rdbKuzeyRAy080, rdbKuzeyRAy060, rdbKuzeyRAy050, chkBoxRKuzey, txtRKuzey) & "##" & SecimDizisi(rdbKuzeyBatiRAy080, rdbKuzeyBatiRAy060, rdbKuzeyBatiRAy050, chkBoxRKuzeyBati, txtRKuzeyBati) & "##" & SecimDizisi(rdbKuzeyDoguRAy080, rdbKuzeyDoguRAy060, rdbKuzeyDoguRAy050, chkBoxRKuzeyDogu, txtRKuzeyDogu) & "##" & _
+            SecimDizisi(rdbGuneyBatiRAy080, rdbGuneyBatiRAy060, rdbGuneyBatiRAy050, chkBoxRGuneyBati, txtRGuneyBati) & "##" & SecimDizisi(rdbGuneyDoguRAy080, rdbGuneyDoguRAy060, rdbGuneyDoguRAy050, chkBoxRGuneyDogu, txtRGuneyDogu) & "##" & SecimDizisi(rdbYatayRAy080, rdbYatayRAy060, rdbYatayRAy050, chkBoxRYatay, txtRYatay)
+            .Item(1) = SecimDizisi(rdbDoguG085, rdbDoguG075, rdbDoguG050, chkBoxGDogu, txtGDogu) & "##" & SecimDizisi(rdbBatiG085, rdbBatiG075, rdbBatiG050, chkBoxGBati, txtGBati) & "##" & SecimDizisi(rdbGuneyG085, rdbGuneyG075, rdbGuneyG050, chkBoxGGuney, txtGGuney) & "##" & _
+            SecimDizisi(rdbKuzeyG085, rdbKuzeyG075, rdbKuzeyG050, chkBoxGkuzey, txtGKuzey) & "##" & SecimDizisi(rdbKuzeyBatiG085, rdbKuzeyBatiG075, rdbKuzeyBatiG050, chkBoxGKuzeyBati, txtGKuzeyBati) & "##" & SecimDizisi(rdbKuzeyDoguG085, rdbKuzeyDoguG075, rdbKuzeyDoguG050, chkBoxGKuzeyDogu, txtGKuzeyDogu) & "##" & _
+            SecimDizisi(rdbGuneyBatiG085, rdbGuneyBatiG075, rdbGuneyBatiG050, chkBoxGGuneyBati, txtGGuneyBati) & "##" & SecimDizisi(rdbGuneyDoguG085, rdbGuneyDoguG075, rdbGuneyDoguG050, chkBoxGGuneyDogu, txtGGuneyDogu) & "##" & SecimDizisi(rdbYatayG085, rdbYatayG075, rdbYatayG050, chkBoxGYatay, txtGYatay)
+            .Item(2) = txtDoguAp.Text & "|" & txtBatiAp.Text & "|" & txtGuneyAp.Text & "|" & txtKuzeyAp.Text & "|" & txtKuzeyBatiAp.Text & "|" & txtKuzeyDoguAp.Text & "|" & txtGuneyBatiAp.Text & "|" & txtGuneyDoguAp.Text & "|" & txtYatayAp.Text
+        End With
+        GirilmisAlanDegerleri()
+    End Sub
+
+    ' Checked: the detailed shading factor of GunesDialog replaces the presets. Unchecked: back to
+    ' the 0.80 preset.
+    Private Sub RSecimi(ByVal chk As CheckBox, ByVal txt As TextBox, ByVal rdb080 As RadioButton, ByVal rdb060 As RadioButton, ByVal rdb050 As RadioButton)
+        If chk.Checked Then
+            frmGunesII = New GunesDialog
+            If frmGunesII.ShowDialog(Me) = DialogResult.OK Then
+                rdb080.Checked = False : rdb080.Enabled = False
+                rdb060.Checked = False : rdb060.Enabled = False
+                rdb050.Checked = False : rdb050.Enabled = False
+                txt.Text = frmGunesII.txtRJAY.Text
+            Else
+                chk.Checked = False
+            End If
+        Else
+            txt.Text = 0.8
+            rdb080.Checked = True : rdb080.Enabled = True
+            rdb060.Checked = False : rdb060.Enabled = True
+            rdb050.Checked = False : rdb050.Enabled = True
+        End If
+    End Sub
+
+    Private Sub chkBoxR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBoxRDogu.Click, chkBoxRBati.Click, chkBoxRGuney.Click, chkBoxRKuzey.Click, chkBoxRKuzeyBati.Click, chkBoxRKuzeyDogu.Click, chkBoxRGuneyBati.Click, chkBoxRGuneyDogu.Click, chkBoxRYatay.Click
+        If sender Is chkBoxRDogu Then RSecimi(chkBoxRDogu, txtRDogu, rdbDoguRAy080, rdbDoguRAy060, rdbDoguRAy050)
+        If sender Is chkBoxRBati Then RSecimi(chkBoxRBati, txtRBati, rdbBatiRAy080, rdbBatiRAy060, rdbBatiRAy050)
+        If sender Is chkBoxRGuney Then RSecimi(chkBoxRGuney, txtRGuney, rdbGuneyRAy080, rdbGuneyRAy060, rdbGuneyRAy050)
+        If sender Is chkBoxRKuzey Then RSecimi(chkBoxRKuzey, txtRKuzey, rdbKuzeyRAy080, rdbKuzeyRAy060, rdbKuzeyRAy050)
+        If sender Is chkBoxRKuzeyBati Then RSecimi(chkBoxRKuzeyBati, txtRKuzeyBati, rdbKuzeyBatiRAy080, rdbKuzeyBatiRAy060, rdbKuzeyBatiRAy050)
+        If sender Is chkBoxRKuzeyDogu Then RSecimi(chkBoxRKuzeyDogu, txtRKuzeyDogu, rdbKuzeyDoguRAy080, rdbKuzeyDoguRAy060, rdbKuzeyDoguRAy050)
+        If sender Is chkBoxRGuneyBati Then RSecimi(chkBoxRGuneyBati, txtRGuneyBati, rdbGuneyBatiRAy080, rdbGuneyBatiRAy060, rdbGuneyBatiRAy050)
+        If sender Is chkBoxRGuneyDogu Then RSecimi(chkBoxRGuneyDogu, txtRGuneyDogu, rdbGuneyDoguRAy080, rdbGuneyDoguRAy060, rdbGuneyDoguRAy050)
+        If sender Is chkBoxRYatay Then RSecimi(chkBoxRYatay, txtRYatay, rdbYatayRAy080, rdbYatayRAy060, rdbYatayRAy050)
+    End Sub
+
+    Private Sub txtG_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGDogu.Leave, txtGBati.Leave, txtGGuney.Leave, txtGKuzey.Leave, txtGKuzeyBati.Leave, txtGKuzeyDogu.Leave, txtGGuneyBati.Leave, txtGGuneyDogu.Leave, txtGYatay.Leave
+        If sender.Text = "" Or IsNumeric(sender.Text) = False Then sender.Text = 0.85
+    End Sub
+
 End Class

@@ -6,6 +6,21 @@ Partial Public Class GunesEnerjisi
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        EnableDoubleBuffering()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' Friend WithEvents lets any part of this partial class bind handlers with a Handles clause on
     ''' these fields. Renaming a field or dropping WithEvents breaks those clauses at compile time.
