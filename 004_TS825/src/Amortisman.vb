@@ -85,9 +85,9 @@ Public Class Amortisman
 
     End Sub
     Public Sub Logon()
-        ' Thousand-separator dots are removed and the decimal comma becomes a dot, so "1.234,5" is
-        ' passed as "1234.5".
-        txtmy.Text = "+" & Myhesapla(NKDegeri, HUDegeri, Replace(Replace(txtDQ.Text, ".", ""), ",", "."))
+        ' Thousand-separator dots are removed and the decimal comma stays, so "1.234,5" is
+        ' passed as "1234,5".
+        txtmy.Text = "+" & Myhesapla(NKDegeri, HUDegeri, Replace(txtDQ.Text, ".", ""))
         AmortismanHesabiYapildi = True
     End Sub
     Private Sub Amortisman_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
@@ -142,7 +142,7 @@ Public Class Amortisman
         Dim t As String
         If d <> 0 Then
             s = CStr(d)
-            s = Mid(s, 2)
+            If d < 0 Then s = Mid(s, 2)
             x = InStr(s, ",")
             If x <> 0 Then
                 ' This cuts to three digits after the comma, with no rounding. Text without a
@@ -220,7 +220,7 @@ Public Class Amortisman
             GrafikVerileriKaydet(I, Ciro, Net)
         Next
     End Sub
-    Private Sub txtMYalitim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMYalitim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMYalitim.KeyPress
         Dim keyascii As Integer
         keyascii = Asc(e.KeyChar)
         Select Case keyascii
@@ -256,7 +256,7 @@ Public Class Amortisman
         End While
         Return s & ondalik & basamak
     End Function
-    Private Sub txtMYalitim_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMYalitim_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMYalitim.KeyUp
         txtMYalitim.Text = CheckBasamak(txtMYalitim.Text)
         txtMYalitim.SelectionStart = Len(txtMYalitim.Text)
         txtMYalitim.SelectionLength = 1
