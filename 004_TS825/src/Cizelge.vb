@@ -246,10 +246,10 @@ Public Class Cizelge
         YukY = 16
 
 
-        ' The paths are joined with no separator, so AppPath() must end with a backslash. Picture
+        ' The paths are joined with no separator, so AppPath() must end with a separator. Picture
         ' files are named after the image number, so image number 3 loads "3.JPG" from the folder.
-        DikeyPath = TanimFonksiyonlari.AppPath() & "images\KESITLER\DikeyII\"
-        YatayPath = TanimFonksiyonlari.AppPath() & "images\KESITLER\YatayII\"
+        DikeyPath = TanimFonksiyonlari.AppPath() & "images/KESITLER/DikeyII/"
+        YatayPath = TanimFonksiyonlari.AppPath() & "images/KESITLER/YatayII/"
 
         '<<< DUVAR ICIN >>>
 

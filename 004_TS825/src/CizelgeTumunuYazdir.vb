@@ -200,8 +200,8 @@ tamam:  Return str
         ' starting at 16; for ceiling and floor sheets it is a top position starting at 230.
         Dim x As Integer = 16
         Dim j As Integer = 0
-        Dim c1 As String = AppPath() & "images\KESITLER\DikeyII\"
-        Dim c2 As String = AppPath() & "images\KESITLER\YatayII\"
+        Dim c1 As String = AppPath() & "images/KESITLER/DikeyII/"
+        Dim c2 As String = AppPath() & "images/KESITLER/YatayII/"
 
         ' Lets pending messages run before the first sheet is built.
         System.Windows.Forms.Application.DoEvents()
