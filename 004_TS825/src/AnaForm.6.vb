@@ -308,8 +308,8 @@ zortaklaZort:
         frmProje.txtSahibi.Text = _SaveFile._Proje_txtSahibi
         frmProje.txtKullanimAmaci.SelectedIndex = frmProje.txtKullanimAmaci.FindStringExact(_SaveFile.__OzgulDegerler_cmbBinalarText)
         frmProje.txtKatAdedi.Text = _SaveFile._Proje_txtKatAdedi
-        frmProje.cmbilID.SelectedValue = _SaveFile._Proje_cmbilID
-        frmProje.cmbilceID.SelectedValue = _SaveFile._Proje_cmbilceID
+        frmProje.IDSec(frmProje.cmbilID, _SaveFile._Proje_cmbilID)
+        frmProje.IDSec(frmProje.cmbilceID, _SaveFile._Proje_cmbilceID)
         frmProje.txtMahalle.Text = _SaveFile._Proje_txtMahalle
         frmProje.txtSokak.Text = _SaveFile._Proje_txtSokak
         frmProje.txtPafta.Text = _SaveFile._Proje_txtPafta

@@ -65,7 +65,8 @@ Public Class IsiKoprusu
         If Not chkManuel.Checked Then
             txtPsi.Text = WEIDegerleriGetir(lstDetaylar.Text, IIf(rdbWe.Checked, "WE", IIf(rdbWio.Checked, "WIO", "WI")))
         End If
-        Dim Resim As String = AppPath() & KlasorYoluGetir(cmbYapilar.Text) & "\" & lstDetaylar.Text & ".jpg"
+        ' The detail's picture lies in its structure's folder beside the program.
+        Dim Resim As String = AppPath() & KlasorYoluGetir(cmbYapilar.Text) & Valtevan.DBI.OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT ResimAdi FROM IsiKoprusuYapiDegerleri WHERE YapiAdi=?", lstDetaylar.Text)
         If IO.File.Exists(Resim) Then
             picDetay.Image = Image.FromFile(Resim)
         Else

@@ -45,7 +45,8 @@ Public Class PencereManuel
         txtUh.Text = ""
         txtU.Text = ""
         If Not (IsNumeric(cmbOlcu.SelectedValue) And IsNumeric(cmbDolgu.SelectedValue) And IsNumeric(cmbCerceve.SelectedValue)) Then Exit Sub
-        Dim Uh As Double = UhGetir(cmbOlcu.SelectedValue, cmbDolgu.SelectedValue)
+        ' Ug is a two-decimal value of the table; rounding keeps it the row key of PencereUW.
+        Dim Uh As Double = Math.Round(UhGetir(cmbOlcu.SelectedValue, cmbDolgu.SelectedValue), 2)
         txtUh.Text = Uh
         txtU.Text = PencereUBul(cmbCerceve.SelectedValue, Uh)
     End Sub

@@ -30,9 +30,20 @@ Public Class Proje
         txtKullanimAmaci.DataSource = BinaTipGetir()
     End Sub
 
+    ''' <summary>
+    ''' Selects the row whose ValueMember equals ID, whatever integer type the table holds.
+    ''' </summary>
+    Public Sub IDSec(ByVal cmb As ComboBox, ByVal ID As Integer)
+        Dim dt As DataTable = cmb.DataSource
+        If dt Is Nothing Then Exit Sub
+        For i As Integer = 0 To dt.Rows.Count - 1
+            If dt.Rows(i)(cmb.ValueMember) = ID Then cmb.SelectedIndex = i
+        Next
+    End Sub
+
     Private Sub cmbilID_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbilID.SelectedIndexChanged
         If Not IsNumeric(cmbilID.SelectedValue) Then Exit Sub
-        cmbilceID.DisplayMember = "Ilce"
+        cmbilceID.DisplayMember = "IlceAdi"
         cmbilceID.ValueMember = "IlceID"
         cmbilceID.DataSource = IlceleriGetir(cmbilID.SelectedValue)
     End Sub
