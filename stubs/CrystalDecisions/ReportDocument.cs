@@ -10,10 +10,8 @@ namespace CrystalDecisions.CrystalReports.Engine
     {
         private readonly DataDefinition dataDefinition = new DataDefinition();
 
-        public ReportDocument() { }
-
         // A report class declares its formula fields by name.
-        protected ReportDocument(params string[] formulaNames)
+        public ReportDocument(params string[] formulaNames)
         {
             foreach (string name in formulaNames)
                 dataDefinition.FormulaFields.Add(new FormulaFieldDefinition(name));
