@@ -381,4 +381,314 @@ Partial Public Class AnaForm
         AU = Nothing
     End Sub
 
+#Region "Proje İşlemleri"
+
+    ''' <summary>
+    ''' Hands every open page's values to _SaveFile through its DataAktar, then closes the pages.
+    ''' </summary>
+    Public Sub FormGizle()
+        ProjeDataAktar()
+        MalzemeDataAktar()
+        PencereDataAktar()
+        KapiDataAktar()
+        OdaYuksekligiDataAktar()
+        GunesEnerjisiDataAktar()
+        ParametreDataAktar()
+        YogusmaDataAktar()
+        IsiKoprusuDataAktar()
+        AmortismanParametreleriDataAktar()
+        AmortismanDataAktar()
+        For Each frm As Form In Me.MdiChildren
+            frm.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Closes the open pages (their values go to the old project) and starts an empty project.
+    ''' </summary>
+    Public Sub YeniProjeyeHazirlikYap()
+        FormGizle()
+        _SaveFile = New SaveProjects.SaveFile
+        DosyaAdiGetir = Nothing
+        HesaplamaYapilmisMi = False
+        __Page = 1
+        Text = "IXTENO TS 825"
+    End Sub
+
+    ''' <summary>
+    ''' A new project: an empty project shown on its first page.
+    ''' </summary>
+    Public Sub YeniProjeyeHazirlikYapII()
+        YeniProjeyeHazirlikYap()
+        Proj_1()
+    End Sub
+
+    ''' <summary>
+    ''' Adds the file to the recent projects (SonAcilanProjeler) unless one of the three shown already
+    ''' names it.
+    ''' </summary>
+    Public Sub ProjeListesineEkle(ByVal Yol As String)
+        If TanimFonksiyonlari.ProjeVarMiDosya(Yol).Rows.Count = 0 Then
+            TanimFonksiyonlari.ProjeListesiInsert(Yol)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Page 1 of the project just read: Proj_1 fills a fresh page from _SaveFile.
+    ''' </summary>
+    Public Sub ProjeBilgileriYukle()
+        frmProje.Dispose()
+        Proj_1()
+    End Sub
+
+    Public Sub GunesEnerjisiDataAktar()
+        If Not frmGunesEnerjisi Is Nothing Then
+            Me._SaveFile.dsGunesIsiKazanci = frmGunesEnerjisi.dsGunesIsiKazanci
+        End If
+        frmGunesEnerjisi = Nothing
+    End Sub
+
+    Public Sub AmortismanParametreleriDataAktar()
+        If Not frmAmortismanParametreleri Is Nothing Then
+            With frmAmortismanParametreleri
+                Me._SaveFile._AmortismanP_txtYakitTuru = .cmbYakitTuru.Text
+                Me._SaveFile._AmortismanP_txtKazanVerimi = IIf(IsNumeric(.txtKazanVerimi.Text), .txtKazanVerimi.Text, 0)
+                Me._SaveFile._AmortismanP_txtAltIsilDegeri = IIf(IsNumeric(.txtAltIsilDegeri.Text), .txtAltIsilDegeri.Text, 0)
+                Me._SaveFile._AmortismanP_txtBirimFiyati = IIf(IsNumeric(.txtBirimFiyati.Text), .txtBirimFiyati.Text, 0)
+                Me._SaveFile._AmortismanP_txtEnflasyonOrani = IIf(IsNumeric(.txtEnflasyonOrani.Text), .txtEnflasyonOrani.Text, 0)
+            End With
+        End If
+        frmAmortismanParametreleri = Nothing
+    End Sub
+
+    Public Sub AmortismanDataAktar()
+        If Not frmAmortisman Is Nothing Then
+            With frmAmortisman
+                Me._SaveFile._Amortisman_txtMYalitim = IIf(IsNumeric(.txtMYalitim.Text), .txtMYalitim.Text, 0)
+                Me._SaveFile._Amortisman_txtQYalitimli = IIf(IsNumeric(.txtQyalitimli.Text), .txtQyalitimli.Text, 0)
+                Me._SaveFile._Amortisman_txtQYalitimsiz = IIf(IsNumeric(.txtQyalitimsiz.Text), .txtQyalitimsiz.Text, 0)
+                Me._SaveFile._Amortisman_txtMY = IIf(IsNumeric(.txtmy.Text), .txtmy.Text, 0)
+                Me._SaveFile._Amortisman_txtDQ = IIf(IsNumeric(.txtDQ.Text), .txtDQ.Text, 0)
+                Me._SaveFile._Amortisman_txtToplamFiyat = IIf(IsNumeric(.txtToplamFiyat.Text), .txtToplamFiyat.Text, 0)
+            End With
+        End If
+        frmAmortisman = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' The element table of the cross-section and heat loss reports: the rows AnaCizelgeRaporuOlustur
+    ''' fills (key, text, d, λ, d/λ or 1/α, U, A, U·A, order).
+    ''' </summary>
+    Public Sub AnaRapordtOlustur()
+        dtFormTabloRow.Columns.Add("Anahtar", Type.GetType("System.String"))
+        dtFormTabloRow.Columns.Add("Malzeme", Type.GetType("System.String"))
+        dtFormTabloRow.Columns.Add("d", Type.GetType("System.String"))
+        dtFormTabloRow.Columns.Add("Lamda", Type.GetType("System.String"))
+        dtFormTabloRow.Columns.Add("R", Type.GetType("System.Double"))
+        dtFormTabloRow.Columns.Add("U", Type.GetType("System.Double"))
+        dtFormTabloRow.Columns.Add("A", Type.GetType("System.Double"))
+        dtFormTabloRow.Columns.Add("UA", Type.GetType("System.Double"))
+        dtFormTabloRow.Columns.Add("Sira", Type.GetType("System.Int32"))
+    End Sub
+
+#End Region
+
+#Region "Menü, Ağaç ve Araç Çubuğu"
+
+    ''' <summary>
+    ''' Opens a page from the trees: the open pages are handed over first, page 18 is the calculation.
+    ''' </summary>
+    Public Sub SayfaAc(ByVal Sayfa As Integer)
+        FormGizle()
+        __Page = Sayfa
+        If Sayfa = 18 Then
+            Hesap_18()
+        Else
+            AcilisFormuGoster()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Roots: project, walls, roofs, floors (three kinds each), windows, doors (outer and unheated),
+    ''' room height; a root with kinds opens nothing itself.
+    ''' </summary>
+    Private Sub trvVeriGirisi_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles trvVeriGirisi.DoubleClick
+        Dim Sayfalar() As Integer = {1, 2, 5, 8, 11, 13, 15}
+        Dim nd As TreeNode = trvVeriGirisi.SelectedNode
+        If nd Is Nothing Then Exit Sub
+        If nd.Parent Is Nothing Then
+            If nd.Nodes.Count = 0 Then SayfaAc(Sayfalar(nd.Index))
+        Else
+            SayfaAc(Sayfalar(nd.Parent.Index) + nd.Index)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The other trees list their pages in order (under one root or as roots).
+    ''' </summary>
+    Private Sub trvSayfalar_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles trvHesaplama.DoubleClick, trvParametre.DoubleClick, trvAmortisman.DoubleClick, trvCizelgeler.DoubleClick
+        Dim Sayfalar() As Integer = {18}
+        Dim nd As TreeNode = CType(sender, TreeView).SelectedNode
+        If nd Is Nothing OrElse nd.Nodes.Count > 0 Then Exit Sub
+        If sender Is trvParametre Then
+            Sayfalar = New Integer() {20, 19, 21, 16}
+        ElseIf sender Is trvAmortisman Then
+            Sayfalar = New Integer() {22, 17}
+        ElseIf sender Is trvCizelgeler Then
+            Sayfalar = New Integer() {23, 24, 25, 26, 27}
+        End If
+        SayfaAc(Sayfalar(Math.Min(nd.Index, Sayfalar.Length - 1)))
+    End Sub
+
+    Private Sub mnFarkliKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnFarkliKaydet.Click
+        FormGizle()
+        mnFarkliKaydetSub()
+    End Sub
+
+    Private Sub mnCikis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnCikis.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The edit and component items work on the open material page (pages 2-10).
+    ''' </summary>
+    Private Sub mnMalzeme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKes.Click, mnKopyala.Click, mnYapistir.Click, mnSatirEkle.Click, mnMalzemeSil.Click, mnTumunuSil.Click, mnBilesenEkle.Click, mnBilesenkaydet.Click
+        If frmMalzeme Is Nothing OrElse frmMalzeme.IsDisposed Then Exit Sub
+        If sender Is mnKes Then
+            frmMalzeme.mnItemKesSub()
+        ElseIf sender Is mnKopyala Then
+            frmMalzeme.mnItemKopyalaSub()
+        ElseIf sender Is mnYapistir Then
+            frmMalzeme.mnItemYapistirSub()
+        ElseIf sender Is mnSatirEkle Then
+            frmMalzeme.mnItemYeniEkleSub()
+        ElseIf sender Is mnMalzemeSil Then
+            frmMalzeme.mnItemSilSub()
+        ElseIf sender Is mnTumunuSil Then
+            frmMalzeme.mnTumunuSil()
+        ElseIf sender Is mnBilesenEkle Then
+            frmMalzeme.mnItemBilesenEkleSub()
+        Else
+            frmMalzeme.mnItemBilesenKaydetSub()
+        End If
+    End Sub
+
+    Private Sub mnToolBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnToolBar.Click
+        mnToolBar.Checked = Not mnToolBar.Checked
+        tlBarAna.Visible = mnToolBar.Checked
+    End Sub
+
+    Private Sub mnVeriGuncelle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnVeriGuncelle.Click
+        Dim frm As New VeriTabaniGuncelle
+        frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnIpucu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnIpucu.Click
+        frmIpucu = New TipOfTheDay
+        frmIpucu.ShowDialog(Me)
+        frmIpucu = Nothing
+    End Sub
+
+    Private Sub mnHelpdosyasi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHelpdosyasi.Click
+        Help.ShowHelp(Me, hlpProvider1.HelpNamespace)
+    End Sub
+
+    Private Sub mnHakkinda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHakkinda.Click
+        MessageBox.Show("IXTENO TS 825 - Binalarda Isı Yalıtımı Kuralları" & vbNewLine & "Sürüm " & Application.ProductVersion, "Hakkında", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' A recent project is opened as mnDosyadanOkuSub opens a file, after the same save prompt.
+    ''' </summary>
+    Private Sub mnProje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnProje1.Click, mnProje2.Click, mnProje3.Click
+        Dim Yol As String = CType(sender, MenuItem).Text
+        If ProjeTuruNedir <> 0 Then
+            Dim myEmin As Integer = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            If myEmin = DialogResult.Cancel Then Exit Sub
+            If myEmin = DialogResult.Yes Then mnKaydetSub()
+        End If
+        Try
+            YeniProjeyeHazirlikYap()
+            DosyadanOku(Yol)
+            DosyaAdiGetir = Yol
+            ProjeTuruNedir = 1
+            ProjeListesineEkle(Yol)
+            SonAcilanProjeleriDuzenle()
+            Text = "IXTENO TS 825 -" & Yol
+            Proj_1()
+        Catch myerror As Exception
+            MessageBox.Show("Dosya verileri okunurken hata oluştu." & vbNewLine & "Hata : " & vbNewLine & myerror.Message.ToString(), "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            YeniProjeyeHazirlikYap()
+            ProjeTuruNedir = 0
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The nine layer sets as the cross-section forms (Cizelge, CizelgeTumunuYazdir) read them.
+    ''' </summary>
+    Private Sub KesitVerileriniAktar(ByVal frm As Object)
+        frm.dsDuvarDisHavayaAcikCiz = _SaveFile.Malzeme_DuvarDisHavayaAcik
+        frm.dsDuvarIstIcOrtamCiz = _SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisik
+        frm.dsDuvarTopragaTemasEdenCiz = _SaveFile.Malzeme_DuvarTopragaTemasEden
+        frm.dsTavanUzeriAcikCiz = _SaveFile.Malzeme_TavanUzeriAcik
+        frm.dsTavanCatiliKullanilanCiz = _SaveFile.Malzeme_TavanCatiliKullanilan
+        frm.dsTavanCatiliKullanilmayanCiz = _SaveFile.Malzeme_TavanCatiliKullanilmayan
+        frm.dsTabanTopragaTemasEdenCiz = _SaveFile.Malzeme_TabanDisHavayaAcik
+        frm.dsTabanIstIcOrtCiz = _SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik
+        frm.dsTabanAcikGecitUzeriCiz = _SaveFile.Malzeme_TabanAcikGecitUzeri
+    End Sub
+
+    ''' <summary>
+    ''' Every cross-section sheet, printed one by one when its button is pressed.
+    ''' </summary>
+    Private Sub mnTumunuYazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnTumunuYazdir.Click
+        FormGizle()
+        Dim frm As New CizelgeTumunuYazdir
+        KesitVerileriniAktar(frm)
+        frm.ShowDialog(Me)
+        AcilisFormuGoster()
+    End Sub
+
+    Private Sub mnKesitYazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKesitYazdir.Click
+        FormGizle()
+        Dim frm As Cizelge = KesitRaporu_27()
+        frm.Refresh()
+        frm.PrintFormYapisi()
+    End Sub
+
+    ''' <summary>
+    ''' Each button does what its menu twin does.
+    ''' </summary>
+    Private Sub tlBarAna_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles tlBarAna.ButtonClick
+        If e.Button Is tlbBtnProjeOlsutur Then
+            mnProjeOlustur.PerformClick()
+        ElseIf e.Button Is tblBtnDosyadanOku Then
+            mnAc.PerformClick()
+        ElseIf e.Button Is tlbKaydet Then
+            mnKaydet.PerformClick()
+        ElseIf e.Button Is tblBtnTumunuYazdir Then
+            mnTumunuYazdir.PerformClick()
+        ElseIf e.Button Is tblBtnKopyala Then
+            mnKopyala.PerformClick()
+        ElseIf e.Button Is tblBtnYapistir Then
+            mnYapistir.PerformClick()
+        ElseIf e.Button Is tblSatirEkle Then
+            mnSatirEkle.PerformClick()
+        ElseIf e.Button Is tblMlzSil Then
+            mnMalzemeSil.PerformClick()
+        ElseIf e.Button Is tblMlzBilesenEkle Then
+            mnBilesenEkle.PerformClick()
+        ElseIf e.Button Is tblMlzBilesenKaydet Then
+            mnBilesenkaydet.PerformClick()
+        ElseIf e.Button Is tblBtnTumunuSil Then
+            mnTumunuSil.PerformClick()
+        ElseIf e.Button Is tblBtnVeriTGuncelle Then
+            mnVeriGuncelle.PerformClick()
+        ElseIf e.Button Is tblBtnHelp Then
+            mnHelpdosyasi.PerformClick()
+        End If
+    End Sub
+
+#End Region
+
 End Class

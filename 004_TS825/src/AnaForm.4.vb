@@ -495,4 +495,15 @@ Partial Public Class AnaForm
     End Function
 
 
+    ''' <summary>
+    ''' The 18 columns of dtIsiRaporu in the order and types Cizelge1Fonksiyonu fills them.
+    ''' </summary>
+    Public Sub IsiEnerjisiTableOlustur()
+        Dim Adlar() As String = {"Ay", "H", "Fi", "KKO", "DeltaT", "HDeltaT", "QAy", "Nay", "Birim", "An", "VBrut", "QSinir", "Fg", "FiFg", "AToplam", "Bolge", "AV", "Formul"}
+        Dim Tipler() As String = {"Int32", "Double", "Double", "Double", "Double", "Double", "Double", "Double", "Int32", "Double", "Int32", "Double", "Double", "Int32", "Int32", "String", "Double", "String"}
+        For c As Integer = 0 To 17
+            dtIsiRaporu.Columns.Add(Adlar(c), Type.GetType("System." & Tipler(c)))
+        Next
+    End Sub
+
 End Class

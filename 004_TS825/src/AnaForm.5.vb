@@ -533,6 +533,338 @@ Partial Public Class AnaForm
     End Sub
 
 
+    ''' <summary>
+    ''' Walls open to outside air (__Page 2), set up as Duvar_3_4.
+    ''' </summary>
+    Public Sub Duvar_1_2(ByVal kokDugumIndex As Integer)
+        __Page = 2
+        MalzemeSayfasiAc(kokDugumIndex, GirdiKisimlari.DuvarDisHavayaAcik, Me._SaveFile.Malzeme_DuvarDisHavayaAcik, Me._SaveFile.Malzeme_DuvarDisHavayaAcikAU, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Walls next to an unheated indoor space (__Page 3), set up as Duvar_3_4.
+    ''' </summary>
+    Public Sub Duvar_2_3(ByVal kokDugumIndex As Integer)
+        __Page = 3
+        MalzemeSayfasiAc(kokDugumIndex, GirdiKisimlari.DuvarIsitilmayanIcOrtamaBitisik, Me._SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisik, Me._SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisikAU, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Floors over an open passage (__Page 10), set up as Taban_2_9.
+    ''' </summary>
+    Public Sub Taban_3_10(ByVal kokDugumIndex As Integer)
+        __Page = 10
+        MalzemeSayfasiAc(kokDugumIndex, GirdiKisimlari.TabanAcikGecitUzeri, Me._SaveFile.Malzeme_TabanAcikGecitUzeri, Me._SaveFile.Malzeme_TabanAcikGecitUzeriAU, Me._SaveFile.Malzeme_TabanAcikGecitUzeriASM)
+    End Sub
+
+    ''' <summary>
+    ''' The steps of Duvar_3_4 (walls: no ventilation choice, vertical panel, no ASM set) and of
+    ''' Taban_2_9 (floors: horizontal panel, ASM set) for the pages above.
+    ''' </summary>
+    Private Sub MalzemeSayfasiAc(ByVal kokDugumIndex As Integer, ByVal Kisim As GirdiKisimlari, ByVal dsVeri As DataSet, ByVal dsVeriAU As DataSet, ByVal dsVeriASM As DataSet)
+        Dim Duvar As Boolean = dsVeriASM Is Nothing
+        Me.frmMalzeme = New Malzeme
+        Me.frmMalzeme.MdiParent = Me
+        Me.frmMalzeme.chkHavalandirma.Enabled = False
+        Me.frmMalzeme.chkHavalandirma.Checked = False
+        Me.frmMalzeme.chkHavalandirma.Visible = False
+        Me.frmMalzeme.GirdiTipi = kokDugumIndex
+        Me.frmMalzeme.ekIndex = 1
+        Me.frmMalzeme.YapiKismi = Kisim
+        Me.frmMalzeme.dsVeri = dsVeri
+        Me.frmMalzeme.dsVeriAU = dsVeriAU
+        If Not Duvar Then Me.frmMalzeme.dsVeriASM = dsVeriASM
+        Me.frmMalzeme.IlceID = Me._SaveFile._Proje_cmbilceID
+        Me.frmMalzeme.lblCount.Text = 1
+        Me.frmMalzeme.pnlDikey.Visible = Duvar
+        Me.frmMalzeme.pnlYatay.Visible = Not Duvar
+        If Me.frmMalzeme.dsVeri.Tables.Count = 0 Then
+            Me.frmMalzeme.txtAlan.Text = ""
+            Me.frmMalzeme.txtUDegeri.Text = ""
+            Me.frmMalzeme.btnListeSil.Enabled = True
+            Me.frmMalzeme.txtListeAdi.Text = Me.frmMalzeme.TableListeAdiDondur()
+            Me.frmMalzeme.GridStyleOlustur(False)
+            Me.frmMalzeme.lblCount.Text = Me.frmMalzeme.dsVeri.Tables.Count
+            Me.frmMalzeme.SetAlanU()
+        Else
+            Me.frmMalzeme.txtListeAdi.Text = Me.frmMalzeme.dsVeri.Tables.Item(0).TableName
+            Try
+                Me.frmMalzeme.txtAlan.Text = Me.frmMalzeme.dsVeriAU.Tables(0).Rows(0).Item("Alan").ToString
+                If CDbl(Me.frmMalzeme.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU").ToString) < 1 Then
+                    Me.frmMalzeme.txtUDegeri.Text = CDbl(Format(CDbl(Me.frmMalzeme.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU").ToString), "0#.###"))
+                Else
+                    Me.frmMalzeme.txtUDegeri.Text = Format(CDbl(Me.frmMalzeme.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU").ToString), "#.###")
+                End If
+            Catch ex As Exception
+                Me.frmMalzeme.txtAlan.Text = ""
+                Me.frmMalzeme.txtUDegeri.Text = ""
+            End Try
+            Me.frmMalzeme.GridStyleOlustur(True)
+        End If
+        Me.frmMalzeme.FormDuzenle()
+        If Me.frmMalzeme.dsVeri.Tables.Count > 1 Then
+            Me.frmMalzeme.btnIleri.Enabled = True
+        Else
+            Me.frmMalzeme.btnIleri.Enabled = False
+            Me.frmMalzeme.btnGeri.Enabled = False
+        End If
+        If Not Duvar Then Me.frmMalzeme.ChkAsmolenAyarla()
+        Me.frmMalzeme.KesitGoruntuleriAyarla(Me.frmMalzeme.dsVeri.Tables(0))
+        Me.frmMalzeme.WindowState = FormWindowState.Maximized
+        If Duvar Then Me.frmMalzeme.DigerTablolardaDonatiliVarMi()
+        If Not Duvar Or Me._SaveFile.MlzGridCopy.Columns.Count = 4 Then
+            Me.frmMalzeme.dtKopyalananMlz = Me._SaveFile.MlzGridCopy
+        End If
+        Me.frmMalzeme.Show()
+    End Sub
+
+    Public Sub Pencere_1_11()
+        PencereSayfasiAc(11, 0)
+    End Sub
+
+    Public Sub Pencere_2_12()
+        PencereSayfasiAc(12, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Windows: pncdugumIndex 0 the outer windows (dsPencere), 1 those to unheated spaces.
+    ''' </summary>
+    Private Sub PencereSayfasiAc(ByVal Sayfa As Integer, ByVal DugumIndex As Integer)
+        __Page = Sayfa
+        frmPencere = New Pencere
+        frmPencere.MdiParent = Me
+        frmPencere.pncdugumIndex = DugumIndex
+        frmPencere.dsPencere = _SaveFile.dsPencere
+        frmPencere.dsIstPencere = _SaveFile.dsIstPencere
+        frmPencere.Show()
+    End Sub
+
+    Public Sub Kapi_1_13()
+        KapiSayfasiAc(13, 0)
+    End Sub
+
+    Public Sub Kapi_2_14()
+        KapiSayfasiAc(14, 1)
+    End Sub
+
+    Private Sub KapiSayfasiAc(ByVal Sayfa As Integer, ByVal DugumIndex As Integer)
+        __Page = Sayfa
+        frmKapi = New Kapi
+        frmKapi.MdiParent = Me
+        frmKapi.kpdugumIndex = DugumIndex
+        frmKapi.dsKapi = _SaveFile.dsKapi
+        frmKapi.dsIstKapi = _SaveFile.dsIstKapi
+        frmKapi.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Solar gains of the outer windows; _dizi holds their names.
+    ''' </summary>
+    Public Sub GunesEnerjisi_16()
+        __Page = 16
+        frmGunesEnerjisi = New GunesEnerjisi
+        frmGunesEnerjisi.MdiParent = Me
+        frmGunesEnerjisi.dsGunesIsiKazanci = _SaveFile.dsGunesIsiKazanci
+        ReDim frmGunesEnerjisi._dizi(_SaveFile.dsPencere.Tables.Count - 1)
+        For i = 0 To _SaveFile.dsPencere.Tables.Count - 1
+            frmGunesEnerjisi._dizi(i) = _SaveFile.dsPencere.Tables(i).TableName
+        Next
+        frmGunesEnerjisi.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Payback: the yearly needs of the calculation (insulated, uninsulated, uninsulated with the
+    ''' window U of page 1) and the heating parameters of page 22.
+    ''' </summary>
+    Public Sub AmortismanIslm_17()
+        __Page = 17
+        If HesaplamaYap() = False Then Exit Sub
+        frmAmortisman = New Amortisman
+        frmAmortisman.MdiParent = Me
+        frmAmortisman.QYli = QToplamIsitmaİhtiyacı
+        frmAmortisman.QYsiz = QRdb1
+        frmAmortisman._QRDB1 = QRdb1
+        frmAmortisman._QRDB2 = QRdb2
+        frmAmortisman._UP = _SaveFile._Proje_txtAmortismanUP
+        If _SaveFile._AmortismanP_txtKazanVerimi <> 0 Then frmAmortisman.NKDegeri = _SaveFile._AmortismanP_txtKazanVerimi
+        If _SaveFile._AmortismanP_txtAltIsilDegeri <> 0 Then frmAmortisman.HUDegeri = _SaveFile._AmortismanP_txtAltIsilDegeri
+        If _SaveFile._AmortismanP_txtBirimFiyati <> 0 Then frmAmortisman.BirimFiyatDegeri = _SaveFile._AmortismanP_txtBirimFiyati
+        If _SaveFile._AmortismanP_txtEnflasyonOrani <> 0 Then frmAmortisman.EnflasyonDegeri = _SaveFile._AmortismanP_txtEnflasyonOrani
+        If _SaveFile._Amortisman_txtMYalitim <> 0 Then frmAmortisman.txtMYalitim.Text = _SaveFile._Amortisman_txtMYalitim
+        frmAmortisman.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The calculation page: HesapKes, then the monthly values in the Hesap form.
+    ''' </summary>
+    Public Sub Hesap_18()
+        __Page = 18
+        If HesaplamaYap() = False Then Exit Sub
+        Dim frmHesap As New Hesap
+        frmHesap.MdiParent = Me
+        frmHesap.KKOGetir = KKOArr.Clone
+        frmHesap.NayGetir = NayArr.Clone
+        frmHesap.FIgGetir = gArr.Clone
+        frmHesap.QGetir = QAylik.Clone
+        frmHesap.FIiGetir = FiAylikOrtIcKazanc
+        frmHesap.HiGetir = HiGetir()
+        frmHesap.HhGetir = HhGetir()
+        frmHesap.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Runs HesapKes once the entered data pass CheckForms.
+    ''' </summary>
+    Public Function HesaplamaYap() As Boolean
+        If CheckForms() = False Then Return False
+        HesapKes()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Condensation: copies of the layer sets (the form takes rows out of them), the saved
+    ''' results, and the indoor values of page 20, which must be entered first.
+    ''' </summary>
+    Public Sub Yogusma_19()
+        If _SaveFile._YogusmaP_txtTYic = 0 Then
+            MessageBox.Show("Lütfen önce yoğuşma parametrelerini giriniz.", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Parametre_20()
+            Exit Sub
+        End If
+        __Page = 19
+        frmYogusma = New Yogusma
+        frmYogusma.MdiParent = Me
+        frmYogusma.BolgeNo = _SaveFile._Proje_cmbilceID
+        frmYogusma.YogusmaTi = _SaveFile._YogusmaP_txtTYic
+        frmYogusma.YogusmaDegerleri = _SaveFile._YogusmaP_txtTYic & "|" & _SaveFile._YogusmaP_txtNemYIc & "|" & _SaveFile._YogusmaP_txtDSBYic & "|" & _SaveFile._YogusmaP_txtSBKBYic
+        frmYogusma.dsDuvarDisHavayaAcikY = _SaveFile.Malzeme_DuvarDisHavayaAcik.Copy
+        frmYogusma.dsDuvarTopragaTemasEdenY = _SaveFile.Malzeme_DuvarTopragaTemasEden.Copy
+        frmYogusma.dsTavanUzeriAcikY = _SaveFile.Malzeme_TavanUzeriAcik.Copy
+        frmYogusma.dsTavanUzeriAcikASMY = _SaveFile.Malzeme_TavanUzeriAcikASM.Copy
+        frmYogusma.dsTavanCatiliKullanilanY = _SaveFile.Malzeme_TavanCatiliKullanilan.Copy
+        frmYogusma.dsTavanCatiliKullanilanASMY = _SaveFile.Malzeme_TavanCatiliKullanilanASM.Copy
+        frmYogusma.dsTavanCatiliKullanilmayanY = _SaveFile.Malzeme_TavanCatiliKullanilmayan.Copy
+        frmYogusma.dsTavanCatiliKullanilmayanASMY = _SaveFile.Malzeme_TavanCatiliKullanilmayanASM.Copy
+        frmYogusma.dsTabanTopragaTemasEdenY = _SaveFile.Malzeme_TabanDisHavayaAcik.Copy
+        frmYogusma.dsTabanTopragaTemasEdenASMY = _SaveFile.Malzeme_TabanDisHavayaAcikASM.Copy
+        frmYogusma.dsTabanIsititilmayanIcOrtamaBitisikY = _SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisik.Copy
+        frmYogusma.dsTabanIsititilmayanIcOrtamaBitisikASMY = _SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisikASM.Copy
+        frmYogusma.dsTabanAcikGecitUzeriY = _SaveFile.Malzeme_TabanAcikGecitUzeri.Copy
+        frmYogusma.dsTabanAcikGecitUzeriASMY = _SaveFile.Malzeme_TabanAcikGecitUzeriASM.Copy
+        frmYogusma.dsDuvarDisHavayaAcikSonuc = _SaveFile.Yogusma_DuvarDisHavayaAcikSonuc
+        frmYogusma.dsDuvarTopragaTemasEdenSonuc = _SaveFile.Yogusma_DuvarTopragaTemasEdenSonuc
+        frmYogusma.dsTavanUzeriAcikSonuc = _SaveFile.Yogusma_TavanUzeriAcikSonuc
+        frmYogusma.dsTavanCatiliKullanilanSonuc = _SaveFile.Yogusma_TavanCatiliKullanilanSonuc
+        frmYogusma.dsTavanCatiliKullanilmayanSonuc = _SaveFile.Yogusma_TavanCatiliKullanilmayanSonuc
+        frmYogusma.dsTabanTopragaTemasEdenSonuc = _SaveFile.Yogusma_TabanDisHavayaAcikSonuc
+        frmYogusma.dsTabanIsititilmayanIcOrtamaBitisikSonuc = _SaveFile.Yogusma_TabanIsitilmayanIcOrtamaBitisikSonuc
+        frmYogusma.dsTabanAcikGecitUzeriSonuc = _SaveFile.Yogusma_TabanAcikGecitUzeriSonuc
+        frmYogusma.WindowState = FormWindowState.Maximized
+        frmYogusma.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Condensation parameters: indoor temperature and humidity, and the district of page 1.
+    ''' </summary>
+    Public Sub Parametre_20()
+        __Page = 20
+        frmParametre = New Parametre
+        frmParametre.MdiParent = Me
+        frmParametre.BolgeNo = _SaveFile._Proje_cmbilceID
+        If _SaveFile._YogusmaP_txtTYic <> 0 Then
+            frmParametre.YogusmaSabitleri = _SaveFile._YogusmaP_txtTYic & "|" & _SaveFile._YogusmaP_txtNemYIc & "|"
+        End If
+        frmParametre.Show()
+    End Sub
+
+    Public Sub AmortismanParametreleri_22()
+        __Page = 22
+        frmAmortismanParametreleri = New AmortismanParametreleri
+        frmAmortismanParametreleri.MdiParent = Me
+        frmAmortismanParametreleri.Show()
+        frmAmortismanParametreleri.LoadComboAndValue()
+        If _SaveFile._AmortismanP_txtYakitTuru <> "" Then
+            frmAmortismanParametreleri.cmbYakitTuru.Text = _SaveFile._AmortismanP_txtYakitTuru
+            frmAmortismanParametreleri.txtKazanVerimi.Text = _SaveFile._AmortismanP_txtKazanVerimi
+            frmAmortismanParametreleri.txtAltIsilDegeri.Text = _SaveFile._AmortismanP_txtAltIsilDegeri
+        End If
+        frmAmortismanParametreleri.txtBirimFiyati.Text = _SaveFile._AmortismanP_txtBirimFiyati
+        frmAmortismanParametreleri.txtEnflasyonOrani.Text = _SaveFile._AmortismanP_txtEnflasyonOrani
+    End Sub
+
+    ''' <summary>
+    ''' The report pages show their report in frmCizelgeProje.
+    ''' </summary>
+    Private Sub CizelgeFormuAc(ByVal Sayfa As Integer)
+        __Page = Sayfa
+        frmCizelgeProje = New CizelgeRaporlari
+        frmCizelgeProje.MdiParent = Me
+        frmCizelgeProje.WindowState = FormWindowState.Maximized
+    End Sub
+
+    Public Sub CizelgeProjeBilg_23()
+        CizelgeFormuAc(23)
+        ProjeBilgileriYazdirFonksiyonu()
+        frmCizelgeProje.Show()
+    End Sub
+
+    Public Sub CizelgeEK10_24()
+        If HesaplamaYap() = False Then Exit Sub
+        CizelgeFormuAc(24)
+        Cizelge1Fonksiyonu()
+        frmCizelgeProje.Show()
+    End Sub
+
+    Public Sub CizelgeEk9_25()
+        If HesaplamaYap() = False Then Exit Sub
+        CizelgeFormuAc(25)
+        CizelgeIsiKimlikBilgileriRaporla()
+        frmCizelgeProje.CryReportSection.RefreshReport()
+        frmCizelgeProje.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The heat loss of every element, layer by layer (AnaCizelgeRaporuOlustur): the walls in
+    ''' rptKesitDuvar, roofs and floors in RptKesitTavan beside it.
+    ''' </summary>
+    Public Sub IsiKazanciRpt_26()
+        CizelgeFormuAc(26)
+        AnaCizelgeRaporuOlustur()
+        dtKesitDuvar = dtFormTabloRow.Clone
+        dtKesitTavan = dtFormTabloRow.Clone
+        Dim Duvar As Boolean
+        For Each dr As DataRow In dtFormTabloRow.Rows
+            If InStr(dr.Item(0), "#*#") > 0 Then Duvar = CInt(Split(dr.Item(0), "#*#")(0)) < 3
+            If Duvar Then dtKesitDuvar.ImportRow(dr) Else dtKesitTavan.ImportRow(dr)
+        Next
+        DsKesitDuvar = New DsDuvarKesit
+        DsKesitDuvar.Tables.Add(dtKesitDuvar)
+        rptDKesit = New rptKesitDuvar
+        rptDKesit.SetDataSource(dtKesitDuvar)
+        DsKesitTavan = New DsKesitTavanTaban
+        DsKesitTavan.Tables.Add(dtKesitTavan)
+        rptTKesit = New RptKesitTavan
+        rptTKesit.SetDataSource(dtKesitTavan)
+        frmCizelgeProje.CryReportSection.ReportSource = rptDKesit
+        frmCizelgeProje.Show()
+        Dim frmTavan As New CizelgeRaporlari
+        frmTavan.MdiParent = Me
+        frmTavan.CryReportSection.ReportSource = rptTKesit
+        frmTavan.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The cross-sections of every element (Cizelge).
+    ''' </summary>
+    Public Function KesitRaporu_27() As Cizelge
+        __Page = 27
+        Dim frmKesit As New Cizelge
+        KesitVerileriniAktar(frmKesit)
+        frmKesit.MdiParent = Me
+        frmKesit.Show()
+        Return frmKesit
+    End Function
+
 #End Region
 
 

@@ -571,6 +571,64 @@ Partial Public Class AnaForm
 
     End Sub
 
+    ''' <summary>
+    ''' The building envelope as entered: field 0 the total area A (m²), field 1 Σ f·A·U (W/K). Walls,
+    ''' roofs and floors take HesaplananU of their AU table, windows and doors their U; f is 0,5 for
+    ''' the parts touching the ground or an unheated space and 0,8 for a ceiling under an unused
+    ''' attic. Uninsulated (Yalitimsiz) walls, roofs and floors take the region's default U values,
+    ''' and a nonzero UP replaces the windows' U.
+    ''' </summary>
+    Public Function ParametreleriGetir(Optional ByVal Yalitimsiz As Boolean = False, Optional ByVal UP As Double = 0) As String
+        Dim dsAU() As DataSet = {_SaveFile.Malzeme_DuvarDisHavayaAcikAU, _SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisikAU, _SaveFile.Malzeme_DuvarTopragaTemasEdenAU, _SaveFile.Malzeme_TavanUzeriAcikAU, _SaveFile.Malzeme_TavanCatiliKullanilanAU, _SaveFile.Malzeme_TavanCatiliKullanilmayanAU, _SaveFile.Malzeme_TabanDisHavayaAcikAU, _SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisikAU, _SaveFile.Malzeme_TabanAcikGecitUzeriAU, _SaveFile.dsPencere, _SaveFile.dsIstPencere, _SaveFile.dsKapi, _SaveFile.dsIstKapi}
+        Dim Carpan() As Double = {1, 0.5, 0.5, 1, 1, 0.8, 0.5, 0.5, 1, 1, 0.5, 1, 0.5}
+        Dim Kolon() As String = {"Ud", "Ud", "Ud", "UTavan", "UTavan", "UTavan", "UTaban", "UTaban", "UTaban"}
+        Dim BolgeID As Integer = BolgeGetir(_SaveFile._Proje_cmbilceID)
+        Dim A, U, ToplamA As Double
+        ToplamAUDegeri = 0
+        For k As Integer = 0 To 12
+            For Each dt As DataTable In dsAU(k).Tables
+                Try
+                    If k < 9 Then
+                        A = CDbl(dt.Rows(0).Item("Alan").ToString)
+                        U = If(Yalitimsiz, VarsayilanUDegeriGetir(BolgeID, Kolon(k)), CDbl(dt.Rows(0).Item("HesaplananU").ToString))
+                    Else
+                        A = CDbl(dt.Rows(0).Item("A").ToString)
+                        U = If(k < 11 And UP <> 0, UP, CDbl(dt.Rows(0).Item("U").ToString))
+                    End If
+                    ToplamA += A
+                    ToplamAUDegeri += Carpan(k) * A * U
+                Catch ex As Exception
+                End Try
+            Next
+        Next
+        Return ToplamA & "|" & ToplamAUDegeri
+    End Function
+
+    ''' <summary>
+    ''' Transmission loss Hi = Σ f·A·U + Σ l·Ul (the heat bridges of page 21), W/K.
+    ''' </summary>
+    Public Function HiGetir() As Double
+        Return CDbl(Split(ParametreleriGetir(), "|")(1)) + _SaveFile.__IsiKoprusu_IsiKoprusuGetir
+    End Function
+
+    Public Function HiYalitimsizGetir() As Double
+        Return CDbl(Split(ParametreleriGetir(True), "|")(1)) + _SaveFile.__IsiKoprusu_IsiKoprusuGetir
+    End Function
+
+    ''' <summary>
+    ''' As HiYalitimsizGetir, with the windows at the uninsulated window U of page 1.
+    ''' </summary>
+    Public Function HiYalitimsizGetirRdb2(ByVal UP As Double) As Double
+        Return CDbl(Split(ParametreleriGetir(True, UP), "|")(1)) + _SaveFile.__IsiKoprusu_IsiKoprusuGetir
+    End Function
+
+    ''' <summary>
+    ''' Ventilation loss Hh from nh and V brüt of page 15, W/K.
+    ''' </summary>
+    Public Function HhGetir() As Double
+        Return OdaYuksekligi.HhHesapla(_SaveFile.__OzgulDegerler_txtNh, _SaveFile.__OzgulDegerler_txtVBrut)
+    End Function
+
 #End Region
 
 End Class
