@@ -491,6 +491,75 @@ Partial Public Class Yogusma
         CryRptCizelge3.ReportSource = Cizelge3Rpt
 
     End Sub
+
+    ' As the 11-month table: the months run from the one before the start to the one after the end.
+    Private Sub Cizelge3RaporuHazirla12Ay()
+        Dim Cizelge3Rpt As New RptCizelge12Ay
+        Dim dtRptCizelge3 As New DSCizelge12Ay
+        Dim qte As String = """"
+        Dim Aylar As New ArrayList
+        Dim temprow As DataRow
+
+        dtCizelge3RPT12Ay.Rows.Clear()
+        YogusmaBitisAyi = YogusmaBitisAyiGetir()
+        Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
+        Dim IlkSDIndis As Integer = SDIndisDegeriDondur(IlkNoktayiDondur())
+        Dim IkiSDIndis As Integer = SDIndisDegeriDondur(IkiniciNoktayiDondur())
+        Kacinci = 1
+        If YogusmaVarMi = False Then
+            YogusmaBaslangicAyi = 11
+            YogusmaBitisAyi = 2
+        End If
+        For Ay1N As Integer = YogusmaBaslangicAyi - 1 To 11
+            Aylar.Add(Ay1N)
+        Next
+        For Ay1N As Integer = 0 To YogusmaBitisAyi + 1
+            Aylar.Add(Ay1N)
+        Next
+        If YogusmaVarMi = True Then
+            Cizelge3Rpt.DataDefinition.FormulaFields("Msj").Text = qte & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & qte
+        Else
+            Cizelge3Rpt.DataDefinition.FormulaFields("Msj").Text = qte & "" & qte
+        End If
+        For i As Integer = 0 To Aylar.Count - 1
+            Try
+                Cizelge3Rpt.DataDefinition.FormulaFields("Ay" & i + 1).Text = qte & AyAdiGetirTR(Aylar(i)) & qte
+            Catch ex As Exception
+            End Try
+        Next
+        For YuzN As Integer = 0 To YuzeySayisi
+            temprow = dtCizelge3RPT12Ay.NewRow
+            If YogusmaVarMi = True And (YuzN = IlkSDIndis Or YuzN = IkiSDIndis) Then
+                temprow(0) = YuzeyAdiGetir(YuzN, YuzeySayisi) & " (*)"
+            Else
+                temprow(0) = YuzeyAdiGetir(YuzN, YuzeySayisi)
+            End If
+            For i As Integer = 0 To Aylar.Count - 1
+                Try
+                    temprow(2 * i + 1) = IIf(InStr(TdGetir(Aylar(i), YuzN), ",") <> 0, Strings.Left(TdGetir(Aylar(i), YuzN), InStr(TdGetir(Aylar(i), YuzN), ",") + 1), TdGetir(Aylar(i), YuzN))
+                    temprow(2 * i + 2) = PsGetir(Aylar(i), YuzN)
+                Catch ex As Exception
+                End Try
+            Next
+            dtCizelge3RPT12Ay.Rows.Add(temprow)
+        Next
+        For f As Integer = 0 To Cizelge3Rpt.DataDefinition.FormulaFields.Count - 1
+            If (Cizelge3Rpt.DataDefinition.FormulaFields(f).FormulaName) = "{@Mesaj}" Then
+                If TiKontrol = "True" Then
+                    Cizelge3Rpt.DataDefinition.FormulaFields(f).Text = qte & RPTMesaji1 & qte
+                Else
+                    Cizelge3Rpt.DataDefinition.FormulaFields(f).Text = qte & RPTMesaji2 & qte
+                End If
+            End If
+        Next
+
+        If dtRptCizelge3.Tables.Count > 1 Then
+            dtRptCizelge3.Tables.RemoveAt(1)
+        End If
+        dtRptCizelge3.Tables.Add(dtCizelge3RPT12Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        CryRptCizelge3.ReportSource = Cizelge3Rpt
+    End Sub
 #End Region
 
 End Class

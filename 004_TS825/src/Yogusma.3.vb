@@ -478,4 +478,83 @@ Partial Public Class Yogusma
 
     End Sub
 
+    ' Each component gets one table, named after it, in the Sonuc set of its kind (the tree's root
+    ' order). Its one UserValue row holds the user's material limits, "kod|sınır" for each point.
+    Public Sub SonucIcinTabloOlustur(ByVal Kok As Integer, ByVal Ad As String)
+        If Not SonucSetiGetir(Kok).Tables.Contains(Ad) Then
+            Dim dt As New DataTable(Ad)
+            dt.Columns.Add("UserValue", Type.GetType("System.String"))
+            dt.Rows.Add(New Object() {"0|0|0|0"})
+            SonucSetiGetir(Kok).Tables.Add(dt)
+        End If
+    End Sub
+
+    Private Function SonucSetiGetir(ByVal Kok As Integer) As DataSet
+        Dim dsSonuc() As DataSet = {dsDuvarDisHavayaAcikSonuc, dsDuvarTopragaTemasEdenSonuc, dsTavanUzeriAcikSonuc, dsTavanCatiliKullanilanSonuc, _
+                                    dsTavanCatiliKullanilmayanSonuc, dsTabanTopragaTemasEdenSonuc, dsTabanIsititilmayanIcOrtamaBitisikSonuc, dsTabanAcikGecitUzeriSonuc}
+        Return dsSonuc(Kok)
+    End Function
+
+    ' Çizelge 1 (the layers) and the monthly results (Çizelge 4) of the chosen component.
+    Public Sub RaporlariBas()
+        Cizelge1VerileriAktar()
+        Dim rptCizelge1 As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        rptCizelge1.SetDataSource(dtCizelge1RPT.Copy)
+        CryRptCizelge1.ReportSource = rptCizelge1
+        CryRptCizelge1.RefreshReport()
+        CryRptCizelge3.RefreshReport()
+
+        Dim lblT() As Label = {lbl1, lbl2, lbl3, lbl4, lbl5, lbl6, lbl7, lbl8, lbl9, lbl10, lbl11, lbl12}
+        Dim lblNem() As Label = {lblNem1, lblNem2, lblNem3, lblNem4, lblNem5, lblNem6, lblNem7, lblNem8, lblNem9, lblNem10, lblNem11, lblNem12}
+        Dim KumMiktar As Double = 0
+        dtCizelge4RPT.Rows.Clear()
+        For i As Integer = 0 To 11
+            ' Without condensation the masses of the component chosen before are not shown.
+            If Not YogusmaVarMi Then YogusanSuKutlesi(i, 0) = 0 : YogusanSuKutlesi(i, 1) = 0
+            KumMiktar = KumMiktar + YogusanSuKutlesi(i, 0)
+            dtCizelge4RPT.Rows.Add(New Object() {AylikSuKutlesiParametreleri(i, 1), AyAdiGetirTR(i), lblT(i).Text, lblNem(i).Text, YogusanSuKutlesi(i, 0), KumMiktar})
+        Next
+    End Sub
+
+    Private Sub tbYogusma_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbYogusma.SelectedIndexChanged
+        ' The other tabs show the chosen component; with none chosen yet, back to the first tab.
+        If trvYapiBilesenleri.SelectedNode Is Nothing OrElse trvYapiBilesenleri.SelectedNode.Parent Is Nothing Then
+            tbYogusma.SelectedIndex = 0
+        End If
+    End Sub
+
+    ' The user's limits for the condensation sheet, kept in the component's Sonuc table, then the
+    ' sheet of one point or of two.
+    Private Sub btnTamam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTamam.Click
+        Dim Sonuc As DataRow = SonucSetiGetir(KokIndeks).Tables(trvYapiBilesenleri.SelectedNode.Text).Rows(0)
+        Dim Deger As String = InputBox("Yoğuşan suyun sınırı için malzeme kodu ve sınır değeri (kg/m²), her yoğuşma noktası için ""kod|sınır"":" & vbCrLf & _
+                                       "1 : İşlenmiş ahşap ürünü (% 5), 2 : İşlenmiş ahşap ürünü (% 3), 3 : 0,5 kg/m², 4 : 1 kg/m², 0 : Yok", "Kullanıcı Bilgi Girişi", Sonuc(0))
+        If Deger = "" Then Exit Sub
+        Sonuc(0) = Deger
+
+        Dim SonucDizisi(11, 4) As String
+        For i As Integer = 0 To 11
+            SonucDizisi(i, 0) = dtCizelge4RPT.Rows(i)("AyAdi")
+            SonucDizisi(i, 1) = dtCizelge4RPT.Rows(i)("Td")
+            SonucDizisi(i, 2) = dtCizelge4RPT.Rows(i)("NemOrani")
+            SonucDizisi(i, 3) = dtCizelge4RPT.Rows(i)("Miktar")
+            SonucDizisi(i, 4) = YogusanSuKutlesi(i, 1)
+        Next
+        If TekNoktaMiCiftNoktaMi Then
+            Dim frmSonuc As New SonucCizelgesiTek
+            frmSonuc.p_YogusmaSuKutlesi = SonucDizisi
+            frmSonuc.p_TicValue = TiKontrol
+            frmSonuc.p_UserData = Deger
+            frmSonuc.ShowDialog(Me)
+        Else
+            Dim frmSonuc As New SonucCizelgesiCift
+            frmSonuc.p_YogusmaSuKutlesi = SonucDizisi
+            frmSonuc.p_TicValue = TiKontrol
+            frmSonuc.p_UserData1 = Deger
+            ' The second point's "kod|sınır" follows the first one's.
+            frmSonuc.p_UserData2 = Split(Deger & "||", "|", 3)(2)
+            frmSonuc.ShowDialog(Me)
+        End If
+    End Sub
+
 End Class

@@ -263,6 +263,45 @@ Partial Public Class Yogusma
 
     End Function
 
+    ' The last condensation month: BaslangicAyiDondur's months scanned from the other end.
+    Public Function YogusmaBitisAyiGetir() As Integer
+        If SatirIndeks(2) > 0 Then Return 2
+        If SatirIndeks(1) > 0 Then Return 1
+        If SatirIndeks(0) > 0 Then Return 0
+        If SatirIndeks(11) > 0 Then Return 11
+        If SatirIndeks(10) > 0 Then Return 10
+        If SatirIndeks(9) > 0 Then Return 9
+        If SatirIndeks(8) > 0 Then Return 8
+
+        Return 100
+
+    End Function
+
+    ' Index of the SD in KumalatifSD; 1000 when it is not there.
+    Public Function SDIndisDegeriDondur(ByVal SD As Double) As Integer
+        For i As Integer = 0 To UBound(KumalatifSD)
+            If KumalatifSD(i) = SD Then Return i
+        Next
+        Return 1000
+    End Function
+
+    Public Function AyAdiGetirTR(ByVal AyID As Integer) As String
+        Return Split("Ocak|Şubat|Mart|Nisan|Mayıs|Haziran|Temmuz|Ağustos|Eylül|Ekim|Kasım|Aralık", "|")(AyID)
+    End Function
+
+    ' The month's temperature and saturation pressure at a surface.
+    Public Function TdGetir(ByVal AyID As Integer, ByVal Yuzey As Integer) As Double
+        Dim TdAy()() As Double = {TdArrAylikHesaplananOcak, TdArrAylikHesaplananSubat, TdArrAylikHesaplananMart, TdArrAylikHesaplananNisan, TdArrAylikHesaplananMayis, TdArrAylikHesaplananHaziran, _
+                                  TdArrAylikHesaplananTemmuz, TdArrAylikHesaplananAgustos, TdArrAylikHesaplananEylul, TdArrAylikHesaplananEkim, TdArrAylikHesaplananKasim, TdArrAylikHesaplananAralik}
+        Return TdAy(AyID)(Yuzey)
+    End Function
+
+    Public Function PsGetir(ByVal AyID As Integer, ByVal Yuzey As Integer) As Double
+        Dim PsAy()() As Double = {PsArrAylikHesaplananOcak, PsArrAylikHesaplananSubat, PsArrAylikHesaplananMart, PsArrAylikHesaplananNisan, PsArrAylikHesaplananMayis, PsArrAylikHesaplananHaziran, _
+                                  PsArrAylikHesaplananTemmuz, PsArrAylikHesaplananAgustos, PsArrAylikHesaplananEylul, PsArrAylikHesaplananEkim, PsArrAylikHesaplananKasim, PsArrAylikHesaplananAralik}
+        Return PsAy(AyID)(Yuzey)
+    End Function
+
 
 #Region "Hesaplamalar.."
 
