@@ -582,7 +582,7 @@ Partial Public Class AnaForm
         Dim dsAU() As DataSet = {_SaveFile.Malzeme_DuvarDisHavayaAcikAU, _SaveFile.Malzeme_DuvarIsitilmayanIcOrtamaBitisikAU, _SaveFile.Malzeme_DuvarTopragaTemasEdenAU, _SaveFile.Malzeme_TavanUzeriAcikAU, _SaveFile.Malzeme_TavanCatiliKullanilanAU, _SaveFile.Malzeme_TavanCatiliKullanilmayanAU, _SaveFile.Malzeme_TabanDisHavayaAcikAU, _SaveFile.Malzeme_TabanIsitilmayanIcOrtamaBitisikAU, _SaveFile.Malzeme_TabanAcikGecitUzeriAU, _SaveFile.dsPencere, _SaveFile.dsIstPencere, _SaveFile.dsKapi, _SaveFile.dsIstKapi}
         Dim Carpan() As Double = {1, 0.5, 0.5, 1, 1, 0.8, 0.5, 0.5, 1, 1, 0.5, 1, 0.5}
         Dim Kolon() As String = {"Ud", "Ud", "Ud", "UTavan", "UTavan", "UTavan", "UTaban", "UTaban", "UTaban"}
-        Dim BolgeID As Integer = BolgeGetir(_SaveFile._Proje_cmbilceID)
+        Dim BolgeID As Integer = If(Yalitimsiz, BolgeGetir(_SaveFile._Proje_cmbilceID), 0)
         Dim A, U, ToplamA As Double
         ToplamAUDegeri = 0
         For k As Integer = 0 To 12

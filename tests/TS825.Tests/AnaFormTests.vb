@@ -1,0 +1,66 @@
+Imports System.IO
+Imports System.Linq
+Imports System.Windows.Forms
+
+' AnaForm's jobs: the envelope calculation from the entered values, and a project saved and reopened.
+Public Class AnaFormTests
+
+    ' A project as DosyadanOku reads it: a wall open to outside air (10 m², U 1), a wall next to an
+    ' unheated space (4 m², U 2), an outer window (2 m², U 3), V brüt 100, nh 1 and 1 W/K of heat
+    ' bridges.
+    Private Shared Function ProjeDosyasi() As String
+        Dim Satirlar() As String = {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Cankaya", "0", "Normal", "Formlar",
+            "dsDuvarDisHavayaAcik::1", "Duvar1::1", "10", "1", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
+            "dsDuvarIsitilmayanIcOrtamaBitisik::1", "Duvar2::1", "4", "2", "1", "0::0::1::0,1::1.1 Beton::2::100::?",
+            "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", "1", "0", "0", "0", "Konut",
+            "dsPencere::1", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0",
+            "Isikoprusu", "", "", "1"}
+        Dim Yol As String = Path.GetTempFileName()
+        File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        Return Yol
+    End Function
+
+    ' DosyayaYaz ends with a message box: this closes every modal window once it is up.
+    Private Shared Sub MesajKutulariniKapat()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If frm.Modal Then frm.Close()
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function ProjeAc(ByVal Yol As String) As Global.TS825.AnaForm
+        Dim frm As New Global.TS825.AnaForm
+        frm.YeniProjeyeHazirlikYap()
+        frm.DosyadanOku(Yol)
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Hesap_TakesEnteredAreasAndUValues_HalfForUnheatedSide()
+        MesajKutulariniKapat()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        Dim Parametreler() As String = Split(frm.ParametreleriGetir(), "|")
+        Assert.Equal(16.0, CDbl(Parametreler(0)), 6)
+        Assert.Equal(10 + 0.5 * 8 + 6, CDbl(Parametreler(1)), 6)
+        Assert.Equal(21.0, frm.HiGetir(), 6)
+        Assert.Equal(0.33 * 1 * 0.8 * 100, frm.HhGetir(), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Proje_SavedAndReopened_KeepsItsValues()
+        MesajKutulariniKapat()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        Dim Kayit1 As String = Path.GetTempFileName()
+        frm.DosyayaYaz(Kayit1)
+        Dim frm2 As Global.TS825.AnaForm = ProjeAc(Kayit1)
+        Dim Kayit2 As String = Path.GetTempFileName()
+        frm2.DosyayaYaz(Kayit2)
+        Assert.Equal(frm.ParametreleriGetir(), frm2.ParametreleriGetir())
+        Assert.Equal(frm.HiGetir(), frm2.HiGetir())
+        Assert.Equal(File.ReadAllLines(Kayit1).Skip(1), File.ReadAllLines(Kayit2).Skip(1))
+    End Sub
+
+End Class
