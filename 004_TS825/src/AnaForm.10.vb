@@ -509,35 +509,11 @@ Partial Public Class AnaForm
     End Sub
 
     ''' <summary>
-    ''' Roots: project, walls, roofs, floors (three kinds each), windows, doors (outer and unheated),
-    ''' room height; a root with kinds opens nothing itself.
+    ''' Every tree node that opens a page carries the page number as its Tag.
     ''' </summary>
-    Private Sub trvVeriGirisi_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles trvVeriGirisi.DoubleClick
-        Dim Sayfalar() As Integer = {1, 2, 5, 8, 11, 13, 15}
-        Dim nd As TreeNode = trvVeriGirisi.SelectedNode
-        If nd Is Nothing Then Exit Sub
-        If nd.Parent Is Nothing Then
-            If nd.Nodes.Count = 0 Then SayfaAc(Sayfalar(nd.Index))
-        Else
-            SayfaAc(Sayfalar(nd.Parent.Index) + nd.Index)
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' The other trees list their pages in order (under one root or as roots).
-    ''' </summary>
-    Private Sub trvSayfalar_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles trvHesaplama.DoubleClick, trvParametre.DoubleClick, trvAmortisman.DoubleClick, trvCizelgeler.DoubleClick
-        Dim Sayfalar() As Integer = {18}
+    Private Sub trvSayfalar_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles trvVeriGirisi.DoubleClick, trvHesaplama.DoubleClick, trvParametre.DoubleClick, trvAmortisman.DoubleClick, trvCizelgeler.DoubleClick
         Dim nd As TreeNode = CType(sender, TreeView).SelectedNode
-        If nd Is Nothing OrElse nd.Nodes.Count > 0 Then Exit Sub
-        If sender Is trvParametre Then
-            Sayfalar = New Integer() {20, 19, 21, 16}
-        ElseIf sender Is trvAmortisman Then
-            Sayfalar = New Integer() {22, 17}
-        ElseIf sender Is trvCizelgeler Then
-            Sayfalar = New Integer() {23, 24, 25, 26, 27}
-        End If
-        SayfaAc(Sayfalar(Math.Min(nd.Index, Sayfalar.Length - 1)))
+        If Not nd Is Nothing AndAlso IsNumeric(nd.Tag) Then SayfaAc(CInt(nd.Tag))
     End Sub
 
     Private Sub mnFarkliKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnFarkliKaydet.Click

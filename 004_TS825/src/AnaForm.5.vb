@@ -658,7 +658,7 @@ Partial Public Class AnaForm
     End Sub
 
     ''' <summary>
-    ''' Solar gains of the outer windows; _dizi holds their names.
+    ''' Solar gains of the outer windows; _dizi holds them as "Ad|Alan".
     ''' </summary>
     Public Sub GunesEnerjisi_16()
         __Page = 16
@@ -667,7 +667,9 @@ Partial Public Class AnaForm
         frmGunesEnerjisi.dsGunesIsiKazanci = _SaveFile.dsGunesIsiKazanci
         ReDim frmGunesEnerjisi._dizi(_SaveFile.dsPencere.Tables.Count - 1)
         For i = 0 To _SaveFile.dsPencere.Tables.Count - 1
-            frmGunesEnerjisi._dizi(i) = _SaveFile.dsPencere.Tables(i).TableName
+            With _SaveFile.dsPencere.Tables(i)
+                frmGunesEnerjisi._dizi(i) = .TableName & "|" & If(.Rows.Count > 0 AndAlso IsNumeric(.Rows(0).Item("A")), .Rows(0).Item("A"), 0)
+            End With
         Next
         frmGunesEnerjisi.Show()
     End Sub

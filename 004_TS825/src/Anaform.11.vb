@@ -393,8 +393,8 @@ Partial Public Class AnaForm
                         End Try
 
                         ' Each window group is seven lines: "name::count", then A, U, Image, Name,
-                        ' Satir, Sutun. There is no per-group > 0 check, so a group with count 0
-                        ' adds no table and naming Tables(i) then raises.
+                        ' Satir, Sutun. A group with count 0 (a window page left empty) adds no
+                        ' table and is not named.
                         Dim p As Short = 1
                         For i As Short = 0 To CInt(Split(parcalanmis(k), "::")(1)) - 1
                             For r As Short = 0 To CInt(Split(parcalanmis(k + p), "::")(1)) - 1
@@ -425,7 +425,7 @@ Partial Public Class AnaForm
                                 dsIstPencere = Nothing
 
                             Next
-                            _SaveFile.dsIstPencere.Tables(i).Tablename = Split(parcalanmis(k + p), "::")(0)
+                            If CInt(Split(parcalanmis(k + p), "::")(1)) > 0 Then _SaveFile.dsIstPencere.Tables(i).Tablename = Split(parcalanmis(k + p), "::")(0)
 
                             p = p + 7
 
@@ -472,7 +472,7 @@ Partial Public Class AnaForm
                                 dsPencereRow = Nothing
                                 dsPencere = Nothing
                             Next
-                            _SaveFile.dsPencere.Tables(i).Tablename = Split(parcalanmis(k + p), "::")(0)
+                            If CInt(Split(parcalanmis(k + p), "::")(1)) > 0 Then _SaveFile.dsPencere.Tables(i).Tablename = Split(parcalanmis(k + p), "::")(0)
 
                             p = p + 7
 

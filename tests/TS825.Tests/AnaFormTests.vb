@@ -6,14 +6,14 @@ Imports System.Windows.Forms
 Public Class AnaFormTests
 
     ' A project as DosyadanOku reads it: a wall open to outside air (10 m², U 1), a wall next to an
-    ' unheated space (4 m², U 2), an outer window (2 m², U 3), V brüt 100, nh 1 and 1 W/K of heat
-    ' bridges.
+    ' unheated space (4 m², U 2), an outer window (2 m², U 3) and a window page left empty, V brüt
+    ' 100, nh 1 and 1 W/K of heat bridges.
     Private Shared Function ProjeDosyasi() As String
         Dim Satirlar() As String = {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Cankaya", "0", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::1", "10", "1", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
             "dsDuvarIsitilmayanIcOrtamaBitisik::1", "Duvar2::1", "4", "2", "1", "0::0::1::0,1::1.1 Beton::2::100::?",
             "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", "1", "0", "0", "0", "Konut",
-            "dsPencere::1", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0",
+            "dsPencere::2", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0", "Dış Pencere1::0",
             "Isikoprusu", "", "", "1"}
         Dim Yol As String = Path.GetTempFileName()
         File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
