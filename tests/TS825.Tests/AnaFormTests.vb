@@ -7,12 +7,12 @@ Public Class AnaFormTests
 
     ' A project as DosyadanOku reads it: a wall open to outside air (10 m², U 1), a wall next to an
     ' unheated space (4 m², U 2), an outer window (2 m², U 3) and a window page left empty, V brüt
-    ' 100, nh 1 and 1 W/K of heat bridges.
+    ' 100, nh 0,8 and 1 W/K of heat bridges.
     Private Shared Function ProjeDosyasi() As String
         Dim Satirlar() As String = {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Cankaya", "0", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::1", "10", "1", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
             "dsDuvarIsitilmayanIcOrtamaBitisik::1", "Duvar2::1", "4", "2", "1", "0::0::1::0,1::1.1 Beton::2::100::?",
-            "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", "1", "0", "0", "0", "Konut",
+            "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", CStr(0.8), "0", "0", "0", "Konut",
             "dsPencere::2", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0", "Dış Pencere1::0",
             "Isikoprusu", "", "", "1"}
         Dim Yol As String = Path.GetTempFileName()
@@ -46,7 +46,7 @@ Public Class AnaFormTests
         Assert.Equal(16.0, CDbl(Parametreler(0)), 6)
         Assert.Equal(10 + 0.5 * 8 + 6, CDbl(Parametreler(1)), 6)
         Assert.Equal(21.0, frm.HiGetir(), 6)
-        Assert.Equal(0.33 * 1 * 0.8 * 100, frm.HhGetir(), 6)
+        Assert.Equal(0.33 * 0.8 * 0.8 * 100, frm.HhGetir(), 6)
     End Sub
 
     <Fact>
