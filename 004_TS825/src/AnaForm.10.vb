@@ -519,6 +519,7 @@ Partial Public Class AnaForm
     Private Sub mnFarkliKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnFarkliKaydet.Click
         FormGizle()
         mnFarkliKaydetSub()
+        If Me.MdiChildren.Length = 0 Then AcilisFormuGoster()
     End Sub
 
     Private Sub mnCikis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnCikis.Click
@@ -566,7 +567,11 @@ Partial Public Class AnaForm
     End Sub
 
     Private Sub mnHelpdosyasi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHelpdosyasi.Click
-        Help.ShowHelp(Me, hlpProvider1.HelpNamespace)
+        Try
+            System.Diagnostics.Process.Start(TanimFonksiyonlari.AppPath() & hlpProvider1.HelpNamespace)
+        Catch ex As Exception
+            MessageBox.Show("Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub mnHakkinda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHakkinda.Click
