@@ -50,6 +50,24 @@ Public Class AnaFormTests
     End Sub
 
     <Fact>
+    Public Sub HiYalitimsiz_TakesTheRegionDefaultsAndTheUninsulatedWindowU()
+        MesajKutulariniKapat()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        Dim Ud As Double = IK_TNM.TanimFonksiyonlari.VarsayilanUDegeriGetir(IK_TNM.TanimFonksiyonlari.BolgeGetir(2), "Ud")
+        Assert.Equal(10 * Ud + 0.5 * 4 * Ud + 2 * 3 + 1, frm.HiYalitimsizGetir(), 6)
+        Assert.Equal(10 * Ud + 0.5 * 4 * Ud + 2 * 5 + 1, frm.HiYalitimsizGetirRdb2(5), 6)
+    End Sub
+
+    <Fact>
+    Public Sub ProjeListesineEkle_AddsAFileOnce()
+        Dim frm As New Global.TS825.AnaForm
+        Dim Yol As String = Path.GetTempFileName()
+        frm.ProjeListesineEkle(Yol)
+        frm.ProjeListesineEkle(Yol)
+        Assert.Equal(1, IK_TNM.TanimFonksiyonlari.ProjeListesiGetir().Select("fProjeAdi = '" & Yol & "'").Length)
+    End Sub
+
+    <Fact>
     Public Sub Proje_SavedAndReopened_KeepsItsValues()
         MesajKutulariniKapat()
         Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
