@@ -412,7 +412,7 @@ Partial Class Proje
         Me.lblAmortismanUP.Location = New System.Drawing.Point(10, 76)
         Me.lblAmortismanUP.Name = "lblAmortismanUP"
         Me.lblAmortismanUP.Size = New System.Drawing.Size(150, 20)
-        Me.lblAmortismanUP.Text = "Amortisman için U (W/m²K)"
+        Me.lblAmortismanUP.Text = "Amortisman için pencere U (W/m²K)"
         Me.grpHesap.Controls.Add(Me.lblAmortismanUP)
         '
         'txtAmortismanUP
