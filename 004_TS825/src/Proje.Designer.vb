@@ -411,13 +411,13 @@ Partial Class Proje
         '
         Me.lblAmortismanUP.Location = New System.Drawing.Point(10, 76)
         Me.lblAmortismanUP.Name = "lblAmortismanUP"
-        Me.lblAmortismanUP.Size = New System.Drawing.Size(150, 20)
+        Me.lblAmortismanUP.Size = New System.Drawing.Size(230, 20)
         Me.lblAmortismanUP.Text = "Amortisman için pencere U (W/m²K)"
         Me.grpHesap.Controls.Add(Me.lblAmortismanUP)
         '
         'txtAmortismanUP
         '
-        Me.txtAmortismanUP.Location = New System.Drawing.Point(160, 74)
+        Me.txtAmortismanUP.Location = New System.Drawing.Point(250, 74)
         Me.txtAmortismanUP.Name = "txtAmortismanUP"
         Me.txtAmortismanUP.Size = New System.Drawing.Size(80, 20)
         Me.txtAmortismanUP.Text = "0"
