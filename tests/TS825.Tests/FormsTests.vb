@@ -27,11 +27,11 @@ Public Class FormsTests
 
     <Fact>
     Public Sub PencereManuel_WindowUFromGlazingAndFrame()
-        ' 4-12-4 glazing with argon gives Ug 2,7; with an uninsulated metal frame the window U is 3,5.
+        ' 4-12-4 glazing with argon gives Ug 2,7; with an uninsulated metal frame the window U is 3,6.
         Dim Ug As Double = Math.Round(IK_TNM.TanimFonksiyonlari.UhGetir(4, 2), 2)
         Assert.Equal(2.7, Ug, 2)
-        Assert.Equal(3.5, PencereManuel.PencereUBul(3, Ug), 6)
-        Assert.Equal(4.8, PencereManuel.PencereUBul(1, 5.8), 6)
+        Assert.Equal(3.6, PencereManuel.PencereUBul(3, Ug), 6)
+        Assert.Equal(4.7, PencereManuel.PencereUBul(1, 5.8), 6)
     End Sub
 
 End Class

@@ -145,10 +145,10 @@ INSERT INTO PencereUH VALUES (1,1,5.8),(1,2,5.8),(2,1,3.3),(2,2,3.0),(3,1,3.0),(
 CREATE TABLE PencereSutun (ID INTEGER PRIMARY KEY, Adi TEXT);
 INSERT INTO PencereSutun VALUES (1,'Ahşap veya PVC çerçeve'),(2,'Isı yalıtımlı metal çerçeve'),(3,'Yalıtımsız metal çerçeve');
 -- Window U (W/m²K) by glazing Ug (UH, the values of PencereUH) and frame (Uf<ID of PencereSutun>),
--- read by PencereManuel ("TS 2164'den Bul")
+-- read by PencereManuel ("TS 2164'den Bul"); the same values as UPencere where the Ug is the same
 CREATE TABLE PencereUW (UH DOUBLE, Uf1 DOUBLE, Uf2 DOUBLE, Uf3 DOUBLE);
-INSERT INTO PencereUW VALUES (5.8,4.8,5.1,5.8),(3.3,2.9,3.2,3.9),(3.0,2.7,3.0,3.7),(2.9,2.7,2.9,3.6),(2.8,2.6,2.8,3.5),(2.7,2.5,2.8,3.5),
-(2.6,2.4,2.7,3.4),(2.3,2.2,2.5,3.2),(2.1,2.1,2.3,3.0),(2.0,2.0,2.2,3.0),(1.9,1.9,2.2,2.9),(1.8,1.9,2.1,2.8);
+INSERT INTO PencereUW VALUES (5.8,4.7,5.2,5.8),(3.3,3.3,3.6,4.2),(3.0,3.0,3.3,3.9),(2.9,2.9,3.2,3.8),(2.8,2.8,3.1,3.7),(2.7,2.7,3.0,3.6),
+(2.6,2.6,2.9,3.6),(2.3,2.3,2.6,3.3),(2.1,2.1,2.4,3.1),(2.0,2.0,2.3,3.0),(1.9,1.9,2.2,2.9),(1.8,1.8,2.1,2.8);
 
 -- Building types: indoor temperature (°C) and internal gain (W/m²)
 CREATE TABLE Binalar (BinaTipID INTEGER PRIMARY KEY, BinaTipi TEXT, Sicaklik REAL, IslikDegeri INTEGER);
