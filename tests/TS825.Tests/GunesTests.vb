@@ -11,14 +11,28 @@ Public Class GunesTests
         Return frm.Controls.Find(Ad, True)(0)
     End Function
 
+    ' The program runs under tr-TR (AnaForm); each test sets it and gives the thread's back.
+    Private Shared Function TurkceKultur() As IDisposable
+        Dim Onceki As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Return New KulturGeriAl With {.Kultur = Onceki}
+    End Function
+
+    Private Class KulturGeriAl
+        Implements IDisposable
+        Public Kultur As CultureInfo
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Thread.CurrentThread.CurrentCulture = Kultur
+        End Sub
+    End Class
+
     Private Shared Sub Tikla(ByVal frm As Form, ByVal Ad As String)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bul(frm, Ad), New Object() {EventArgs.Empty})
     End Sub
 
     <Fact>
     Public Sub GunesDialog_TableValuesGiveRAsTheirProduct()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        Using frm As New GunesDialog
+        Using kultur = TurkceKultur(), frm As New GunesDialog
             Tikla(frm, "lblA14")
             Tikla(frm, "lblB10")
             Tikla(frm, "lblC12")
@@ -33,8 +47,7 @@ Public Class GunesTests
 
     <Fact>
     Public Sub GunesEnerjisi_WindowValuesAreStoredAndRestored()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        Using frm As New GunesEnerjisi
+        Using kultur = TurkceKultur(), frm As New GunesEnerjisi
             frm._dizi = New String() {"Dış Pencere1|10", "Dış Pencere2|2,5"}
             frm.dsGunesIsiKazanci = New DataSet
             frm.ToplamPencereAlanlari()
