@@ -527,8 +527,8 @@ Partial Public Class Yogusma
     ' sheet of one point or of two.
     Private Sub btnTamam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTamam.Click
         Dim Sonuc As DataRow = SonucSetiGetir(KokIndeks).Tables(trvYapiBilesenleri.SelectedNode.Text).Rows(0)
-        Dim Deger As String = InputBox("Yoğuşan suyun sınırı için malzeme kodu ve sınır değeri (kg/m²), her yoğuşma noktası için ""kod|sınır"":" & vbCrLf & _
-                                       "1 : İşlenmiş ahşap ürünü (% 5), 2 : İşlenmiş ahşap ürünü (% 3), 3 : 0,5 kg/m², 4 : 1 kg/m², 0 : Yok", "Kullanıcı Bilgi Girişi", Sonuc(0))
+        Dim Deger As String = InputBox("Her yoğuşma noktası için kod|sınır (kg/m²)" & vbCrLf & "1: işlenmiş ahşap % 5, 2: işlenmiş ahşap % 3" & vbCrLf & _
+                                       "3: 0,5 kg/m², 4: 1 kg/m², 0: yok", "Kullanıcı Bilgi Girişi", Sonuc(0))
         If Deger = "" Then Exit Sub
         Sonuc(0) = Deger
 
