@@ -120,7 +120,7 @@ Partial Public Class GunesDialog
 
     ' r = Fh x Fg x Ff x Fc
     Private Sub btn_Hesapla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Hesapla.Click
-        txtRJAY.Text = Math.Round(CDbl(txtFh.Text) * CDbl(txtFg.Text) * CDbl(txtFf.Text) * CDbl(txtFc.Text), 2)
+        txtRJAY.Text = CDbl(txtFh.Text) * CDbl(txtFg.Text) * CDbl(txtFf.Text) * CDbl(txtFc.Text)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -39,9 +39,9 @@ Public Class GunesTests
             Tikla(frm, "lblD10")
             Tikla(frm, "btn_Hesapla")
             Assert.Equal("0,61", Bul(frm, "txtFh").Text)
-            Assert.Equal("0,8", Bul(frm, "txtFc").Text.TrimEnd("0"c))
+            Assert.Equal("0,80", Bul(frm, "txtFc").Text)
             ' 0,61 x 0,50 x 1,00 x 0,80 = 0,244
-            Assert.Equal("0,24", Bul(frm, "txtRJAY").Text)
+            Assert.Equal(0.244, CDbl(Bul(frm, "txtRJAY").Text), 6)
         End Using
     End Sub
 
