@@ -667,7 +667,7 @@ Partial Public Class AnaForm
         frmGunesEnerjisi.dsGunesIsiKazanci = _SaveFile.dsGunesIsiKazanci
         ReDim frmGunesEnerjisi._dizi(_SaveFile.dsPencere.Tables.Count - 1)
         For i = 0 To _SaveFile.dsPencere.Tables.Count - 1
-            frmGunesEnerjisi._dizi(i) = _SaveFile.dsPencere.Tables(i).TableName
+            frmGunesEnerjisi._dizi(i) = _SaveFile.dsPencere.Tables(i).TableName & "|" & If(_SaveFile.dsPencere.Tables(i).Rows.Count = 0, "", _SaveFile.dsPencere.Tables(i).Rows(0).Item(0).ToString)
         Next
         frmGunesEnerjisi.Show()
     End Sub

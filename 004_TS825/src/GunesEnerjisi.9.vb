@@ -742,8 +742,8 @@ Partial Public Class GunesEnerjisi
     End Sub
 
     ''' <summary>
-    ''' _dizi holds the windows of the window pages as "Ad|Alan". They fill the list, and their areas
-    ''' add up to lblToplamA.
+    ''' _dizi holds the windows of the window pages as "Ad|Alan" (the area of cell 0,0, as
+    ''' AnaForm.PencereCheck reads it). They fill the list, and their areas add up to lblToplamA.
     ''' </summary>
     Public Sub ToplamPencereAlanlari()
         Dim Toplam As Double = 0
@@ -751,7 +751,7 @@ Partial Public Class GunesEnerjisi
         If Not _dizi Is Nothing Then
             For Each Pencere As String In _dizi
                 cmbPencereList.Items.Add(Split(Pencere, "|")(0))
-                Toplam = Toplam + Split(Pencere, "|")(1)
+                If Split(Pencere, "|")(1) <> "" Then Toplam = Toplam + Split(Pencere, "|")(1)
             Next
         End If
         lblToplamA.Text = Toplam
