@@ -1,0 +1,53 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports TS825
+
+' The program's start (main window, trees, first page) and the project information page.
+Public Class BaslangicTests
+
+    ' Starts AnaForm as the program does, with the tip of the day switched off so that no modal
+    ' window stays open; waits for the splash thread, which polls every 500 ms.
+    Private Shared Function Baslat() As AnaForm
+        SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "0")
+        Dim frm As New AnaForm
+        frm.Show()
+        For i As Integer = 1 To 15
+            Application.DoEvents()
+            Thread.Sleep(100)
+        Next
+        SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "1")
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Baslangic_ShowsMenusTreesHelpAndTheProjectPage()
+        Dim frm As AnaForm = Baslat()
+        Assert.Equal("&Dosya", frm.Menu.MenuItems(0).Text)
+        Assert.Equal(7, frm.trvVeriGirisi.Nodes.Count)
+        Assert.Equal(1, frm.trvCizelgeler.Nodes.Count)
+        Assert.Equal("Help\TS825.htm", frm.hlpProvider1.HelpNamespace)
+        Assert.IsType(Of Proje)(frm.ActiveMdiChild)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Proje_DistrictGivesTheRegionAndIsSavedWithTheProvince()
+        Dim frm As AnaForm = Baslat()
+        Dim sayfa As Proje = frm.ActiveMdiChild
+        sayfa.txtSahibi.Text = "Ayşe"
+        sayfa.cmbilID.SelectedIndex = sayfa.cmbilID.FindStringExact("Konya")
+        sayfa.cmbilceID.SelectedIndex = 0
+        Assert.Equal(CStr(IK_TNM.TanimFonksiyonlari.BolgeGetir(sayfa.cmbilceID.SelectedValue)), sayfa.lblBolge.Text)
+        frm.ProjeDataAktar()
+        Dim Yol As String = Path.GetTempFileName()
+        frm.DosyayaYaz(Yol)
+        Dim Satirlar() As String = File.ReadAllLines(Yol)
+        Assert.Equal("Ayşe", Satirlar(2))
+        Assert.Equal(CStr(sayfa.cmbilceID.SelectedValue), Satirlar(9))
+        Assert.Equal("Konya", Satirlar(16))
+        Assert.Equal(sayfa.cmbilceID.Text, Satirlar(17))
+        frm.Dispose()
+    End Sub
+
+End Class
