@@ -21,7 +21,7 @@ Public Class AnaFormTests
     End Function
 
     ' DosyayaYaz ends with a message box: this closes every modal window once it is up.
-    Private Shared Sub MesajKutulariniKapat()
+    Friend Shared Sub MesajKutulariniKapat()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()

@@ -9,6 +9,7 @@ Public Class BaslangicTests
     ' Starts AnaForm as the program does, with the tip of the day switched off so that no modal
     ' window stays open; waits for the splash thread, which polls every 500 ms.
     Private Shared Function Baslat() As AnaForm
+        Dim Eski As String = GetSetting("SOLRAREX", "TipOfTheDay", "Deger", "1")
         SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "0")
         Dim frm As New AnaForm
         frm.Show()
@@ -16,7 +17,7 @@ Public Class BaslangicTests
             Application.DoEvents()
             Thread.Sleep(100)
         Next
-        SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "1")
+        SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", Eski)
         Return frm
     End Function
 
@@ -40,6 +41,7 @@ Public Class BaslangicTests
         sayfa.cmbilceID.SelectedIndex = 0
         Assert.Equal(CStr(IK_TNM.TanimFonksiyonlari.BolgeGetir(sayfa.cmbilceID.SelectedValue)), sayfa.lblBolge.Text)
         frm.ProjeDataAktar()
+        AnaFormTests.MesajKutulariniKapat()
         Dim Yol As String = Path.GetTempFileName()
         frm.DosyayaYaz(Yol)
         Dim Satirlar() As String = File.ReadAllLines(Yol)
