@@ -497,7 +497,6 @@ Partial Public Class Yogusma
 
     ' Çizelge 1 (the layers) and the monthly results (Çizelge 4) of the chosen component.
     Public Sub RaporlariBas()
-        Cizelge1VerileriAktar()
         Dim rptCizelge1 As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         rptCizelge1.SetDataSource(dtCizelge1RPT.Copy)
         CryRptCizelge1.ReportSource = rptCizelge1
