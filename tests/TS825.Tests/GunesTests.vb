@@ -1,6 +1,7 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
+Imports System.Linq
 Imports System.Windows.Forms
 Imports TS825
 
@@ -70,6 +71,36 @@ Public Class GunesTests
             Assert.Equal("6", Bul(frm, "txtGuneyAp").Text)
             Assert.True(CType(Bul(frm, "rdbGuneyRAy060"), RadioButton).Checked)
             Assert.Equal("0,6", Bul(frm, "txtRGuney").Text)
+        End Using
+    End Sub
+
+    ' The calculation (page 18) sums the gains of every window of page 16: a south window of 2 m²
+    ' (r 0,6, g 0,75) and an east window of 5 m² (r 0,1342832 from the detailed dialog, g 0,85)
+    ' give in January 0,72 x 72 + 0,46 x 43 = 71,62 W.
+    <Fact>
+    Public Sub Hesap_SumsTheSolarGainsOfEveryWindow()
+        Dim Satirlar() As String = {"gunes.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Antalya", "Alanya", "0", "Normal", "Formlar",
+            "dsDuvarDisHavayaAcik::1", "Duvar1::1", "10", "1", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
+            "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", "0,8", "0", "0", "1", "Konutlar",
+            "Gunesdegerleri", "0", "2",
+            "1|0|0|0|0,8##1|0|0|0|0,8##0|1|0|0|0,6##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8",
+            "1|0|0|0|0,85##1|0|0|0|0,85##0|1|0|0|0,75##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85",
+            "0|0|2|0|0|0|0|0|0", "Pencere1",
+            "0|0|0|1|0,1342832##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8",
+            "1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85",
+            "5|0|0|0|0|0|0|0|0", "Pencere2",
+            "dsPencere::2", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0", "Pencere2::1", "5", "2,4", "0", "Pencere2", "0", "0",
+            "Isikoprusu", "", "", "1"}
+        Dim Yol As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        Using kultur = TurkceKultur()
+            AnaFormTests.MesajKutulariniKapat()
+            Dim frm As New Global.TS825.AnaForm
+            frm.YeniProjeyeHazirlikYap()
+            frm.DosyadanOku(Yol)
+            frm.Hesap_18()
+            Dim frmHesap As Global.TS825.Hesap = frm.MdiChildren.OfType(Of Global.TS825.Hesap)().Single()
+            Assert.Equal(72.0, CDbl(frmHesap.FIgGetir(0)))
         End Using
     End Sub
 
