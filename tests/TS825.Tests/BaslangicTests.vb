@@ -7,11 +7,12 @@ Imports TS825
 Public Class BaslangicTests
 
     ' Starts AnaForm as the program does, with the tip of the day switched off so that no modal
-    ' window stays open; waits for the splash thread, which polls every 500 ms.
-    Private Shared Function Baslat() As AnaForm
+    ' window stays open; waits for the splash thread, which polls every 500 ms. A project file given
+    ' is opened as the command line opens it.
+    Friend Shared Function Baslat(Optional ByVal Proje As String = "") As AnaForm
         Dim Eski As String = GetSetting("SOLRAREX", "TipOfTheDay", "Deger", "1")
         SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "0")
-        Dim frm As New AnaForm
+        Dim frm As New AnaForm With {.OpenFileName = Proje}
         frm.Show()
         For i As Integer = 1 To 15
             Application.DoEvents()

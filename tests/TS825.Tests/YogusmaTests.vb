@@ -1,6 +1,8 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
+Imports System.Linq
+Imports System.Windows.Forms
 Imports TS825
 
 ' Condensation (page 19): the look-ups the Çizelge 3 reports and the result tables rest on.
@@ -92,6 +94,72 @@ Public Class YogusmaTests
                 Assert.Equal(2.009, CDbl(Aylik.Rows(0).Item("Miktar")), 3)
                 Assert.True(CDbl(Aylik.Rows(6).Item("Miktar")) < 0)
             End Using
+        Finally
+            Thread.CurrentThread.CurrentCulture = Onceki
+        End Try
+    End Sub
+
+    ' Page 19 as the user reaches it: the program is started on a project with one wall open to
+    ' outside air in a region-4 district (inner plaster, mineral wool, concrete outside), page 19
+    ' opened and the wall chosen in the component tree, which runs the calculation.
+    Private Shared Function DuvarSecili() As Yogusma
+        Dim Satirlar() As String = {"yogusma.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "7", "13", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Erzurum", "Yakutiye", "0", "Normal", "Formlar",
+            "dsDuvarDisHavayaAcik::1", "Duvar1::3", "10", "0,45", "1",
+            "0::0::1::0,02::İç sıva::0,87::10::?", "0::0::2::0,08::Taş yünü::0,04::1::?", "0::0::3::0,2::Beton::2,5::100::?",
+            "YogusmaParametreleri", "2337::65::1519::20"}
+        Dim Yol As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        Dim frm As AnaForm = BaslangicTests.Baslat(Yol)
+        AnaFormTests.MesajKutulariniKapat()
+        frm.Yogusma_19()
+        Dim frmYogusma As Yogusma = frm.MdiChildren.OfType(Of Yogusma)().Single()
+        frmYogusma.trvYapiBilesenleri.SelectedNode = frmYogusma.trvYapiBilesenleri.Nodes(0).Nodes(0)
+        Return frmYogusma
+    End Function
+
+    ' The "Yoğuşma Grafikleri" button hands the report every point of the Glaser chart.
+    <Fact>
+    Public Sub GrafikRaporu_ChartsEveryPoint()
+        Dim Onceki As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Try
+            Dim frm As Yogusma = DuvarSecili()
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.btnGraphicReport, New Object() {EventArgs.Empty})
+            Dim Onizleme As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = "Önizleme")
+            Dim Grafik As Object = Onizleme.Controls(0).Controls.Cast(Of Control)().First(Function(c) c.GetType().Name = "ChartControl")
+            Dim Noktalar As DataTable = GetType(Yogusma).GetField("dtNoktalar2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+            Dim Rapor As DataTable = Grafik.DataSource
+            Onizleme.Close()
+            Assert.True(Noktalar.Rows.Count > 0)
+            Assert.Equal(Noktalar.Rows.Count, Rapor.Rows.Count)
+            For i As Integer = 0 To Noktalar.Rows.Count - 1
+                Assert.Equal(Noktalar.Rows(i).ItemArray, Rapor.Rows(i).ItemArray)
+            Next
+            frm.MdiParent.Dispose()
+        Finally
+            Thread.CurrentThread.CurrentCulture = Onceki
+        End Try
+    End Sub
+
+    ' Çizelge 3 over twelve months (Mayıs to Nisan) has a temperature and a pressure for each month.
+    <Fact>
+    Public Sub Cizelge3RaporuHazirla12Ay_FillsBothColumnsOfEveryMonth()
+        Dim Onceki As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Try
+            Dim frm As Yogusma = DuvarSecili()
+            ' The wall condenses until Mart; a start in Haziran makes the span twelve months.
+            GetType(Yogusma).GetField("YogusmaBaslangicAyi", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, 5)
+            GetType(Yogusma).GetMethod("Cizelge3RaporuHazirla12Ay", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
+            Dim Gosterici3 As Object = frm.Controls.Find("CryRptCizelge3", True)(0)
+            Dim Cizelge3 As Object = Gosterici3.ReportSource
+            Assert.Equal("""Nisan""", Cizelge3.DataDefinition.FormulaFields("Ay12").Text)
+            For Each Satir As DataRow In CType(Cizelge3.DataSource, DataTable).Rows
+                For k As Integer = 1 To 24
+                    Assert.False(IsDBNull(Satir(k)), Satir(0) & ", sütun " & k)
+                Next
+            Next
+            frm.MdiParent.Dispose()
         Finally
             Thread.CurrentThread.CurrentCulture = Onceki
         End Try
