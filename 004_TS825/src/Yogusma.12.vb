@@ -145,7 +145,7 @@ Partial Public Class Yogusma
                     ' position 3, so Left takes 4 characters and gives "12,3". Only a comma counts
                     ' as the separator, so a value written with a point goes in whole. IIf
                     ' evaluates both branches, so TdGetir runs several times for each cell.
-                    dtCizelge3RPT4Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT4Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT4Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -160,7 +160,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To YogusmaBitisAyi + 1
                 Try
-                    dtCizelge3RPT4Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT4Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT4Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -291,7 +291,7 @@ Partial Public Class Yogusma
             For Ay1N = AyS1 To 11
                 Try
                     ' Same trimming as the 4-month table: one digit is kept after a decimal comma.
-                    dtCizelge3RPT3Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT3Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT3Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -303,7 +303,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To AyB1
                 Try
-                    dtCizelge3RPT3Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT3Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT3Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -454,7 +454,7 @@ Partial Public Class Yogusma
             k = 1
             For Ay1N = YogusmaBaslangicAyi - 1 To 11
                 Try
-                    dtCizelge3RPT11Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT11Ay.Rows(YuzN).Item(k) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT11Ay.Rows(YuzN).Item(1 + k) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -466,7 +466,7 @@ Partial Public Class Yogusma
             SirN = k - 1
             For Ay1N = 0 To YogusmaBitisAyi + 1
                 Try
-                    dtCizelge3RPT11Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
+                    dtCizelge3RPT11Ay.Rows(YuzN).Item(SirN + 1) = IIf(InStr(TdGetir(Ay1N, YuzN), ",") <> 0, Strings.Left(TdGetir(Ay1N, YuzN), InStr(TdGetir(Ay1N, YuzN), ",") + 1), TdGetir(Ay1N, YuzN))
                     dtCizelge3RPT11Ay.Rows(YuzN).Item(2 + SirN) = PsGetir(Ay1N, YuzN)
                 Catch ex As Exception
                 End Try
@@ -490,6 +490,75 @@ Partial Public Class Yogusma
         Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
         CryRptCizelge3.ReportSource = Cizelge3Rpt
 
+    End Sub
+
+    ' As the 11-month table: the months run from the one before the start to the one after the end.
+    Private Sub Cizelge3RaporuHazirla12Ay()
+        Dim Cizelge3Rpt As New RptCizelge12Ay
+        Dim dtRptCizelge3 As New DSCizelge12Ay
+        Dim qte As String = """"
+        Dim Aylar As New ArrayList
+        Dim temprow As DataRow
+
+        dtCizelge3RPT12Ay.Rows.Clear()
+        YogusmaBitisAyi = YogusmaBitisAyiGetir()
+        Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
+        Dim IlkSDIndis As Integer = SDIndisDegeriDondur(IlkNoktayiDondur())
+        Dim IkiSDIndis As Integer = SDIndisDegeriDondur(IkiniciNoktayiDondur())
+        Kacinci = 1
+        If YogusmaVarMi = False Then
+            YogusmaBaslangicAyi = 11
+            YogusmaBitisAyi = 2
+        End If
+        For Ay1N As Integer = YogusmaBaslangicAyi - 1 To 11
+            Aylar.Add(Ay1N)
+        Next
+        For Ay1N As Integer = 0 To YogusmaBitisAyi + 1
+            Aylar.Add(Ay1N)
+        Next
+        If YogusmaVarMi = True Then
+            Cizelge3Rpt.DataDefinition.FormulaFields("Msj").Text = qte & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & qte
+        Else
+            Cizelge3Rpt.DataDefinition.FormulaFields("Msj").Text = qte & "" & qte
+        End If
+        For i As Integer = 0 To Aylar.Count - 1
+            Try
+                Cizelge3Rpt.DataDefinition.FormulaFields("Ay" & i + 1).Text = qte & AyAdiGetirTR(Aylar(i)) & qte
+            Catch ex As Exception
+            End Try
+        Next
+        For YuzN As Integer = 0 To YuzeySayisi
+            temprow = dtCizelge3RPT12Ay.NewRow
+            If YogusmaVarMi = True And (YuzN = IlkSDIndis Or YuzN = IkiSDIndis) Then
+                temprow(0) = YuzeyAdiGetir(YuzN, YuzeySayisi) & " (*)"
+            Else
+                temprow(0) = YuzeyAdiGetir(YuzN, YuzeySayisi)
+            End If
+            For i As Integer = 0 To Aylar.Count - 1
+                Try
+                    temprow(2 * i + 1) = IIf(InStr(TdGetir(Aylar(i), YuzN), ",") <> 0, Strings.Left(TdGetir(Aylar(i), YuzN), InStr(TdGetir(Aylar(i), YuzN), ",") + 1), TdGetir(Aylar(i), YuzN))
+                    temprow(2 * i + 2) = PsGetir(Aylar(i), YuzN)
+                Catch ex As Exception
+                End Try
+            Next
+            dtCizelge3RPT12Ay.Rows.Add(temprow)
+        Next
+        For f As Integer = 0 To Cizelge3Rpt.DataDefinition.FormulaFields.Count - 1
+            If (Cizelge3Rpt.DataDefinition.FormulaFields(f).FormulaName) = "{@Mesaj}" Then
+                If TiKontrol = "True" Then
+                    Cizelge3Rpt.DataDefinition.FormulaFields(f).Text = qte & RPTMesaji1 & qte
+                Else
+                    Cizelge3Rpt.DataDefinition.FormulaFields(f).Text = qte & RPTMesaji2 & qte
+                End If
+            End If
+        Next
+
+        If dtRptCizelge3.Tables.Count > 1 Then
+            dtRptCizelge3.Tables.RemoveAt(1)
+        End If
+        dtRptCizelge3.Tables.Add(dtCizelge3RPT12Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        CryRptCizelge3.ReportSource = Cizelge3Rpt
     End Sub
 #End Region
 
