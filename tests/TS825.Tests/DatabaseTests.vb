@@ -5,15 +5,7 @@ Imports Valtevan.DBI
 ' through OleDBHelper and TanimFonksiyonlari as the pages reach it.
 Public Class DatabaseTests
 
-    Private Shared ReadOnly Baglanti As String
-
-    Shared Sub New()
-        ' The connection string joins "DB\solrarex.use" straight onto BaseDirectory, which ends
-        ' with a separator beside TS825.exe but not in the test runner's AppDomain under Mono.
-        Dim kurulum As Object = GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
-        If Not kurulum.ApplicationBase.EndsWith(IO.Path.DirectorySeparatorChar) Then kurulum.ApplicationBase &= IO.Path.DirectorySeparatorChar
-        Baglanti = IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir()
-    End Sub
+    Private Shared ReadOnly Baglanti As String = IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir()
 
     <Fact>
     Public Sub PlacesAndClimate_FollowTheDistrictsRegion()
