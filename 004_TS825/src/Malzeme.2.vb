@@ -363,6 +363,8 @@ Partial Public Class Malzeme
     Public Sub SetDGSource(ByVal durum As Boolean)
         Try
             'TRUE ise Add TRUE ise DataGridden geliyor...
+            ' Bound afresh: Mono's grid shows no row for the first one added to an empty list.
+            dgYapiGirdileri.DataSource = Nothing
             If durum = True Then
                 ' The grid and the section images are always switched together, so both show the
                 ' same list.
