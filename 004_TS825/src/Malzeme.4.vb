@@ -479,13 +479,13 @@ Partial Public Class Malzeme
                 Try
 
                     ' lblCount holds the 1-based component number, and its AU table is at that
-                    ' number minus one.
+                    ' number minus one. Clear first so each component's AU table holds at most one
+                    ' result (Clear also empties a row made before it).
+                    dsVeriAU.Tables.Item(CInt(CDbl(lblCount.Text) - 1)).Clear()
                     row = dsVeriAU.Tables.Item(CInt(CDbl(lblCount.Text) - 1)).NewRow
                     row.Item("Alan") = txtAlan.Text
                     row.Item("HesaplananU") = Uhes
                     row.Item("Image") = imageInd
-                    ' Clear first so each component's AU table holds at most one result.
-                    dsVeriAU.Tables.Item(CInt(CDbl(lblCount.Text) - 1)).Clear()
                     dsVeriAU.Tables.Item(CInt(CDbl(lblCount.Text) - 1)).Rows.Add(row)
                     row = Nothing
                     ' With "#.###" a value below 1 would show as ".456". "0#.###" gives "00.456",

@@ -157,7 +157,6 @@ Partial Public Class Malzeme
                 Dim rw As DataRow = dsVeriAU.Tables(CInt(lblCount.Text) - 1).NewRow()
                 rw("Alan") = txtAlan.Text
                 rw("HesaplananU") = Uhesap
-                dsVeriAU.Tables(CInt(lblCount.Text) - 1).Clear()
                 dsVeriAU.Tables(CInt(lblCount.Text) - 1).Rows.Add(rw)
                 rw = Nothing
 
