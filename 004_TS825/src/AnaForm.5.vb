@@ -126,13 +126,7 @@ Partial Public Class AnaForm
     Public Sub Tavan_1_5(ByVal kokDugumIndex As Integer)
         'Tavan uzeri Acik -----> Question5
         __Page = 5
-
-        Me.frmMalzeme = Nothing
-        If Me.frmMalzeme Is Nothing Then
-            Me.frmMalzeme = New Malzeme
-        End If
-        Me.frmMalzeme.MdiParent = Me
-
+        MalzemeSayfasiAc(kokDugumIndex, GirdiKisimlari.TavanUzeriAcik, Me._SaveFile.Malzeme_TavanUzeriAcik, Me._SaveFile.Malzeme_TavanUzeriAcikAU, Me._SaveFile.Malzeme_TavanUzeriAcikASM)
 
         'Tavan üzeri Açık Girdisi Yatay Olduğu için Havalandırma Tarafı Der detay 16.4.2
         Me.frmMalzeme.chkHavalandirma.Enabled = True
@@ -558,8 +552,8 @@ Partial Public Class AnaForm
     End Sub
 
     ''' <summary>
-    ''' The steps of Duvar_3_4 (walls: no ventilation choice, vertical panel, no ASM set) and of
-    ''' Taban_2_9 (floors: horizontal panel, ASM set) for the pages above.
+    ''' The steps of Duvar_3_4 (walls: a ventilation choice only when open to outside air, vertical
+    ''' panel, no ASM set) and of Taban_2_9 (floors: horizontal panel, ASM set) for the pages above.
     ''' </summary>
     Private Sub MalzemeSayfasiAc(ByVal kokDugumIndex As Integer, ByVal Kisim As GirdiKisimlari, ByVal dsVeri As DataSet, ByVal dsVeriAU As DataSet, ByVal dsVeriASM As DataSet)
         Dim Duvar As Boolean = dsVeriASM Is Nothing
@@ -567,7 +561,7 @@ Partial Public Class AnaForm
         Me.frmMalzeme.MdiParent = Me
         Me.frmMalzeme.chkHavalandirma.Enabled = False
         Me.frmMalzeme.chkHavalandirma.Checked = False
-        Me.frmMalzeme.chkHavalandirma.Visible = False
+        Me.frmMalzeme.chkHavalandirma.Visible = (Kisim = GirdiKisimlari.DuvarDisHavayaAcik)
         Me.frmMalzeme.GirdiTipi = kokDugumIndex
         Me.frmMalzeme.ekIndex = 1
         Me.frmMalzeme.YapiKismi = Kisim
