@@ -74,6 +74,9 @@ Partial Public Class Malzeme
                 yenirow("Malzeme Adı") = pMalzemeAdi
                 yenirow("Lamda(W/mK)") = lamda
                 yenirow("µ") = u
+                ' Rows are added with the grid unbound and SetDGSource binds it again: Mono's grid
+                ' stops taking clicks when a row comes into an empty list it shows.
+                Me.dgYapiGirdileri.DataSource = Nothing
                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows.Add(yenirow)
             Else
                 Dim Sayi As Integer = 0
@@ -110,6 +113,7 @@ Partial Public Class Malzeme
                 yenirow("Malzeme Adı") = pMalzemeAdi
                 yenirow("Lamda(W/mK)") = lamda
                 yenirow("µ") = u
+                Me.dgYapiGirdileri.DataSource = Nothing
                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows.Add(yenirow)
             End If
             SetDGSource(True)
@@ -363,8 +367,6 @@ Partial Public Class Malzeme
     Public Sub SetDGSource(ByVal durum As Boolean)
         Try
             'TRUE ise Add TRUE ise DataGridden geliyor...
-            ' Bound afresh: Mono's grid shows no row for the first one added to an empty list.
-            dgYapiGirdileri.DataSource = Nothing
             If durum = True Then
                 ' The grid and the section images are always switched together, so both show the
                 ' same list.

@@ -124,11 +124,14 @@ Partial Public Class Malzeme
             ' Number of existing rows at or after hitRow. These rows must move down to make room.
             oldCount = count2 - hitRow
 
+            ' Unbound while rows are added (see TempTableEkle).
+            dgYapiGirdileri.DataSource = Nothing
             For i = 0 To count1 - 1
                 Dim tmpRow As DataRow = tmpTable.NewRow
                 tmpTable.Rows.Add(tmpRow)
                 tmpRow = Nothing
             Next
+            dgYapiGirdileri.DataSource = tmpTable
             fark = tmpTable.Rows.Count
 
             ' Move the old rows from hitRow onward down by count1, starting from the bottom so no
@@ -160,7 +163,6 @@ Partial Public Class Malzeme
                 dr.Item(0) = in_
                 in_ = in_ + 1
             Next
-            dgYapiGirdileri.DataSource = tmpTable
 
             KesitGoruntuleriAyarla(dgYapiGirdileri.DataSource)
 
@@ -184,7 +186,7 @@ Partial Public Class Malzeme
             dtSource = TableDondur(True)
             dvTarget = dtSource.DefaultView
             dvTarget.Sort = "No"
-            dgYapiGirdileri.DataSource = dvTarget.Table
+            dgYapiGirdileri.DataSource = Nothing
 
             dr = dtSource.NewRow
             newdr = dtSource.NewRow
@@ -220,6 +222,8 @@ Partial Public Class Malzeme
 
         Catch ex As Exception
         End Try
+        ' Unbound while rows are added and removed (see TempTableEkle), bound again here.
+        SetDGSource(True)
     End Sub
 
     Private Sub mnItemBilesenEkle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnItemBilesenEkle.Click
@@ -326,6 +330,7 @@ Partial Public Class Malzeme
             ' A saved component is loaded only into an empty grid. If layers are already present,
             ' nothing is added.
             If dtTarget.Rows.Count = 0 Then
+                dgYapiGirdileri.DataSource = Nothing
                 ' Source columns DM, Bilesen, Lamda, U go to grid columns 1 to 4. Column 0 is
                 ' numbered from 1.
                 For i = 0 To dtDatasource.Rows.Count - 1
@@ -341,7 +346,7 @@ Partial Public Class Malzeme
                 Next
             End If
             dtDatasource = Nothing
-            KesitGoruntuleriAyarla(dgYapiGirdileri.DataSource)
+            SetDGSource(True)
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

@@ -208,6 +208,7 @@ Partial Public Class Malzeme
             ' Numbering runs on from 1 across all three steps, so the merged rows stay in
             ' sequence.
             Dim no As Object = 1
+            dgYapiGirdileri.DataSource = Nothing
             dsVeri.Tables(CInt(lblCount.Text) - 1).Rows.Clear()
             For i = 0 To dtAdim1.Rows.Count - 1
                 Dim DR As DataRow = dsVeri.Tables(CInt(lblCount.Text) - 1).NewRow()
