@@ -630,6 +630,14 @@ Partial Public Class AnaForm
         frmPencere.pncdugumIndex = DugumIndex
         frmPencere.dsPencere = _SaveFile.dsPencere
         frmPencere.dsIstPencere = _SaveFile.dsIstPencere
+        ' A page opened again shows its first window.
+        Dim ds As DataSet = IIf(DugumIndex = 0, _SaveFile.dsPencere, _SaveFile.dsIstPencere)
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+            frmPencere.txtAdi.Text = ds.Tables(0).TableName
+            frmPencere.txtAlan.Text = ds.Tables(0).Rows(0).Item("A").ToString
+            frmPencere.txtUDegeri.Text = ds.Tables(0).Rows(0).Item("U").ToString
+            frmPencere.imgDuvar.Image = frmPencere.imgList.Images(CInt(ds.Tables(0).Rows(0).Item("Image")))
+        End If
         frmPencere.Show()
     End Sub
 
@@ -648,6 +656,13 @@ Partial Public Class AnaForm
         frmKapi.kpdugumIndex = DugumIndex
         frmKapi.dsKapi = _SaveFile.dsKapi
         frmKapi.dsIstKapi = _SaveFile.dsIstKapi
+        ' A page opened again shows its first door.
+        Dim ds As DataSet = IIf(DugumIndex = 0, _SaveFile.dsKapi, _SaveFile.dsIstKapi)
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+            frmKapi.txtAdi.Text = ds.Tables(0).TableName
+            frmKapi.txtAlan.Text = ds.Tables(0).Rows(0).Item("A").ToString
+            frmKapi.txtUDegeri.Text = ds.Tables(0).Rows(0).Item("U").ToString
+        End If
         frmKapi.Show()
     End Sub
 
