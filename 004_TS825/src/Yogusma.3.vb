@@ -497,7 +497,6 @@ Partial Public Class Yogusma
 
     ' Çizelge 1 (the layers) and the monthly results (Çizelge 4) of the chosen component.
     Public Sub RaporlariBas()
-        Cizelge1VerileriAktar()
         Dim rptCizelge1 As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         rptCizelge1.SetDataSource(dtCizelge1RPT.Copy)
         CryRptCizelge1.ReportSource = rptCizelge1
@@ -527,8 +526,8 @@ Partial Public Class Yogusma
     ' sheet of one point or of two.
     Private Sub btnTamam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTamam.Click
         Dim Sonuc As DataRow = SonucSetiGetir(KokIndeks).Tables(trvYapiBilesenleri.SelectedNode.Text).Rows(0)
-        Dim Deger As String = InputBox("Yoğuşan suyun sınırı için malzeme kodu ve sınır değeri (kg/m²), her yoğuşma noktası için ""kod|sınır"":" & vbCrLf & _
-                                       "1 : İşlenmiş ahşap ürünü (% 5), 2 : İşlenmiş ahşap ürünü (% 3), 3 : 0,5 kg/m², 4 : 1 kg/m², 0 : Yok", "Kullanıcı Bilgi Girişi", Sonuc(0))
+        Dim Deger As String = InputBox("Her yoğuşma noktası için kod|sınır (kg/m²)" & vbCrLf & "1: işlenmiş ahşap % 5, 2: işlenmiş ahşap % 3" & vbCrLf & _
+                                       "3: 0,5 kg/m², 4: 1 kg/m², 0: yok", "Kullanıcı Bilgi Girişi", Sonuc(0))
         If Deger = "" Then Exit Sub
         Sonuc(0) = Deger
 
