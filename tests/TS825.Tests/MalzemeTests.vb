@@ -91,6 +91,9 @@ Public Class MalzemeTests
         Cagir(frm, "btnHesapla_Click", Nothing, EventArgs.Empty)
         ' 1 / (0,13 + 0,02/0,87 + 0,2/0,51 + 0,04)
         Assert.Equal("1,709", Bul(frm, "txtUDegeri").Text)
+        ' The area and U value stay with the list, for the calculation and for the next visit.
+        Assert.Equal(20.0, frm.dsVeriAU.Tables(0).Rows(0).Item("Alan"))
+        Assert.Equal(1.709, frm.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU"), 3)
         Assert.Equal(0, CType(CType(Bul(frm, "imgDuvar"), PictureBox).Image, Bitmap).GetPixel(1, 1).R \ 8)
 
         Katmanlar.Rows(1).Item("d(m)") = 1.0
@@ -98,9 +101,6 @@ Public Class MalzemeTests
         Assert.Equal("0,464", Bul(frm, "txtUDegeri").Text)
         Assert.True(0.464 < Sinir)
         Assert.Equal(1, CType(CType(Bul(frm, "imgDuvar"), PictureBox).Image, Bitmap).GetPixel(1, 1).R \ 8)
-        ' The area and U value stay with the list, for the calculation and for the next visit.
-        Assert.Equal(20.0, frm.dsVeriAU.Tables(0).Rows(0).Item("Alan"))
-        Assert.Equal(0.464, frm.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU"), 3)
     End Sub
 
     <Fact>
