@@ -126,7 +126,13 @@ Partial Public Class AnaForm
     Public Sub Tavan_1_5(ByVal kokDugumIndex As Integer)
         'Tavan uzeri Acik -----> Question5
         __Page = 5
-        MalzemeSayfasiAc(kokDugumIndex, GirdiKisimlari.TavanUzeriAcik, Me._SaveFile.Malzeme_TavanUzeriAcik, Me._SaveFile.Malzeme_TavanUzeriAcikAU, Me._SaveFile.Malzeme_TavanUzeriAcikASM)
+
+        Me.frmMalzeme = Nothing
+        If Me.frmMalzeme Is Nothing Then
+            Me.frmMalzeme = New Malzeme
+        End If
+        Me.frmMalzeme.MdiParent = Me
+
 
         'Tavan üzeri Açık Girdisi Yatay Olduğu için Havalandırma Tarafı Der detay 16.4.2
         Me.frmMalzeme.chkHavalandirma.Enabled = True
