@@ -140,13 +140,16 @@ Public Class MalzemeTests
     <Fact>
     Public Sub AsmolenUDegeriGetir_LeavesOutEvery10Layer()
         Dim frm As Malzeme = SayfaAc("Taban_3_10", 3)
-        ' Two "10." layers before the strips, the block and the rib, one layer above.
+        ' Two "10." layers before the strips, the block and the rib, two "10." layers and one
+        ' other above.
         Dim Katmanlar As DataTable = frm.dsVeri.Tables(0)
         Katmanlar.Rows.Add(1, 0.02, "10.1 Asmolen", 0.5, 5)
         Katmanlar.Rows.Add(2, 0.03, "10.2 Asmolen", 0.5, 5)
         Katmanlar.Rows.Add(3, 0.2, "1.1 Kireç harcı", 0.5, 20)
         Katmanlar.Rows.Add(4, 0.2, "5.1.1 Betonarme", 2.5, 80)
-        Katmanlar.Rows.Add(5, 0.02, "1.3 Alçı sıva", 0.51, 10)
+        Katmanlar.Rows.Add(5, 0.01, "10.3 Asmolen", 0.5, 5)
+        Katmanlar.Rows.Add(6, 0.01, "10.4 Asmolen", 0.5, 5)
+        Katmanlar.Rows.Add(7, 0.02, "1.3 Alçı sıva", 0.51, 10)
         Dim Asm As New DataTable("1")
         Asm.Columns.Add("Li")
         Asm.Columns.Add("BilesenAdi")
