@@ -84,26 +84,29 @@ Public Class PencereKapiTests
 
     <Fact>
     Public Sub Pencere_TypedUValue_IsDescribedAsTheDesignersOnBackAndForward()
-        Using frm As New Pencere
-            Yukle(frm)
-            ' Windows 1 and 3 get a typed U value, window 2 one from the table.
-            For Each Alan As String In New String() {"3", "2", "4"}
-                If Alan <> "3" Then Cagir(frm, "btnEkle_Click", Nothing, EventArgs.Empty)
-                Bul(frm, "txtAlan").Text = Alan
-                If Alan = "2" Then
-                    frm.lwDoubleClick(0, 3)
-                Else
-                    Bul(frm, "txtUDegeri").Text = "1,8"
-                    Cagir(frm, "txtUDegeri_Leave", Nothing, EventArgs.Empty)
-                End If
-            Next
-            Cagir(frm, "btnGeri_Click", Nothing, EventArgs.Empty)
-            Cagir(frm, "btnGeri_Click", Nothing, EventArgs.Empty)
-            Assert.Equal("3|Tasarımcı tarafından tanımlanmıştır.|", Bul(frm, "txtAlan").Text & "|" & Bul(frm, "lblPencere").Text & "|" & Bul(frm, "lblCam").Text)
-            Cagir(frm, "btnIleri_Click", Nothing, EventArgs.Empty)
-            Cagir(frm, "btnIleri_Click", Nothing, EventArgs.Empty)
-            Assert.Equal("4|Tasarımcı tarafından tanımlanmıştır.|", Bul(frm, "txtAlan").Text & "|" & Bul(frm, "lblPencere").Text & "|" & Bul(frm, "lblCam").Text)
-        End Using
+        For Dugum As Integer = 0 To 1
+            Using frm As New Pencere
+                frm.pncdugumIndex = Dugum
+                Yukle(frm)
+                ' Windows 1 and 3 get a typed U value, window 2 one from the table.
+                For Each Alan As String In New String() {"3", "2", "4"}
+                    If Alan <> "3" Then Cagir(frm, "btnEkle_Click", Nothing, EventArgs.Empty)
+                    Bul(frm, "txtAlan").Text = Alan
+                    If Alan = "2" Then
+                        frm.lwDoubleClick(0, 3)
+                    Else
+                        Bul(frm, "txtUDegeri").Text = "1,8"
+                        Cagir(frm, "txtUDegeri_Leave", Nothing, EventArgs.Empty)
+                    End If
+                Next
+                Cagir(frm, "btnGeri_Click", Nothing, EventArgs.Empty)
+                Cagir(frm, "btnGeri_Click", Nothing, EventArgs.Empty)
+                Assert.Equal("3|Tasarımcı tarafından tanımlanmıştır.|", Bul(frm, "txtAlan").Text & "|" & Bul(frm, "lblPencere").Text & "|" & Bul(frm, "lblCam").Text)
+                Cagir(frm, "btnIleri_Click", Nothing, EventArgs.Empty)
+                Cagir(frm, "btnIleri_Click", Nothing, EventArgs.Empty)
+                Assert.Equal("4|Tasarımcı tarafından tanımlanmıştır.|", Bul(frm, "txtAlan").Text & "|" & Bul(frm, "lblPencere").Text & "|" & Bul(frm, "lblCam").Text)
+            End Using
+        Next
     End Sub
 
     <Fact>
