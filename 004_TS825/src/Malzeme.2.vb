@@ -74,6 +74,9 @@ Partial Public Class Malzeme
                 yenirow("Malzeme Adı") = pMalzemeAdi
                 yenirow("Lamda(W/mK)") = lamda
                 yenirow("µ") = u
+                ' Rows are added with the grid unbound and SetDGSource binds it again: Mono's grid
+                ' stops taking clicks when a row comes into an empty list it shows.
+                Me.dgYapiGirdileri.DataSource = Nothing
                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows.Add(yenirow)
             Else
                 Dim Sayi As Integer = 0
@@ -110,6 +113,7 @@ Partial Public Class Malzeme
                 yenirow("Malzeme Adı") = pMalzemeAdi
                 yenirow("Lamda(W/mK)") = lamda
                 yenirow("µ") = u
+                Me.dgYapiGirdileri.DataSource = Nothing
                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows.Add(yenirow)
             End If
             SetDGSource(True)
