@@ -1599,11 +1599,16 @@ Public Class Cizelge
     ''' <summary>
     ''' GetFormImage has to run first, because the print handler draws formImage, which is Nothing
     ''' before the first capture. Print sends the job to the printer in PrintDocument1's settings,
-    ''' the default printer unless changed, without showing PrintDialog1.
+    ''' the default printer unless changed, without showing PrintDialog1. With no printer installed
+    ''' the sheet is not printed and the user is told so.
     ''' </summary>
     Public Sub PrintFormYapisi()
         GetFormImage()
-        PrintDocument1.Print()
+        Try
+            PrintDocument1.Print()
+        Catch hata As InvalidPrinterException
+            MessageBox.Show(Me, "Yazıcı bulunamadı. Sayfa yazdırılamadı.", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
 
     End Sub
 

@@ -1321,13 +1321,18 @@ tamam:  Return str
 
     ''' <summary>
     ''' The capture must come before Print, because the PrintPage handler draws whatever formImage
-    ''' holds at that moment. Each call prints one sheet as a separate document.
+    ''' holds at that moment. Each call prints one sheet as a separate document. With no printer
+    ''' installed the sheet is not printed, the user is told so and the next sheet follows.
     ''' </summary>
     Public Sub PrintFormYapisi()
         GetFormImage()
         ' Uses PrintDocument1's printer settings, which are not changed here, so every sheet goes
         ' to the same printer.
-        PrintDocument1.Print()
+        Try
+            PrintDocument1.Print()
+        Catch hata As InvalidPrinterException
+            MessageBox.Show(Me, "Yazıcı bulunamadı. Sayfa yazdırılamadı.", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
     End Sub
 
     ''' <summary>
