@@ -589,8 +589,12 @@ Partial Public Class AnaForm
         frmIpucu = Nothing
     End Sub
 
+    ''' <summary>
+    ''' The help page lies beside the exe (HelpNamespace is relative to it), whatever the current
+    ''' folder is.
+    ''' </summary>
     Private Sub mnHelpdosyasi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHelpdosyasi.Click
-        Help.ShowHelp(Me, hlpProvider1.HelpNamespace)
+        Help.ShowHelp(Me, TanimFonksiyonlari.AppPath() & hlpProvider1.HelpNamespace)
     End Sub
 
     Private Sub mnHakkinda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHakkinda.Click
