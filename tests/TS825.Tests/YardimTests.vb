@@ -1,0 +1,56 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports IK_TNM
+Imports TS825
+
+' The Yardım menu: the help page and the tip of the day.
+Public Class YardimTests
+
+    <Fact>
+    Public Sub YardimKonulari_OpensTheHelpPageBesideTheExeFromAnyFolder()
+        ' The viewer Mono runs (MONO_HELP_VIEWER) notes the page it was given if it finds it.
+        Dim Klasor As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Klasor)
+        Dim Gosterici As String = Path.Combine(Klasor, "gosterici.sh")
+        Dim Sonuc As String = Path.Combine(Klasor, "sayfa.txt")
+        File.WriteAllText(Gosterici, "#!/bin/sh" & vbLf & "[ -f ""$1"" ] && echo ""$1"" > """ & Sonuc & """" & vbLf)
+        Process.Start("chmod", "+x """ & Gosterici & """").WaitForExit()
+        Dim EskiKlasor As String = Environment.CurrentDirectory
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Gosterici)
+        Environment.CurrentDirectory = Klasor
+        Try
+            Dim frm As New AnaForm
+            CType(GetType(AnaForm).GetProperty("mnHelpdosyasi", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MenuItem).PerformClick()
+            Dim Bekle As Stopwatch = Stopwatch.StartNew()
+            While Not File.Exists(Sonuc) AndAlso Bekle.ElapsedMilliseconds < 5000
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal(TanimFonksiyonlari.AppPath() & "Help/TS825.htm", File.ReadAllText(Sonuc).Trim())
+        Finally
+            Environment.CurrentDirectory = EskiKlasor
+            Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GununIpucu_ShowsTheTipsOfTheFileForwardAndBack()
+        Dim Ipuclari() As String = Split(File.ReadAllText(TanimFonksiyonlari.AppPath() & "TipOfDay/tips.txt").Trim(), vbCrLf)
+        Interaction.SaveSetting("TipOfTheDay", "Parameters", "NextOffset", "1")
+        Using frm As New TipOfTheDay
+            frm.Show()
+            Dim Ipucu As Control = frm.Controls.Find("lblTip", True)(0)
+            Assert.Equal(Ipuclari(1), Ipucu.Text)
+            Tikla(frm, "btnNextTip")
+            Assert.Equal(Ipuclari(2), Ipucu.Text)
+            Tikla(frm, "btnGeri")
+            Assert.Equal(Ipuclari(1), Ipucu.Text)
+        End Using
+    End Sub
+
+    Private Shared Sub Tikla(ByVal frm As Form, ByVal Ad As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.Controls.Find(Ad, True)(0), New Object() {EventArgs.Empty})
+    End Sub
+
+End Class
