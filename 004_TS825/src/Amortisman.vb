@@ -11,6 +11,9 @@ Public Class Amortisman
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        ' Scaled to a wider system font (Mono), the tab page's right-anchored group grows past the
+        ' page and takes Raporla out of sight: the form keeps its designed size.
+        Me.AutoScaleMode = AutoScaleMode.None
         EnableDoubleBuffering()
     End Sub
     Public Sub EnableDoubleBuffering()
