@@ -26,12 +26,12 @@ INSERT INTO AylikNemOranlari VALUES
 
 -- Recommended U values (W/m²K) per region; BolgeID 5-8 are the same regions with the values
 -- 25 % lower (special case 2 of the annual heating energy limits).
-CREATE TABLE BolgeUDegeri (BolgeID INTEGER PRIMARY KEY, Ud REAL, Up REAL, UTavan REAL, UTaban REAL);
+CREATE TABLE BolgeUDegeri (BolgeID INTEGER PRIMARY KEY, Ud DOUBLE, Up DOUBLE, UTavan DOUBLE, UTaban DOUBLE);
 INSERT INTO BolgeUDegeri VALUES (1,0.70,2.4,0.45,0.70),(2,0.60,2.4,0.40,0.60),(3,0.50,2.4,0.30,0.45),(4,0.40,2.4,0.25,0.40),
 (5,0.525,2.1,0.3375,0.525),(6,0.45,2.1,0.30,0.45),(7,0.375,2.1,0.225,0.3375),(8,0.30,2.1,0.1875,0.30);
 
 -- Monthly mean outdoor temperatures (°C) per region
-CREATE TABLE OrtDisSicakliklar (ID INTEGER PRIMARY KEY, Ay TEXT, Bolge1 REAL, Bolge2 REAL, Bolge3 REAL, Bolge4 REAL);
+CREATE TABLE OrtDisSicakliklar (ID INTEGER PRIMARY KEY, Ay TEXT, Bolge1 DOUBLE, Bolge2 DOUBLE, Bolge3 DOUBLE, Bolge4 DOUBLE);
 INSERT INTO OrtDisSicakliklar VALUES (1,'Ocak',10.8,5.2,-0.3,-5.4),(2,'Şubat',11.4,5.7,0.1,-5.0),(3,'Mart',13.1,8.3,4.2,-0.4),
 (4,'Nisan',16.2,12.6,9.5,6.2),(5,'Mayıs',20.0,17.3,14.0,11.0),(6,'Haziran',24.4,21.9,18.1,15.1),(7,'Temmuz',27.2,24.3,21.1,18.7),
 (8,'Ağustos',27.1,23.9,20.8,18.2),(9,'Eylül',24.0,20.1,16.8,13.8),(10,'Ekim',19.6,15.5,11.2,8.0),(11,'Kasım',15.4,10.6,5.6,1.8),(12,'Aralık',12.3,7.1,1.7,-2.5);
@@ -56,7 +56,7 @@ INSERT INTO AylikOrtGunesIsinimi VALUES (1,'Ocak',72,26,43),(2,'Şubat',84,37,57
 
 -- Annual heating energy limit Q = Parametre1 x A/V + Parametre2 per region, per m² (height up
 -- to 2.6 m) or m³, for A/V <= 0.2 (FormulID 1), between (2) and >= 1.05 (3)
-CREATE TABLE AVQParametreleri (ID INTEGER PRIMARY KEY, BolgeNo INTEGER, Parametre1 REAL, Parametre2 REAL, BaglantiIliskisi TEXT, FormulID INTEGER);
+CREATE TABLE AVQParametreleri (ID INTEGER PRIMARY KEY, BolgeNo INTEGER, Parametre1 DOUBLE, Parametre2 DOUBLE, BaglantiIliskisi TEXT, FormulID INTEGER);
 INSERT INTO AVQParametreleri (BolgeNo,Parametre1,Parametre2,BaglantiIliskisi,FormulID) VALUES
 (1,0,19.22,'m2',1),(1,51.6,8.9,'m2',2),(1,0,63.08,'m2',3),(1,0,6.15,'m3',1),(1,16.5,2.85,'m3',2),(1,0,20.18,'m3',3),
 (2,0,34.18,'m2',1),(2,68.4,20.5,'m2',2),(2,0,92.32,'m2',3),(2,0,10.95,'m3',1),(2,21.9,6.57,'m3',2),(2,0,29.57,'m3',3),
@@ -164,7 +164,7 @@ INSERT INTO Enflasyon VALUES ('Yıllık enflasyon',10);
 -- Heat bridges: structures and their details (ψ values, W/mK)
 CREATE TABLE IsiKoprusuYapilari (IsiKoprusu_ID INTEGER PRIMARY KEY, YapiAdi TEXT, KlasorYolu TEXT);
 INSERT INTO IsiKoprusuYapilari VALUES (1,'Dış duvar - döşeme birleşimi','images\IsiKoprusu\1\'),(2,'Dış duvar - pencere birleşimi','images\IsiKoprusu\2\');
-CREATE TABLE IsiKoprusuYapiDegerleri (IsiID INTEGER, YapiAdi TEXT, ResimAdi TEXT, WiDegeri REAL, WeDegeri REAL, WioDegeri REAL, OrderID INTEGER);
+CREATE TABLE IsiKoprusuYapiDegerleri (IsiID INTEGER, YapiAdi TEXT, ResimAdi TEXT, WiDegeri DOUBLE, WeDegeri DOUBLE, WioDegeri DOUBLE, OrderID INTEGER);
 INSERT INTO IsiKoprusuYapiDegerleri VALUES (1,'Döşeme, yalıtım dıştan','1.jpg',0.10,0.05,0.08,1),(1,'Döşeme, yalıtım içten','2.jpg',0.55,0.50,0.52,2),
 (2,'Pencere, yalıtımla hizalı','3.jpg',0.05,0.03,0.04,1),(2,'Pencere, yalıtımsız söve','4.jpg',0.25,0.20,0.22,2);
 
