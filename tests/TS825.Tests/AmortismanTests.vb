@@ -1,0 +1,67 @@
+Imports System.Linq
+Imports System.Windows.Forms
+
+' Payback (pages 22 and 17): the energy the insulation saves as fuel and money, and the ten
+' years of the report.
+Public Class AmortismanTests
+    Implements IDisposable
+
+    Private ReadOnly Kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = Kultur
+    End Sub
+
+    <Fact>
+    Public Sub Amortisman_FuelAndMoneySavedAndTheYearsOfTheReport()
+        ' LPG: efficiency 0,90, 12,8 kWh/kg, 1,2 YTL/kg, 12 % a year; the insulation costs 5000.
+        Dim frm As Global.TS825.AnaForm = HesapTests.ProjeAc(HesapTests.ProjeDosyasi("0,90::12,8::1,2::12::5000::0::0::0::0::0::LPG"))
+        frm.AmortismanIslm_17()
+        Dim Sayfa As Form = frm.MdiChildren.Last()
+        ' Insulated 16.781,49 kWh a year; uninsulated (walls at the region's U, windows at Up 2,8)
+        ' 18.102,32 kWh: 1.320,83 kWh saved are 1320,83 / (0,90 x 12,8) = 114,655 kg, 137,6 YTL.
+        Assert.Equal("16.781,49", HesapTests.Ctl(Sayfa, "txtQyalitimli").Text)
+        Assert.Equal("18.102,32", HesapTests.Ctl(Sayfa, "txtQyalitimsiz").Text)
+        Assert.Equal("-1.320,83", HesapTests.Ctl(Sayfa, "txtDQ").Text)
+        Assert.Equal("+114,655", HesapTests.Ctl(Sayfa, "txtmy").Text)
+        Assert.Equal("138", HesapTests.Ctl(Sayfa, "txtToplamFiyat").Text)
+        ' The page's Load (not raised while AnaForm is hidden) makes the report table.
+        CType(Sayfa, Global.TS825.Amortisman).DataTableOlustur()
+        HesapTests.Tikla(Sayfa, "btnRaporla")
+        Dim Gorunum As Object = HesapTests.Ctl(Sayfa, "CryRpViewer")
+        Dim Yillar As DataTable = Gorunum.ReportSource.DataSource
+        ' Ten years: the cost grows by 12 %, the savings add up growing by 12 %.
+        Assert.Equal(10, Yillar.Rows.Count)
+        Assert.Equal(5000 * 1.12, CDbl(Yillar.Rows(1)("Yalitim")), 6)
+        Assert.Equal(138 * 2.12, CDbl(Yillar.Rows(1)("Tasarruf")), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Logon_TakesTheGroupedDifferenceUnderTurkishCulture()
+        ' "-1.234,5" kWh over 1 x 1 is 1234,5 of fuel, not 12345.
+        Dim frm As New Global.TS825.Amortisman With {.NKDegeri = 1, .HUDegeri = 1}
+        HesapTests.Ctl(frm, "txtDQ").Text = "-1.234,5"
+        frm.Logon()
+        Assert.Equal("+1234,5", HesapTests.Ctl(frm, "txtmy").Text)
+    End Sub
+
+    <Fact>
+    Public Sub FixDeger_CutsToThreeDecimalsAndKeepsTheFirstDigit()
+        Assert.Equal(122.678, Global.TS825.Amortisman.fixDeger(122.6789), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Amortisman_RaporlaStaysOnThePageUnderTheSystemFont()
+        Dim frm As New Global.TS825.Amortisman
+        frm.Show()
+        Application.DoEvents()
+        Dim Sayfa As Control = HesapTests.Ctl(frm, "tbParametre")
+        Assert.True(HesapTests.Ctl(frm, "grpDeltaQ").Right <= Sayfa.ClientSize.Width)
+        frm.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,126 @@
+Imports System.IO
+Imports System.Linq
+Imports System.Windows.Forms
+
+' Room height and volume (page 15), heat bridges (page 21) and the heating energy calculation
+' (page 18) on a project opened as DosyadanOku reads it.
+Public Class HesapTests
+    Implements IDisposable
+
+    Private ReadOnly Kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = Kultur
+    End Sub
+
+    ' Çankaya (region 3), a dwelling (Ti 19): a wall open to outside air 200 m², U 0,4; a window
+    ' 40 m², U 2,8, facing the first solar direction with r 0,8 and g 0,85; a door 2 m², U 3;
+    ' V brüt 1000, natural ventilation, page 15 done (A/V 0,24, Q limit 55,95); Up 2,8 for the
+    ' payback. Amortisman is the payback line ("" leaves the section out).
+    Friend Shared Function ProjeDosyasi(Optional ByVal Amortisman As String = "") As String
+        Dim Satirlar As New List(Of String) From {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "5", "9", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Çankaya", "2,8", "Normal", "Formlar",
+            "dsDuvarDisHavayaAcik::1", "Duvar1::1", "200", "0,4", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
+            "Ozguldegerler", "0", "0", "0", "1", "242", "1000", "0,24", "19", "198", "0,8", "211,2", "409,2", "55,95", "Konutlar",
+            "Gunesdegerleri", "0", "1", Join(Enumerable.Repeat("1|0|0|0|0,8", 9).ToArray(), "##"), Join(Enumerable.Repeat("1|0|0|0|0,85", 9).ToArray(), "##"), "0|0|40|0|0|0|0|0|0", "Pencere1",
+            "dsKapi::1", "Kapi1::1", "2", "3",
+            "dsPencere::1", "Pencere1::1", "40", "2,8", "0", "Pencere1", "0", "0",
+            "Isikoprusu", "", "0::True::False::False::False", "0"}
+        If Amortisman <> "" Then Satirlar.InsertRange(Satirlar.Count - 4, {"Amortisman", Amortisman})
+        Dim Yol As String = Path.GetTempFileName()
+        File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        Return Yol
+    End Function
+
+    Friend Shared Function ProjeAc(ByVal Yol As String) As Global.TS825.AnaForm
+        Dim frm As New Global.TS825.AnaForm
+        frm.YeniProjeyeHazirlikYap()
+        frm.DosyadanOku(Yol)
+        Return frm
+    End Function
+
+    Friend Shared Function Ctl(ByVal frm As Form, ByVal Ad As String) As Control
+        Return frm.Controls.Find(Ad, True)(0)
+    End Function
+
+    ' The page's button handler, as a click on it runs it (the pages of an AnaForm that is not
+    ' shown are not visible, so PerformClick does nothing).
+    Friend Shared Sub Tikla(ByVal frm As Form, ByVal Dugme As String)
+        frm.GetType().GetMethod(Dugme & "_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' DosyayaYaz ends with a message box: this closes every modal window once it is up.
+    Private Shared Sub MesajKutulariniKapat()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If frm.Modal Then frm.Close()
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub OdaYuksekligi_Page15TakesTheComponentsAndGoesIntoTheSavedProject()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        frm.OdaYuksekligi_15()
+        Dim Sayfa As Form = frm.MdiChildren.Last()
+        ' A toplam and Hi come from the walls, the window and the door; Ti from the building type.
+        Assert.Equal("242", Ctl(Sayfa, "txtAToplam").Text)
+        Assert.Equal("198", Ctl(Sayfa, "txtHi").Text)
+        Assert.Equal("19", Ctl(Sayfa, "txtTi").Text)
+        ' The user takes the storey height above 2,60 m and a volume of 800 m³.
+        CType(Ctl(Sayfa, "rdbBuyukYukseklik"), RadioButton).Checked = True
+        Ctl(Sayfa, "txtVBrut").Text = "800"
+        Tikla(Sayfa, "btnHesapla")
+        frm.FormGizle()
+        MesajKutulariniKapat()
+        Dim Kayit As String = Path.GetTempFileName()
+        frm.DosyayaYaz(Kayit)
+        Dim Satirlar() As String = File.ReadAllLines(Kayit)
+        Dim i As Integer = Array.IndexOf(Satirlar, "Ozguldegerler")
+        ' Type, >2,60 m, natural, A, V, A/V, Ti, Hi, nh, Hh, H, Q limit per m³ (24,9 x 0,3025 + 11,94).
+        Assert.Equal({"2", "1", "1", "242", "800", "0,3", "19", "198", "0,8", "168,96", "366,96", "19,47", "Konutlar"}, Satirlar.Skip(i + 2).Take(13).ToArray())
+        Assert.Equal(0.33 * 0.8 * 0.8 * 800, frm.HhGetir(), 6)
+    End Sub
+
+    <Fact>
+    Public Sub IsiKoprusu_Page21DetailFromTheDatabaseAddsItsLossToHi()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        frm.IsiKoprusu_21()
+        Dim Sayfa As Form = frm.MdiChildren.Last()
+        ' Outer wall - floor junction, insulation inside: Ψi 0,55 W/mK over 10 m.
+        CType(Ctl(Sayfa, "lstDetaylar"), ListBox).SelectedIndex = 1
+        Assert.Equal("0,55", Ctl(Sayfa, "txtPsi").Text)
+        Ctl(Sayfa, "txtUzunluk").Text = "10"
+        Tikla(Sayfa, "btnEkle")
+        Assert.Equal("Döşeme, yalıtım içten | 0,55 | 10 | 5,5", CType(Ctl(Sayfa, "lstIsiKopruleri"), ListBox).Items(0))
+        frm.FormGizle()
+        Assert.Equal(198 + 5.5, frm.HiGetir(), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Hesap_MonthlyBalanceAndTheYearlyNeed()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        frm.Hesap_18()
+        Dim Sayfa As Form = frm.MdiChildren.Last()
+        ' H = 198 + 0,33 x 0,8 x 0,8 x 1000 = 409,2 W/K; internal gains 5 x 0,32 x 1000 = 1600 W.
+        Assert.Equal("198", Ctl(Sayfa, "lblHi1").Text)
+        Assert.Equal("211,2", Ctl(Sayfa, "lblHh1").Text)
+        Assert.Equal("1.600", Ctl(Sayfa, "lblFIi1").Text)
+        ' January, Tdış -0,3: solar 0,8 x 0,85 x 0,8 x 40 x 72 = 1567 W, KKO 3167 / (409,2 x 19,3)
+        ' = 0,4, η = 1 - e^(-1/0,4) = 0,92, Q = (7897,56 - 0,92 x 3167) x 2592 kJ.
+        Assert.Equal("1.567", Ctl(Sayfa, "lblFi1").Text)
+        Assert.Equal("0,4", Ctl(Sayfa, "lblKKO1").Text)
+        Assert.Equal("0,92", Ctl(Sayfa, "lblN1").Text)
+        Assert.Equal("12.918,42", Ctl(Sayfa, "lblQAylik1").Text)
+        ' June: KKO above 2,5 needs no heating.
+        Assert.Equal("0", Ctl(Sayfa, "lblQAylik6").Text)
+        ' The year in thousands, as the months: 60.365.088 kJ.
+        Assert.Equal("60.365,09", Ctl(Sayfa, "lblQToplam").Text)
+    End Sub
+
+End Class
