@@ -92,9 +92,10 @@ Public Class HesapTests
         Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
         frm.IsiKoprusu_21()
         Dim Sayfa As Form = frm.MdiChildren.Last()
-        ' Outer wall - floor junction, insulation inside: Ψi 0,55 W/mK over 10 m.
+        ' Outer wall - floor junction, insulation inside: its picture, Ψi 0,55 W/mK over 10 m.
         CType(Ctl(Sayfa, "lstDetaylar"), ListBox).SelectedIndex = 1
         Assert.Equal("0,55", Ctl(Sayfa, "txtPsi").Text)
+        Assert.NotNull(CType(Ctl(Sayfa, "picDetay"), PictureBox).Image)
         Ctl(Sayfa, "txtUzunluk").Text = "10"
         Tikla(Sayfa, "btnEkle")
         Assert.Equal("Döşeme, yalıtım içten | 0,55 | 10 | 5,5", CType(Ctl(Sayfa, "lstIsiKopruleri"), ListBox).Items(0))

@@ -163,7 +163,7 @@ INSERT INTO Enflasyon VALUES ('Yıllık enflasyon',10);
 
 -- Heat bridges: structures and their details (ψ values, W/mK)
 CREATE TABLE IsiKoprusuYapilari (IsiKoprusu_ID INTEGER PRIMARY KEY, YapiAdi TEXT, KlasorYolu TEXT);
-INSERT INTO IsiKoprusuYapilari VALUES (1,'Dış duvar - döşeme birleşimi','images\IsiKoprusu\1\'),(2,'Dış duvar - pencere birleşimi','images\IsiKoprusu\2\');
+INSERT INTO IsiKoprusuYapilari VALUES (1,'Dış duvar - döşeme birleşimi','images/IsiKoprusu/1/'),(2,'Dış duvar - pencere birleşimi','images/IsiKoprusu/2/');
 CREATE TABLE IsiKoprusuYapiDegerleri (IsiID INTEGER, YapiAdi TEXT, ResimAdi TEXT, WiDegeri DOUBLE, WeDegeri DOUBLE, WioDegeri DOUBLE, OrderID INTEGER);
 INSERT INTO IsiKoprusuYapiDegerleri VALUES (1,'Döşeme, yalıtım dıştan','1.jpg',0.10,0.05,0.08,1),(1,'Döşeme, yalıtım içten','2.jpg',0.55,0.50,0.52,2),
 (2,'Pencere, yalıtımla hizalı','3.jpg',0.05,0.03,0.04,1),(2,'Pencere, yalıtımsız söve','4.jpg',0.25,0.20,0.22,2);
