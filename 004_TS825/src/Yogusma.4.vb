@@ -72,6 +72,8 @@ Partial Public Class Yogusma
             ' When the start and end months are the same, the three-month table is used and
             ' GunDondur is not called.
             If YogusmaBaslangicAyi - YogusmaBitisAyi <> 0 Then
+                ' A span that starts in Ocak runs on from Aralık, the month before it.
+                If YogusmaBaslangicAyi = 0 Then YogusmaBaslangicAyi = 12
                 SayiVar = GunDondur(YogusmaBaslangicAyi, True)
                 SayiYok = GunDondur(YogusmaBitisAyi, False)
                 Toplam = SayiVar + SayiYok

@@ -100,12 +100,13 @@ Public Class YogusmaTests
     End Sub
 
     ' Page 19 as the user reaches it: the program is started on a project with one wall open to
-    ' outside air in a region-4 district (inner plaster, mineral wool, concrete outside), page 19
-    ' opened and the wall chosen in the component tree, which runs the calculation.
-    Private Shared Function DuvarSecili() As Yogusma
-        Dim Satirlar() As String = {"yogusma.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "7", "13", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Erzurum", "Yakutiye", "0", "Normal", "Formlar",
+    ' outside air, by default in a region-4 district (inner plaster, mineral wool, concrete
+    ' outside), page 19 opened and the wall chosen in the component tree, which runs the
+    ' calculation.
+    Private Shared Function DuvarSecili(Optional ByVal Il As String = "7", Optional ByVal Ilce As String = "13", Optional ByVal DisKatman As String = "0::0::3::0,2::Beton::2,5::100::?") As Yogusma
+        Dim Satirlar() As String = {"yogusma.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", Il, Ilce, "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Erzurum", "Yakutiye", "0", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::3", "10", "0,45", "1",
-            "0::0::1::0,02::İç sıva::0,87::10::?", "0::0::2::0,08::Taş yünü::0,04::1::?", "0::0::3::0,2::Beton::2,5::100::?",
+            "0::0::1::0,02::İç sıva::0,87::10::?", "0::0::2::0,08::Taş yünü::0,04::1::?", DisKatman,
             "YogusmaParametreleri", "2337::65::1519::20"}
         Dim Yol As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
@@ -159,6 +160,26 @@ Public Class YogusmaTests
                     Assert.False(IsDBNull(Satir(k)), Satir(0) & ", sütun " & k)
                 Next
             Next
+            frm.MdiParent.Dispose()
+        Finally
+            Thread.CurrentThread.CurrentCulture = Onceki
+        End Try
+    End Sub
+
+    ' A wall in Antalya that condenses in Ocak and Şubat only: Çizelge 2 runs from Aralık to Mart.
+    <Fact>
+    Public Sub Cizelge2_CondensationFromOcak_RunsFromAralikToMart()
+        Dim Onceki As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Try
+            Dim frm As Yogusma = DuvarSecili("1", "1", "0::0::3::0,1::Dış katman::1::20::?")
+            Dim Gosterici3 As Object = frm.Controls.Find("CryRptCizelge3", True)(0)
+            Dim Cizelge3 As Object = Gosterici3.ReportSource
+            Assert.NotNull(Cizelge3)
+            Assert.Equal("""Aralık""", Cizelge3.DataDefinition.FormulaFields("Ay1").Text)
+            Assert.Equal("""Mart""", Cizelge3.DataDefinition.FormulaFields("Ay4").Text)
+            Assert.Equal("12,3", Cizelge3.DataSource.Rows(0).Item(1))
+            Assert.Equal("13,1", Cizelge3.DataSource.Rows(0).Item(7))
             frm.MdiParent.Dispose()
         Finally
             Thread.CurrentThread.CurrentCulture = Onceki
