@@ -74,9 +74,10 @@ Public Class GunesTests
         End Using
     End Sub
 
-    ' The calculation (page 18) sums the gains of every window of page 16: a south window of 2 m²
-    ' (r 0,6, g 0,75) and an east window of 5 m² (r 0,1342832 from the detailed dialog, g 0,85)
-    ' give in January 0,72 x 72 + 0,46 x 43 = 71,62 W.
+    ' The values of page 16, saved in the project file and read back, reach the calculation (page
+    ' 18), which sums the gains of every window: a south window of 2 m² (r 0,6, g 0,75) and an east
+    ' window of 5 m² (r 0,1342832 from the detailed dialog, g 0,85) give in January
+    ' 0,72 x 72 + 0,46 x 43 = 71,62 W.
     <Fact>
     Public Sub Hesap_SumsTheSolarGainsOfEveryWindow()
         Dim Satirlar() As String = {"gunes.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Antalya", "Alanya", "0", "Normal", "Formlar",
@@ -95,9 +96,14 @@ Public Class GunesTests
         IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
         Using kultur = TurkceKultur()
             AnaFormTests.MesajKutulariniKapat()
+            Dim Acilan As New Global.TS825.AnaForm
+            Acilan.YeniProjeyeHazirlikYap()
+            Acilan.DosyadanOku(Yol)
+            Dim Kayit As String = IO.Path.GetTempFileName()
+            Acilan.DosyayaYaz(Kayit)
             Dim frm As New Global.TS825.AnaForm
             frm.YeniProjeyeHazirlikYap()
-            frm.DosyadanOku(Yol)
+            frm.DosyadanOku(Kayit)
             frm.Hesap_18()
             Dim frmHesap As Global.TS825.Hesap = frm.MdiChildren.OfType(Of Global.TS825.Hesap)().Single()
             Assert.Equal(72.0, CDbl(frmHesap.FIgGetir(0)))
