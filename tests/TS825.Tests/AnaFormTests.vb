@@ -25,7 +25,7 @@ Public Class AnaFormTests
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If frm.Modal Then frm.Close()
+                                   If frm.Modal AndAlso frm.GetType().Name = "MessageBoxForm" Then frm.Close()
                                Next
                            End Sub
         t.Start()
