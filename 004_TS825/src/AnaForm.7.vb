@@ -69,8 +69,9 @@ Partial Public Class AnaForm
             Next
         Else
 
-            ' Every table writes the same nine slots, RIxGIxAP(0) to RIxGIxAP(8). Only the last
-            ' table in dsGunesIsiKazanci therefore decides the solar factors.
+            ' Every table (one per window) adds its share to the nine slots, RIxGIxAP(0) to
+            ' RIxGIxAP(8), which start from zero.
+            ReDim RIxGIxAP(8)
             For _Ay = 0 To _SaveFile.dsGunesIsiKazanci.Tables.Count - 1
                 Dim FayA, FayB, FayC As String
                 FayA = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(0).ToString()
@@ -112,7 +113,7 @@ Partial Public Class AnaForm
                 ' uses 0, slot 3 uses 1, slots 4 and 5 use 6 and 7, slots 6 and 7 use 4 and 5, and
                 ' slot 8 uses 8. Each slot must stay paired with the IayArr column filled for it
                 ' below. Example: 0.8 × 0.75 × 0.8 × 10 = 4.80.
-                RIxGIxAP(0) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(2), 2)
+                RIxGIxAP(0) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(2), 2)
 
                 If Split(Split(FayA, "##")(3), "|")(3) = "1" Then
                     GuEDG = Split(Split(FayA, "##")(3), "|")(4)
@@ -136,7 +137,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(1) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(3), 2)
+                RIxGIxAP(1) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(3), 2)
 
                 If Split(Split(FayA, "##")(0), "|")(3) = "1" Then
                     GuEDG = Split(Split(FayA, "##")(0), "|")(4)
@@ -160,7 +161,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(2) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(0), 2)
+                RIxGIxAP(2) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(0), 2)
 
                 If Split(Split(FayA, "##")(1), "|")(3) = "1" Then
                     GuEDG = Split(Split(FayA, "##")(1), "|")(4)
@@ -184,7 +185,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(3) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(1), 2)
+                RIxGIxAP(3) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(1), 2)
 
 
                 If Split(Split(FayA, "##")(6), "|")(3) = "1" Then
@@ -209,7 +210,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(4) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(6), 2)
+                RIxGIxAP(4) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(6), 2)
 
 
                 If Split(Split(FayA, "##")(7), "|")(3) = "1" Then
@@ -234,7 +235,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(5) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(7), 2)
+                RIxGIxAP(5) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(7), 2)
 
 
                 If Split(Split(FayA, "##")(4), "|")(3) = "1" Then
@@ -259,7 +260,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(6) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(4), 2)
+                RIxGIxAP(6) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(4), 2)
 
 
                 If Split(Split(FayA, "##")(5), "|")(3) = "1" Then
@@ -284,7 +285,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(7) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(5), 2)
+                RIxGIxAP(7) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(5), 2)
 
                 If Split(Split(FayA, "##")(8), "|")(3) = "1" Then
                     GuEDG = Split(Split(FayA, "##")(8), "|")(4)
@@ -308,7 +309,7 @@ Partial Public Class AnaForm
                         GuADG = 0.5
                     End If
                 End If
-                RIxGIxAP(8) = FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(8), 2)
+                RIxGIxAP(8) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(8), 2)
 
             Next
         End If

@@ -124,4 +124,22 @@ Public Class HesapTests
         Assert.Equal("60.365,09", Ctl(Sayfa, "lblQToplam").Text)
     End Sub
 
+    <Fact>
+    Public Sub Hesap_SolarGainsOfEveryWindow()
+        ' A second window of 10 m², south as the first, with its own solar table.
+        Dim Satirlar As List(Of String) = File.ReadAllLines(ProjeDosyasi()).ToList()
+        Dim i As Integer = Satirlar.IndexOf("Gunesdegerleri")
+        Satirlar(i + 2) = "2"
+        Satirlar.InsertRange(i + 7, {Satirlar(i + 3), Satirlar(i + 4), "0|0|10|0|0|0|0|0|0", "Pencere2"})
+        i = Satirlar.IndexOf("dsPencere::1")
+        Satirlar(i) = "dsPencere::2"
+        Satirlar.InsertRange(i + 8, {"Pencere2::1", "10", "2,8", "0", "Pencere2", "0", "0"})
+        Dim Yol As String = Path.GetTempFileName()
+        File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        Dim frm As Global.TS825.AnaForm = ProjeAc(Yol)
+        frm.Hesap_18()
+        ' January: 0,8 x 0,85 x 0,8 x (40 + 10) x 72 = 1958,4 W.
+        Assert.Equal("1.958", Ctl(frm.MdiChildren.Last(), "lblFi1").Text)
+    End Sub
+
 End Class
