@@ -23,6 +23,9 @@ Public Class AmortismanParametreleri
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Scaled to a wider system font (Mono), the right-anchored groups grow past the page: the
+        ' form keeps its designed size.
+        Me.AutoScaleMode = AutoScaleMode.None
         EnableDoubleBuffering()
         'Add any initialization after the InitializeComponent() call
 
