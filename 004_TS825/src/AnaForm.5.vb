@@ -558,8 +558,8 @@ Partial Public Class AnaForm
     End Sub
 
     ''' <summary>
-    ''' The steps of Duvar_3_4 (walls: no ventilation choice, vertical panel, no ASM set) and of
-    ''' Taban_2_9 (floors: horizontal panel, ASM set) for the pages above.
+    ''' The steps of Duvar_3_4 (walls: a ventilation choice only when open to outside air, vertical
+    ''' panel, no ASM set) and of Taban_2_9 (floors: horizontal panel, ASM set) for the pages above.
     ''' </summary>
     Private Sub MalzemeSayfasiAc(ByVal kokDugumIndex As Integer, ByVal Kisim As GirdiKisimlari, ByVal dsVeri As DataSet, ByVal dsVeriAU As DataSet, ByVal dsVeriASM As DataSet)
         Dim Duvar As Boolean = dsVeriASM Is Nothing
@@ -567,7 +567,7 @@ Partial Public Class AnaForm
         Me.frmMalzeme.MdiParent = Me
         Me.frmMalzeme.chkHavalandirma.Enabled = False
         Me.frmMalzeme.chkHavalandirma.Checked = False
-        Me.frmMalzeme.chkHavalandirma.Visible = False
+        Me.frmMalzeme.chkHavalandirma.Visible = (Kisim = GirdiKisimlari.DuvarDisHavayaAcik)
         Me.frmMalzeme.GirdiTipi = kokDugumIndex
         Me.frmMalzeme.ekIndex = 1
         Me.frmMalzeme.YapiKismi = Kisim
@@ -636,6 +636,14 @@ Partial Public Class AnaForm
         frmPencere.pncdugumIndex = DugumIndex
         frmPencere.dsPencere = _SaveFile.dsPencere
         frmPencere.dsIstPencere = _SaveFile.dsIstPencere
+        ' A page opened again shows its first window.
+        Dim ds As DataSet = IIf(DugumIndex = 0, _SaveFile.dsPencere, _SaveFile.dsIstPencere)
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+            frmPencere.txtAdi.Text = ds.Tables(0).TableName
+            frmPencere.txtAlan.Text = ds.Tables(0).Rows(0).Item("A").ToString
+            frmPencere.txtUDegeri.Text = ds.Tables(0).Rows(0).Item("U").ToString
+            frmPencere.imgDuvar.Image = frmPencere.imgList.Images(CInt(ds.Tables(0).Rows(0).Item("Image")))
+        End If
         frmPencere.Show()
     End Sub
 
@@ -654,6 +662,13 @@ Partial Public Class AnaForm
         frmKapi.kpdugumIndex = DugumIndex
         frmKapi.dsKapi = _SaveFile.dsKapi
         frmKapi.dsIstKapi = _SaveFile.dsIstKapi
+        ' A page opened again shows its first door.
+        Dim ds As DataSet = IIf(DugumIndex = 0, _SaveFile.dsKapi, _SaveFile.dsIstKapi)
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+            frmKapi.txtAdi.Text = ds.Tables(0).TableName
+            frmKapi.txtAlan.Text = ds.Tables(0).Rows(0).Item("A").ToString
+            frmKapi.txtUDegeri.Text = ds.Tables(0).Rows(0).Item("U").ToString
+        End If
         frmKapi.Show()
     End Sub
 

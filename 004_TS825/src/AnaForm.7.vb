@@ -68,10 +68,10 @@ Partial Public Class AnaForm
                 RIxGIxAP(_Ay) = 0
             Next
         Else
-
-            ' Every table (one per window) adds its share to the nine slots, RIxGIxAP(0) to
-            ' RIxGIxAP(8), which start from zero.
             ReDim RIxGIxAP(8)
+
+            ' Every table (window) adds its gains to the same nine slots, RIxGIxAP(0) to
+            ' RIxGIxAP(8).
             For _Ay = 0 To _SaveFile.dsGunesIsiKazanci.Tables.Count - 1
                 Dim FayA, FayB, FayC As String
                 FayA = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(0).ToString()

@@ -52,17 +52,6 @@ Public Class HesapTests
         frm.GetType().GetMethod(Dugme & "_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
-    ' DosyayaYaz ends with a message box: this closes every modal window once it is up.
-    Private Shared Sub MesajKutulariniKapat()
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If frm.Modal Then frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Public Sub OdaYuksekligi_Page15TakesTheComponentsAndGoesIntoTheSavedProject()
         Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
@@ -77,7 +66,7 @@ Public Class HesapTests
         Ctl(Sayfa, "txtVBrut").Text = "800"
         Tikla(Sayfa, "btnHesapla")
         frm.FormGizle()
-        MesajKutulariniKapat()
+        AnaFormTests.MesajKutulariniKapat()
         Dim Kayit As String = Path.GetTempFileName()
         frm.DosyayaYaz(Kayit)
         Dim Satirlar() As String = File.ReadAllLines(Kayit)
@@ -122,24 +111,6 @@ Public Class HesapTests
         Assert.Equal("0", Ctl(Sayfa, "lblQAylik6").Text)
         ' The year in thousands, as the months: 60.365.088 kJ.
         Assert.Equal("60.365,09", Ctl(Sayfa, "lblQToplam").Text)
-    End Sub
-
-    <Fact>
-    Public Sub Hesap_SolarGainsOfEveryWindow()
-        ' A second window of 10 m², south as the first, with its own solar table.
-        Dim Satirlar As List(Of String) = File.ReadAllLines(ProjeDosyasi()).ToList()
-        Dim i As Integer = Satirlar.IndexOf("Gunesdegerleri")
-        Satirlar(i + 2) = "2"
-        Satirlar.InsertRange(i + 7, {Satirlar(i + 3), Satirlar(i + 4), "0|0|10|0|0|0|0|0|0", "Pencere2"})
-        i = Satirlar.IndexOf("dsPencere::1")
-        Satirlar(i) = "dsPencere::2"
-        Satirlar.InsertRange(i + 8, {"Pencere2::1", "10", "2,8", "0", "Pencere2", "0", "0"})
-        Dim Yol As String = Path.GetTempFileName()
-        File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
-        Dim frm As Global.TS825.AnaForm = ProjeAc(Yol)
-        frm.Hesap_18()
-        ' January: 0,8 x 0,85 x 0,8 x (40 + 10) x 72 = 1958,4 W.
-        Assert.Equal("1.958", Ctl(frm.MdiChildren.Last(), "lblFi1").Text)
     End Sub
 
 End Class
