@@ -317,7 +317,7 @@ Partial Class Hesap
         Me.Label6.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label6.Location = New System.Drawing.Point(184, 19)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(8, 8)
+        Me.Label6.Size = New System.Drawing.Size(8, 12)
         Me.Label6.TabIndex = 115
         Me.Label6.Text = "h"
         '
@@ -327,7 +327,7 @@ Partial Class Hesap
         Me.Label4.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Label4.Location = New System.Drawing.Point(120, 20)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(8, 8)
+        Me.Label4.Size = New System.Drawing.Size(8, 11)
         Me.Label4.TabIndex = 114
         Me.Label4.Text = "i"
         '
