@@ -18,10 +18,16 @@ Public Class AmortismanTests
 
     <Fact>
     Public Sub Amortisman_FuelAndMoneySavedAndTheYearsOfTheReport()
-        ' LPG: efficiency 0,90, 12,8 kWh/kg, 1,2 YTL/kg, 12 % a year; the insulation costs 5000.
-        Dim frm As Global.TS825.AnaForm = HesapTests.ProjeAc(HesapTests.ProjeDosyasi("0,90::12,8::1,2::12::5000::0::0::0::0::0::LPG"))
-        frm.AmortismanIslm_17()
+        Dim frm As Global.TS825.AnaForm = HesapTests.ProjeAc(HesapTests.ProjeDosyasi())
+        ' Page 22: LPG (efficiency 0,90, 12,8 kWh/kg from the database), 1,2 YTL/kg, 12 % a year.
+        frm.AmortismanParametreleri_22()
         Dim Sayfa As Form = frm.MdiChildren.Last()
+        CType(HesapTests.Ctl(Sayfa, "cmbYakitTuru"), ComboBox).Text = "LPG"
+        HesapTests.Ctl(Sayfa, "txtBirimFiyati").Text = "1,2"
+        HesapTests.Ctl(Sayfa, "txtEnflasyonOrani").Text = "12"
+        frm.FormGizle()
+        frm.AmortismanIslm_17()
+        Sayfa = frm.MdiChildren.Last()
         ' Insulated 16.781,49 kWh a year; uninsulated (walls at the region's U, windows at Up 2,8)
         ' 18.102,32 kWh: 1.320,83 kWh saved are 1320,83 / (0,90 x 12,8) = 114,655 kg, 137,6 YTL.
         Assert.Equal("16.781,49", HesapTests.Ctl(Sayfa, "txtQyalitimli").Text)
@@ -29,7 +35,9 @@ Public Class AmortismanTests
         Assert.Equal("-1.320,83", HesapTests.Ctl(Sayfa, "txtDQ").Text)
         Assert.Equal("+114,655", HesapTests.Ctl(Sayfa, "txtmy").Text)
         Assert.Equal("138", HesapTests.Ctl(Sayfa, "txtToplamFiyat").Text)
-        ' The page's Load (not raised while AnaForm is hidden) makes the report table.
+        ' The insulation costs 5000. The page's Load (not raised while AnaForm is hidden) makes the
+        ' report table.
+        HesapTests.Ctl(Sayfa, "txtMYalitim").Text = "5.000"
         CType(Sayfa, Global.TS825.Amortisman).DataTableOlustur()
         HesapTests.Tikla(Sayfa, "btnRaporla")
         Dim Gorunum As Object = HesapTests.Ctl(Sayfa, "CryRpViewer")

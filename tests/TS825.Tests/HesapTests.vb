@@ -18,18 +18,17 @@ Public Class HesapTests
     End Sub
 
     ' Çankaya (region 3), a dwelling (Ti 19): a wall open to outside air 200 m², U 0,4; a window
-    ' 40 m², U 2,8, facing the first solar direction with r 0,8 and g 0,85; a door 2 m², U 3;
+    ' 40 m², U 2,8, facing south with r 0,8 and g 0,85; a door 2 m², U 3;
     ' V brüt 1000, natural ventilation, page 15 done (A/V 0,24, Q limit 55,95); Up 2,8 for the
-    ' payback. Amortisman is the payback line ("" leaves the section out).
-    Friend Shared Function ProjeDosyasi(Optional ByVal Amortisman As String = "") As String
-        Dim Satirlar As New List(Of String) From {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "5", "9", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Çankaya", "2,8", "Normal", "Formlar",
+    ' payback.
+    Friend Shared Function ProjeDosyasi() As String
+        Dim Satirlar() As String = {"deneme.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "5", "9", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Çankaya", "2,8", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::1", "200", "0,4", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
             "Ozguldegerler", "0", "0", "0", "1", "242", "1000", "0,24", "19", "198", "0,8", "211,2", "409,2", "55,95", "Konutlar",
             "Gunesdegerleri", "0", "1", Join(Enumerable.Repeat("1|0|0|0|0,8", 9).ToArray(), "##"), Join(Enumerable.Repeat("1|0|0|0|0,85", 9).ToArray(), "##"), "0|0|40|0|0|0|0|0|0", "Pencere1",
             "dsKapi::1", "Kapi1::1", "2", "3",
             "dsPencere::1", "Pencere1::1", "40", "2,8", "0", "Pencere1", "0", "0",
             "Isikoprusu", "", "0::True::False::False::False", "0"}
-        If Amortisman <> "" Then Satirlar.InsertRange(Satirlar.Count - 4, {"Amortisman", Amortisman})
         Dim Yol As String = Path.GetTempFileName()
         File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
         Return Yol
