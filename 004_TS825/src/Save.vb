@@ -55,7 +55,8 @@ Public Class Save
             Next
             MsgBox("Kayıt Edildi", , "Uyarı")
             txtKayitAdi.Text = ""
-            Me.Visible = False
+            ' Closed, not hidden: under Mono a hidden modal form keeps the program waiting on it.
+            Me.Close()
         Else
             MsgBox("Girilen kayıt sistemde mevcuttur." & Chr(13) & Chr(10) & "Lütfen yeni bir isim giriniz.", , "Uyarı")
             txtKayitAdi.Focus()
