@@ -19,8 +19,8 @@ Public Class MalzemeTests
         o.GetType().GetMethod(Ad, Gizli).Invoke(o, Degerler)
     End Sub
 
-    ' Message boxes are closed; the rib slab dialog gets L1 0,4, L2 0,1, area 80 and the layers
-    ' d/λ: before 0,02/0,51, block 0,25/0,5 and rib 0,25/2,5, after 0,05/2,5.
+    ' Message boxes are closed (the component-list dialog is left to its test); the rib slab dialog
+    ' gets L1 0,4, L2 0,1, area 80 and the layers d/λ: before 0,02/0,51, block 0,25/0,5 and rib 0,25/2,5, after 0,05/2,5.
     Private Shared Sub DiyaloglariYanitla()
         Dim t As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler t.Tick, Sub()
@@ -34,7 +34,7 @@ Public Class MalzemeTests
                                        a.dtAdim2.Rows.Add(0.25, "5.1.1 Betonarme", 2.5, 80)
                                        a.dtAdim3.Rows.Add(0.05, "5.1.1 Betonarme", 2.5, 80)
                                        Cagir(a, "btnTamam_Click", Nothing, EventArgs.Empty)
-                                   Else
+                                   ElseIf Not TypeOf frm Is Save Then
                                        frm.Close()
                                    End If
                                Next
@@ -126,6 +126,36 @@ Public Class MalzemeTests
         Assert.Equal(80.0, frm.dsVeriAU.Tables(0).Rows(0).Item("Alan"))
         Assert.Equal(U, frm.dsVeriAU.Tables(0).Rows(0).Item("HesaplananU"), 6)
         Assert.Equal("0,4||0,1||80||1", frm.dsVeriASM.Tables("1").Rows(0).Item(0))
+    End Sub
+
+    <Fact>
+    Public Sub Save_StoresTheLayers_ThenAnEmptyListLoadsThem()
+        Dim frm As Malzeme = SayfaAc("Duvar_1_2", 1)
+        frm.dsVeri.Tables(0).Rows.Add(1, 0.02, "1.1 Kireç harcı", 0.87, 20)
+        frm.dsVeri.Tables(0).Rows.Add(2, 0.25, "2.1 Gazbeton", 0.23, 8)
+        Dim Ad As String = "Test " & Guid.NewGuid().ToString("N")
+        Dim Kayit As New Save
+        Kayit.DtGetir(frm.dsVeri.Tables(0))
+        ' The dialog gets the name and saves once it is up.
+        Dim Adim As Integer = 0
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Adim += 1
+                               If Adim = 2 Then
+                                   Bul(Kayit, "txtKayitAdi").Text = Ad
+                                   Cagir(Kayit, "btnKaydet_Click", Nothing, EventArgs.Empty)
+                               ElseIf Adim > 30 Then
+                                   Kayit.Close()
+                               End If
+                           End Sub
+        t.Start()
+        Kayit.ShowDialog()
+        t.Stop()
+
+        frm.dsVeri.Tables(0).Rows.Clear()
+        frm.BilesenEkle(Ad)
+        IK_TNM.TanimFonksiyonlari.BilesenSil(Ad)
+        Assert.Equal(New Object() {2, 0.25, "2.1 Gazbeton", 0.23, 8L}, frm.dsVeri.Tables(0).Rows(1).ItemArray)
     End Sub
 
     <Fact>
