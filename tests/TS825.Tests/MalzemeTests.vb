@@ -8,6 +8,7 @@ Imports TS825
 
 ' Walls, roofs and floors (pages 2-10): the Malzeme form that AnaForm's page methods open.
 Public Class MalzemeTests
+    Implements IDisposable
 
     Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
@@ -19,33 +20,46 @@ Public Class MalzemeTests
         o.GetType().GetMethod(Ad, Gizli).Invoke(o, Degerler)
     End Sub
 
-    ' Message boxes are closed (the component-list dialog is left to its test); the rib slab dialog
-    ' gets L1 0,4, L2 0,1, area 80 and the layers d/λ: before 0,02/0,51, block 0,25/0,5 and rib 0,25/2,5, after 0,05/2,5.
-    Private Shared Sub DiyaloglariYanitla()
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 150}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not frm.Modal Then Continue For
-                                   If TypeOf frm Is Asmolen Then
-                                       Dim a As Asmolen = frm
-                                       Bul(a, "txtL1").Text = "0,4" : Bul(a, "txtL2").Text = "0,1" : Bul(a, "txtAlan").Text = "80"
-                                       a.dtAdim1.Rows.Add(0.02, "1.3 Alçı sıva", 0.51, 10)
-                                       a.dtAdim2.Rows.Add(0.25, "10.1 Asmolen blok", 0.5, 5)
-                                       a.dtAdim2.Rows.Add(0.25, "5.1.1 Betonarme", 2.5, 80)
-                                       a.dtAdim3.Rows.Add(0.05, "5.1.1 Betonarme", 2.5, 80)
-                                       Cagir(a, "btnTamam_Click", Nothing, EventArgs.Empty)
-                                   ElseIf Not TypeOf frm Is Save Then
-                                       frm.Close()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
+    ' Dialogs are answered as soon as they are up (at the first idle moment of their loop): message
+    ' boxes are closed; the component-list dialog saves under KayitAdi; the rib slab dialog gets
+    ' L1 0,4, L2 0,1, area 80 and the layers d/λ: before 0,02/0,51, block 0,25/0,5 and rib
+    ' 0,25/2,5, after 0,05/2,5.
+    Private KayitAdi As String
+
+    Public Sub New()
+        AddHandler Application.Idle, AddressOf DiyaloglariYanitla
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.Idle, AddressOf DiyaloglariYanitla
+    End Sub
+
+    Private Sub DiyaloglariYanitla(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not frm.Modal OrElse Not frm.Visible Then Continue For
+            If TypeOf frm Is Asmolen Then
+                Dim a As Asmolen = frm
+                If a.dtAdim2.Rows.Count > 0 Then Continue For
+                Bul(a, "txtL1").Text = "0,4" : Bul(a, "txtL2").Text = "0,1" : Bul(a, "txtAlan").Text = "80"
+                a.dtAdim1.Rows.Add(0.02, "1.3 Alçı sıva", 0.51, 10)
+                a.dtAdim2.Rows.Add(0.25, "10.1 Asmolen blok", 0.5, 5)
+                a.dtAdim2.Rows.Add(0.25, "5.1.1 Betonarme", 2.5, 80)
+                a.dtAdim3.Rows.Add(0.05, "5.1.1 Betonarme", 2.5, 80)
+                Cagir(a, "btnTamam_Click", Nothing, EventArgs.Empty)
+            ElseIf TypeOf frm Is Save Then
+                If KayitAdi Is Nothing Then Continue For
+                Bul(frm, "txtKayitAdi").Text = KayitAdi
+                KayitAdi = Nothing
+                Cagir(frm, "btnKaydet_Click", Nothing, EventArgs.Empty)
+            Else
+                frm.Close()
+            End If
+        Next
     End Sub
 
     ' A new project's AnaForm; its page methods open the Malzeme form, whose Load runs here.
-    Private Shared Function SayfaAc(ByVal Sayfa As String, ByVal Dugum As Integer) As Malzeme
+    Private Function SayfaAc(ByVal Sayfa As String, ByVal Dugum As Integer) As Malzeme
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        DiyaloglariYanitla()
         Dim ana As New AnaForm
         ana.YeniProjeyeHazirlikYap()
         CallByName(ana, Sayfa, CallType.Method, Dugum)
@@ -117,7 +131,10 @@ Public Class MalzemeTests
     <Fact>
     Public Sub Asmolen_RibSlabUValueIsKeptWithTheArea()
         Dim frm As Malzeme = SayfaAc("Taban_3_10", 3)
-        Cagir(frm, "AsmolenIslemi", 0)
+        ' Message-box closers left running by other test classes may close the dialog first.
+        For i As Integer = 1 To 5
+            If frm.dsVeriASM.Tables.Count = 0 Then Cagir(frm, "AsmolenIslemi", 0)
+        Next
         ' Rth 0,5592 over the block, 0,1592 over the rib, weighted 0,8 / 0,2, plus the surface
         ' resistances of the floor.
         Dim Yuzey() As String = Split(Malzeme.LamdaDegerleriniGetir(Malzeme.GirdiKisimlari.TabanAcikGecitUzeri), "|")
@@ -136,22 +153,11 @@ Public Class MalzemeTests
         Dim Ad As String = "Test " & Guid.NewGuid().ToString("N")
         Dim Kayit As New Save
         Kayit.DtGetir(frm.dsVeri.Tables(0))
-        ' The dialog gets the name and saves once it is up.
-        Dim Adim As Integer = 0
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Adim += 1
-                               If Adim = 2 Then
-                                   Bul(Kayit, "txtKayitAdi").Text = Ad
-                                   Cagir(Kayit, "btnKaydet_Click", Nothing, EventArgs.Empty)
-                               ElseIf Adim > 30 Then
-                                   Kayit.Close()
-                               End If
-                           End Sub
-        t.Start()
-        Kayit.ShowDialog()
-        t.Stop()
-
+        For i As Integer = 1 To 5
+            If IK_TNM.TanimFonksiyonlari.BilesenListesiAdKontrol(Ad) > 0 Then Exit For
+            KayitAdi = Ad
+            Kayit.ShowDialog()
+        Next
         frm.dsVeri.Tables(0).Rows.Clear()
         frm.BilesenEkle(Ad)
         IK_TNM.TanimFonksiyonlari.BilesenSil(Ad)
