@@ -566,12 +566,12 @@ Partial Public Class AnaForm
         frmIpucu = Nothing
     End Sub
 
+    ''' <summary>
+    ''' The help page lies beside the exe (HelpNamespace is relative to it), whatever the current
+    ''' folder is.
+    ''' </summary>
     Private Sub mnHelpdosyasi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHelpdosyasi.Click
-        Try
-            System.Diagnostics.Process.Start(TanimFonksiyonlari.AppPath() & hlpProvider1.HelpNamespace)
-        Catch ex As Exception
-            MessageBox.Show("Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
+        Help.ShowHelp(Me, TanimFonksiyonlari.AppPath() & hlpProvider1.HelpNamespace)
     End Sub
 
     Private Sub mnHakkinda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnHakkinda.Click
