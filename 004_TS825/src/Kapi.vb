@@ -63,7 +63,7 @@ Public Class Kapi
         If kpdugumIndex = 0 Then
             If dsKapi.Tables.Count > 1 Then btnIleri.Enabled = True
         Else
-            If dsIstKapi.Tables.Count > 1 Then btnIleri.Enabled = True
+            If dsKapi.Tables.Count > 1 Then btnIleri.Enabled = True
         End If
         ' The view starts at the first entry, so there is nothing to go back to.
         btnSil.Enabled = True
