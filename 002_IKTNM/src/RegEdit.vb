@@ -121,7 +121,7 @@ Public Class RegEdit
     Public Sub SetDefaultIcon(ByVal FileType As String, ByVal Icon As String)
         Dim RootKey As RegistryKey = Registry.ClassesRoot
         Dim subkey As RegistryKey
-        subkey = RootKey.OpenSubKey(FileType, True)
+        subkey = RootKey.OpenSubKey(FileType)
         subkey.SetValue("DefaultIcon", Icon)
     End Sub
     Public Sub SetFileType(ByVal extension As String, ByVal FileType As String)

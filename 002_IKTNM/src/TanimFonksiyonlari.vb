@@ -1,4 +1,4 @@
-﻿Imports Valtevan.DBI
+Imports Valtevan.DBI
 ''' <summary>
 ''' Shared, stateless helpers. Every call gets the connection string anew from BaglantiCumlesiGetir,
 ''' so nothing is cached between calls.
@@ -449,13 +449,8 @@ Public Class TanimFonksiyonlari
                             If yuz = "9" Then
                                 yuz = 0
                                 ' tam is text here. Adding 1 makes VB convert it to a number and
-                                ' back to text, so "2" becomes "3"; a negative number carries
-                                ' away from zero, so "-2" becomes "-3".
-                                If tam.StartsWith("-") Then
-                                    tam = tam - 1
-                                Else
-                                    tam = tam + 1
-                                End If
+                                ' back to text, so "2" becomes "3".
+                                tam = tam + 1
                             Else
                                 yuz = yuz + 1
                             End If

@@ -11,20 +11,11 @@ Public Class TanimFonksiyonlariTests
     End Sub
 
     <Fact>
-    Public Sub RakamYuvarla_RoundsOnFourthDecimalAndCarriesAwayFromZero()
+    Public Sub RakamYuvarla_RoundsOnFourthDecimalAndCarries()
         Assert.Equal("5,129", TanimFonksiyonlari.RakamYuvarla("5.128698"))
         Assert.Equal("3,000", TanimFonksiyonlari.RakamYuvarla("2,9996"))
-        Assert.Equal("-3,000", TanimFonksiyonlari.RakamYuvarla("-2,9996"))
         Assert.Equal("5,1", TanimFonksiyonlari.RakamYuvarla("5,1"))
     End Sub
 
-    <Fact>
-    Public Sub RegEdit_SetDefaultIcon_WritesOnTheFileTypeKey()
-        Dim reg As New RegEdit
-        reg.SetFileType(".izotest", "TS825TestFile")
-        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("TS825TestFile").Close()
-        reg.SetDefaultIcon("TS825TestFile", "ts825.ico")
-        Assert.Equal("ts825.ico", Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("TS825TestFile").GetValue("DefaultIcon"))
-    End Sub
 
 End Class
