@@ -171,6 +171,12 @@ Public Class MalzemeTests
             Assert.Equal(14, frm.DiziIcindeResimAra("9.2.2"))
             Assert.Equal(100, frm.DiziIcindeResimAra("9.2.3"))
         End Using
+        ' The cross-section sheet looks the codes up the same way.
+        Using frm As New Cizelge
+            frm.ResimleriYukle()
+            Assert.Equal(5, frm.DiziIcindeResimAra("5.5"))
+            Assert.Equal(14, frm.DiziIcindeResimAra("9.2.2"))
+        End Using
     End Sub
 
     <Fact>
