@@ -20,8 +20,9 @@ Public Class AnaFormTests
         Return Yol
     End Function
 
-    ' DosyayaYaz ends with a message box: this closes every modal window once it is up.
-    Friend Shared Sub MesajKutulariniKapat()
+    ' DosyayaYaz ends with a message box: this closes every message box once it is up, until the
+    ' returned timer is stopped.
+    Friend Shared Function MesajKutulariniKapat() As Timer
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
@@ -29,7 +30,8 @@ Public Class AnaFormTests
                                Next
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     Private Shared Function ProjeAc(ByVal Yol As String) As Global.TS825.AnaForm
         Dim frm As New Global.TS825.AnaForm

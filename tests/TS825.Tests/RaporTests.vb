@@ -35,18 +35,6 @@ Public Class RaporTests
         Return String.Join("##", Enumerable.Repeat("1|0|0|0|" & Deger, 9))
     End Function
 
-    ' Closes every modal window (message boxes) once it is up.
-    Private Shared Function MesajKutulariniKapat() As Windows.Forms.Timer
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If frm.Modal Then frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     Private Shared Function ProjeAc(ByVal Yol As String) As AnaForm
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
         Dim frm As New AnaForm
@@ -66,7 +54,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub Cizelgeler_ShowTheProjectItsHeatingEnergyCertificateAndElements()
-        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
         Dim frm As AnaForm = ProjeAc(ProjeDosyasi("10", "2,4"))
 
         frm.SayfaAc(23)
@@ -107,7 +95,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub KesitYazdir_And_TumunuYazdir_RunEverySheetToThePrinter()
-        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
         Dim frm As AnaForm = ProjeAc(ProjeDosyasi("10", "2,4"))
         ' Kesit Yazdır: the cross-section page is opened and printed (with no printer: a message).
         CType(GetType(AnaForm).GetProperty("mnKesitYazdir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MenuItem).PerformClick()
@@ -127,7 +115,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub Ek10_WindowRule_PassesOnlyWithWindowsUpTo21AndPartsAQuarterBelowTheLimits()
-        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
         ' Windows under 60 % of windows and outer walls: the special case does not apply.
         Assert.Equal("", ProjeAc(ProjeDosyasi("10", "1,8")).Cizelge2PencereDegeriGetir())
         ' 200 of 320 m²: windows of U 1,8 and a wall 0,35, roof 0,2, floor 0,3 under region 3's

@@ -56,13 +56,7 @@ Public Class VeriTabaniGuncelleTests
         Dim Yedek As String = Path.GetTempFileName()
         File.Copy(VeriTabani, Yedek, True)
         ' The message of the failed row is closed once it is up.
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If f.Modal Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
+        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
         Try
             ' Iller is merged before YogusmaSinirlari, whose last row has no Ti.
             Dim Yol As String = GuncelDosyasi("INSERT INTO Iller VALUES (99, 'Deneme'); UPDATE YogusmaSinirlari SET Ti = NULL WHERE ID = (SELECT MAX(ID) FROM YogusmaSinirlari);")
