@@ -1,5 +1,3 @@
-Imports System.Linq
-Imports System.Windows.Forms
 
 ' Payback (pages 22 and 17): the energy the insulation saves as fuel and money, and the ten
 ' years of the report.

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Linq
-Imports System.Windows.Forms
 
 ' AnaForm's jobs: the envelope calculation from the entered values, and a project saved and reopened.
 Public Class AnaFormTests

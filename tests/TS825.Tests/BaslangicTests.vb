@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Threading
-Imports System.Windows.Forms
 Imports TS825
 
 ' The program's start (main window, trees, first page) and the project information page.

@@ -1,8 +1,6 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
-Imports System.Linq
-Imports System.Windows.Forms
 Imports TS825
 
 ' Solar gains (page 16): the detailed shading factor and the values kept per window.

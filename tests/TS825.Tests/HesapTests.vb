@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Linq
-Imports System.Windows.Forms
 
 ' Room height and volume (page 15), heat bridges (page 21) and the heating energy calculation
 ' (page 18) on a project opened as DosyadanOku reads it.

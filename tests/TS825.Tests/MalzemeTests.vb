@@ -1,9 +1,6 @@
-Imports System.Drawing
 Imports System.Globalization
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports TS825
 
 ' Walls, roofs and floors (pages 2-10): the Malzeme form that AnaForm's page methods open.

@@ -1,8 +1,6 @@
 Imports System.Globalization
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports TS825
 
 ' Windows and doors (pages 11-14): the Pencere and Kapi forms.

@@ -1,10 +1,7 @@
-Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Windows.Forms
 Imports TS825

@@ -1,10 +1,7 @@
-Imports System.Diagnostics
 Imports System.Globalization
 Imports System.IO
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports IK_TNM
 Imports TS825
 

@@ -1,7 +1,5 @@
-Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports IK_TNM
 Imports TS825
 

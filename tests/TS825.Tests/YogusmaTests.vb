@@ -1,8 +1,6 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Threading
-Imports System.Linq
-Imports System.Windows.Forms
 Imports TS825
 
 ' Condensation (page 19): the look-ups the Çizelge 3 reports and the result tables rest on.
