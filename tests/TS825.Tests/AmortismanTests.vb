@@ -1,4 +1,3 @@
-
 ' Payback (pages 22 and 17): the energy the insulation saves as fuel and money, and the ten
 ' years of the report.
 Public Class AmortismanTests
