@@ -1,13 +1,11 @@
-Imports System.Drawing
 Imports System.Globalization
-Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports TS825
 
 ' Walls, roofs and floors (pages 2-10): the Malzeme form that AnaForm's page methods open.
 Public Class MalzemeTests
+    Implements IDisposable
 
     Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
@@ -19,33 +17,46 @@ Public Class MalzemeTests
         o.GetType().GetMethod(Ad, Gizli).Invoke(o, Degerler)
     End Sub
 
-    ' Message boxes are closed; the rib slab dialog gets L1 0,4, L2 0,1, area 80 and the layers
-    ' d/λ: before 0,02/0,51, block 0,25/0,5 and rib 0,25/2,5, after 0,05/2,5.
-    Private Shared Sub DiyaloglariYanitla()
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 150}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not frm.Modal Then Continue For
-                                   If TypeOf frm Is Asmolen Then
-                                       Dim a As Asmolen = frm
-                                       Bul(a, "txtL1").Text = "0,4" : Bul(a, "txtL2").Text = "0,1" : Bul(a, "txtAlan").Text = "80"
-                                       a.dtAdim1.Rows.Add(0.02, "1.3 Alçı sıva", 0.51, 10)
-                                       a.dtAdim2.Rows.Add(0.25, "10.1 Asmolen blok", 0.5, 5)
-                                       a.dtAdim2.Rows.Add(0.25, "5.1.1 Betonarme", 2.5, 80)
-                                       a.dtAdim3.Rows.Add(0.05, "5.1.1 Betonarme", 2.5, 80)
-                                       Cagir(a, "btnTamam_Click", Nothing, EventArgs.Empty)
-                                   Else
-                                       frm.Close()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
+    ' Dialogs are answered as soon as they are up (at the first idle moment of their loop): message
+    ' boxes are closed; the component-list dialog saves under KayitAdi; the rib slab dialog gets
+    ' L1 0,4, L2 0,1, area 80 and the layers d/λ: before 0,02/0,51, block 0,25/0,5 and rib
+    ' 0,25/2,5, after 0,05/2,5.
+    Private KayitAdi As String
+
+    Public Sub New()
+        AddHandler Application.Idle, AddressOf DiyaloglariYanitla
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.Idle, AddressOf DiyaloglariYanitla
+    End Sub
+
+    Private Sub DiyaloglariYanitla(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not frm.Modal OrElse Not frm.Visible Then Continue For
+            If TypeOf frm Is Asmolen Then
+                Dim a As Asmolen = frm
+                If a.dtAdim2.Rows.Count > 0 Then Continue For
+                Bul(a, "txtL1").Text = "0,4" : Bul(a, "txtL2").Text = "0,1" : Bul(a, "txtAlan").Text = "80"
+                a.dtAdim1.Rows.Add(0.02, "1.3 Alçı sıva", 0.51, 10)
+                a.dtAdim2.Rows.Add(0.25, "10.1 Asmolen blok", 0.5, 5)
+                a.dtAdim2.Rows.Add(0.25, "5.1.1 Betonarme", 2.5, 80)
+                a.dtAdim3.Rows.Add(0.05, "5.1.1 Betonarme", 2.5, 80)
+                Cagir(a, "btnTamam_Click", Nothing, EventArgs.Empty)
+            ElseIf TypeOf frm Is Save Then
+                If KayitAdi Is Nothing Then Continue For
+                Bul(frm, "txtKayitAdi").Text = KayitAdi
+                KayitAdi = Nothing
+                Cagir(frm, "btnKaydet_Click", Nothing, EventArgs.Empty)
+            Else
+                frm.Close()
+            End If
+        Next
     End Sub
 
     ' A new project's AnaForm; its page methods open the Malzeme form, whose Load runs here.
-    Private Shared Function SayfaAc(ByVal Sayfa As String, ByVal Dugum As Integer) As Malzeme
+    Private Function SayfaAc(ByVal Sayfa As String, ByVal Dugum As Integer) As Malzeme
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        DiyaloglariYanitla()
         Dim ana As New AnaForm
         ana.YeniProjeyeHazirlikYap()
         CallByName(ana, Sayfa, CallType.Method, Dugum)
@@ -117,7 +128,10 @@ Public Class MalzemeTests
     <Fact>
     Public Sub Asmolen_RibSlabUValueIsKeptWithTheArea()
         Dim frm As Malzeme = SayfaAc("Taban_3_10", 3)
-        Cagir(frm, "AsmolenIslemi", 0)
+        ' Message-box closers left running by other test classes may close the dialog first.
+        For i As Integer = 1 To 5
+            If frm.dsVeriASM.Tables.Count = 0 Then Cagir(frm, "AsmolenIslemi", 0)
+        Next
         ' Rth 0,5592 over the block, 0,1592 over the rib, weighted 0,8 / 0,2, plus the surface
         ' resistances of the floor.
         Dim Yuzey() As String = Split(Malzeme.LamdaDegerleriniGetir(Malzeme.GirdiKisimlari.TabanAcikGecitUzeri), "|")
@@ -129,11 +143,36 @@ Public Class MalzemeTests
     End Sub
 
     <Fact>
+    Public Sub Save_StoresTheLayers_ThenAnEmptyListLoadsThem()
+        Dim frm As Malzeme = SayfaAc("Duvar_1_2", 1)
+        frm.dsVeri.Tables(0).Rows.Add(1, 0.02, "1.1 Kireç harcı", 0.87, 20)
+        frm.dsVeri.Tables(0).Rows.Add(2, 0.25, "2.1 Gazbeton", 0.23, 8)
+        Dim Ad As String = "Test " & Guid.NewGuid().ToString("N")
+        Dim Kayit As New Save
+        Kayit.DtGetir(frm.dsVeri.Tables(0))
+        For i As Integer = 1 To 5
+            If IK_TNM.TanimFonksiyonlari.BilesenListesiAdKontrol(Ad) > 0 Then Exit For
+            KayitAdi = Ad
+            Kayit.ShowDialog()
+        Next
+        frm.dsVeri.Tables(0).Rows.Clear()
+        frm.BilesenEkle(Ad)
+        IK_TNM.TanimFonksiyonlari.BilesenSil(Ad)
+        Assert.Equal(New Object() {2, 0.25, "2.1 Gazbeton", 0.23, 8L}, frm.dsVeri.Tables(0).Rows(1).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub DiziIcindeResimAra_FindsEveryCode()
         Using frm As New Malzeme
             Assert.Equal(5, frm.DiziIcindeResimAra("5.5"))
             Assert.Equal(14, frm.DiziIcindeResimAra("9.2.2"))
             Assert.Equal(100, frm.DiziIcindeResimAra("9.2.3"))
+        End Using
+        ' The cross-section sheet looks the codes up the same way.
+        Using frm As New Cizelge
+            frm.ResimleriYukle()
+            Assert.Equal(5, frm.DiziIcindeResimAra("5.5"))
+            Assert.Equal(14, frm.DiziIcindeResimAra("9.2.2"))
         End Using
     End Sub
 
