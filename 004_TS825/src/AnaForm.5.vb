@@ -679,6 +679,11 @@ Partial Public Class AnaForm
         __Page = 16
         frmGunesEnerjisi = New GunesEnerjisi
         frmGunesEnerjisi.MdiParent = Me
+        ' The values of a window deleted on page 11 go with it; PencereCheck would find them in
+        ' the entered areas, and no page could take them out.
+        For Each dt As DataTable In _SaveFile.dsGunesIsiKazanci.Tables.Cast(Of DataTable)().ToArray()
+            If Not _SaveFile.dsPencere.Tables.Contains(dt.TableName) Then _SaveFile.dsGunesIsiKazanci.Tables.Remove(dt)
+        Next
         frmGunesEnerjisi.dsGunesIsiKazanci = _SaveFile.dsGunesIsiKazanci
         ReDim frmGunesEnerjisi._dizi(_SaveFile.dsPencere.Tables.Count - 1)
         For i = 0 To _SaveFile.dsPencere.Tables.Count - 1

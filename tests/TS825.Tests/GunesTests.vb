@@ -72,12 +72,10 @@ Public Class GunesTests
         End Using
     End Sub
 
-    ' The values of page 16, saved in the project file and read back, reach the calculation (page
-    ' 18), which sums the gains of every window: a south window of 2 m² (r 0,6, g 0,75) and an east
-    ' window of 5 m² (r 0,1342832 from the detailed dialog, g 0,85) give in January
-    ' 0,72 x 72 + 0,46 x 43 = 71,62 W.
-    <Fact>
-    Public Sub Hesap_SumsTheSolarGainsOfEveryWindow()
+    ' A project of two outer windows, a south window of 2 m² (r 0,6, g 0,75) and an east window of
+    ' 5 m² (r 0,1342832 from the detailed dialog, g 0,85), with their values of page 16. Without
+    ' the second window on page 11 its values stay behind.
+    Private Shared Function GunesProjesi(Optional ByVal IkinciPencere As Boolean = True) As String
         Dim Satirlar() As String = {"gunes.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", "1", "2", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Antalya", "Alanya", "0", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::1", "10", "1", "1", "0::0::1::0,2::1.1 Beton::2::100::?",
             "Ozguldegerler", "0", "1", "0", "1", "0", "100", "0", "19", "0", "0,8", "0", "0", "1", "Konutlar",
@@ -88,10 +86,18 @@ Public Class GunesTests
             "0|0|0|1|0,1342832##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8##1|0|0|0|0,8",
             "1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85##1|0|0|0|0,85",
             "5|0|0|0|0|0|0|0|0", "Pencere2",
-            "dsPencere::2", "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0", "Pencere2::1", "5", "2,4", "0", "Pencere2", "0", "0",
             "Isikoprusu", "", "", "1"}
+        Dim Pencereler() As String = {"dsPencere::" & If(IkinciPencere, 2, 1), "Pencere1::1", "2", "3", "0", "Pencere1", "0", "0", "Pencere2::1", "5", "2,4", "0", "Pencere2", "0", "0"}
         Dim Yol As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
+        IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar.Concat(Pencereler.Take(If(IkinciPencere, 15, 8)))))
+        Return Yol
+    End Function
+
+    ' The values of page 16, saved in the project file and read back, reach the calculation (page
+    ' 18), which sums the gains of every window: in January 0,72 x 72 + 0,46 x 43 = 71,62 W.
+    <Fact>
+    Public Sub Hesap_SumsTheSolarGainsOfEveryWindow()
+        Dim Yol As String = GunesProjesi()
         Using kultur = TurkceKultur()
             AnaFormTests.MesajKutulariniKapat()
             Dim Acilan As New Global.TS825.AnaForm
@@ -105,6 +111,20 @@ Public Class GunesTests
             frm.Hesap_18()
             Dim frmHesap As Global.TS825.Hesap = frm.MdiChildren.OfType(Of Global.TS825.Hesap)().Single()
             Assert.Equal(72.0, CDbl(frmHesap.FIgGetir(0)))
+        End Using
+    End Sub
+
+    ' Opening page 16 drops the values of a window deleted on page 11, so the entered areas match
+    ' the windows again and the calculation's check passes.
+    <Fact>
+    Public Sub GunesEnerjisi_DropsTheValuesOfADeletedWindow()
+        Using kultur = TurkceKultur()
+            AnaFormTests.MesajKutulariniKapat()
+            Dim frm As New Global.TS825.AnaForm
+            frm.YeniProjeyeHazirlikYap()
+            frm.DosyadanOku(GunesProjesi(False))
+            frm.GunesEnerjisi_16()
+            Assert.True(frm.PencereCheck())
         End Using
     End Sub
 
