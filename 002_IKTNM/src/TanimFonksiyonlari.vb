@@ -750,8 +750,8 @@ Public Class TanimFonksiyonlari
         Return Uh
     End Function
 
-    Public Shared Function UPencereGetir(ByVal str As String) As Double
-        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str)
+    Public Shared Function UPencereGetir(ByVal str As String, ByVal ParamArray Degerler() As Object) As Double
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str, Degerler)
     End Function
 
     Public Shared Function Cizelge2PencereUGetir(ByVal BlgNo As Integer) As DataTable

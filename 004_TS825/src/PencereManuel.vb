@@ -30,7 +30,7 @@ Public Class PencereManuel
     ''' Uf1, Uf2... per frame of PencereSutun.
     ''' </summary>
     Public Shared Function PencereUBul(ByVal CerceveID As Integer, ByVal Uh As Double) As Double
-        Return UPencereGetir("SELECT Uf" & CerceveID & " FROM PencereUW WHERE UH=" & Str(Uh))
+        Return UPencereGetir("SELECT Uf" & CerceveID & " FROM PencereUW WHERE UH=?", Uh)
     End Function
 
     Private Sub cmbCamTipi_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCamTipi.SelectedIndexChanged
