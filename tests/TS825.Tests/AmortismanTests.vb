@@ -1,43 +1,33 @@
 ' Payback (pages 22 and 17): the energy the insulation saves as fuel and money, and the ten
 ' years of the report.
 Public Class AmortismanTests
-    Implements IDisposable
-
-    Private ReadOnly Kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = Kultur
-    End Sub
+    Inherits TurkceKulturluTest
 
     <Fact>
     Public Sub Amortisman_FuelAndMoneySavedAndTheYearsOfTheReport()
-        Dim frm As Global.TS825.AnaForm = HesapTests.ProjeAc(HesapTests.ProjeDosyasi())
+        Dim frm As Global.TS825.AnaForm = ProjeAc(HesapTests.ProjeDosyasi())
         ' Page 22: LPG (efficiency 0,90, 12,8 kWh/kg from the database), 1,2 YTL/kg, 12 % a year.
         frm.AmortismanParametreleri_22()
         Dim Sayfa As Form = frm.MdiChildren.Last()
-        CType(HesapTests.Ctl(Sayfa, "cmbYakitTuru"), ComboBox).Text = "LPG"
-        HesapTests.Ctl(Sayfa, "txtBirimFiyati").Text = "1,2"
-        HesapTests.Ctl(Sayfa, "txtEnflasyonOrani").Text = "12"
+        CType(Bul(Sayfa, "cmbYakitTuru"), ComboBox).Text = "LPG"
+        Bul(Sayfa, "txtBirimFiyati").Text = "1,2"
+        Bul(Sayfa, "txtEnflasyonOrani").Text = "12"
         frm.FormGizle()
         frm.AmortismanIslm_17()
         Sayfa = frm.MdiChildren.Last()
         ' Insulated 16.781,49 kWh a year; uninsulated (walls at the region's U, windows at Up 2,8)
         ' 18.102,32 kWh: 1.320,83 kWh saved are 1320,83 / (0,90 x 12,8) = 114,655 kg, 137,6 YTL.
-        Assert.Equal("16.781,49", HesapTests.Ctl(Sayfa, "txtQyalitimli").Text)
-        Assert.Equal("18.102,32", HesapTests.Ctl(Sayfa, "txtQyalitimsiz").Text)
-        Assert.Equal("-1.320,83", HesapTests.Ctl(Sayfa, "txtDQ").Text)
-        Assert.Equal("+114,655", HesapTests.Ctl(Sayfa, "txtmy").Text)
-        Assert.Equal("138", HesapTests.Ctl(Sayfa, "txtToplamFiyat").Text)
+        Assert.Equal("16.781,49", Bul(Sayfa, "txtQyalitimli").Text)
+        Assert.Equal("18.102,32", Bul(Sayfa, "txtQyalitimsiz").Text)
+        Assert.Equal("-1.320,83", Bul(Sayfa, "txtDQ").Text)
+        Assert.Equal("+114,655", Bul(Sayfa, "txtmy").Text)
+        Assert.Equal("138", Bul(Sayfa, "txtToplamFiyat").Text)
         ' The insulation costs 5000. The page's Load (not raised while AnaForm is hidden) makes the
         ' report table.
-        HesapTests.Ctl(Sayfa, "txtMYalitim").Text = "5.000"
+        Bul(Sayfa, "txtMYalitim").Text = "5.000"
         CType(Sayfa, Global.TS825.Amortisman).DataTableOlustur()
         HesapTests.Tikla(Sayfa, "btnRaporla")
-        Dim Gorunum As Object = HesapTests.Ctl(Sayfa, "CryRpViewer")
+        Dim Gorunum As Object = Bul(Sayfa, "CryRpViewer")
         Dim Yillar As DataTable = Gorunum.ReportSource.DataSource
         ' Ten years: the cost grows by 12 %, the savings add up growing by 12 %.
         Assert.Equal(10, Yillar.Rows.Count)
@@ -49,9 +39,9 @@ Public Class AmortismanTests
     Public Sub Logon_TakesTheGroupedDifferenceUnderTurkishCulture()
         ' "-1.234,5" kWh over 1 x 1 is 1234,5 of fuel, not 12345.
         Dim frm As New Global.TS825.Amortisman With {.NKDegeri = 1, .HUDegeri = 1}
-        HesapTests.Ctl(frm, "txtDQ").Text = "-1.234,5"
+        Bul(frm, "txtDQ").Text = "-1.234,5"
         frm.Logon()
-        Assert.Equal("+1234,5", HesapTests.Ctl(frm, "txtmy").Text)
+        Assert.Equal("+1234,5", Bul(frm, "txtmy").Text)
     End Sub
 
     <Fact>
@@ -64,8 +54,8 @@ Public Class AmortismanTests
         Dim frm As New Global.TS825.Amortisman
         frm.Show()
         Application.DoEvents()
-        Dim Sayfa As Control = HesapTests.Ctl(frm, "tbParametre")
-        Assert.True(HesapTests.Ctl(frm, "grpDeltaQ").Right <= Sayfa.ClientSize.Width)
+        Dim Sayfa As Control = Bul(frm, "tbParametre")
+        Assert.True(Bul(frm, "grpDeltaQ").Right <= Sayfa.ClientSize.Width)
         frm.Close()
     End Sub
 

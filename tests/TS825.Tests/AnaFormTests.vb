@@ -18,26 +18,6 @@ Public Class AnaFormTests
         Return Yol
     End Function
 
-    ' DosyayaYaz ends with a message box: this closes every message box once it is up, until the
-    ' returned timer is stopped.
-    Friend Shared Function MesajKutulariniKapat() As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If frm.Modal AndAlso frm.GetType().Name = "MessageBoxForm" Then frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
-    Private Shared Function ProjeAc(ByVal Yol As String) As Global.TS825.AnaForm
-        Dim frm As New Global.TS825.AnaForm
-        frm.YeniProjeyeHazirlikYap()
-        frm.DosyadanOku(Yol)
-        Return frm
-    End Function
-
     <Fact>
     Public Sub Hesap_TakesEnteredAreasAndUValues_HalfForUnheatedSide()
         MesajKutulariniKapat()

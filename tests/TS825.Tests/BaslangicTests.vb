@@ -41,7 +41,7 @@ Public Class BaslangicTests
         sayfa.cmbilceID.SelectedIndex = 0
         Assert.Equal(CStr(IK_TNM.TanimFonksiyonlari.BolgeGetir(sayfa.cmbilceID.SelectedValue)), sayfa.lblBolge.Text)
         frm.ProjeDataAktar()
-        AnaFormTests.MesajKutulariniKapat()
+        MesajKutulariniKapat()
         Dim Yol As String = Path.GetTempFileName()
         frm.DosyayaYaz(Yol)
         Dim Satirlar() As String = File.ReadAllLines(Yol)

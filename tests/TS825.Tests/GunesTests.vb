@@ -1,33 +1,7 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Threading
 Imports TS825
 
 ' Solar gains (page 16): the detailed shading factor and the values kept per window.
 Public Class GunesTests
-
-    Private Shared Function Bul(ByVal frm As Form, ByVal Ad As String) As Control
-        Return frm.Controls.Find(Ad, True)(0)
-    End Function
-
-    ' The program runs under tr-TR (AnaForm); each test sets it and gives the thread's back.
-    Private Shared Function TurkceKultur() As IDisposable
-        Dim Onceki As CultureInfo = Thread.CurrentThread.CurrentCulture
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        Return New KulturGeriAl With {.Kultur = Onceki}
-    End Function
-
-    Private Class KulturGeriAl
-        Implements IDisposable
-        Public Kultur As CultureInfo
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Thread.CurrentThread.CurrentCulture = Kultur
-        End Sub
-    End Class
-
-    Private Shared Sub Tikla(ByVal frm As Form, ByVal Ad As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bul(frm, Ad), New Object() {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub GunesDialog_TableValuesGiveRAsTheirProduct()
@@ -99,7 +73,7 @@ Public Class GunesTests
     Public Sub Hesap_SumsTheSolarGainsOfEveryWindow()
         Dim Yol As String = GunesProjesi()
         Using kultur = TurkceKultur()
-            AnaFormTests.MesajKutulariniKapat()
+            MesajKutulariniKapat()
             Dim Acilan As New Global.TS825.AnaForm
             Acilan.YeniProjeyeHazirlikYap()
             Acilan.DosyadanOku(Yol)
@@ -119,7 +93,7 @@ Public Class GunesTests
     <Fact>
     Public Sub GunesEnerjisi_DropsTheValuesOfADeletedWindow()
         Using kultur = TurkceKultur()
-            AnaFormTests.MesajKutulariniKapat()
+            MesajKutulariniKapat()
             Dim frm As New Global.TS825.AnaForm
             frm.YeniProjeyeHazirlikYap()
             frm.DosyadanOku(GunesProjesi(False))

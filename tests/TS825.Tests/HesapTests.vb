@@ -3,17 +3,7 @@ Imports System.IO
 ' Room height and volume (page 15), heat bridges (page 21) and the heating energy calculation
 ' (page 18) on a project opened as DosyadanOku reads it.
 Public Class HesapTests
-    Implements IDisposable
-
-    Private ReadOnly Kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = Kultur
-    End Sub
+    Inherits TurkceKulturluTest
 
     ' Çankaya (region 3), a dwelling (Ti 19): a wall open to outside air 200 m², U 0,4; a window
     ' 40 m², U 2,8, facing south with r 0,8 and g 0,85; a door 2 m², U 3;
@@ -32,17 +22,6 @@ Public Class HesapTests
         Return Yol
     End Function
 
-    Friend Shared Function ProjeAc(ByVal Yol As String) As Global.TS825.AnaForm
-        Dim frm As New Global.TS825.AnaForm
-        frm.YeniProjeyeHazirlikYap()
-        frm.DosyadanOku(Yol)
-        Return frm
-    End Function
-
-    Friend Shared Function Ctl(ByVal frm As Form, ByVal Ad As String) As Control
-        Return frm.Controls.Find(Ad, True)(0)
-    End Function
-
     ' The page's button handler, as a click on it runs it (the pages of an AnaForm that is not
     ' shown are not visible, so PerformClick does nothing).
     Friend Shared Sub Tikla(ByVal frm As Form, ByVal Dugme As String)
@@ -55,15 +34,15 @@ Public Class HesapTests
         frm.OdaYuksekligi_15()
         Dim Sayfa As Form = frm.MdiChildren.Last()
         ' A toplam and Hi come from the walls, the window and the door; Ti from the building type.
-        Assert.Equal("242", Ctl(Sayfa, "txtAToplam").Text)
-        Assert.Equal("198", Ctl(Sayfa, "txtHi").Text)
-        Assert.Equal("19", Ctl(Sayfa, "txtTi").Text)
+        Assert.Equal("242", Bul(Sayfa, "txtAToplam").Text)
+        Assert.Equal("198", Bul(Sayfa, "txtHi").Text)
+        Assert.Equal("19", Bul(Sayfa, "txtTi").Text)
         ' The user takes the storey height above 2,60 m and a volume of 800 m³.
-        CType(Ctl(Sayfa, "rdbBuyukYukseklik"), RadioButton).Checked = True
-        Ctl(Sayfa, "txtVBrut").Text = "800"
+        CType(Bul(Sayfa, "rdbBuyukYukseklik"), RadioButton).Checked = True
+        Bul(Sayfa, "txtVBrut").Text = "800"
         Tikla(Sayfa, "btnHesapla")
         frm.FormGizle()
-        AnaFormTests.MesajKutulariniKapat()
+        MesajKutulariniKapat()
         Dim Kayit As String = Path.GetTempFileName()
         frm.DosyayaYaz(Kayit)
         Dim Satirlar() As String = File.ReadAllLines(Kayit)
@@ -79,12 +58,12 @@ Public Class HesapTests
         frm.IsiKoprusu_21()
         Dim Sayfa As Form = frm.MdiChildren.Last()
         ' Outer wall - floor junction, insulation inside: its picture, Ψi 0,55 W/mK over 10 m.
-        CType(Ctl(Sayfa, "lstDetaylar"), ListBox).SelectedIndex = 1
-        Assert.Equal("0,55", Ctl(Sayfa, "txtPsi").Text)
-        Assert.NotNull(CType(Ctl(Sayfa, "picDetay"), PictureBox).Image)
-        Ctl(Sayfa, "txtUzunluk").Text = "10"
+        CType(Bul(Sayfa, "lstDetaylar"), ListBox).SelectedIndex = 1
+        Assert.Equal("0,55", Bul(Sayfa, "txtPsi").Text)
+        Assert.NotNull(CType(Bul(Sayfa, "picDetay"), PictureBox).Image)
+        Bul(Sayfa, "txtUzunluk").Text = "10"
         Tikla(Sayfa, "btnEkle")
-        Assert.Equal("Döşeme, yalıtım içten | 0,55 | 10 | 5,5", CType(Ctl(Sayfa, "lstIsiKopruleri"), ListBox).Items(0))
+        Assert.Equal("Döşeme, yalıtım içten | 0,55 | 10 | 5,5", CType(Bul(Sayfa, "lstIsiKopruleri"), ListBox).Items(0))
         frm.FormGizle()
         Assert.Equal(198 + 5.5, frm.HiGetir(), 6)
     End Sub
@@ -95,19 +74,19 @@ Public Class HesapTests
         frm.Hesap_18()
         Dim Sayfa As Form = frm.MdiChildren.Last()
         ' H = 198 + 0,33 x 0,8 x 0,8 x 1000 = 409,2 W/K; internal gains 5 x 0,32 x 1000 = 1600 W.
-        Assert.Equal("198", Ctl(Sayfa, "lblHi1").Text)
-        Assert.Equal("211,2", Ctl(Sayfa, "lblHh1").Text)
-        Assert.Equal("1.600", Ctl(Sayfa, "lblFIi1").Text)
+        Assert.Equal("198", Bul(Sayfa, "lblHi1").Text)
+        Assert.Equal("211,2", Bul(Sayfa, "lblHh1").Text)
+        Assert.Equal("1.600", Bul(Sayfa, "lblFIi1").Text)
         ' January, Tdış -0,3: solar 0,8 x 0,85 x 0,8 x 40 x 72 = 1567 W, KKO 3167 / (409,2 x 19,3)
         ' = 0,4, η = 1 - e^(-1/0,4) = 0,92, Q = (7897,56 - 0,92 x 3167) x 2592 kJ.
-        Assert.Equal("1.567", Ctl(Sayfa, "lblFi1").Text)
-        Assert.Equal("0,4", Ctl(Sayfa, "lblKKO1").Text)
-        Assert.Equal("0,92", Ctl(Sayfa, "lblN1").Text)
-        Assert.Equal("12.918,42", Ctl(Sayfa, "lblQAylik1").Text)
+        Assert.Equal("1.567", Bul(Sayfa, "lblFi1").Text)
+        Assert.Equal("0,4", Bul(Sayfa, "lblKKO1").Text)
+        Assert.Equal("0,92", Bul(Sayfa, "lblN1").Text)
+        Assert.Equal("12.918,42", Bul(Sayfa, "lblQAylik1").Text)
         ' June: KKO above 2,5 needs no heating.
-        Assert.Equal("0", Ctl(Sayfa, "lblQAylik6").Text)
+        Assert.Equal("0", Bul(Sayfa, "lblQAylik6").Text)
         ' The year in thousands, as the months: 60.365.088 kJ.
-        Assert.Equal("60.365,09", Ctl(Sayfa, "lblQToplam").Text)
+        Assert.Equal("60.365,09", Bul(Sayfa, "lblQToplam").Text)
     End Sub
 
 End Class

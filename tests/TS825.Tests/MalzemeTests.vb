@@ -1,21 +1,10 @@
 Imports System.Globalization
-Imports System.Reflection
 Imports System.Threading
 Imports TS825
 
 ' Walls, roofs and floors (pages 2-10): the Malzeme form that AnaForm's page methods open.
 Public Class MalzemeTests
     Implements IDisposable
-
-    Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-
-    Private Shared Function Bul(ByVal frm As Form, ByVal Ad As String) As Control
-        Return frm.Controls.Find(Ad, True)(0)
-    End Function
-
-    Private Shared Sub Cagir(ByVal o As Object, ByVal Ad As String, ByVal ParamArray Degerler() As Object)
-        o.GetType().GetMethod(Ad, Gizli).Invoke(o, Degerler)
-    End Sub
 
     ' Dialogs are answered as soon as they are up (at the first idle moment of their loop): message
     ' boxes are closed; the component-list dialog saves under KayitAdi; the rib slab dialog gets

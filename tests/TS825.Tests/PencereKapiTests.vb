@@ -1,20 +1,9 @@
 Imports System.Globalization
-Imports System.Reflection
 Imports System.Threading
 Imports TS825
 
 ' Windows and doors (pages 11-14): the Pencere and Kapi forms.
 Public Class PencereKapiTests
-
-    Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-
-    Private Shared Function Bul(ByVal frm As Form, ByVal Ad As String) As Control
-        Return frm.Controls.Find(Ad, True)(0)
-    End Function
-
-    Private Shared Sub Cagir(ByVal o As Object, ByVal Ad As String, ByVal ParamArray Degerler() As Object)
-        o.GetType().GetMethod(Ad, Gizli).Invoke(o, Degerler)
-    End Sub
 
     Private Shared Sub Yukle(ByVal frm As Form)
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")

@@ -1,7 +1,5 @@
-Imports System.Globalization
 Imports System.IO
 Imports System.Reflection
-Imports System.Threading
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Windows.Forms
 Imports TS825
@@ -9,6 +7,7 @@ Imports TS825
 ' The report pages of the Çizelgeler tree (23-27) and the cross-section printing, on a project that
 ' DosyadanOku reads.
 Public Class RaporTests
+    Inherits TurkceKulturluTest
 
     ' Ankara/Çankaya (region 3): a 120 m² wall of two layers, a roof and a floor of 100 m², a door,
     ' windows of the given area and U (all facing south), V brüt 300 and A toplam 332.
@@ -32,14 +31,6 @@ Public Class RaporTests
         Return String.Join("##", Enumerable.Repeat("1|0|0|0|" & Deger, 9))
     End Function
 
-    Private Shared Function ProjeAc(ByVal Yol As String) As AnaForm
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
-        Dim frm As New AnaForm
-        frm.YeniProjeyeHazirlikYap()
-        frm.DosyadanOku(Yol)
-        Return frm
-    End Function
-
     ' The reports shown on the open report pages.
     Private Shared Function Raporlar(ByVal frm As AnaForm) As List(Of ReportDocument)
         Return frm.MdiChildren.SelectMany(Function(c) c.Controls.OfType(Of CrystalReportViewer)()).Select(Function(v) CType(v.ReportSource, ReportDocument)).ToList()
@@ -51,7 +42,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub Cizelgeler_ShowTheProjectItsHeatingEnergyCertificateAndElements()
-        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
         Dim frm As AnaForm = ProjeAc(ProjeDosyasi("10", "2,4"))
 
         frm.SayfaAc(23)
@@ -92,7 +83,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub KesitYazdir_And_TumunuYazdir_RunEverySheetToThePrinter()
-        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
         Dim frm As AnaForm = ProjeAc(ProjeDosyasi("10", "2,4"))
         ' Kesit Yazdır: the cross-section page is opened and printed (with no printer: a message).
         CType(GetType(AnaForm).GetProperty("mnKesitYazdir", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MenuItem).PerformClick()
@@ -112,7 +103,7 @@ Public Class RaporTests
 
     <Fact>
     Public Sub Ek10_WindowRule_PassesOnlyWithWindowsUpTo21AndPartsAQuarterBelowTheLimits()
-        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
         ' Windows under 60 % of windows and outer walls: the special case does not apply.
         Assert.Equal("", ProjeAc(ProjeDosyasi("10", "1,8")).Cizelge2PencereDegeriGetir())
         ' 200 of 320 m²: windows of U 1,8 and a wall 0,35, roof 0,2, floor 0,3 under region 3's

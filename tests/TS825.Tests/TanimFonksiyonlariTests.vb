@@ -17,5 +17,4 @@ Public Class TanimFonksiyonlariTests
         Assert.Equal("5,1", TanimFonksiyonlari.RakamYuvarla("5,1"))
     End Sub
 
-
 End Class

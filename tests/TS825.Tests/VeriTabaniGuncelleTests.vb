@@ -53,7 +53,7 @@ Public Class VeriTabaniGuncelleTests
         Dim Yedek As String = Path.GetTempFileName()
         File.Copy(VeriTabani, Yedek, True)
         ' The message of the failed row is closed once it is up.
-        Dim t As Windows.Forms.Timer = AnaFormTests.MesajKutulariniKapat()
+        Dim t As Windows.Forms.Timer = MesajKutulariniKapat()
         Try
             ' Iller is merged before YogusmaSinirlari, whose last row has no Ti.
             Dim Yol As String = GuncelDosyasi("INSERT INTO Iller VALUES (99, 'Deneme'); UPDATE YogusmaSinirlari SET Ti = NULL WHERE ID = (SELECT MAX(ID) FROM YogusmaSinirlari);")

@@ -47,8 +47,4 @@ Public Class YardimTests
         End Using
     End Sub
 
-    Private Shared Sub Tikla(ByVal frm As Form, ByVal Ad As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.Controls.Find(Ad, True)(0), New Object() {EventArgs.Empty})
-    End Sub
-
 End Class

@@ -109,7 +109,7 @@ Public Class YogusmaTests
         Dim Yol As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(Yol, String.Join(vbCrLf, Satirlar))
         Dim frm As AnaForm = BaslangicTests.Baslat(Yol)
-        AnaFormTests.MesajKutulariniKapat()
+        MesajKutulariniKapat()
         frm.Yogusma_19()
         Dim frmYogusma As Yogusma = frm.MdiChildren.OfType(Of Yogusma)().Single()
         frmYogusma.trvYapiBilesenleri.SelectedNode = frmYogusma.trvYapiBilesenleri.Nodes(0).Nodes(0)
