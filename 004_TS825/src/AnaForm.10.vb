@@ -125,15 +125,22 @@ Partial Public Class AnaForm
 
         ofd.ShowDialog()
         If ofd.FileName = "" Then Exit Sub 'cancel button clicked
+        ProjeDosyasiniAc(ofd.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Opens a project file (the open dialog's or a recent project's) on its first page.
+    ''' </summary>
+    Public Sub ProjeDosyasiniAc(ByVal Yol As String)
         Try
             FormGizle()
             YeniProjeyeHazirlikYap()
-            DosyadanOku(ofd.FileName) 'dosyadan okuyoz
-            DosyaAdiGetir = ofd.FileName
+            DosyadanOku(Yol) 'dosyadan okuyoz
+            DosyaAdiGetir = Yol
             ProjeTuruNedir = 1
-            ProjeListesineEkle(ofd.FileName)
+            ProjeListesineEkle(Yol)
             SonAcilanProjeleriDuzenle()
-            Text = "IXTENO TS 825 -" & ofd.FileName
+            Text = "IXTENO TS 825 -" & Yol
             ProjeTuruNedir = 1
             ' A freshly loaded project is marked as not yet calculated.
             HesaplamaYapilmisMi = False
@@ -582,26 +589,12 @@ Partial Public Class AnaForm
     ''' A recent project is opened as mnDosyadanOkuSub opens a file, after the same save prompt.
     ''' </summary>
     Private Sub mnProje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnProje1.Click, mnProje2.Click, mnProje3.Click
-        Dim Yol As String = CType(sender, MenuItem).Text
         If ProjeTuruNedir <> 0 Then
             Dim myEmin As Integer = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             If myEmin = DialogResult.Cancel Then Exit Sub
             If myEmin = DialogResult.Yes Then mnKaydetSub()
         End If
-        Try
-            YeniProjeyeHazirlikYap()
-            DosyadanOku(Yol)
-            DosyaAdiGetir = Yol
-            ProjeTuruNedir = 1
-            ProjeListesineEkle(Yol)
-            SonAcilanProjeleriDuzenle()
-            Text = "IXTENO TS 825 -" & Yol
-            Proj_1()
-        Catch myerror As Exception
-            MessageBox.Show("Dosya verileri okunurken hata oluştu." & vbNewLine & "Hata : " & vbNewLine & myerror.Message.ToString(), "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
-            YeniProjeyeHazirlikYap()
-            ProjeTuruNedir = 0
-        End Try
+        ProjeDosyasiniAc(CType(sender, MenuItem).Text)
     End Sub
 
     ''' <summary>
