@@ -848,15 +848,9 @@ Partial Public Class GunesEnerjisi
         If sender.Text = "" Or IsNumeric(sender.Text) = False Then sender.Text = 0.85
     End Sub
 
+    ' The help page of the main menu (Yardım), opened the same way.
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
-        Try
-            Dim SInfo As New System.Diagnostics.ProcessStartInfo
-            SInfo.UseShellExecute = True
-            SInfo.FileName = IK_TNM.TanimFonksiyonlari.AppPath & "Help\TS825.htm"
-            System.Diagnostics.Process.Start(SInfo)
-        Catch ex As Exception
-            MessageBox.Show("Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-        End Try
+        Help.ShowHelp(Me, IK_TNM.TanimFonksiyonlari.AppPath & "Help\TS825.htm")
     End Sub
 
 End Class
