@@ -52,7 +52,7 @@ Public Class MalzemeFonksiyonlari
             index += 1
 
             lwMlz.Items.Insert(index - 1, BosluklariAyarla(strAdi, dr.Item("Cesit"), dr.Item("MalzemeID"), dt))
-            If dr.Item("BirimHacim") Is DBNull.Value Then
+            If dr.Item("BirimHacim").ToString = "" Then
                 lwMlz.Items(index - 1).SubItems.Add("")
             Else
                 ' Longer values get a decimal comma and a one-character value has its dot blanked:

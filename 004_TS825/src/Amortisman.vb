@@ -89,8 +89,8 @@ Public Class Amortisman
     End Sub
     Public Sub Logon()
         ' Thousand-separator dots are removed and the decimal comma stays, so "1.234,5" is
-        ' passed as "1234,5".
-        txtmy.Text = "+" & Myhesapla(NKDegeri, HUDegeri, Replace(txtDQ.Text, ".", ""))
+        ' passed as "1234,5". A negative saving keeps its sign.
+        txtmy.Text = Format(CDbl(Myhesapla(NKDegeri, HUDegeri, Replace(txtDQ.Text, ".", ""))), "+0.###;-0.###")
         AmortismanHesabiYapildi = True
     End Sub
     Private Sub Amortisman_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
@@ -116,9 +116,10 @@ Public Class Amortisman
         y = Val(A1) * Val(A2)
         Return y
     End Function
+    ' The energy saved: Q2 (uninsulated) less Q1 (insulated).
     Private Function Dqhesapla(ByVal Q1 As String, ByVal Q2 As String)
         Dim y As String
-        y = Val(Q1) - Val(Q2)
+        y = Val(Q2) - Val(Q1)
         Return y
     End Function
     Public Function Myhesapla(ByVal nk As String, ByVal Hu As String, ByVal dq As String)
@@ -145,7 +146,6 @@ Public Class Amortisman
         Dim t As String
         If d <> 0 Then
             s = CStr(d)
-            If d < 0 Then s = Mid(s, 2)
             x = InStr(s, ",")
             If x <> 0 Then
                 ' This cuts to three digits after the comma, with no rounding. Text without a

@@ -135,7 +135,11 @@ Partial Public Class AnaForm
         Try
             FormGizle()
             YeniProjeyeHazirlikYap()
-            DosyadanOku(Yol) 'dosyadan okuyoz
+            ' A file that is not a project leaves the empty project without a file name.
+            If Not DosyadanOku(Yol) Then
+                ProjeTuruNedir = 0
+                Exit Sub
+            End If
             DosyaAdiGetir = Yol
             ProjeTuruNedir = 1
             ProjeListesineEkle(Yol)
@@ -534,27 +538,44 @@ Partial Public Class AnaForm
     End Sub
 
     ''' <summary>
-    ''' The edit and component items work on the open material page (pages 2-10).
+    ''' The edit and component items work on the open material page (pages 2-10), each item in
+    ''' its own handler: while a page is maximized, Mono's merged copy of the menu raises the click
+    ''' with the copy as sender.
     ''' </summary>
-    Private Sub mnMalzeme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKes.Click, mnKopyala.Click, mnYapistir.Click, mnSatirEkle.Click, mnMalzemeSil.Click, mnTumunuSil.Click, mnBilesenEkle.Click, mnBilesenkaydet.Click
-        If frmMalzeme Is Nothing OrElse frmMalzeme.IsDisposed Then Exit Sub
-        If sender Is mnKes Then
-            frmMalzeme.mnItemKesSub()
-        ElseIf sender Is mnKopyala Then
-            frmMalzeme.mnItemKopyalaSub()
-        ElseIf sender Is mnYapistir Then
-            frmMalzeme.mnItemYapistirSub()
-        ElseIf sender Is mnSatirEkle Then
-            frmMalzeme.mnItemYeniEkleSub()
-        ElseIf sender Is mnMalzemeSil Then
-            frmMalzeme.mnItemSilSub()
-        ElseIf sender Is mnTumunuSil Then
-            frmMalzeme.mnTumunuSil()
-        ElseIf sender Is mnBilesenEkle Then
-            frmMalzeme.mnItemBilesenEkleSub()
-        Else
-            frmMalzeme.mnItemBilesenKaydetSub()
-        End If
+    Private Function MalzemeSayfasiAcik() As Boolean
+        Return frmMalzeme IsNot Nothing AndAlso Not frmMalzeme.IsDisposed
+    End Function
+
+    Private Sub mnKes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKes.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemKesSub()
+    End Sub
+
+    Private Sub mnKopyala_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKopyala.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemKopyalaSub()
+    End Sub
+
+    Private Sub mnYapistir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnYapistir.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemYapistirSub()
+    End Sub
+
+    Private Sub mnSatirEkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnSatirEkle.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemYeniEkleSub()
+    End Sub
+
+    Private Sub mnMalzemeSil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnMalzemeSil.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemSilSub()
+    End Sub
+
+    Private Sub mnTumunuSil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnTumunuSil.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnTumunuSil()
+    End Sub
+
+    Private Sub mnBilesenEkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnBilesenEkle.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemBilesenEkleSub()
+    End Sub
+
+    Private Sub mnBilesenkaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnBilesenkaydet.Click
+        If MalzemeSayfasiAcik() Then frmMalzeme.mnItemBilesenKaydetSub()
     End Sub
 
     Private Sub mnToolBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnToolBar.Click
@@ -627,6 +648,8 @@ Partial Public Class AnaForm
         FormGizle()
         Dim frm As Cizelge = KesitRaporu_27()
         frm.Refresh()
+        ' The print copies the page's screen pixels: pending paint messages run first.
+        Application.DoEvents()
         frm.PrintFormYapisi()
     End Sub
 

@@ -343,6 +343,7 @@ zortaklaZort:
         frmOdaYuksekligi.cmbBinalar.SelectedIndex = frmOdaYuksekligi.cmbBinalar.FindStringExact(_SaveFile.__OzgulDegerler_cmbBinalarText)
         frmOdaYuksekligi.rdbBuyukYukseklik.Checked = (_SaveFile.__OzgulDegerler_rdbBuyukYukseklik = 1)
         frmOdaYuksekligi.rdbMekanik.Checked = (_SaveFile.__OzgulDegerler_rdbDogal <> 1)
+        If _SaveFile.__OzgulDegerler_txtNh <> 0 Then frmOdaYuksekligi.txtNh.Text = _SaveFile.__OzgulDegerler_txtNh
         frmOdaYuksekligi.txtAToplam.Text = _SaveFile.__OzgulDegerler_txtAToplam
         frmOdaYuksekligi.txtHi.Text = _SaveFile.__OzgulDegerler_txtHi
         If _SaveFile.__OzgulDegerler_txtVBrut <> 0 Then

@@ -6,9 +6,10 @@ Partial Public Class AnaForm
     ''' <summary>
     ''' Loads a saved project file into _SaveFile. Every value is addressed by its line index, so
     ''' the file layout must match these offsets exactly. Material and condensation DataSets are
-    ''' appended to, not cleared, so they must be empty on entry.
+    ''' appended to, not cleared, so they must be empty on entry. False when the file is not a
+    ''' project (the message has been shown).
     ''' </summary>
-    Public Sub DosyadanOku(ByVal projeadi As String)
+    Public Function DosyadanOku(ByVal projeadi As String) As Boolean
 
         Dim dsDataSetleri(8) As DataSet
         dsDataSetleri(0) = _SaveFile.Malzeme_DuvarDisHavayaAcik
@@ -114,7 +115,7 @@ Partial Public Class AnaForm
             Else
                 MessageBox.Show("Dosya formatı hatalı! Proje Bilgilerine ulaşılamadı. ", "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                 dosya.Close()
-                Exit Sub
+                Return False
             End If
 
             ' Sections are found by scanning every line from index 21 and matching it against each
@@ -560,9 +561,10 @@ Partial Public Class AnaForm
         Else
             dosya.Close()
             MessageBox.Show("Dosya Solrarex programının eski versiyonu ile oluşturulmuştur. İşlem iptal edildi.", "Dosya Okunamadı", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End If
-
-    End Sub
+        Return True
+    End Function
 #End Region
 
 End Class

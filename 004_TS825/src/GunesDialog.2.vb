@@ -498,7 +498,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD18.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD18.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD18.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD18.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD18.Location = New System.Drawing.Point(155, 492)
         Me.lblD18.Name = "lblD18"
@@ -511,7 +511,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD16.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD16.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD16.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD16.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD16.Location = New System.Drawing.Point(155, 479)
         Me.lblD16.Name = "lblD16"
@@ -524,7 +524,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD14.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD14.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD14.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD14.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD14.Location = New System.Drawing.Point(155, 466)
         Me.lblD14.Name = "lblD14"
@@ -537,7 +537,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD17.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD17.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD17.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD17.Location = New System.Drawing.Point(65, 492)
         Me.lblD17.Name = "lblD17"
@@ -550,7 +550,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD15.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD15.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD15.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD15.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD15.Location = New System.Drawing.Point(65, 479)
         Me.lblD15.Name = "lblD15"
@@ -563,7 +563,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD13.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD13.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD13.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD13.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD13.Location = New System.Drawing.Point(65, 466)
         Me.lblD13.Name = "lblD13"
@@ -576,7 +576,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD12.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD12.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD12.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD12.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD12.Location = New System.Drawing.Point(155, 453)
         Me.lblD12.Name = "lblD12"
@@ -589,7 +589,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD10.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD10.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD10.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD10.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD10.Location = New System.Drawing.Point(155, 440)
         Me.lblD10.Name = "lblD10"
@@ -602,7 +602,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD8.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD8.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD8.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD8.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD8.Location = New System.Drawing.Point(155, 427)
         Me.lblD8.Name = "lblD8"
@@ -615,7 +615,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD11.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD11.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD11.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD11.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD11.Location = New System.Drawing.Point(65, 453)
         Me.lblD11.Name = "lblD11"
@@ -628,7 +628,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD9.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD9.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD9.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD9.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD9.Location = New System.Drawing.Point(65, 440)
         Me.lblD9.Name = "lblD9"
@@ -641,7 +641,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD7.BackColor = System.Drawing.Color.FromArgb(CType(CType(200, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.lblD7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD7.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD7.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD7.Location = New System.Drawing.Point(65, 427)
         Me.lblD7.Name = "lblD7"
@@ -654,7 +654,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD6.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD6.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD6.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD6.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD6.Location = New System.Drawing.Point(155, 414)
         Me.lblD6.Name = "lblD6"
@@ -667,7 +667,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD4.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD4.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD4.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD4.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD4.Location = New System.Drawing.Point(155, 401)
         Me.lblD4.Name = "lblD4"
@@ -680,7 +680,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD2.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD2.Font = New System.Drawing.Font("Verdana", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD2.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD2.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD2.Location = New System.Drawing.Point(155, 388)
         Me.lblD2.Name = "lblD2"
@@ -693,7 +693,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD5.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD5.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD5.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD5.Location = New System.Drawing.Point(65, 414)
         Me.lblD5.Name = "lblD5"
@@ -706,7 +706,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD3.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD3.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD3.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD3.Location = New System.Drawing.Point(65, 401)
         Me.lblD3.Name = "lblD3"
@@ -719,7 +719,7 @@ Partial Public Class GunesDialog
         '
         Me.lblD1.BackColor = System.Drawing.Color.WhiteSmoke
         Me.lblD1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblD1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblD1.Font = New System.Drawing.Font("Verdana", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lblD1.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblD1.Location = New System.Drawing.Point(65, 388)
         Me.lblD1.Name = "lblD1"

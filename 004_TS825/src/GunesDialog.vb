@@ -120,11 +120,16 @@ Partial Public Class GunesDialog
 
     ' r = Fh x Fg x Ff x Fc
     Private Sub btn_Hesapla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Hesapla.Click
+        If Not IsNumeric(txtFh.Text) Or Not IsNumeric(txtFg.Text) Or Not IsNumeric(txtFf.Text) Or Not IsNumeric(txtFc.Text) Then
+            MessageBox.Show("Lütfen Fh, Fg, Ff ve Fc değerlerini çizelgelerden seçiniz.", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         txtRJAY.Text = CDbl(txtFh.Text) * CDbl(txtFg.Text) * CDbl(txtFf.Text) * CDbl(txtFc.Text)
     End Sub
 
+    ' Without a computed r the page keeps what it had, as after İptal.
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Me.DialogResult = DialogResult.OK
+        Me.DialogResult = IIf(txtRJAY.Text = "", DialogResult.Cancel, DialogResult.OK)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

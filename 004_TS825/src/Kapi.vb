@@ -17,6 +17,9 @@ Public Class Kapi
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Scaled to a wider system font (Mono), the right-anchored group grows past the page: the
+        ' form keeps its designed size.
+        Me.AutoScaleMode = AutoScaleMode.None
 
         'Add any initialization after the InitializeComponent() call
 

@@ -19,7 +19,7 @@ Public Class AmortismanTests
         ' 18.102,32 kWh: 1.320,83 kWh saved are 1320,83 / (0,90 x 12,8) = 114,655 kg, 137,6 YTL.
         Assert.Equal("16.781,49", Bul(Sayfa, "txtQyalitimli").Text)
         Assert.Equal("18.102,32", Bul(Sayfa, "txtQyalitimsiz").Text)
-        Assert.Equal("-1.320,83", Bul(Sayfa, "txtDQ").Text)
+        Assert.Equal("1.320,83", Bul(Sayfa, "txtDQ").Text)
         Assert.Equal("+114,655", Bul(Sayfa, "txtmy").Text)
         Assert.Equal("138", Bul(Sayfa, "txtToplamFiyat").Text)
         ' The insulation costs 5000. The page's Load (not raised while AnaForm is hidden) makes the
@@ -36,12 +36,14 @@ Public Class AmortismanTests
     End Sub
 
     <Fact>
-    Public Sub Logon_TakesTheGroupedDifferenceUnderTurkishCulture()
-        ' "-1.234,5" kWh over 1 x 1 is 1234,5 of fuel, not 12345.
-        Dim frm As New Global.TS825.Amortisman With {.NKDegeri = 1, .HUDegeri = 1}
+    Public Sub Logon_TakesTheGroupedDifferenceUnderTurkishCulture_ALossStaysNegative()
+        ' "-1.234,5" kWh (a building worse than the uninsulated one) over 1 x 1 is -1234,5 of
+        ' fuel, not 12345 or +1234,5, and at 1 YTL it costs 1.235 YTL a year.
+        Dim frm As New Global.TS825.Amortisman With {.NKDegeri = 1, .HUDegeri = 1, .BirimFiyatDegeri = 1}
         Bul(frm, "txtDQ").Text = "-1.234,5"
         frm.Logon()
-        Assert.Equal("+1234,5", Bul(frm, "txtmy").Text)
+        Assert.Equal("-1234,5", Bul(frm, "txtmy").Text)
+        Assert.Equal("-1.235", Bul(frm, "txtToplamFiyat").Text)
     End Sub
 
     <Fact>

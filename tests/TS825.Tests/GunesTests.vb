@@ -18,6 +18,41 @@ Public Class GunesTests
         End Using
     End Sub
 
+    ' Page 16 opens the dialog for a window's r. Answered at the first idle moment of its loop:
+    ' Hesapla with only Fh chosen, then Kapat.
+    Private Hata As Exception
+
+    Private Sub DiyaloguYanitla(ByVal sender As Object, ByVal e As EventArgs)
+        Dim frm As GunesDialog = Application.OpenForms.OfType(Of GunesDialog)().FirstOrDefault()
+        If frm Is Nothing OrElse Not frm.Visible Then Exit Sub
+        RemoveHandler Application.Idle, AddressOf DiyaloguYanitla
+        Try
+            Tikla(frm, "lblA14")
+            Tikla(frm, "btn_Hesapla")
+        Catch ex As Exception
+            Hata = ex
+        End Try
+        Tikla(frm, "btnClose")
+    End Sub
+
+    ' An empty factor gets a message, not an exception; Kapat without a computed r leaves the
+    ' page's r as it was, as İptal does.
+    <Fact>
+    Public Sub GunesDialog_EmptyFactorAndKapatWithoutRLeaveThePagesR()
+        Using kultur = TurkceKultur(), frm As New GunesEnerjisi
+            frm._dizi = New String() {"Dış Pencere1|10"}
+            frm.dsGunesIsiKazanci = New DataSet
+            Dim r As String = Bul(frm, "txtRGuney").Text
+            Dim t As Timer = MesajKutulariniKapat()
+            AddHandler Application.Idle, AddressOf DiyaloguYanitla
+            Tikla(frm, "chkBoxRGuney")
+            t.Stop()
+            Assert.Null(Hata)
+            Assert.False(CType(Bul(frm, "chkBoxRGuney"), CheckBox).Checked)
+            Assert.Equal(r, Bul(frm, "txtRGuney").Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GunesEnerjisi_WindowValuesAreStoredAndRestored()
         Using kultur = TurkceKultur(), frm As New GunesEnerjisi

@@ -52,6 +52,25 @@ Public Class HesapTests
         Assert.Equal(0.33 * 0.8 * 0.8 * 800, frm.HhGetir(), 6)
     End Sub
 
+    ' A mechanical ventilation rate typed on page 15 is saved, used by the calculation and shown
+    ' when the page opens again.
+    <Fact>
+    Public Sub OdaYuksekligi_TypedNhIsSavedUsedAndShownAgain()
+        Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())
+        frm.OdaYuksekligi_15()
+        Dim Sayfa As Form = frm.MdiChildren.Last()
+        CType(Bul(Sayfa, "rdbMekanik"), RadioButton).Checked = True
+        Bul(Sayfa, "txtNh").Text = "1,5"
+        frm.FormGizle()
+        MesajKutulariniKapat()
+        Dim Kayit As String = Path.GetTempFileName()
+        frm.DosyayaYaz(Kayit)
+        frm = ProjeAc(Kayit)
+        Assert.Equal(0.33 * 1.5 * 0.8 * 1000, frm.HhGetir(), 6)
+        frm.OdaYuksekligi_15()
+        Assert.Equal("1,5", Bul(frm.MdiChildren.Last(), "txtNh").Text)
+    End Sub
+
     <Fact>
     Public Sub IsiKoprusu_Page21DetailFromTheDatabaseAddsItsLossToHi()
         Dim frm As Global.TS825.AnaForm = ProjeAc(ProjeDosyasi())

@@ -103,6 +103,15 @@ Public Class MalzemeTests
         Assert.Equal(1, CType(CType(Bul(frm, "imgDuvar"), PictureBox).Image, Bitmap).GetPixel(1, 1).R \ 8)
     End Sub
 
+    ' While a page is maximized, Mono's menu bar shows a copy of the main menu (CloneMenu): the
+    ' copy of Satır Ekle adds a row on the open page, as the item itself does.
+    <Fact>
+    Public Sub DuzenMenusu_TheMenuBarsCopyOfAnItemActsOnTheOpenPage()
+        Dim frm As Malzeme = SayfaAc("Duvar_1_2", 1)
+        CType(frm.MdiParent, AnaForm).mnSatirEkle.CloneMenu().PerformClick()
+        Assert.Equal(1, frm.dsVeri.Tables(0).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub Tavan_PagesOpenWithTheirOwnSets()
         Dim frm As Malzeme = SayfaAc("Tavan_1_5", 2)

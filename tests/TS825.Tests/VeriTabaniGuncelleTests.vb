@@ -36,13 +36,21 @@ Public Class VeriTabaniGuncelleTests
         Dim Yedek As String = Path.GetTempFileName()
         File.Copy(VeriTabani, Yedek, True)
         Try
-            Dim Yol As String = GuncelDosyasi("UPDATE BolgeUDegeri SET Ud = 0.55 WHERE BolgeID = 3; INSERT INTO Iller VALUES (99, 'Deneme'); UPDATE Malzemeler SET Iletkenlik = '0.031' WHERE Kod = '8.1';")
+            Dim Yol As String = GuncelDosyasi("UPDATE BolgeUDegeri SET Ud = 0.55 WHERE BolgeID = 3; INSERT INTO Iller VALUES (99, 'Deneme'); UPDATE Malzemeler SET Iletkenlik = '0.031' WHERE Kod = '8.1'; INSERT INTO Malzemeler VALUES (999, 1, 1, 'Deneme sıvası', '1500', '0.7', '15', '1.9', 5);")
             Assert.Equal("Güncellme işlemi tamamlandı. Formu kapatabilirsiniz.", Guncelle(Yol))
             ' The region's U read under the program's culture (0,55) is written back as the number.
             Assert.Equal(0.55, TanimFonksiyonlari.VarsayilanUDegeriGetir(3, "Ud"), 6)
             Assert.Single(TanimFonksiyonlari.IlleriGetir().Select("IlID = 99 AND Il = 'Deneme'"))
             Assert.Equal("0.031", TanimFonksiyonlari.ScalarDondurTxt(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT Iletkenlik FROM Malzemeler WHERE Kod = '8.1'"))
             Assert.False(File.Exists(TanimFonksiyonlari.AppPath() & "DB/backup.use"))
+            ' The material page's list (groups with their unit weight left empty by the update)
+            ' shows every group, and the first group the new material.
+            Dim Malzemeler As DataTable = TanimFonksiyonlari.MalzemeListesi()
+            Dim Liste As New ListView
+            MalzemeFonksiyonlari.MalzemeDoldur(MalzemeFonksiyonlari.KodIDGetir(Malzemeler), Liste, 0, 0, Malzemeler)
+            Assert.Equal(Malzemeler.Select("KokID = 0").Length, Liste.Items.Count)
+            MalzemeFonksiyonlari.MalzemeDoldur(MalzemeFonksiyonlari.KodIDGetir(Malzemeler), Liste, 1, 1, Malzemeler)
+            Assert.Contains(Liste.Items.Cast(Of ListViewItem)(), Function(x) x.Text.Trim() = "1.9   Deneme sıvası")
         Finally
             File.Copy(Yedek, VeriTabani, True)
         End Try

@@ -725,7 +725,7 @@ Public Class SaveFile
             Return _OzgulDegerler_txtNh
         End Get
         Set(ByVal Value As Double)
-            _OzgulDegerler_txtNh = 0.8
+            _OzgulDegerler_txtNh = Value
         End Set
     End Property
 
