@@ -417,7 +417,11 @@ Partial Public Class AnaForm
             ' A non-empty OpenFileName opens that project. Otherwise the start page is shown.
             If Me.OpenFileName <> "" Then
                 Try
-                    DosyadanOku(OpenFileName)
+                    ' A file that is not a project leaves the start page with the empty project.
+                    If Not DosyadanOku(OpenFileName) Then
+                        BaslangicSayfasiniAc()
+                        Exit Try
+                    End If
                     Me.DosyaAdiGetir = OpenFileName
                     Me.ProjeTuruNedir = 1
                     ' Adds the file to the recent-projects list only after it was read without

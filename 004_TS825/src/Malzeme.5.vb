@@ -376,12 +376,9 @@ Partial Public Class Malzeme
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Dim pdfPath As String = IK_TNM.TanimFonksiyonlari.AppPath & "Help\SolrarexAsm.pdf"
         Try
-            Dim SInfo As New System.Diagnostics.ProcessStartInfo
-            ' Shell execution lets the system's default viewer open the PDF. A missing file or
-            ' viewer ends in the error message.
-            SInfo.UseShellExecute = True
-            SInfo.FileName = pdfPath
-            System.Diagnostics.Process.Start(SInfo)
+            ' Help.ShowHelp hands the PDF to the system's viewer (MONO_HELP_VIEWER under Mono). A
+            ' missing file or viewer ends in the error message.
+            Help.ShowHelp(Me, pdfPath)
         Catch ex As Exception
             MessageBox.Show("Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -390,10 +387,7 @@ Partial Public Class Malzeme
     Private Sub mnDipNot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnDipNot.Click
         Dim pdfPath As String = IK_TNM.TanimFonksiyonlari.AppPath & "TipOfDay\DIPNOTLAR.pdf"
         Try
-            Dim SInfo As New System.Diagnostics.ProcessStartInfo
-            SInfo.UseShellExecute = True
-            SInfo.FileName = pdfPath
-            System.Diagnostics.Process.Start(SInfo)
+            Help.ShowHelp(Me, pdfPath)
         Catch ex As Exception
             MessageBox.Show("Hata Oluştu : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try

@@ -47,8 +47,9 @@ Public Class AnaFormTests
         Assert.Equal(1, IK_TNM.TanimFonksiyonlari.ProjeListesiGetir().Select("fProjeAdi = '" & Yol & "'").Length)
     End Sub
 
-    ' Dosya > Aç on a file that is not a project (another first line, or no project header
-    ' after it): after the message the project stays empty, without a file name or a recent entry.
+    ' Dosya > Aç and the start on a file that is not a project (another first line, or no project
+    ' header after it): after the message the project stays empty, without a file name or a recent
+    ' entry.
     <Fact>
     Public Sub ProjeDosyasiniAc_AFileThatIsNotAProjectIsNotOpened()
         Dim t As Timer = MesajKutulariniKapat()
@@ -58,6 +59,12 @@ Public Class AnaFormTests
             Dim frm As New Global.TS825.AnaForm With {.ProjeTuruNedir = 1}
             frm.ProjeDosyasiniAc(Yol)
             Assert.Equal(New Object() {"IXTENO TS 825", Nothing, 0S}, New Object() {frm.Text, frm.DosyaAdiGetir, frm.ProjeTuruNedir})
+            ' Given at the start (OpenFileName), the file leaves the same empty project.
+            Dim frm2 As Global.TS825.AnaForm = BaslangicTests.Baslat(Yol)
+            Assert.Equal(New Object() {Nothing, 0S}, New Object() {frm2.DosyaAdiGetir, frm2.ProjeTuruNedir})
+            Assert.DoesNotContain(Yol, frm2.Text)
+            Assert.IsType(Of Global.TS825.Proje)(frm2.ActiveMdiChild)
+            frm2.Dispose()
             Assert.Empty(IK_TNM.TanimFonksiyonlari.ProjeListesiGetir().Select("fProjeAdi = '" & Yol & "'"))
         Next
         t.Stop()

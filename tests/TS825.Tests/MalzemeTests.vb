@@ -198,4 +198,16 @@ Public Class MalzemeTests
         Assert.Equal(U, CType(frm.MdiParent, AnaForm).AsmolenUDegeriGetir(0, 0, 1), 6)
     End Sub
 
+    <Fact>
+    Public Sub AsmolenYardimiVeDipNotlar_OpenTheirPdfsInTheViewer()
+        Dim frm As Malzeme = SayfaAc("Duvar_1_2", 1)
+        Dim DipNot As MenuItem = GetType(Malzeme).GetProperty("mnDipNot", Gizli).GetValue(frm)
+        Dim Verilenler() As String = YardimTests.GostericiyeVerilenler(2, Sub()
+                                                                            Tikla(frm, "PictureBox1")
+                                                                            DipNot.PerformClick()
+                                                                        End Sub)
+        Dim Klasor As String = IK_TNM.TanimFonksiyonlari.AppPath()
+        Assert.Equal({Klasor & "Help/SolrarexAsm.pdf", Klasor & "TipOfDay/DIPNOTLAR.pdf"}, Verilenler)
+    End Sub
+
 End Class

@@ -6,30 +6,35 @@ Imports TS825
 ' The Yardım menu: the help page and the tip of the day.
 Public Class YardimTests
 
-    <Fact>
-    Public Sub YardimKonulari_OpensTheHelpPageBesideTheExeFromAnyFolder()
-        ' The viewer Mono runs (MONO_HELP_VIEWER) notes the page it was given if it finds it.
+    ' Runs Ac with a viewer as MONO_HELP_VIEWER, from another folder, and returns the files the
+    ' viewer was given that it found, once Adet of them have come.
+    Friend Shared Function GostericiyeVerilenler(ByVal Adet As Integer, ByVal Ac As Action) As String()
         Dim Klasor As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Klasor)
         Dim Gosterici As String = Path.Combine(Klasor, "gosterici.sh")
         Dim Sonuc As String = Path.Combine(Klasor, "sayfa.txt")
-        File.WriteAllText(Gosterici, "#!/bin/sh" & vbLf & "[ -f ""$1"" ] && echo ""$1"" > """ & Sonuc & """" & vbLf)
+        File.WriteAllText(Gosterici, "#!/bin/sh" & vbLf & "[ -f ""$1"" ] && echo ""$1"" >> """ & Sonuc & """" & vbLf)
         Process.Start("chmod", "+x """ & Gosterici & """").WaitForExit()
         Dim EskiKlasor As String = Environment.CurrentDirectory
         Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Gosterici)
         Environment.CurrentDirectory = Klasor
         Try
-            Dim frm As New AnaForm
-            CType(GetType(AnaForm).GetProperty("mnHelpdosyasi", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MenuItem).PerformClick()
+            Ac()
             Dim Bekle As Stopwatch = Stopwatch.StartNew()
-            While Not File.Exists(Sonuc) AndAlso Bekle.ElapsedMilliseconds < 5000
+            While (Not File.Exists(Sonuc) OrElse File.ReadAllLines(Sonuc).Length < Adet) AndAlso Bekle.ElapsedMilliseconds < 5000
                 Threading.Thread.Sleep(100)
             End While
-            Assert.Equal(TanimFonksiyonlari.AppPath() & "Help/TS825.htm", File.ReadAllText(Sonuc).Trim())
+            Return If(File.Exists(Sonuc), File.ReadAllLines(Sonuc), New String() {})
         Finally
             Environment.CurrentDirectory = EskiKlasor
             Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
         End Try
+    End Function
+
+    <Fact>
+    Public Sub YardimKonulari_OpensTheHelpPageBesideTheExeFromAnyFolder()
+        Dim frm As New AnaForm
+        Assert.Equal({TanimFonksiyonlari.AppPath() & "Help/TS825.htm"}, GostericiyeVerilenler(1, Sub() CType(GetType(AnaForm).GetProperty("mnHelpdosyasi", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), MenuItem).PerformClick()))
     End Sub
 
     <Fact>
