@@ -376,8 +376,8 @@ Partial Public Class Malzeme
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Dim pdfPath As String = IK_TNM.TanimFonksiyonlari.AppPath & "Help\SolrarexAsm.pdf"
         Try
-            ' Help.ShowHelp hands the PDF to the system's viewer (MONO_HELP_VIEWER under Mono). A
-            ' missing file or viewer ends in the error message.
+            ' Help.ShowHelp hands the PDF to the system's viewer: MONO_HELP_VIEWER under Mono, which
+            ' says so itself when that viewer can't be started. An exception ends in the message.
             Help.ShowHelp(Me, pdfPath)
         Catch ex As Exception
             MessageBox.Show("Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
