@@ -17,7 +17,7 @@ namespace Valtevan.DBI
 
 		public static System.Data.DataSet ExecuteDataSet(string connectionString, string commandString, params object[] commandParameters)
 		{ 
-			OleDbConnection objConn;
+			OleDbConnection objConn = null;
 			OleDbCommand objCmd;
 			OleDbDataAdapter objDataAdapter;
 			// A failure is logged rather than thrown, and the caller then gets an empty DataSet.
@@ -41,8 +41,8 @@ namespace Valtevan.DBI
 				// fails at ToString and is logged.
 				foreach(object parameter in commandParameters)
 				{
-					objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
-					objCmd.Parameters[parameter.ToString()].Value = parameter;
+					OleDbParameter objParam = objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
+					objParam.Value = parameter;
 				}
 
 				objDataSet = new System.Data.DataSet("Results");
@@ -57,14 +57,19 @@ namespace Valtevan.DBI
 			{
 				System.Diagnostics.EventLog.WriteEntry("ExecuteDataSet", e.Message);
 			}
+			finally
+			{
+				if (objConn != null) objConn.Close();
+			}
 			return objDataSet;
 		}
 
 		public static void ExecuteNonQuery(string connectionString, string commandString, params object[] commandParameters)
 		{
+			OleDbConnection objConn = null;
 			try
 			{
-				OleDbConnection objConn = new OleDbConnection(); 
+				objConn = new OleDbConnection(); 
 
 				objConn.ConnectionString = connectionString; 
 			
@@ -76,8 +81,8 @@ namespace Valtevan.DBI
 
 				foreach (object parameter in commandParameters)
 				{
-					objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
-					objCmd.Parameters[parameter.ToString()].Value = parameter;
+					OleDbParameter objParam = objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
+					objParam.Value = parameter;
 				}
 
 				objCmd.ExecuteNonQuery();
@@ -88,11 +93,15 @@ namespace Valtevan.DBI
 				// The command text is logged with the message, unlike the other two methods.
 				System.Diagnostics.EventLog.WriteEntry("ExecuteNonQuery", e.Message + "--" + commandString);
 			}
+			finally
+			{
+				if (objConn != null) objConn.Close();
+			}
         }
 
 		public static object ExecuteScalar(string connectionString, string commandString, params object[] commandParameters)
 		{
-			OleDbConnection objConn;
+			OleDbConnection objConn = null;
 			OleDbCommand objCmd;
 			// The empty string is returned if anything fails, so callers cannot tell a failure
 			// from a real result by null.
@@ -111,8 +120,8 @@ namespace Valtevan.DBI
 
 				foreach (object parameter in commandParameters)
 				{
-					objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
-					objCmd.Parameters[parameter.ToString()].Value = parameter;
+					OleDbParameter objParam = objCmd.Parameters.Add(new OleDbParameter(parameter.ToString(), GetParameterType(parameter)));
+					objParam.Value = parameter;
 				}
 
 				objReturn = objCmd.ExecuteScalar();
@@ -121,6 +130,10 @@ namespace Valtevan.DBI
 			catch(Exception e)
 			{
 				System.Diagnostics.EventLog.WriteEntry("ExecuteScalar", e.Message);
+			}
+			finally
+			{
+				if (objConn != null) objConn.Close();
 			}
 			return objReturn;
 		}

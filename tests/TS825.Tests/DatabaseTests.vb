@@ -10,6 +10,8 @@ Public Class DatabaseTests
     <Fact>
     Public Sub PlacesAndClimate_FollowTheDistrictsRegion()
         Assert.Equal(2, TanimFonksiyonlari.IlceleriGetir(5).Rows.Count) ' bound to the ? placeholder
+        ' Two parameters with the same value each bind their own placeholder.
+        Assert.Equal(2, CInt(OleDBHelper.ExecuteScalar(Baglanti, "SELECT COUNT(*) FROM Ilceler WHERE IlID=? AND IlID=?", 5, 5)))
         Dim bolge As Integer = TanimFonksiyonlari.BolgeGetir(9)
         Assert.Equal(3, bolge)
         Assert.Equal(0.5, TanimFonksiyonlari.VarsayilanUDegeriGetir(bolge, "Ud"))
