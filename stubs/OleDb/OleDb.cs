@@ -47,10 +47,6 @@ namespace System.Data.OleDb
     {
         internal readonly List<OleDbParameter> List = new List<OleDbParameter>();
         public OleDbParameter Add(OleDbParameter value) { List.Add(value); return value; }
-        public OleDbParameter this[string parameterName]
-        {
-            get { return List.Find(p => p.ParameterName == parameterName); }
-        }
     }
 
     public class OleDbCommand
