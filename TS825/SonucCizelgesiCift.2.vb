@@ -1,4 +1,0 @@
-Partial Public Class SonucCizelgesiCift
-    Inherits System.Windows.Forms.Form
-
-End Class
