@@ -1,7 +1,6 @@
 Imports System.Drawing.Design
 Imports IK_TNM.TanimFonksiyonlari
 Imports System.Data.SqlClient
-Imports Microsoft.Office.Interop
 Imports System.Drawing.Printing
 
 

@@ -1,6 +1,5 @@
 Imports System.Threading
 Imports System.Security.Cryptography
-Imports Microsoft.Office.Core
 Imports IK_TNM
 Imports IK_GNL
 Imports System.Globalization

@@ -2,14 +2,8 @@ Imports System
 Imports System.Windows.Forms
 Imports System.Data
 Imports System.Data.SqlClient
-Imports Yetki.Yetkili
-Imports TS825.GenelIslemler
-Imports TS825.Veritabani
-Imports TS825.Raporlar
-Imports TS825.GenelYapilandirma
 Imports System.Math
 Imports IK_TNM.TanimFonksiyonlari
-Imports IK_TNM.Enumlar
 
 
 Partial Public Class AnaForm

@@ -7,11 +7,8 @@ Imports System.Windows.Forms
 Imports System.Data
 Imports System.Data.SqlClient
 Imports CrystalDecisions.CrystalReports.Engine
-Imports CrystalDecisions.ReportSource
-Imports CrystalDecisions.Shared
 Imports System.Math
 Imports System.Data.OleDb
-Imports MalzemeVeriYonetimi
 
 Imports System.Drawing.Printing
 

@@ -1,8 +1,6 @@
-Imports EnvDTE
 Imports System.Data.OleDb
 Imports Microsoft.Win32
 Imports System.Math
-Imports IK_GNL.modGnl
 Imports System.runtime.InteropServices
 
 Partial Public Class AnaForm

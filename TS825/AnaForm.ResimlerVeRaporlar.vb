@@ -3,12 +3,8 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Imports Microsoft.Win32
 Imports System.IO.File
-Imports TS825.OleDBHelper
-Imports TS825.Eyefinder.GUIFinder
 Imports TS825.SaveProjects
 Imports System.data.OleDb
-Imports DATAObjeler.DataObjects
-Imports OleDbHelper.OleDBHelper
 
 Partial Public Class AnaForm
     Inherits System.Windows.Forms.Form

@@ -1,13 +1,9 @@
 Imports System.Drawing.Printing
-Imports Common
 Imports XPToolsControl
 Imports System.Windows.Forms
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
-Imports DevExpress.XtraEditors
 Imports DevExpress.XtraCharts
-Imports DevExpress.Utils
-Imports DevExpress.Utils.Frames
 
 Partial Public Class AnaForm
     Inherits System.Windows.Forms.Form

@@ -4,7 +4,6 @@ Imports System.Drawing.Bitmap
 Imports System.Data.OleDb
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
-Imports IK_TNM.GlobalVariables
 
 
 Public Class CizelgeTumunuYazdir

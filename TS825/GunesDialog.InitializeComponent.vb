@@ -1,4 +1,3 @@
-Imports OleDBHelper.OleDBHelper
 
 
 Partial Public Class GunesDialog

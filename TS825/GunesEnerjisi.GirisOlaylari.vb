@@ -1,9 +1,3 @@
-Imports TS.Genel
-Imports TS.Marmara.Genel
-Imports TS.Marmara.Asansor
-Imports TS.Eyefinder
-Imports TS.IK_GNL
-Imports TS.IK_TNM
 Imports System.Drawing.Printing
 
 Partial Public Class GunesEnerjisi

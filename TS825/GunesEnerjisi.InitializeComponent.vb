@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports EnvDTE
 Imports System.Data.OleDb
 Imports System.Drawing.Printing
 Imports System.Drawing.Imaging

@@ -1,16 +1,8 @@
 Imports System.Data.OleDb
 Imports System.Windows.Forms.MessageBox
 Imports System.Drawing.Printing
-Imports Microsoft.Office.Interop
 Imports Microsoft.VisualBasic
-Imports Crownwood.Magic.Menus
 Imports CrystalDecisions.CrystalReports.Engine
-Imports CrystalDecisions.Shared
-Imports DevExpress.XtraRichEdit
-Imports DevExpress.XtraRichEdit.API.Native
-Imports DevExpress.XtraRichEdit.Model
-Imports DevExpress.XtraRichEdit.Layout
-Imports DevExpress.XtraRichEdit.Layout.Export
 Imports System.Drawing.Drawing2D
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraPrinting

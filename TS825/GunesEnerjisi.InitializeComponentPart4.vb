@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Imports System.Drawing.Printing
-Imports OleDbHelper.clsHelper
 Imports DevExpress.XtraReports.UI
 
 

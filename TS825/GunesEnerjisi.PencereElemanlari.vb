@@ -2,8 +2,6 @@ Imports System.Drawing.Printing
 Imports System.Data.OleDb
 Imports Microsoft.VisualBasic.DateAndTime
 Imports Microsoft.VisualBasic
-Imports DevExpress.XtraEditors
-Imports OleDBHelper.MDBIslemleri
 Imports System.IO.Path
 Partial Public Class GunesEnerjisi
     Inherits System.Windows.Forms.Form

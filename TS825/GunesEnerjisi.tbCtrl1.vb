@@ -1,7 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports IK_TNMLib
-Imports IK_GNLLib
-Imports IKPencere.PrjTEK
 Imports System.Math
 
 Partial Public Class GunesEnerjisi

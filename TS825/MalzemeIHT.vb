@@ -2,9 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports System.Data.OleDb
 Imports IK_TNM.MalzemeFonksiyonlari
-Imports IK_TNM.Fonksiyonlar
-Imports DevExpress.XtraRichTextEdit.Forms
-Imports DevExpress.XtraReports.UserDesigner.Designer
 
 Partial Public Class Malzeme
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,6 @@
 Imports System.Data.OleDb
 Imports IK_TNM
 Imports IK_GNL
-Imports OfficeMenuCmd
 
 Public Class Parametre
 #Region " Windows Form Designer generated code "

@@ -1,6 +1,3 @@
-Imports OleDBHelper
-Imports CrystalDecisions.Shared
-Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.CrystalReports.Engine
 
 Partial Public Class SonucCizelgesiCift

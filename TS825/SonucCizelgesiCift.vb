@@ -1,5 +1,4 @@
 Option Explicit On 
-Imports TS825.Yardimci
 Partial Public Class SonucCizelgesiCift
     Inherits System.Windows.Forms.Form
 #Region " Win32 Declarations "

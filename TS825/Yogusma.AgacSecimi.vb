@@ -1,6 +1,4 @@
 Imports System.Drawing.Printing
-Imports TS825.BaseFunctions
-Imports TS825.zTableFunctions
 
 Partial Public Class Yogusma
     Inherits System.Windows.Forms.Form

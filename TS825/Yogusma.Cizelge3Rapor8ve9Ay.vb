@@ -1,4 +1,3 @@
-Imports OleDbHelper.OleDbHelper
 #Region "Çizelge 3 Raporları"
 Partial Public Class Yogusma
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,6 @@
 #Region "Imports"
 
 Imports CrystalDecisions.CrystalReports.Engine
-Imports CrystalDecisions.Shared
 
 #End Region
 

@@ -1,7 +1,4 @@
-Imports Eyefinder
 Imports DevExpress
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors
 Imports DevExpress.XtraCharts
 Imports System.Security.Principal
 Imports IK_TNM
