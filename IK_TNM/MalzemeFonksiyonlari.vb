@@ -15,13 +15,11 @@ Public Class MalzemeFonksiyonlari
     ''' </summary>
     Public Shared Function KodIDGetir(ByVal dt As DataTable) As Array
         Dim index As Int32
-        Dim dt1 As New DataTable
         Dim i As Integer = 0
         index = 0
 
-        dt1 = dt
         Dim Malzemeler() As MalzemeKod
-        For Each dr As DataRow In dt1.Rows
+        For Each dr As DataRow In dt.Rows
             ReDim Preserve Malzemeler(i + 1)
             Malzemeler(i).ID = dr.Item("MalzemeID")
             Malzemeler(i).Kod = dr.Item("Kod")

@@ -22,8 +22,7 @@ Public Class TanimFonksiyonlari
 
     Public Shared Function BolgeGetir(ByVal Ilce_ID As Integer) As Integer
         Dim str As String = "SELECT Bolge FROM Ilceler WHERE IlceID=" & Ilce_ID
-        Dim BolgeNo As Integer = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str)
-        Return BolgeNo
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str)
     End Function
 
     Public Shared Function UnvanGetir() As DataTable
@@ -121,15 +120,13 @@ Public Class TanimFonksiyonlari
         ' Each saved list is stored as one row per layer under the same KayitAdi, and DISTINCT
         ' gives one entry per list.
         Dim str As String = "SELECT DISTINCT KayitAdi FROM BilesenListesi"
-        Dim BLT As DataTable = OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str).Tables(0)
-        Return BLT
+        Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str).Tables(0)
     End Function
 
     Public Shared Function BilesenListele(ByVal KayitAd As String) As DataTable
         ' Apostrophes are doubled so that names containing ' stay inside the literal.
         Dim str As String = "SELECT DM,Bilesen,Lamda,U FROM BilesenListesi WHERE KayitAdi='" & Replace(KayitAd, "'", "''") & "'"
-        Dim BLT As DataTable = OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str).Tables(0)
-        Return BLT
+        Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str).Tables(0)
     End Function
 
     Public Shared Function BilesenSil(ByVal KayitAd As String)
@@ -184,8 +181,7 @@ Public Class TanimFonksiyonlari
 
     Public Shared Function ProjeIDGetir(ByVal txt As String) As Integer
         Dim str As String = "SELECT ProjeId FROM Proje WHERE ProjeAdi='" & Replace(txt, "'", "''") & "'"
-        Dim prj_ID As Integer = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str)
-        Return prj_ID
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str)
     End Function
     Public Shared Function AmortismanVerileriGetir(ByVal ProjeID As Long) As DataTable
         Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT * FROM Amortisman WHERE ProjeID=" & ProjeID).Tables(0)
@@ -225,8 +221,6 @@ Public Class TanimFonksiyonlari
 
 
     Public Shared Function DoymusSubuhariBasinciGetir(ByVal Satir As String, ByVal Sutun As String) As String
-        Dim dPs As String = Nothing
-        Dim sDegerler As String
         Dim dt As New DataTable
         Dim SQL As String
         Try
@@ -237,10 +231,7 @@ Public Class TanimFonksiyonlari
             dt.Columns.Add(Sutun, System.Type.GetType("System.Double"))
 
             dt = OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), SQL).Tables(0)   'Veri okuyoruz sql deki
-            sDegerler = dt.Rows(0).Item(Sutun).ToString                                                     'sutun veya satır isimlerine göre
-
-            dPs = sDegerler
-            Return dPs
+            Return dt.Rows(0).Item(Sutun).ToString                                                     'sutun veya satır isimlerine göre
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -268,18 +259,17 @@ Public Class TanimFonksiyonlari
         ' Here the value is matched against BolgeId, a region number.
         Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT * FROM TdYogusma Where BolgeId =" & BlgNo).Tables(0)
     End Function
-    Public Shared Function AylikNemOraniGetir(ByVal BlgNo As Integer) As DataTable
+    Public Shared Function AylikNemOraniGetir(ByVal IlceID As Integer) As DataTable
 
         ' The value is matched against IlceID, so a district ID is what selects the row.
-        Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT * FROM AylikNemOranlari Where IlceID =" & BlgNo).Tables(0)
+        Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT * FROM AylikNemOranlari Where IlceID =" & IlceID).Tables(0)
     End Function
 
     Public Shared Function NemOraniGetir(ByVal Ilce As Integer, ByVal Ay As String) As Double
 
         ' Ay is used as a column name. The stored value is a percentage, so 65 returns 0.65.
         Dim str As String = "SELECT " & Ay & " FROM AylikNemOranlari WHERE IlceID=" & Ilce
-        Dim dNemOrani As Double = (CDbl(OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str))) / 100
-        Return dNemOrani
+        Return (CDbl(OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, str))) / 100
     End Function
 
     Public Shared Function VarsayilanUDegeriGetir(ByVal BlgNo As Integer, ByVal HangiYapiBileseni As String) As Double
@@ -328,10 +318,10 @@ Public Class TanimFonksiyonlari
         Catch ex As Exception
         End Try
     End Function
-    Public Shared Function IsiKoprusuYapiAyrintilariniGetir(ByVal ID_X As Integer) As DataTable
+    Public Shared Function IsiKoprusuYapiAyrintilariniGetir(ByVal IsiID As Integer) As DataTable
         Try
             ' As above, an error returns Nothing instead of an empty table.
-            Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT YapiAdi FROM IsiKoprusuYapiDegerleri WHERE IsiID=" & ID_X & " Order By OrderID Asc").Tables(0)
+            Return OleDBHelper.ExecuteDataSet(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT YapiAdi FROM IsiKoprusuYapiDegerleri WHERE IsiID=" & IsiID & " Order By OrderID Asc").Tables(0)
         Catch ex As Exception
         End Try
     End Function
@@ -339,8 +329,7 @@ Public Class TanimFonksiyonlari
     Public Shared Function KlasorYoluGetir(ByVal str As String) As String
         ' The structure name must match exactly. The folder path is read as stored, without any
         ' change.
-        Dim KlasorYolu As String = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT KlasorYolu FROM IsiKoprusuYapilari Where YapiAdi='" & Replace(str, "'", "''") & "'")
-        Return KlasorYolu
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT KlasorYolu FROM IsiKoprusuYapilari Where YapiAdi='" & Replace(str, "'", "''") & "'")
     End Function
 
     Public Shared Function WEIDegerleriGetir(ByVal BAdi As String, ByVal Ext_Int As String) As Double
@@ -370,12 +359,10 @@ Public Class TanimFonksiyonlari
     End Function
 
     Public Shared Function BilesenListesiKaydet(ByVal Adi As String, ByVal Dm As String, ByVal MalzemeAdi As String, ByVal Lamda As String, ByVal U As String)
-        Dim intt As Object = ""
         Try
             ' Every value, including Lamda and U, is stored as quoted text with apostrophes
             ' doubled. On error a message is shown and Nothing is returned.
-            intt = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "INSERT INTO BilesenListesi(KayitAdi,DM,Bilesen,Lamda,U) VALUES('" & Replace(Adi, "'", "''") & "','" & Replace(Dm, "'", "''") & "','" & Replace(MalzemeAdi, "'", "''") & "','" & Replace(Lamda, "'", "''") & "','" & Replace(U, "'", "''") & "')")
-            Return intt
+            Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "INSERT INTO BilesenListesi(KayitAdi,DM,Bilesen,Lamda,U) VALUES('" & Replace(Adi, "'", "''") & "','" & Replace(Dm, "'", "''") & "','" & Replace(MalzemeAdi, "'", "''") & "','" & Replace(Lamda, "'", "''") & "','" & Replace(U, "'", "''") & "')")
         Catch ex As Exception
             MsgBox(ex.ToString())
         End Try
@@ -387,8 +374,7 @@ Public Class TanimFonksiyonlari
     ''' </summary>
     Public Shared Function BilesenListesiAdKontrol(ByVal Adi As String) As Integer
         Try
-            Dim AdBoyutu As Integer = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT Count(*) FROM BilesenListesi WHERE KayitAdi='" & Replace(Adi, "'", "''") & "'")
-            Return AdBoyutu
+            Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "SELECT Count(*) FROM BilesenListesi WHERE KayitAdi='" & Replace(Adi, "'", "''") & "'")
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -422,20 +408,20 @@ Public Class TanimFonksiyonlari
         str = Replace(str, ".", ",")
         Dim SplitStr As String()
         Dim tam As String
-        Dim janti As String
+        Dim OndalikKisim As String
         Dim [on] As String
         Dim yuz As String
         If InStr(str, ",") Then               'eğer costantaki bir sayı 5.128698. şeklinde ise
             SplitStr = Split(str, ",")      ' bu sayının.128698 kısmını yuvarlamak için aşağıdaki işlemler yapılıyor.
             tam = SplitStr(0)
-            janti = SplitStr(1)
+            OndalikKisim = SplitStr(1)
 
             ' Three or fewer decimals are returned as they are, with no padding, so 5,1 stays 5,1.
-            If Len(janti) > 3 Then
-                yuz = Mid(janti, 1, 1)
-                [on] = Mid(janti, 2, 1)
-                Dim birler As String = Mid(janti, 3, 1)
-                Dim virgulden_sonra_4_Basamak As String = Mid(janti, 4, 1) 'virgülden sonra 4.basamak
+            If Len(OndalikKisim) > 3 Then
+                yuz = Mid(OndalikKisim, 1, 1)
+                [on] = Mid(OndalikKisim, 2, 1)
+                Dim birler As String = Mid(OndalikKisim, 3, 1)
+                Dim virgulden_sonra_4_Basamak As String = Mid(OndalikKisim, 4, 1) 'virgülden sonra 4.basamak
 
                 ' Only the fourth decimal digit decides the rounding, and later digits are
                 ' dropped. So 5,128698 looks at the 6 and gives 5,129, while 5,12849 gives 5,128.
@@ -463,7 +449,7 @@ Public Class TanimFonksiyonlari
                 End If
                 Return tam & "," & yuz & [on] & birler
             Else
-                Return tam & "," & janti
+                Return tam & "," & OndalikKisim
             End If
         Else
             Return str
@@ -478,16 +464,16 @@ Public Class TanimFonksiyonlari
         str = Replace(str, ".", ",")
         Dim birler As String
         Dim SplitStr As String()
-        Dim janti As String
+        Dim OndalikKisim As String
 
         If InStr(str, ",") Then               'eğer costantaki bir sayı 5.128698. şeklinde ise
             SplitStr = Split(str, ",")      ' bu sayının.128698 kısmını yuvarlamak için aşağıdaki işlemler yapılıyor.
             Dim tam As String = SplitStr(0)
-            janti = SplitStr(1)
+            OndalikKisim = SplitStr(1)
             ' A single decimal digit needs no rounding and is returned unchanged.
-            If Len(janti) >= 2 Then
-                birler = Mid(janti, 1, 1)
-                Dim on_ As String = Mid(janti, 2, 1)
+            If Len(OndalikKisim) >= 2 Then
+                birler = Mid(OndalikKisim, 1, 1)
+                Dim on_ As String = Mid(OndalikKisim, 2, 1)
 
                 If CInt(on_) >= 5 Then
                     If birler = "9" Then
@@ -505,7 +491,7 @@ Public Class TanimFonksiyonlari
                 End If
                 Return tam & "," & birler
             Else
-                Return tam & "," & janti
+                Return tam & "," & OndalikKisim
             End If
         Else
             ' Whole numbers get a ",0" suffix so every result shows one decimal, for example 45
@@ -648,13 +634,13 @@ Public Class TanimFonksiyonlari
     ''' True only means no exception was raised. It does not show that a row with that ID existed.
     ''' </summary>
     Public Shared Function ProjeSil(ByVal PrjID As Integer) As Boolean
-        Dim YanitYok As Boolean = True
+        Dim Basarili As Boolean = True
         Try
             OleDBHelper.ExecuteNonQuery(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "DELETE FROM Proje WHERE ProjeId=" & PrjID)
         Catch ex As Exception
-            YanitYok = False
+            Basarili = False
         End Try
-        Return YanitYok
+        Return Basarili
     End Function
 
     Public Shared Function ProjeListesiGetir() As DataTable
@@ -697,19 +683,19 @@ Public Class TanimFonksiyonlari
     ''' 2 shows as 2.5, using the current culture's separators.
     ''' </summary>
     Public Shared Function FormatAyarla(ByVal Sayi As Double, Optional ByVal Digit As Integer = 2) As String
-        Dim OnKisim As String = ""
+        Dim OndalikKisim As String = ""
         For i = 0 To Digit - 1 Step 1
-            OnKisim = OnKisim + "#"
+            OndalikKisim = OndalikKisim + "#"
         Next
 
         ' Values below 1 use "0." so a leading zero appears, as in 0.75 rather than .75. Every
         ' negative value also takes this branch, so -5000 is shown without group separators.
         If Sayi < 1 Then
-            Return Format(Sayi, "0." + OnKisim)
+            Return Format(Sayi, "0." + OndalikKisim)
         Else
             ' Values of 1 or more get group separators, so 1234.5 with Digit 2 shows as 1,234.5 in
             ' a culture using a point.
-            Return Format(Sayi, "#,###." + OnKisim)
+            Return Format(Sayi, "#,###." + OndalikKisim)
         End If
     End Function
 
@@ -740,14 +726,12 @@ Public Class TanimFonksiyonlari
     End Function
 
     Public Shared Function MainCamIDGetir(ByVal ID As Integer) As Integer
-        Dim MainType As Integer = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT MainType FROM CamTipi Where CamTypeID=" & ID)
-        Return MainType
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT MainType FROM CamTipi Where CamTypeID=" & ID)
     End Function
 
     Public Shared Function UhGetir(ByVal OlcuID As Integer, ByVal DolguID As Integer) As Double
         ' OlcuID and DolguID must both match the same row.
-        Dim Uh As Double = OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT UH FROM PencereUH Where OlcuID=" & OlcuID & "  AND DolguID=" & DolguID)
-        Return Uh
+        Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir, "SELECT UH FROM PencereUH Where OlcuID=" & OlcuID & "  AND DolguID=" & DolguID)
     End Function
 
     Public Shared Function UPencereGetir(ByVal str As String, ByVal ParamArray Degerler() As Object) As Double
