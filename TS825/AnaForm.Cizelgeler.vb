@@ -91,10 +91,10 @@ Partial Public Class AnaForm
 
         Dim Tirnak As String
         Dim Pencere As String
-        Dim rptTeslim As rptIsitmaEnerjisi
+        Dim raporIsitmaEnerjisi As rptIsitmaEnerjisi
         Tirnak = """"
-        If rptTeslim Is Nothing Then
-            rptTeslim = New rptIsitmaEnerjisi
+        If raporIsitmaEnerjisi Is Nothing Then
+            raporIsitmaEnerjisi = New rptIsitmaEnerjisi
         End If
 
         If dsIsiEnerjisi Is Nothing Then
@@ -110,27 +110,27 @@ Partial Public Class AnaForm
         ' A copy is added so the dataset does not own dtIsiRaporu, which is cleared at the end.
         dsIsiEnerjisi.Tables.Add(dtIsiRaporu.Copy)
 
-        rptTeslim.SetDataSource(dsIsiEnerjisi.Tables(1))
+        raporIsitmaEnerjisi.SetDataSource(dsIsiEnerjisi.Tables(1))
         ' The totals come from row 11, the last month row. Formula text must be a quoted literal,
         ' hence the surrounding quote marks.
-        rptTeslim.DataDefinition.FormulaFields.Item("An").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 12) & Tirnak
-        rptTeslim.DataDefinition.FormulaFields.Item("Vbrut").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 11) & Tirnak
-        rptTeslim.DataDefinition.FormulaFields.Item("QUssu").Text = Tirnak & FormatNumber(SicaklikCizelgesiDegerleri(11, 16), 2) & Tirnak
-        rptTeslim.DataDefinition.FormulaFields.Item("AToplamVbrut").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 15) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("An").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 12) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("Vbrut").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 11) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("QUssu").Text = Tirnak & FormatNumber(SicaklikCizelgesiDegerleri(11, 16), 2) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("AToplamVbrut").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 15) & Tirnak
         ' Example: A/Vbrut of 0.8 lies within 0.2 to 1.5 inclusive and selects EK A.2. Any other
         ' value selects EK A.1. "And" evaluates both sides, so a non-numeric value throws here.
-        rptTeslim.DataDefinition.FormulaFields.Item("BelgeTip").Text = Tirnak & IIf(CDbl(SicaklikCizelgesiDegerleri(11, 15)) >= 0.2 And CDbl(SicaklikCizelgesiDegerleri(11, 15)) <= 1.5, "EK A.2' den", "EK A.1' den") & Tirnak
-        rptTeslim.DataDefinition.FormulaFields.Item("Formul").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 17) & Tirnak
-        rptTeslim.DataDefinition.FormulaFields.Item("AToplam").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 14) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("BelgeTip").Text = Tirnak & IIf(CDbl(SicaklikCizelgesiDegerleri(11, 15)) >= 0.2 And CDbl(SicaklikCizelgesiDegerleri(11, 15)) <= 1.5, "EK A.2' den", "EK A.1' den") & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("Formul").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 17) & Tirnak
+        raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("AToplam").Text = Tirnak & SicaklikCizelgesiDegerleri(11, 14) & Tirnak
 
         Try
 
         ' "Normal" gives 5 and any other value gives 10. If the read fails, the exception is
         ' swallowed and the field keeps the value set in the report design.
         If _SaveFile._Proje_EnerjiKazanciTipiP = "Normal" Then
-            rptTeslim.DataDefinition.FormulaFields.Item("IslikDegeri").Text = Tirnak & "5" & Tirnak
+            raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("IslikDegeri").Text = Tirnak & "5" & Tirnak
         Else
-            rptTeslim.DataDefinition.FormulaFields.Item("IslikDegeri").Text = Tirnak & "10" & Tirnak
+            raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("IslikDegeri").Text = Tirnak & "10" & Tirnak
         End If
 
         Catch ex As Exception
@@ -142,17 +142,17 @@ Partial Public Class AnaForm
         ' An empty result means the special rule does not apply, so a12 keeps the report's own
         ' text.
         If Not Pencere = "" Then
-            rptTeslim.DataDefinition.FormulaFields.Item("a12").Text = Tirnak & Pencere & Tirnak
+            raporIsitmaEnerjisi.DataDefinition.FormulaFields.Item("a12").Text = Tirnak & Pencere & Tirnak
         End If
 
-        frmCizelgeProje.CryReportSection.ReportSource = rptTeslim
+        frmCizelgeProje.CryReportSection.ReportSource = raporIsitmaEnerjisi
 
         frmCizelgeProje.CryReportSection.RefreshReport()
 
         ' Cleared so that every call rebuilds the table, the dataset and the report.
         dtIsiRaporu = Nothing
         dsIsiEnerjisi = Nothing
-        rptTeslim = Nothing
+        raporIsitmaEnerjisi = Nothing
 
     End Sub
 
@@ -234,16 +234,16 @@ Partial Public Class AnaForm
             Else
 
                 Dim UDuvar, UTavan, UTaban As Double
-                Dim SehirID As Integer
+                Dim BolgeNo As Integer
                 Dim dt As DataTable
 
                 Gecerli = True
 
 
-                SehirID = BolgeGetir(_SaveFile._Proje_cmbilceID)
+                BolgeNo = BolgeGetir(_SaveFile._Proje_cmbilceID)
                 ' The region from BolgeGetir is shifted by 4 before the lookup. Only the first row
                 ' of the result supplies the three limits.
-                dt = Cizelge2PencereUGetir(SehirID + 4)
+                dt = Cizelge2PencereUGetir(BolgeNo + 4)
 
                 ' These reads are outside any Try. An empty result or a non-numeric limit raises
                 ' to the caller.
@@ -470,11 +470,11 @@ Partial Public Class AnaForm
             Dim dt As DataTable
 
             dt = PencereUDegerleri()
-            Dim c, UBound As Integer
-            UBound = dt.Columns.Count
+            Dim c, KolonSayisi As Integer
+            KolonSayisi = dt.Columns.Count
             ' A table with no rows always gives "(*)".
             For Each dr As DataRow In dt.Rows
-                For c = 2 To UBound - 1
+                For c = 2 To KolonSayisi - 1
                     If str = CStr(dr.Item(c)) Then
                         Return ""
 

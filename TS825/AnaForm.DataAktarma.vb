@@ -79,48 +79,48 @@ Partial Public Class AnaForm
     ''' </summary>
     Public Sub MalzemeDataKontrolForUserValues()
 
-        Dim NotEditedByUserFields As DataTable
-        Dim chk_denk As Boolean
-        Dim temp_denk As DataTable
-        Dim val_editedthrdata As Double
-        Dim val_editedthcmb As Double
-        Dim txt_Ax As String
+        Dim dtKatmanlar As DataTable
+        Dim degisti As Boolean
+        Dim dtKayitliMalzeme As DataTable
+        Dim kullaniciLamda As Double
+        Dim kullaniciMu As Double
+        Dim malzemeKodu As String
 
-        For Each NotEditedByUserFields In frmMalzeme.dsVeri.Tables
-            For i_ax As Integer = 0 To NotEditedByUserFields.Rows.Count - 1
-                chk_denk = False
+        For Each dtKatmanlar In frmMalzeme.dsVeri.Tables
+            For satir As Integer = 0 To dtKatmanlar.Rows.Count - 1
+                degisti = False
 
                 ' Rows already holding "(*)" are skipped, so a second run adds no second marker.
                 ' InStr returns 0 when the text is not found.
-                If InStr(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, "(*)") = 0 Then
+                If InStr(dtKatmanlar.Rows(satir).Item(2).ToString, "(*)") = 0 Then
 
                     'Kullanici denk malzeme girmemis ise
 
                     'Esas olarak kontrol edilmesi gereken kisim: Malzeme Tanımı, malzeme kalinligi ve malzeme nem degerinin kullanici tarafindan hic degismemesi.
-                    If NotEditedByUserFields.Rows(i_ax).Item(2).ToString = "" Or Not IsNumeric(Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, 1, 1)) Then
+                    If dtKatmanlar.Rows(satir).Item(2).ToString = "" Or Not IsNumeric(Mid(dtKatmanlar.Rows(satir).Item(2).ToString, 1, 1)) Then
                         ' Without a leading digit there is no material number to look up, so the
                         ' row is only marked and the lookup below is skipped.
-                        NotEditedByUserFields.Rows(i_ax).Item(2) = " (*) " & NotEditedByUserFields.Rows(i_ax).Item(2).ToString
-                        GoTo zortaklaZort
+                        dtKatmanlar.Rows(satir).Item(2) = " (*) " & dtKatmanlar.Rows(satir).Item(2).ToString
+                        GoTo SonrakiSatir
                     End If
 
                     'Get denk material name
-                    txt_Ax = Split(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, " ")(0)
+                    malzemeKodu = Split(dtKatmanlar.Rows(satir).Item(2).ToString, " ")(0)
 
                     'UserValue of denk material
-                    val_editedthrdata = NotEditedByUserFields.Rows(i_ax).Item(3).ToString
-                    val_editedthcmb = NotEditedByUserFields.Rows(i_ax).Item(4).ToString
+                    kullaniciLamda = dtKatmanlar.Rows(satir).Item(3).ToString
+                    kullaniciMu = dtKatmanlar.Rows(satir).Item(4).ToString
 
 
                     'Get system denk material values
-                    temp_denk = IK_TNM.TanimFonksiyonlari.NumaraGetir(txt_Ax)
+                    dtKayitliMalzeme = IK_TNM.TanimFonksiyonlari.NumaraGetir(malzemeKodu)
 
                     'Malzeme orijinalmi kontrolu
-                    If temp_denk.Rows.Count = 0 Then
+                    If dtKayitliMalzeme.Rows.Count = 0 Then
                         ' A number with no stored material loses the number and keeps the rest.
                         ' Example: "12 abc" becomes " (*)  abc".
-                        NotEditedByUserFields.Rows(i_ax).Item(2) = " (*) " & Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, Len(txt_Ax) + 1)
-                        GoTo zortaklaZort
+                        dtKatmanlar.Rows(satir).Item(2) = " (*) " & Mid(dtKatmanlar.Rows(satir).Item(2).ToString, Len(malzemeKodu) + 1)
+                        GoTo SonrakiSatir
                     End If
 
                     'check for Deger values
@@ -128,10 +128,10 @@ Partial Public Class AnaForm
                         ' The stored value has a dot replaced by a comma before it is compared
                         ' with the Double. The string is then converted with the current culture,
                         ' so under a comma-decimal culture "0.70" becomes "0,70" and reads as 0.7.
-                        ' If the conversion throws, the Catch leaves chk_denk unchanged and the
+                        ' If the conversion throws, the Catch leaves degisti unchanged and the
                         ' row is not marked on this value.
-                        If val_editedthrdata <> Replace(temp_denk.Rows(0)(5), ".", ",") Then
-                            chk_denk = True
+                        If kullaniciLamda <> Replace(dtKayitliMalzeme.Rows(0)(5), ".", ",") Then
+                            degisti = True
                         End If
                     Catch ex As Exception
                     End Try
@@ -139,8 +139,8 @@ Partial Public Class AnaForm
 
                     'Check for Demet Values
                     Try
-                        If val_editedthcmb <> Replace(temp_denk.Rows(0)(6), ".", ",") Then
-                            chk_denk = True
+                        If kullaniciMu <> Replace(dtKayitliMalzeme.Rows(0)(6), ".", ",") Then
+                            degisti = True
                         End If
                     Catch ex As Exception
                     End Try
@@ -148,9 +148,9 @@ Partial Public Class AnaForm
                     ' Example: "12 abc" whose values differ from the stored ones becomes "12 (*)
                     ' abc". The number stays in front, and Mid keeps the text after it, including
                     ' its leading space.
-                    If chk_denk = True Then NotEditedByUserFields.Rows(i_ax).Item(2) = txt_Ax & " (*) " & Mid(NotEditedByUserFields.Rows(i_ax).Item(2).ToString, Len(txt_Ax) + 1)
+                    If degisti = True Then dtKatmanlar.Rows(satir).Item(2) = malzemeKodu & " (*) " & Mid(dtKatmanlar.Rows(satir).Item(2).ToString, Len(malzemeKodu) + 1)
 
-zortaklaZort:
+SonrakiSatir:
                 End If
 
             Next
@@ -408,11 +408,11 @@ zortaklaZort:
         "İşlemi iptal etmek istiyorsanız [İptal] tuşuna basınız.", "Dikkat", _
         MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
 
-        ' 6 is Yes: the project is saved and the form closes. 2 is Cancel: e.Cancel keeps the form
-        ' open. No (7) matches neither branch, so the form closes without saving.
-        If TestMessageBox = 6 Then
+        ' Yes: the project is saved and the form closes. Cancel: e.Cancel keeps the form
+        ' open. No matches neither branch, so the form closes without saving.
+        If TestMessageBox = DialogResult.Yes Then
             mnDosyayaYazSub()
-        ElseIf TestMessageBox = 2 Then
+        ElseIf TestMessageBox = DialogResult.Cancel Then
             e.Cancel = True
         End If
     End Sub

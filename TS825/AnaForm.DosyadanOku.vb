@@ -199,12 +199,12 @@ Partial Public Class AnaForm
                                         ' the default name given by Tables.Add.
                                         dsAsm(m).Tables(iii).Tablename = CStr(iii + 1)
 
-                                        Dim dsAsmTable As DataRow = dsAsm(m).Tables(iii).NewRow
+                                        Dim dsAsmRow As DataRow = dsAsm(m).Tables(iii).NewRow
 
-                                        dsAsmTable(0) = dsVar(7)
-                                        dsAsmTable(1) = Replace(dsVar(4), "##", "'")
+                                        dsAsmRow(0) = dsVar(7)
+                                        dsAsmRow(1) = Replace(dsVar(4), "##", "'")
 
-                                        dsAsm(m).Tables(iii).Rows.Add(dsAsmTable)
+                                        dsAsm(m).Tables(iii).Rows.Add(dsAsmRow)
 
                                     End If
 

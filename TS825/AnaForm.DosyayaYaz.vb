@@ -15,16 +15,16 @@ Partial Public Class AnaForm
     Public Sub DosyayaYaz(ByVal projeadi As String)
         ' Get a StreamWriter to write with.
         Dim str As String
-        Dim gunsayisi As String
+        Dim apDegeri As String
         Dim str3 As String
         Dim str4 As String
         Dim str5 As String
-        Dim ay As String
+        Dim gDegeri As String
         ' num is Int16, so it holds table indices up to 32767 in the For loops below.
         Dim num As Int16
         Dim tabloadi As String
-        Dim satirsayisi As Integer
-        Dim alanAdi As String
+        Dim tabloSayisi As Integer
+        Dim rDegeri As String
         ' File.CreateText creates the file or overwrites an existing one, and writes UTF-8.
         Dim sw As System.IO.TextWriter = System.IO.File.CreateText(projeadi)
         ' DosyadanOku splits on CR LF, so every line ends with it on any system.
@@ -461,23 +461,21 @@ Partial Public Class AnaForm
         ' Write the Gunesdegerleri.
         sw.WriteLine("Gunesdegerleri")
         sw.WriteLine(ProjeIDs)
-        satirsayisi = 0
-        ' Despite its name, satirsayisi holds the number of tables, not rows. A reader uses it to
-        ' know how many four-line groups follow.
-        satirsayisi = _SaveFile.dsGunesIsiKazanci.Tables.Count
-        sw.WriteLine(satirsayisi)
+        tabloSayisi = 0
+        tabloSayisi = _SaveFile.dsGunesIsiKazanci.Tables.Count
+        sw.WriteLine(tabloSayisi)
         ' Every table here must have at least one row, because only Rows(0) is read. Each table
         ' contributes four lines: three values from its first row, then the table name. ToString
         ' turns a DBNull cell into an empty line.
         For i = 0 To _SaveFile.dsGunesIsiKazanci.Tables.Count - 1
-            alanAdi = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(0).ToString
-            ay = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(1).ToString
-            gunsayisi = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(2).ToString
+            rDegeri = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(0).ToString
+            gDegeri = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(1).ToString
+            apDegeri = _SaveFile.dsGunesIsiKazanci.Tables(i).Rows(0).Item(2).ToString
             tabloadi = _SaveFile.dsGunesIsiKazanci.Tables(i).TableName
 
-            sw.WriteLine(alanAdi)
-            sw.WriteLine(ay)
-            sw.WriteLine(gunsayisi)
+            sw.WriteLine(rDegeri)
+            sw.WriteLine(gDegeri)
+            sw.WriteLine(apDegeri)
             sw.WriteLine(tabloadi)
 
         Next

@@ -13,19 +13,19 @@ Partial Public Class AnaForm
     ''' </summary>
     Public Sub HesapKes()
         'Amortisman Yöntemi Hesabý Değiþebiliyor.
-        Dim _Yil, _Ay As Integer
+        Dim _AyIndeks, _Ay As Integer
         Dim _TabloVeri, _DtVeri As DataTable
 
-        ' _Yil is the row index while IayArr is filled, so it must start at 0.
-        _Yil = 0
+        ' _AyIndeks is the row index while IayArr is filled, so it must start at 0.
+        _AyIndeks = 0
         _Ay = 0
 
         Dim _EtkinSicaklik As String
 
         _TabloVeri = New DataTable()
         _DtVeri = New DataTable()
-        Dim GuADG As Double
-        Dim GuEDG As Double
+        Dim gDegeri As Double
+        Dim rDegeri As Double
 
         Try
             ' The first "|" field of ParametreleriGetir() becomes __OzgulDegerler_txtAToplam. Any
@@ -73,39 +73,39 @@ Partial Public Class AnaForm
             ' Every table (window) adds its gains to the same nine slots, RIxGIxAP(0) to
             ' RIxGIxAP(8).
             For _Ay = 0 To _SaveFile.dsGunesIsiKazanci.Tables.Count - 1
-                Dim FayA, FayB, FayC As String
-                FayA = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(0).ToString()
-                FayB = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(1).ToString()
-                FayC = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(2).ToString()
+                Dim RSatiri, GSatiri, ApSatiri As String
+                RSatiri = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(0).ToString()
+                GSatiri = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(1).ToString()
+                ApSatiri = _SaveFile.dsGunesIsiKazanci.Tables(_Ay).Rows(0).Item(2).ToString()
 
 
-                ' FayA holds nine "##"-separated groups of "|" fields. Fields 0 to 2 pick a
+                ' RSatiri holds nine "##"-separated groups of "|" fields. Fields 0 to 2 pick a
                 ' preset, and field 3 set to "1" makes field 4 a typed value that overrides them.
-                ' If no flag is "1", GuEDG keeps the value from the previous group, or 0 before
+                ' If no flag is "1", rDegeri keeps the value from the previous group, or 0 before
                 ' any was set.
-                If Split(Split(FayA, "##")(2), "|")(3) = "1" Then
+                If Split(Split(RSatiri, "##")(2), "|")(3) = "1" Then
                     ' The typed value is converted from text to Double here. Text that is not a
                     ' number throws, and nothing in this method catches it.
-                    GuEDG = Split(Split(FayA, "##")(2), "|")(4)
+                    rDegeri = Split(Split(RSatiri, "##")(2), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(2), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(2), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(2), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(2), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(2), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(2), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                ' FayB has the same layout as FayA, but its presets are 0.85, 0.75 and 0.5.
-                If Split(Split(FayB, "##")(2), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(2), "|")(4)
+                ' GSatiri has the same layout as RSatiri, but its presets are 0.85, 0.75 and 0.5.
+                If Split(Split(GSatiri, "##")(2), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(2), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(2), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(2), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(2), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(2), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(2), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(2), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
 
@@ -113,203 +113,203 @@ Partial Public Class AnaForm
                 ' uses 0, slot 3 uses 1, slots 4 and 5 use 6 and 7, slots 6 and 7 use 4 and 5, and
                 ' slot 8 uses 8. Each slot must stay paired with the IayArr column filled for it
                 ' below. Example: 0.8 × 0.75 × 0.8 × 10 = 4.80.
-                RIxGIxAP(0) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(2), 2)
+                RIxGIxAP(0) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(2), 2)
 
-                If Split(Split(FayA, "##")(3), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(3), "|")(4)
+                If Split(Split(RSatiri, "##")(3), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(3), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(3), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(3), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(3), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(3), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(3), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(3), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(3), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(3), "|")(4)
+                If Split(Split(GSatiri, "##")(3), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(3), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(3), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(3), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(3), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(3), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(3), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(3), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(1) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(3), 2)
+                RIxGIxAP(1) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(3), 2)
 
-                If Split(Split(FayA, "##")(0), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(0), "|")(4)
+                If Split(Split(RSatiri, "##")(0), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(0), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(0), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(0), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(0), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(0), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(0), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(0), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(0), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(0), "|")(4)
+                If Split(Split(GSatiri, "##")(0), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(0), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(0), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(0), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(0), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(0), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(0), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(0), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(2) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(0), 2)
+                RIxGIxAP(2) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(0), 2)
 
-                If Split(Split(FayA, "##")(1), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(1), "|")(4)
+                If Split(Split(RSatiri, "##")(1), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(1), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(1), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(1), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(1), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(1), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(1), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(1), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(1), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(1), "|")(4)
+                If Split(Split(GSatiri, "##")(1), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(1), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(1), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(1), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(1), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(1), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(1), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(1), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(3) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(1), 2)
-
-
-                If Split(Split(FayA, "##")(6), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(6), "|")(4)
-                Else
-                    If Split(Split(FayA, "##")(6), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(6), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(6), "|")(2) = "1" Then
-                        GuEDG = 0.5
-                    End If
-                End If
-                If Split(Split(FayB, "##")(6), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(6), "|")(4)
-                Else
-                    If Split(Split(FayB, "##")(6), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(6), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(6), "|")(2) = "1" Then
-                        GuADG = 0.5
-                    End If
-                End If
-                RIxGIxAP(4) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(6), 2)
+                RIxGIxAP(3) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(1), 2)
 
 
-                If Split(Split(FayA, "##")(7), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(7), "|")(4)
+                If Split(Split(RSatiri, "##")(6), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(6), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(7), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(7), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(7), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(6), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(6), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(6), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(7), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(7), "|")(4)
+                If Split(Split(GSatiri, "##")(6), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(6), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(7), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(7), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(7), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(6), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(6), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(6), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(5) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(7), 2)
+                RIxGIxAP(4) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(6), 2)
 
 
-                If Split(Split(FayA, "##")(4), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(4), "|")(4)
+                If Split(Split(RSatiri, "##")(7), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(7), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(4), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(4), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(4), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(7), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(7), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(7), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(4), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(4), "|")(4)
+                If Split(Split(GSatiri, "##")(7), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(7), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(4), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(4), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(4), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(7), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(7), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(7), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(6) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(4), 2)
+                RIxGIxAP(5) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(7), 2)
 
 
-                If Split(Split(FayA, "##")(5), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(5), "|")(4)
+                If Split(Split(RSatiri, "##")(4), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(4), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(5), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(5), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(5), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(4), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(4), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(4), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(5), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(5), "|")(4)
+                If Split(Split(GSatiri, "##")(4), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(4), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(5), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(5), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(5), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(4), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(4), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(4), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(7) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(5), 2)
+                RIxGIxAP(6) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(4), 2)
 
-                If Split(Split(FayA, "##")(8), "|")(3) = "1" Then
-                    GuEDG = Split(Split(FayA, "##")(8), "|")(4)
+
+                If Split(Split(RSatiri, "##")(5), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(5), "|")(4)
                 Else
-                    If Split(Split(FayA, "##")(8), "|")(0) = "1" Then
-                        GuEDG = 0.8
-                    ElseIf Split(Split(FayA, "##")(8), "|")(1) = "1" Then
-                        GuEDG = 0.6
-                    ElseIf Split(Split(FayA, "##")(8), "|")(2) = "1" Then
-                        GuEDG = 0.5
+                    If Split(Split(RSatiri, "##")(5), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(5), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(5), "|")(2) = "1" Then
+                        rDegeri = 0.5
                     End If
                 End If
-                If Split(Split(FayB, "##")(8), "|")(3) = "1" Then
-                    GuADG = Split(Split(FayB, "##")(8), "|")(4)
+                If Split(Split(GSatiri, "##")(5), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(5), "|")(4)
                 Else
-                    If Split(Split(FayB, "##")(8), "|")(0) = "1" Then
-                        GuADG = 0.85
-                    ElseIf Split(Split(FayB, "##")(8), "|")(1) = "1" Then
-                        GuADG = 0.75
-                    ElseIf Split(Split(FayB, "##")(8), "|")(2) = "1" Then
-                        GuADG = 0.5
+                    If Split(Split(GSatiri, "##")(5), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(5), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(5), "|")(2) = "1" Then
+                        gDegeri = 0.5
                     End If
                 End If
-                RIxGIxAP(8) += FormatAyarla(GuEDG * GuADG * 0.8 * Split(FayC, "|")(8), 2)
+                RIxGIxAP(7) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(5), 2)
+
+                If Split(Split(RSatiri, "##")(8), "|")(3) = "1" Then
+                    rDegeri = Split(Split(RSatiri, "##")(8), "|")(4)
+                Else
+                    If Split(Split(RSatiri, "##")(8), "|")(0) = "1" Then
+                        rDegeri = 0.8
+                    ElseIf Split(Split(RSatiri, "##")(8), "|")(1) = "1" Then
+                        rDegeri = 0.6
+                    ElseIf Split(Split(RSatiri, "##")(8), "|")(2) = "1" Then
+                        rDegeri = 0.5
+                    End If
+                End If
+                If Split(Split(GSatiri, "##")(8), "|")(3) = "1" Then
+                    gDegeri = Split(Split(GSatiri, "##")(8), "|")(4)
+                Else
+                    If Split(Split(GSatiri, "##")(8), "|")(0) = "1" Then
+                        gDegeri = 0.85
+                    ElseIf Split(Split(GSatiri, "##")(8), "|")(1) = "1" Then
+                        gDegeri = 0.75
+                    ElseIf Split(Split(GSatiri, "##")(8), "|")(2) = "1" Then
+                        gDegeri = 0.5
+                    End If
+                End If
+                RIxGIxAP(8) += FormatAyarla(rDegeri * gDegeri * 0.8 * Split(ApSatiri, "|")(8), 2)
 
             Next
         End If
@@ -332,16 +332,16 @@ Partial Public Class AnaForm
         ' Each slot takes the Iguney, Ikuzey or Ibati_dogu value matching its solar factor slot
         ' above.
         For Each Row In _TabloVeri.Rows
-            IayArr(_Yil, 0) = Row.Item("Iguney")
-            IayArr(_Yil, 1) = Row.Item("Ikuzey")
-            IayArr(_Yil, 2) = Row.Item("Ibati_dogu")
-            IayArr(_Yil, 3) = Row.Item("Ibati_dogu")
-            IayArr(_Yil, 4) = Row.Item("Iguney")
-            IayArr(_Yil, 5) = Row.Item("Iguney")
-            IayArr(_Yil, 6) = Row.Item("Ikuzey")
-            IayArr(_Yil, 7) = Row.Item("Ikuzey")
-            IayArr(_Yil, 8) = Row.Item("Iguney")
-            _Yil += 1
+            IayArr(_AyIndeks, 0) = Row.Item("Iguney")
+            IayArr(_AyIndeks, 1) = Row.Item("Ikuzey")
+            IayArr(_AyIndeks, 2) = Row.Item("Ibati_dogu")
+            IayArr(_AyIndeks, 3) = Row.Item("Ibati_dogu")
+            IayArr(_AyIndeks, 4) = Row.Item("Iguney")
+            IayArr(_AyIndeks, 5) = Row.Item("Iguney")
+            IayArr(_AyIndeks, 6) = Row.Item("Ikuzey")
+            IayArr(_AyIndeks, 7) = Row.Item("Ikuzey")
+            IayArr(_AyIndeks, 8) = Row.Item("Iguney")
+            _AyIndeks += 1
         Next
         QToplamIsitmaİhtiyacı = 0
         QToplamIsitmaİhtiyaciYalitimsiz = 0
@@ -350,36 +350,36 @@ Partial Public Class AnaForm
         QRdb3 = 0
         QRdb4 = 0
 
-        For _Yil = 0 To 11
-            gArr(_Yil) = 0
+        For _AyIndeks = 0 To 11
+            gArr(_AyIndeks) = 0
             For _Ay = 0 To 8
-                gArr(_Yil) = gArr(_Yil) + FormatAyarla(RIxGIxAP(_Ay) * IayArr(_Yil, _Ay), 2)
+                gArr(_AyIndeks) = gArr(_AyIndeks) + FormatAyarla(RIxGIxAP(_Ay) * IayArr(_AyIndeks, _Ay), 2)
             Next
             ' A month warmer outside than inside adds nothing, and its ratio and factor are
             ' zeroed.
-            If Tic >= Tdis(_Yil) Then
+            If Tic >= Tdis(_AyIndeks) Then
                 ' Gain/loss ratio is (solar + internal gains) / (H × (Tic − Tdis)). Gains 1500, H
                 ' 200 and a difference of 15 give 1500 / 3000 = 0.5.
-                KKOArr(_Yil) = FormatAyarla((gArr(_Yil) + FiAylikOrtIcKazanc) / (AmortismanRdb1 * (Tic - Tdis(_Yil))), 2)
+                KKOArr(_AyIndeks) = FormatAyarla((gArr(_AyIndeks) + FiAylikOrtIcKazanc) / (AmortismanRdb1 * (Tic - Tdis(_AyIndeks))), 2)
                 ' A ratio that is zero or negative gets no utilisation factor, including a small
                 ' one rounded to 0.00. This also keeps -1/KKO from dividing by zero.
-                If KKOArr(_Yil) <= 0 Then
-                    KKOArr(_Yil) = 0
-                    NayArr(_Yil) = 0
+                If KKOArr(_AyIndeks) <= 0 Then
+                    KKOArr(_AyIndeks) = 0
+                    NayArr(_AyIndeks) = 0
                 Else
                     ' Utilisation factor is 1 − e^(−1/KKO). For KKO 0.5 this is 1 − e^−2 ≈ 0.86.
-                    NayArr(_Yil) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_Yil)))), 2)
+                    NayArr(_AyIndeks) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_AyIndeks)))), 2)
 
                 End If
                 ' Monthly need is (H × ΔT − η × gains) × 2592. Example: (3000 − 0.86 × 1500) ×
                 ' 2592 = 1710 × 2592 = 4,432,320.
-                QAylik(_Yil) = (AmortismanRdb1 * (Tic - Tdis(_Yil)) - FormatAyarla(NayArr(_Yil) * (FiAylikOrtIcKazanc + gArr(_Yil)), 1)) * 864 * 3
+                QAylik(_AyIndeks) = (AmortismanRdb1 * (Tic - Tdis(_AyIndeks)) - FormatAyarla(NayArr(_AyIndeks) * (FiAylikOrtIcKazanc + gArr(_AyIndeks)), 1)) * 864 * 3
             Else
-                KKOArr(_Yil) = 0
-                NayArr(_Yil) = 0
-                QAylik(_Yil) = 0
+                KKOArr(_AyIndeks) = 0
+                NayArr(_AyIndeks) = 0
+                QAylik(_AyIndeks) = 0
             End If
-            QToplamIsitmaİhtiyaciYalitimsiz += QAylik(_Yil)
+            QToplamIsitmaİhtiyaciYalitimsiz += QAylik(_AyIndeks)
 
         Next
         ' The yearly sum is scaled by 0.000278, so 4,432,320 becomes about 1232.2.
@@ -389,26 +389,26 @@ Partial Public Class AnaForm
         ' This repeats the pass above with AmortismanRdb2 in place of AmortismanRdb1. When
         ' _Proje_txtAmortismanUP is 0, QRdb2 stays 0.
         If _SaveFile._Proje_txtAmortismanUP <> 0 Then
-            For _Yil = 0 To 11
-                gArr(_Yil) = 0
+            For _AyIndeks = 0 To 11
+                gArr(_AyIndeks) = 0
                 For _Ay = 0 To 8
-                    gArr(_Yil) = gArr(_Yil) + FormatAyarla(RIxGIxAP(_Ay) * IayArr(_Yil, _Ay), 2)
+                    gArr(_AyIndeks) = gArr(_AyIndeks) + FormatAyarla(RIxGIxAP(_Ay) * IayArr(_AyIndeks, _Ay), 2)
                 Next
-                If Tic >= Tdis(_Yil) Then
-                    KKOArr(_Yil) = FormatAyarla((gArr(_Yil) + FiAylikOrtIcKazanc) / (AmortismanRdb2 * (Tic - Tdis(_Yil))), 2)
-                    If KKOArr(_Yil) <= 0 Then
-                        KKOArr(_Yil) = 0
-                        NayArr(_Yil) = 0
+                If Tic >= Tdis(_AyIndeks) Then
+                    KKOArr(_AyIndeks) = FormatAyarla((gArr(_AyIndeks) + FiAylikOrtIcKazanc) / (AmortismanRdb2 * (Tic - Tdis(_AyIndeks))), 2)
+                    If KKOArr(_AyIndeks) <= 0 Then
+                        KKOArr(_AyIndeks) = 0
+                        NayArr(_AyIndeks) = 0
                     Else
-                        NayArr(_Yil) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_Yil)))), 2)
+                        NayArr(_AyIndeks) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_AyIndeks)))), 2)
                     End If
-                    QAylik(_Yil) = (AmortismanRdb2 * (Tic - Tdis(_Yil)) - FormatAyarla(NayArr(_Yil) * (FiAylikOrtIcKazanc + gArr(_Yil)), 1)) * 864 * 3
+                    QAylik(_AyIndeks) = (AmortismanRdb2 * (Tic - Tdis(_AyIndeks)) - FormatAyarla(NayArr(_AyIndeks) * (FiAylikOrtIcKazanc + gArr(_AyIndeks)), 1)) * 864 * 3
                 Else
-                    KKOArr(_Yil) = 0
-                    NayArr(_Yil) = 0
-                    QAylik(_Yil) = 0
+                    KKOArr(_AyIndeks) = 0
+                    NayArr(_AyIndeks) = 0
+                    QAylik(_AyIndeks) = 0
                 End If
-                QRdb2 += QAylik(_Yil)
+                QRdb2 += QAylik(_AyIndeks)
 
             Next
             QRdb2 *= 0.000278
@@ -418,35 +418,35 @@ Partial Public Class AnaForm
 
         ' This pass must run last. The report table below reads gArr, KKOArr, NayArr and QAylik as
         ' this insulated pass leaves them.
-        For _Yil = 0 To 11
-            gArr(_Yil) = 0
-            KKOArr(_Yil) = 0
-            NayArr(_Yil) = 0
-            QAylik(_Yil) = 0
+        For _AyIndeks = 0 To 11
+            gArr(_AyIndeks) = 0
+            KKOArr(_AyIndeks) = 0
+            NayArr(_AyIndeks) = 0
+            QAylik(_AyIndeks) = 0
             For _Ay = 0 To 8
-                gArr(_Yil) = gArr(_Yil) + RIxGIxAP(_Ay) * IayArr(_Yil, _Ay)
+                gArr(_AyIndeks) = gArr(_AyIndeks) + RIxGIxAP(_Ay) * IayArr(_AyIndeks, _Ay)
             Next
             ' Gains are summed unrounded and rounded to a whole number once. The two passes above
             ' round each term to 2 decimals instead.
-            gArr(_Yil) = FormatAyarla(gArr(_Yil), 0)
+            gArr(_AyIndeks) = FormatAyarla(gArr(_AyIndeks), 0)
 
-            If Tic >= Tdis(_Yil) Then
-                KKOArr(_Yil) = FormatAyarla((gArr(_Yil) + FiAylikOrtIcKazanc) / (HOzgulIsiKaybi * (Tic - Tdis(_Yil))), 2)
+            If Tic >= Tdis(_AyIndeks) Then
+                KKOArr(_AyIndeks) = FormatAyarla((gArr(_AyIndeks) + FiAylikOrtIcKazanc) / (HOzgulIsiKaybi * (Tic - Tdis(_AyIndeks))), 2)
                 ' A gain/loss ratio above 2.5 counts the month as needing no heating. The
                 ' uninsulated passes have no such cut-off.
-                If KKOArr(_Yil) > 2.5 Then
-                    NayArr(_Yil) = 0
-                    QAylik(_Yil) = 0
+                If KKOArr(_AyIndeks) > 2.5 Then
+                    NayArr(_AyIndeks) = 0
+                    QAylik(_AyIndeks) = 0
                 Else
-                    NayArr(_Yil) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_Yil)))), 2)
-                    QAylik(_Yil) = (HOzgulIsiKaybi * (Tic - Tdis(_Yil)) - FormatAyarla(NayArr(_Yil) * (FiAylikOrtIcKazanc + gArr(_Yil)), 1)) * 864 * 3
+                    NayArr(_AyIndeks) = FormatAyarla((1 - (Math.E ^ (-1 / KKOArr(_AyIndeks)))), 2)
+                    QAylik(_AyIndeks) = (HOzgulIsiKaybi * (Tic - Tdis(_AyIndeks)) - FormatAyarla(NayArr(_AyIndeks) * (FiAylikOrtIcKazanc + gArr(_AyIndeks)), 1)) * 864 * 3
                 End If
             Else
-                KKOArr(_Yil) = 0
-                NayArr(_Yil) = 0
-                QAylik(_Yil) = 0
+                KKOArr(_AyIndeks) = 0
+                NayArr(_AyIndeks) = 0
+                QAylik(_AyIndeks) = 0
             End If
-            QToplamIsitmaİhtiyacı += QAylik(_Yil)
+            QToplamIsitmaİhtiyacı += QAylik(_AyIndeks)
         Next
         QToplamIsitmaİhtiyacı *= 0.000278
 
@@ -518,14 +518,14 @@ Partial Public Class AnaForm
             Dim _DtA2 As New DataTable
             _DtA2.Columns.Add("Parametre1", Type.GetType("System.Double"))
             _DtA2.Columns.Add("Parametre2", Type.GetType("System.Double"))
-            Dim ResultOk As String
+            Dim BaglantiIliskisi As String
 
-            ' Any rdbBuyukYukseklik other than 0 or 1 leaves ResultOk as Nothing when it is passed
+            ' Any rdbBuyukYukseklik other than 0 or 1 leaves BaglantiIliskisi as Nothing when it is passed
             ' to QDegeriBul.
             If _SaveFile.__OzgulDegerler_rdbBuyukYukseklik = 1 Then
-                ResultOk = "m3"
+                BaglantiIliskisi = "m3"
             ElseIf _SaveFile.__OzgulDegerler_rdbBuyukYukseklik = 0 Then
-                ResultOk = "m2"
+                BaglantiIliskisi = "m2"
             End If
 
             Dim EtkinSicaklikOlcutu As Integer
@@ -539,7 +539,7 @@ Partial Public Class AnaForm
                 EtkinSicaklikOlcutu = 2
             End If
 
-            _DtA2 = QDegeriBul(BolgeID, ResultOk, EtkinSicaklikOlcutu)
+            _DtA2 = QDegeriBul(BolgeID, BaglantiIliskisi, EtkinSicaklikOlcutu)
             ' If the lookup has no row or a value fails to convert, the label in column 17 is
             ' empty.
             Try

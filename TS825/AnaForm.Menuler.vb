@@ -203,23 +203,23 @@ Partial Public Class AnaForm
             Case 1
                 Proj_1()
             Case 2
-                Duvar_1_2(1)
+                Duvar_1_2(Malzeme.YapiGirdileri.Duvar)
             Case 3
-                Duvar_2_3(1)
+                Duvar_2_3(Malzeme.YapiGirdileri.Duvar)
             Case 4
-                Duvar_3_4(1)
+                Duvar_3_4(Malzeme.YapiGirdileri.Duvar)
             Case 5
-                Tavan_1_5(2)
+                Tavan_1_5(Malzeme.YapiGirdileri.Tavan)
             Case 6
-                Tavan_2_6(2)
+                Tavan_2_6(Malzeme.YapiGirdileri.Tavan)
             Case 7
-                Tavan_3_7(2)
+                Tavan_3_7(Malzeme.YapiGirdileri.Tavan)
             Case 8
-                Taban_1_8(3)
+                Taban_1_8(Malzeme.YapiGirdileri.Taban)
             Case 9
-                Taban_2_9(3)
+                Taban_2_9(Malzeme.YapiGirdileri.Taban)
             Case 10
-                Taban_3_10(3)
+                Taban_3_10(Malzeme.YapiGirdileri.Taban)
             Case 11
                 Pencere_1_11()
             Case 12
