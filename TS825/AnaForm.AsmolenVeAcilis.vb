@@ -85,7 +85,7 @@ Partial Public Class AnaForm
         Dim dtDS As DataTable
         Dim dtAU As DataTable
         Dim row As Integer
-        Dim Yapikismi As Boolean = False
+        Dim Asmolenmi As Boolean = False
 
         dtAsm = AsmHesapTableGetir(1, TypeID, ASMTableID)
         dtDS = AsmHesapTableGetir(2, TypeID, DsTableID)
@@ -95,12 +95,12 @@ Partial Public Class AnaForm
             ' A component counts as ribbed only when some layer name (column 2) starts with "10."
             ' after trimming. Otherwise the stored U value is used as is.
             If Mid(Trim(dtDS.Rows(row).Item(2).ToString), 1, 3) = "10." Then
-                Yapikismi = True
+                Asmolenmi = True
                 Exit For
             End If
         Next
 
-        If Yapikismi = True Then
+        If Asmolenmi = True Then
             Dim dblETabani As Double
             Dim dblEMalzemesi As Double
             Dim dblBolgeninDecimalKismiBirlikteAlindigindaKalinligi As Double
@@ -195,8 +195,8 @@ Partial Public Class AnaForm
             Dim dblYMalzemesi As Double
             ' Both extra resistances come from the structure code of this component and are added
             ' to each path.
-            Dim ZY1 As Double = CType(Split(Malzeme.LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(0), Double)
-            Dim ZY2 As Double = CType(Split(Malzeme.LamdaDegerleriniGetir(YapiKismiGetir(TypeID)), "|")(1), Double)
+            Dim ZY1 As Double = CType(Split(Malzeme.YuzeyDirencleriniGetir(YapiKismiGetir(TypeID)), "|")(0), Double)
+            Dim ZY2 As Double = CType(Split(Malzeme.YuzeyDirencleriniGetir(YapiKismiGetir(TypeID)), "|")(1), Double)
 
             dblYTaban = dblTekilDecimalKisim + ZY1 + ZY2
             dblYMalzemesi = dbltoplamTekilDecimalMinusBolgeninDec + ZY1 + ZY2
@@ -218,17 +218,17 @@ Partial Public Class AnaForm
     ''' </summary>
     Public Function YapiKismiGetir(ByVal Type As Integer) As Integer
         If Type = 1 Then
-            Return 8
+            Return Malzeme.GirdiKisimlari.TabanAcikGecitUzeri
         ElseIf Type = 2 Then
-            Return 6
+            Return Malzeme.GirdiKisimlari.TabanDisHavayaAcik
         ElseIf Type = 3 Then
-            Return 7
+            Return Malzeme.GirdiKisimlari.TabanIsitilmayanIcOrtamaBitisik
         ElseIf Type = 4 Then
-            Return 4
+            Return Malzeme.GirdiKisimlari.TavanCatiliKullanilan
         ElseIf Type = 5 Then
-            Return 5
+            Return Malzeme.GirdiKisimlari.TavanCatiliKullanilmayan
         ElseIf Type = 6 Then
-            Return 3
+            Return Malzeme.GirdiKisimlari.TavanUzeriAcik
         Else
 
         End If
@@ -292,9 +292,7 @@ Partial Public Class AnaForm
     End Function
 
     Public Function IslikDegeriGetir() As Integer
-        Dim dblText As Integer
-        dblText = IK_TNM.TanimFonksiyonlari.IslikDegeriBul(_SaveFile.__OzgulDegerler_cmbBinalarText)
-        Return dblText
+        Return IK_TNM.TanimFonksiyonlari.IslikDegeriBul(_SaveFile.__OzgulDegerler_cmbBinalarText)
     End Function
 
     Public Function MalzemeCheck() As Boolean

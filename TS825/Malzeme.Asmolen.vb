@@ -12,10 +12,10 @@ Partial Public Class Malzeme
 
 #Region "Anti-Asmolen İşlemleri"
 
-    Private Sub AsmolenIslemi(ByVal Type As Integer)
+    Private Sub AsmolenIslemi(ByVal Islem As Integer)
         Dim i As Integer = 0
 
-        If Type = 1 Then
+        If Islem = 1 Then
             For i = 0 To dsVeriASM.Tables.Count - 1
                 Try
                     If lblCount.Text = dsVeriASM.Tables(i).TableName Then
@@ -39,9 +39,9 @@ Partial Public Class Malzeme
         Dim RthToplami2 As Double = 0
 
         Dim fAsmolen As New Asmolen
-        If Type = 0 Then
+        If Islem = 0 Then
             fAsmolen.AsmolenType = 0
-        ElseIf Type = 2 Then
+        ElseIf Islem = 2 Then
             Dim Adim13_Ayrim_Nokta As Integer
             fAsmolen.AsmolenType = 2
             For i = 0 To dsVeriASM.Tables.Count - 1
@@ -134,17 +134,17 @@ Partial Public Class Malzeme
             ' Step 2 must hold at least two rows. Row 0 is the layer of the first zone and row 1
             ' the layer of the second; any further step 2 rows are not counted.
             RthToplami2 += dtAdim2.Rows(1).Item("DM") / dtAdim2.Rows(1).Item("Lamda")
-            Dim TetaK As Double = 0
-            Dim TetaIKSI As Double = 0
+            Dim IcYuzeyDirenci As Double = 0
+            Dim DisYuzeyDirenci As Double = 0
 
 
             ' The first two "|" parts of the returned string are added to both zone totals, so
             ' they must be resistances in the same units.
-            TetaK = CDbl(Split(LamdaDegerleriniGetir(YapiKismi), "|")(0))
-            TetaIKSI = CDbl(Split(LamdaDegerleriniGetir(YapiKismi), "|")(1))
+            IcYuzeyDirenci = CDbl(Split(YuzeyDirencleriniGetir(YapiKismi), "|")(0))
+            DisYuzeyDirenci = CDbl(Split(YuzeyDirencleriniGetir(YapiKismi), "|")(1))
 
-            RthToplami1 = RthToplami1 + TetaK + TetaIKSI
-            RthToplami2 = RthToplami2 + TetaK + TetaIKSI
+            RthToplami1 = RthToplami1 + IcYuzeyDirenci + DisYuzeyDirenci
+            RthToplami2 = RthToplami2 + IcYuzeyDirenci + DisYuzeyDirenci
 
             ' Area-weighted two-zone transmittance. Each zone's total resistance is weighted by
             ' its width share. Example: R1=2.0, R2=1.0, L1=0.4, L2=0.1 gives 2.0*0.8 + 1.0*0.2 =
@@ -172,21 +172,18 @@ Partial Public Class Malzeme
             Catch ex As Exception
             End Try
 
-            Dim flTableA As String
-            flTableA = lblCount.Text
-
             Dim FlAd As String
             FlAd = "ASMOLEN"
 
-            If Type = 0 Then
-                Dim FlTable As New DataTable(flTableA)
+            If Islem = 0 Then
+                Dim FlTable As New DataTable(lblCount.Text)
                 FlTable.Columns.Add("Li", System.Type.GetType("System.String"))
                 FlTable.Columns.Add("BilesenAdi", System.Type.GetType("System.String"))
                 Dim flRow As DataRow = FlTable.NewRow
                 ' The stored format is "L1||L2||Alan||step 1 row count", one row per table. The
                 ' table name is the page number, and the edit path splits this string again to
                 ' rebuild the dialog.
-                flRow(0) = CStr(L1) & "||" & CStr(L2) & "||" & CStr(Alan) & "||" & CStr(dtAdim1.Rows.Count)
+                flRow(0) = L1 & "||" & L2 & "||" & Alan & "||" & dtAdim1.Rows.Count
                 flRow(1) = FlAd
                 FlTable.Rows.Add(flRow)
                 dsVeriASM.Tables.Add(FlTable)
@@ -196,7 +193,7 @@ Partial Public Class Malzeme
                 For i = 0 To dsVeriASM.Tables.Count - 1
                     Try
                         If lblCount.Text = dsVeriASM.Tables(i).TableName Then
-                            dsVeriASM.Tables(i).Rows(0)(0) = CStr(L1) & "||" & CStr(L2) & "||" & CStr(Alan) & "||" & CStr(dtAdim1.Rows.Count)
+                            dsVeriASM.Tables(i).Rows(0)(0) = L1 & "||" & L2 & "||" & Alan & "||" & dtAdim1.Rows.Count
                             dsVeriASM.Tables(i).Rows(0)(1) = FlAd
                         End If
                     Catch ex As Exception
@@ -265,7 +262,7 @@ Partial Public Class Malzeme
             ' Accepts digits, backspace and a single comma as decimal separator; a second comma
             ' and every other key are rejected.
             Case 48 To 57
-            Case 8
+            Case Keys.Back
             Case 44
                 If InStr(txtAlan.Text, ",") = 0 Then
                     e.Handled = False
@@ -454,7 +451,7 @@ Partial Public Class Malzeme
     Private Sub btnAsmolen_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAsmolen.MouseDown
         If e.Button = MouseButtons.Right Then   'Right Click
             ' The menu is offered only for YapiKismi 3 to 8; otherwise every item is disabled.
-            If YapiKismi >= 3 And YapiKismi <= 8 Then
+            If YapiKismi >= GirdiKisimlari.TavanUzeriAcik And YapiKismi <= GirdiKisimlari.TabanAcikGecitUzeri Then
                 Dim flag As Boolean = False
                 Dim i As Integer = 0
                 For i = 0 To dsVeriASM.Tables.Count - 1

@@ -519,16 +519,13 @@ Partial Public Class Malzeme
     ''' selected. On any failure the function returns 0, the Integer default. OldHitRow then keeps
     ''' its earlier value.
     ''' </summary>
-    Public Function SelectCkBoxRow(ByRef dbg As DataGrid, ByVal e As MouseEventArgs) As Integer
+    Public Function GridSatiriSec(ByRef dbg As DataGrid, ByVal e As MouseEventArgs) As Integer
         '' Sag buton yada sol butona tıklandığında grid kontrolündeki kayıtın çerçeve içine
         '' alınmasını sağlar. (toplu seçim işlemlerinde)
         Dim hti As DataGrid.HitTestInfo
         Try
             With e
-                Dim pt As Point
-                pt = New Point(.X, .Y)
-
-                hti = dbg.HitTest(pt)
+                hti = dbg.HitTest(.X, .Y)
                 dbg.UnSelect(OldHitRow)
                 dbg.Select(hti.Row)
                 OldHitRow = hti.Row
@@ -546,7 +543,7 @@ Partial Public Class Malzeme
 
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
             If hti.Type = DataGrid.HitTestType.Cell Then
-                hitRow = SelectCkBoxRow(Me.dgYapiGirdileri, e)
+                hitRow = GridSatiriSec(Me.dgYapiGirdileri, e)
             End If
             ' Paste is enabled on every right click, even one that lands outside a cell.
             Me.mnItemYapistir.Enabled = True
@@ -556,7 +553,7 @@ Partial Public Class Malzeme
             ' the click missed a cell, so clicking empty grid space keeps the last row selected.
             Try
                 If hti.Type = DataGrid.HitTestType.Cell Then
-                    hitRow = SelectCkBoxRow(Me.dgYapiGirdileri, e)
+                    hitRow = GridSatiriSec(Me.dgYapiGirdileri, e)
                 End If
                 'El' tıklandıgında ilgili satırı seçer.
                 dgYapiGirdileri.Select(hitRow)

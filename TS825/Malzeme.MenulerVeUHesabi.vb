@@ -68,7 +68,7 @@ Partial Public Class Malzeme
                 dtKopyalananMlz.Rows.Add(tmpRow)
                 tmpRow = Nothing
 
-                kayit_str += CStr(i) & "||"
+                kayit_str += i & "||"
             End If
         Next
         If kayit_str.Length > 0 Then
@@ -103,8 +103,6 @@ Partial Public Class Malzeme
             Dim l As Integer
             Dim count2 As Integer
             Dim count1 As Integer
-            Dim fark As Integer
-            Dim tableCount As Integer
             Dim oldCount As Integer
             Dim i As Integer
             ' Nothing is pasted while the clipboard is empty.
@@ -132,12 +130,11 @@ Partial Public Class Malzeme
                 tmpRow = Nothing
             Next
             dgYapiGirdileri.DataSource = tmpTable
-            fark = tmpTable.Rows.Count
 
             ' Move the old rows from hitRow onward down by count1, starting from the bottom so no
             ' row is overwritten before it is read. Example: 5 rows, hitRow 2, 2 copied gives
-            ' oldCount 3 and fark 7, so rows 4, 3, 2 go to 6, 5, 4.
-            For i = tmpTable.Rows.Count - 1 To fark - oldCount Step -1
+            ' oldCount 3 and 7 rows in all, so rows 4, 3, 2 go to 6, 5, 4.
+            For i = tmpTable.Rows.Count - 1 To tmpTable.Rows.Count - oldCount Step -1
                 tmpTable.Rows.Item(i).Item(1) = tmpTable.Rows.Item(count2 - 1).Item(1)
                 tmpTable.Rows.Item(i).Item(2) = tmpTable.Rows.Item(count2 - 1).Item(2)
                 tmpTable.Rows.Item(i).Item(3) = tmpTable.Rows.Item(count2 - 1).Item(3)
@@ -145,10 +142,9 @@ Partial Public Class Malzeme
                 count2 = count2 - 1
             Next
 
-            tableCount = hitRow
             l = 0
             ' Fill the freed slots hitRow to hitRow + count1 - 1 with the copied rows in order.
-            For i = hitRow To count1 - 1 + tableCount
+            For i = hitRow To count1 - 1 + hitRow
                 tmpTable.Rows.Item(i).Item(1) = dtKopyalananMlz.Rows.Item(l).Item(0)
                 tmpTable.Rows.Item(i).Item(2) = dtKopyalananMlz.Rows.Item(l).Item(1)
                 tmpTable.Rows.Item(i).Item(3) = dtKopyalananMlz.Rows.Item(l).Item(2)
@@ -353,21 +349,21 @@ Partial Public Class Malzeme
 
     End Sub
 
-    Public Shared Function LamdaDegerleriniGetir(ByVal index As Integer) As String
-        Dim AId As DataColumn
-        Dim AD As DataColumn
+    Public Shared Function YuzeyDirencleriniGetir(ByVal index As Integer) As String
+        Dim ADKolonu As DataColumn
+        Dim AIKolonu As DataColumn
         Dim str As String
         Dim tmpTable As New DataTable
         Dim ret_val As String
 
-        AD = New DataColumn("AI")
-        AD.ColumnName = "AI"
-        AD.DataType = System.Type.GetType("System.Double")
-        tmpTable.Columns.Add(AD)
-        AId = New DataColumn("AD")
-        AId.ColumnName = "AD"
-        AId.DataType = System.Type.GetType("System.Double")
-        tmpTable.Columns.Add(AId)
+        AIKolonu = New DataColumn("AI")
+        AIKolonu.ColumnName = "AI"
+        AIKolonu.DataType = System.Type.GetType("System.Double")
+        tmpTable.Columns.Add(AIKolonu)
+        ADKolonu = New DataColumn("AD")
+        ADKolonu.ColumnName = "AD"
+        ADKolonu.DataType = System.Type.GetType("System.Double")
+        tmpTable.Columns.Add(ADKolonu)
 
         Try
             ' Indexes 0 to 8 map to AIDGetir(1) to AIDGetir(9). Any other index leaves str empty,
@@ -403,8 +399,8 @@ Partial Public Class Malzeme
                     str = tmpTable.Rows.Item(0).Item(0).ToString & "|" & tmpTable.Rows.Item(0).Item(1).ToString
             End Select
             tmpTable = Nothing
-            AId = Nothing
-            AD = Nothing
+            ADKolonu = Nothing
+            AIKolonu = Nothing
             ret_val = str
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -421,8 +417,8 @@ Partial Public Class Malzeme
     ''' nothing.
     ''' </summary>
     Public Sub HesaplaU()
-        Dim R As Double
-        Dim Lambda As Double
+        Dim IcYuzeyDirenci As Double
+        Dim DisYuzeyDirenci As Double
         Try
 
 
@@ -460,24 +456,24 @@ Partial Public Class Malzeme
 
         ' The returned string is "inner|outer" surface resistance. It has no "|" when the lookup
         ' failed.
-        str = LamdaDegerleriniGetir(YapiKismi)
+        str = YuzeyDirencleriniGetir(YapiKismi)
         If InStr(str, "|") Then
             spstr = Split(str, "|")
 
-            R = CDbl(spstr(0))
-            Lambda = CDbl(spstr(1))
+            IcYuzeyDirenci = CDbl(spstr(0))
+            DisYuzeyDirenci = CDbl(spstr(1))
 
             Dim imageInd As Integer = 0
 
             ' A ventilated component uses fixed resistances 0.13 and 0.08 instead of the looked-up
             ' pair, and is marked with image 1.
             If chkHavalandirma.Checked And chkHavalandirma.Enabled Then
-                R = 0.13
-                Lambda = 0.08
+                IcYuzeyDirenci = 0.13
+                DisYuzeyDirenci = 0.08
                 imageInd = 1
             End If
 
-            Uhes = UHesaplama(R, Lambda)
+            Uhes = UHesaplama(IcYuzeyDirenci, DisYuzeyDirenci)
 
             If Not txtAlan.Text = "" Then
                 Dim row As DataRow
@@ -544,7 +540,7 @@ Partial Public Class Malzeme
 
                     ' Column 1 is thickness d in metres and column 3 is conductivity λ. A λ of
                     ' zero makes R infinite and U zero.
-                    toplam = toplam + (Val(CDbl(tmpTable.Rows(i).Item(1))) / Val(CDbl(tmpTable.Rows(i).Item(3))))
+                    toplam = toplam + (CDbl(tmpTable.Rows(i).Item(1)) / CDbl(tmpTable.Rows(i).Item(3)))
 
                 Next
             Else

@@ -20,7 +20,7 @@ Partial Public Class Malzeme
         Me.UpdateStyles()
     End Sub
 
-    Public a() As MalzemeKod
+    Public MalzemeKodlari() As MalzemeKod
     Public dtMlz As DataTable
     Public dtTemp As DataTable
     Public gridDegerleri As Bilesen
@@ -53,9 +53,9 @@ Partial Public Class Malzeme
 
     Public Sub ListViewRefresh()
         lwMalzemeler.Items.Clear()
-        a = KodIDGetir(dtMlz)
+        MalzemeKodlari = KodIDGetir(dtMlz)
 
-        MalzemeDoldur(a, lwMalzemeler, 0, 0, dtMlz)
+        MalzemeDoldur(MalzemeKodlari, lwMalzemeler, 0, 0, dtMlz)
     End Sub
 
     Private Sub Malzeme_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
@@ -127,15 +127,15 @@ Partial Public Class Malzeme
     End Sub
 
     ''' <summary>
-    ''' Matches the ID in the first four tag characters against a(). The result is Nothing when no
-    ''' entry matches.
+    ''' Matches the ID in the first four tag characters against MalzemeKodlari(). The result is
+    ''' Nothing when no entry matches.
     ''' </summary>
     Private Function KodDondur(ByVal Tag As String) As String
         Dim ik As Integer
         Dim eid As String
-        For ik = 0 To UBound(a) - 1
-            If a(ik).ID = CDbl(Trim(Microsoft.VisualBasic.Left(Tag, 4))) Then
-                eid = a(ik).Kod
+        For ik = 0 To UBound(MalzemeKodlari) - 1
+            If MalzemeKodlari(ik).ID = CDbl(Trim(Microsoft.VisualBasic.Left(Tag, 4))) Then
+                eid = MalzemeKodlari(ik).Kod
                 Exit For
             End If
         Next
@@ -265,7 +265,7 @@ Partial Public Class Malzeme
             If CDbl(Trim(Microsoft.VisualBasic.Left(Microsoft.VisualBasic.Right(lwMalzemeler.Items(lwMalzemeler.SelectedIndices(0)).Tag, 8), 4))) = 0 Then
                 Index = CInt(Trim(Microsoft.VisualBasic.Left(lwMalzemeler.Items(lwMalzemeler.SelectedIndices(0)).Tag, 4)))
                 Dim Leleman As Integer
-                Leleman = MalzemeDoldur(a, lwMalzemeler, Index, lwMalzemeler.SelectedItems(0).Index + 1, dtMlz)
+                Leleman = MalzemeDoldur(MalzemeKodlari, lwMalzemeler, Index, lwMalzemeler.SelectedItems(0).Index + 1, dtMlz)
                 lwMalzemeler.Items(lwMalzemeler.SelectedIndices(0)).Tag = TagOlustur(Index, Trim(Microsoft.VisualBasic.Right _
                 ((Microsoft.VisualBasic.Left(lwMalzemeler.Items(lwMalzemeler.SelectedIndices(0)).Tag, 8)), 4)), 1, Trim(Microsoft.VisualBasic.Right(lwMalzemeler.Items(lwMalzemeler.SelectedIndices(0)).Tag, 4)))
 

@@ -132,7 +132,7 @@ Public Class MalzemeTests
         Next
         ' Rth 0,5592 over the block, 0,1592 over the rib, weighted 0,8 / 0,2, plus the surface
         ' resistances of the floor.
-        Dim Yuzey() As String = Split(Malzeme.LamdaDegerleriniGetir(Malzeme.GirdiKisimlari.TabanAcikGecitUzeri), "|")
+        Dim Yuzey() As String = Split(Malzeme.YuzeyDirencleriniGetir(Malzeme.GirdiKisimlari.TabanAcikGecitUzeri), "|")
         Dim U As Double = 1 / (0.8 * (0.02 / 0.51 + 0.25 / 0.5 + 0.05 / 2.5) + 0.2 * (0.02 / 0.51 + 0.25 / 2.5 + 0.05 / 2.5) + CDbl(Yuzey(0)) + CDbl(Yuzey(1)))
         Assert.Equal(4, frm.dsVeri.Tables(0).Rows.Count)
         Assert.Equal(80.0, frm.dsVeriAU.Tables(0).Rows(0).Item("Alan"))
@@ -192,7 +192,7 @@ Public Class MalzemeTests
         Asm.Columns.Add("BilesenAdi")
         Asm.Rows.Add("0,4||0,1||80||2", "ASMOLEN")
         frm.dsVeriASM.Tables.Add(Asm)
-        Dim Yuzey() As String = Split(Malzeme.LamdaDegerleriniGetir(8), "|")
+        Dim Yuzey() As String = Split(Malzeme.YuzeyDirencleriniGetir(8), "|")
         Dim Ek As Double = CDbl(Yuzey(0)) + CDbl(Yuzey(1)) + 0.02 / 0.51
         Dim U As Double = 1 / (0.8 * (Ek + 0.2 / 0.5) + 0.2 * (Ek + 0.2 / 2.5))
         Assert.Equal(U, CType(frm.MdiParent, AnaForm).AsmolenUDegeriGetir(0, 0, 1), 6)
