@@ -756,7 +756,7 @@ Partial Public Class AnaForm
         __Page = 19
         frmYogusma = New Yogusma
         frmYogusma.MdiParent = Me
-        frmYogusma.BolgeNo = _SaveFile._Proje_cmbilceID
+        frmYogusma.IlceID = _SaveFile._Proje_cmbilceID
         frmYogusma.YogusmaTi = _SaveFile._YogusmaP_txtTYic
         frmYogusma.YogusmaDegerleri = _SaveFile._YogusmaP_txtTYic & "|" & _SaveFile._YogusmaP_txtNemYIc & "|" & _SaveFile._YogusmaP_txtDSBYic & "|" & _SaveFile._YogusmaP_txtSBKBYic
         frmYogusma.dsDuvarDisHavayaAcikY = _SaveFile.Malzeme_DuvarDisHavayaAcik.Copy
@@ -792,7 +792,7 @@ Partial Public Class AnaForm
         __Page = 20
         frmParametre = New Parametre
         frmParametre.MdiParent = Me
-        frmParametre.BolgeNo = _SaveFile._Proje_cmbilceID
+        frmParametre.IlceID = _SaveFile._Proje_cmbilceID
         If _SaveFile._YogusmaP_txtTYic <> 0 Then
             frmParametre.YogusmaSabitleri = _SaveFile._YogusmaP_txtTYic & "|" & _SaveFile._YogusmaP_txtNemYIc & "|"
         End If

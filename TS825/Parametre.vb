@@ -49,13 +49,13 @@ Public Class Parametre
             _YogusmaStr = Value
         End Set
     End Property
-    Private _BolgeID As Integer
-    Public Property BolgeNo() As Integer
+    Private _IlceID As Integer
+    Public Property IlceID() As Integer
         Get
-            Return _BolgeID
+            Return _IlceID
         End Get
         Set(ByVal Value As Integer)
-            _BolgeID = Value
+            _IlceID = Value
         End Set
     End Property
 #End Region
@@ -145,8 +145,8 @@ Public Class Parametre
     End Sub
 
     Public Sub BolgeNumarasiBul()
-        ' The highlight keys on the value BolgeGetir returns, not on BolgeNo itself.
-        BolgeNumarasi = TanimFonksiyonlari.BolgeGetir(Me.BolgeNo)
+        ' The highlight keys on the value BolgeGetir returns, not on IlceID itself.
+        BolgeNumarasi = TanimFonksiyonlari.BolgeGetir(Me.IlceID)
     End Sub
 
     Public Sub TempTableOlustur()
@@ -189,8 +189,7 @@ Public Class Parametre
         Call BasinclariBul()
 
         ' The pair is saved after the restore above, so later fallbacks use these values.
-        Dim strSabitler As String = Me.txtTYic.Text & "|" & Me.txtNemYIc.Text
-        YogusmaSabitleri = strSabitler
+        YogusmaSabitleri = Me.txtTYic.Text & "|" & Me.txtNemYIc.Text
 
     End Sub
 
@@ -429,7 +428,6 @@ Public Class Parametre
     End Sub
 
     Public Sub Bolge1Degerleri()
-        Dim UcAnim_2 As Integer
         For Each dr As DataRow In dtTDTemp.Rows
             ' If several rows share a BolgeID, the last one wins. If there is none, the labels
             ' keep their previous text, which is "-" from the designer.
@@ -451,7 +449,6 @@ Public Class Parametre
     End Sub
 
     Public Sub Bolge2Degerleri()
-        Dim UcAnim_2 As Integer
         For Each dr As DataRow In dtTDTemp.Rows
             If dr("BolgeID") = 2 Then
                 Me.lbl21.Text = dr("Ocak")
@@ -471,7 +468,6 @@ Public Class Parametre
     End Sub
 
     Public Sub Bolge3Degerleri()
-        Dim UcAnim_2 As Integer
         For Each dr As DataRow In dtTDTemp.Rows
             If dr("BolgeID") = 3 Then
                 Me.lbl31.Text = dr("Ocak")
@@ -491,7 +487,6 @@ Public Class Parametre
     End Sub
 
     Public Sub Bolge4Degerleri()
-        Dim UcAnim_2 As Integer
         For Each dr As DataRow In dtTDTemp.Rows
             If dr("BolgeID") = 4 Then
                 Me.lbl41.Text = dr("Ocak")
@@ -533,7 +528,7 @@ Public Class Parametre
         Dim keycode As Integer = Asc(e.KeyChar)
         Select Case keycode
             ' Digits 0 to 9 and Backspace (8) jump to exitsub and are accepted.
-            Case 48 To 57, 8
+            Case 48 To 57, Keys.Back
             Case Else
                 GoTo [continue]
         End Select
@@ -541,7 +536,7 @@ Public Class Parametre
 [continue]:
         Select Case keycode
             ' Enter (13) is accepted as well.
-            Case 13
+            Case Keys.Enter
                 GoTo exitsub
         End Select
         Select Case keycode
@@ -564,14 +559,14 @@ exitsub:
     Private Sub txtTYic_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTYic.KeyPress
         Dim keycode As Integer = Asc(e.KeyChar)
         Select Case keycode
-            Case 48 To 57, 8
+            Case 48 To 57, Keys.Back
             Case Else
                 GoTo [continue]
         End Select
         GoTo exitsub
 [continue]:
         Select Case keycode
-            Case 13
+            Case Keys.Enter
                 GoTo exitsub
         End Select
         Select Case keycode
@@ -629,8 +624,7 @@ exitsub:
         ' never holds a bare minus.
         If Me.txtTYic.Text <> "-" Then
             Call BasinclariBul()
-            Dim strSabitler As String = Me.txtTYic.Text & "|" & Me.txtNemYIc.Text
-            YogusmaSabitleri = strSabitler
+            YogusmaSabitleri = Me.txtTYic.Text & "|" & Me.txtNemYIc.Text
         End If
     End Sub
 #End Region

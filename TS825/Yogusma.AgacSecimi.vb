@@ -63,23 +63,23 @@ Partial Public Class Yogusma
     End Sub
 
     Public Sub Cizelge3RptHazirlik()
-        Dim SayiVar, SayiYok, Toplam As Integer
+        Dim BaslangicAySayisi, BitisAySayisi, Toplam As Integer
         If YogusmaVarMi Then
             YogusmaBaslangicAyi = BaslangicAyiDondur()
             YogusmaBitisAyi = YogusmaBitisAyiGetir()
             ' When the start and end months are the same, the three-month table is used and
-            ' GunDondur is not called.
+            ' AySayisiDondur is not called.
             If YogusmaBaslangicAyi - YogusmaBitisAyi <> 0 Then
                 ' A span that starts in Ocak runs on from Aralık, the month before it.
                 If YogusmaBaslangicAyi = 0 Then YogusmaBaslangicAyi = 12
-                SayiVar = GunDondur(YogusmaBaslangicAyi, True)
-                SayiYok = GunDondur(YogusmaBitisAyi, False)
-                Toplam = SayiVar + SayiYok
+                BaslangicAySayisi = AySayisiDondur(YogusmaBaslangicAyi, True)
+                BitisAySayisi = AySayisiDondur(YogusmaBitisAyi, False)
+                Toplam = BaslangicAySayisi + BitisAySayisi
             Else
                 Toplam = 3
             End If
         Else
-            ' Without condensation the months are fixed at 10 and 1. GunDondur would also give 3 +
+            ' Without condensation the months are fixed at 10 and 1. AySayisiDondur would also give 3 +
             ' 3 = 6 for these, which matches the six-month table.
             YogusmaBaslangicAyi = 10
             YogusmaBitisAyi = 1
@@ -112,14 +112,14 @@ Partial Public Class Yogusma
         End Select
     End Sub
 
-    Public Function GunDondur(ByVal Start As Integer, ByVal BitisMi As Boolean) As Integer
+    Public Function AySayisiDondur(ByVal Ay As Integer, ByVal BaslangicMi As Boolean) As Integer
         Try
-            If BitisMi Then
-                ' For an end month this gives 13 - Start, capped at 11, so Start 10 gives 3. For a
-                ' start month it gives Start + 2, so Start 1 gives 3.
-                Return IIf(11 - Start + 2 > 11, 11, 11 - Start + 2)
+            If BaslangicMi Then
+                ' For a start month this gives 13 - Ay, capped at 11, so Ay 10 gives 3. For an
+                ' end month it gives Ay + 2, so Ay 1 gives 3.
+                Return IIf(11 - Ay + 2 > 11, 11, 11 - Ay + 2)
             Else
-                Return Start + 2
+                Return Ay + 2
             End If
         Catch ex As Exception
             Return 2

@@ -50,30 +50,24 @@ Partial Public Class Yogusma
         ClmAd.DataType = System.Type.GetType("System.Double")
         dt.Columns.Add(ClmAd)
         Try
-            Dim ResultStr As String
             ' Index 0 to 4 maps to AIDGetir keys 1, 3, 4, 5 and 6. The result is "first|second"
             ' from the first row of the returned table.
             Select Case index
                 Case 0
                     dt = AIDGetir(1)
-                    ResultStr = dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
-                    Return ResultStr
+                    Return dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
                 Case 1
                     dt = AIDGetir(3)
-                    ResultStr = dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
-                    Return ResultStr
+                    Return dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
                 Case 2
                     dt = AIDGetir(4)
-                    ResultStr = dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
-                    Return ResultStr
+                    Return dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
                 Case 3
                     dt = AIDGetir(5)
-                    ResultStr = dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
-                    Return ResultStr
+                    Return dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
                 Case 4
                     dt = AIDGetir(6)
-                    ResultStr = dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
-                    Return ResultStr
+                    Return dt.Rows.Item(0).Item(0).ToString & "|" & dt.Rows.Item(0).Item(1).ToString
                 ' Any other index, or any exception while reading (for example an empty result),
                 ' ends with Nothing returned.
                 Case Else

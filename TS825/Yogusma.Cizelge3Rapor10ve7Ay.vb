@@ -26,7 +26,7 @@ Partial Public Class Yogusma
         ' gives -1, and then no rows are written.
         sag = UBound(TdArrAylikHesaplananOcak)
         ilk_tmin = IlkNoktayiDondur()
-        iki_tmin = IkiniciNoktayiDondur()
+        iki_tmin = IkinciNoktayiDondur()
         ilk_nokta_indisi = SDIndisDegeriDondur(ilk_tmin)
         ikinci_nokta_indisi = SDIndisDegeriDondur(iki_tmin)
         Kacinci = 1
@@ -215,7 +215,7 @@ Partial Public Class Yogusma
         Dim sag As Integer
         sag = UBound(TdArrAylikHesaplananOcak)
         ilk_tmin = IlkNoktayiDondur()
-        iki_tmin = IkiniciNoktayiDondur()
+        iki_tmin = IkinciNoktayiDondur()
         ilk_nokta_indisi = SDIndisDegeriDondur(ilk_tmin)
         ikinci_nokta_indisi = SDIndisDegeriDondur(iki_tmin)
         Kacinci = 1

@@ -11,7 +11,7 @@ Partial Public Class Yogusma
         Dim IlkNkt, IkinciNkt As Double
         Dim IlkSDIndis, IkiSDIndis, Ay2N As Integer
 
-        Dim dtRptCizelge3 As New DSCizelge4Ay
+        Dim dsRptCizelge3 As New DSCizelge4Ay
         Dim Cizelge3Rpt As New RptCizelge4Ay
         k = 0
         ' The member table must already have its columns. Only its rows are cleared, so the layout
@@ -22,7 +22,7 @@ Partial Public Class Yogusma
         ' YuzeySayisi is the last surface index, not a count. Rows run from 0 up to it inclusive.
         Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
         IlkNkt = IlkNoktayiDondur()
-        IkinciNkt = IkiniciNoktayiDondur()
+        IkinciNkt = IkinciNoktayiDondur()
         IlkSDIndis = SDIndisDegeriDondur(IlkNkt)
         IkiSDIndis = SDIndisDegeriDondur(IkinciNkt)
         Kacinci = 1
@@ -181,14 +181,14 @@ Partial Public Class Yogusma
         Next
         ' The typed dataset has its own table at index 0. The filled copy goes in at index 1, and
         ' the report binds to that one.
-        If dtRptCizelge3.Tables.Count > 1 Then
-            dtRptCizelge3.Tables.RemoveAt(1)
+        If dsRptCizelge3.Tables.Count > 1 Then
+            dsRptCizelge3.Tables.RemoveAt(1)
         End If
         ' A copy is added because a DataTable can belong to only one DataSet. Adding the member
         ' table itself would fail on the next call, and clearing its rows next time would also
         ' empty this report's data.
-        dtRptCizelge3.Tables.Add(dtCizelge3RPT4Ay.Copy)
-        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        dsRptCizelge3.Tables.Add(dtCizelge3RPT4Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dsRptCizelge3.Tables(1))
         CryRptCizelge3.ReportSource = Cizelge3Rpt
     End Sub
     Sub Cizelge3RaporuHazirla3Ay()
@@ -199,14 +199,14 @@ Partial Public Class Yogusma
         Dim IlkSDIndis, IkiSDIndis, Ay2N As Integer
         Dim AyB1, AyS1 As Integer
         Dim Cizelge3Rpt As New RptCizelge3Ay
-        Dim dtRptCizelge3 As New DSCizelge3Ay
+        Dim dsRptCizelge3 As New DSCizelge3Ay
 
         k = 0
         dtCizelge3RPT3Ay.Rows.Clear()
         YogusmaBitisAyi = YogusmaBitisAyiGetir()
         Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
         IlkNkt = IlkNoktayiDondur()
-        IkinciNkt = IkiniciNoktayiDondur()
+        IkinciNkt = IkinciNoktayiDondur()
         IlkSDIndis = SDIndisDegeriDondur(IlkNkt)
         IkiSDIndis = SDIndisDegeriDondur(IkinciNkt)
         Kacinci = 1
@@ -319,13 +319,13 @@ Partial Public Class Yogusma
                 End If
             End If
         Next
-        If dtRptCizelge3.Tables.Count > 1 Then
-            dtRptCizelge3.Tables.RemoveAt(1)
+        If dsRptCizelge3.Tables.Count > 1 Then
+            dsRptCizelge3.Tables.RemoveAt(1)
         End If
         ' A copy is added for the same reason as in the 4-month table: the member table is cleared
         ' and reused on the next call.
-        dtRptCizelge3.Tables.Add(dtCizelge3RPT3Ay.Copy)
-        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        dsRptCizelge3.Tables.Add(dtCizelge3RPT3Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dsRptCizelge3.Tables(1))
         CryRptCizelge3.ReportSource = Cizelge3Rpt
     End Sub
     Private Sub Cizelge3RaporuHazirla11Ay()
@@ -334,7 +334,7 @@ Partial Public Class Yogusma
         Dim temprow As DataRow
         Dim IlkNkt, IkinciNkt As Double
         Dim IlkSDIndis, IkiSDIndis, Ay2N As Integer
-        Dim dtRptCizelge3 As New DSCizelge11Ay
+        Dim dsRptCizelge3 As New DSCizelge11Ay
         Dim Cizelge3Rpt As New RptCizelge11Ay
 
         If dtCizelge3RPT11Ay Is Nothing Then
@@ -345,7 +345,7 @@ Partial Public Class Yogusma
         YogusmaBitisAyi = YogusmaBitisAyiGetir()
         Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
         IlkNkt = IlkNoktayiDondur()
-        IkinciNkt = IkiniciNoktayiDondur()
+        IkinciNkt = IkinciNoktayiDondur()
         IlkSDIndis = SDIndisDegeriDondur(IlkNkt)
         IkiSDIndis = SDIndisDegeriDondur(IkinciNkt)
         Kacinci = 1
@@ -483,11 +483,11 @@ Partial Public Class Yogusma
             End If
         Next
 
-        If dtRptCizelge3.Tables.Count > 1 Then
-            dtRptCizelge3.Tables.RemoveAt(1)
+        If dsRptCizelge3.Tables.Count > 1 Then
+            dsRptCizelge3.Tables.RemoveAt(1)
         End If
-        dtRptCizelge3.Tables.Add(dtCizelge3RPT11Ay.Copy)
-        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        dsRptCizelge3.Tables.Add(dtCizelge3RPT11Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dsRptCizelge3.Tables(1))
         CryRptCizelge3.ReportSource = Cizelge3Rpt
 
     End Sub
@@ -495,7 +495,7 @@ Partial Public Class Yogusma
     ' As the 11-month table: the months run from the one before the start to the one after the end.
     Private Sub Cizelge3RaporuHazirla12Ay()
         Dim Cizelge3Rpt As New RptCizelge12Ay
-        Dim dtRptCizelge3 As New DSCizelge12Ay
+        Dim dsRptCizelge3 As New DSCizelge12Ay
         Dim qte As String = """"
         Dim Aylar As New ArrayList
         Dim temprow As DataRow
@@ -504,7 +504,7 @@ Partial Public Class Yogusma
         YogusmaBitisAyi = YogusmaBitisAyiGetir()
         Dim YuzeySayisi As Integer = UBound(TdArrAylikHesaplananOcak, 1)
         Dim IlkSDIndis As Integer = SDIndisDegeriDondur(IlkNoktayiDondur())
-        Dim IkiSDIndis As Integer = SDIndisDegeriDondur(IkiniciNoktayiDondur())
+        Dim IkiSDIndis As Integer = SDIndisDegeriDondur(IkinciNoktayiDondur())
         Kacinci = 1
         If YogusmaVarMi = False Then
             YogusmaBaslangicAyi = 11
@@ -553,11 +553,11 @@ Partial Public Class Yogusma
             End If
         Next
 
-        If dtRptCizelge3.Tables.Count > 1 Then
-            dtRptCizelge3.Tables.RemoveAt(1)
+        If dsRptCizelge3.Tables.Count > 1 Then
+            dsRptCizelge3.Tables.RemoveAt(1)
         End If
-        dtRptCizelge3.Tables.Add(dtCizelge3RPT12Ay.Copy)
-        Cizelge3Rpt.SetDataSource(dtRptCizelge3.Tables(1))
+        dsRptCizelge3.Tables.Add(dtCizelge3RPT12Ay.Copy)
+        Cizelge3Rpt.SetDataSource(dsRptCizelge3.Tables(1))
         CryRptCizelge3.ReportSource = Cizelge3Rpt
     End Sub
 #End Region

@@ -29,12 +29,12 @@ Partial Public Class Yogusma
         Dim i As Integer
         Dim ua As Integer
         Dim S As String
-        Dim Pus As Integer
+        Dim Sutun As Integer
         ' UBound is the last index, so every surface loop runs YuzeySay + 1 times. An empty array
         ' gives -1, and no rows are added.
         YuzeySay = UBound(TdArrAylikHesaplananOcak)
         IlkNoktaX = IlkNoktayiDondur() 'Sıcaklık düşüren nokta ve yüzey
-        ikiNoktaX = IkiniciNoktayiDondur()
+        ikiNoktaX = IkinciNoktayiDondur()
         iSDNoIlk = SDIndisDegeriDondur(IlkNoktaX)
         iSDNOIki = SDIndisDegeriDondur(ikiNoktaX)
 
@@ -159,7 +159,7 @@ Partial Public Class Yogusma
         ' loops, goes to dew-point column 2k-1 and vapour-pressure column 2k. This matches header
         ' Ayk.
         For Yuzey = 0 To YuzeySay
-            Pus = 1
+            Sutun = 1
             For j = YogusmaBaslangicAyi - 1 To 11
                 ' Writing past the table's last column throws and is swallowed here. Months beyond
                 ' the table width are dropped without notice.
@@ -167,20 +167,20 @@ Partial Public Class Yogusma
                     ' Only a comma is searched for. The value is cut to one digit after it, with
                     ' no rounding, so "12,39" becomes "12,3". Text with no comma, including
                     ' dot-formatted text, is kept whole.
-                    dtCizelge3RPT6Ay.Rows(Yuzey).Item(Pus) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))
-                    dtCizelge3RPT6Ay.Rows(Yuzey).Item(1 + Pus) = PsGetir(j, Yuzey)
+                    dtCizelge3RPT6Ay.Rows(Yuzey).Item(Sutun) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))
+                    dtCizelge3RPT6Ay.Rows(Yuzey).Item(1 + Sutun) = PsGetir(j, Yuzey)
                 Catch ex As Exception
                 End Try
 
-                Pus = Pus + 2
+                Sutun = Sutun + 2
             Next
         Next
 
         For Yuzey = 0 To YuzeySay
-            ' Pus still holds its value from the last surface's pass, which is 1 + 2 × the number
+            ' Sutun still holds its value from the last surface's pass, which is 1 + 2 × the number
             ' of months before index 0. For example, with start month 11 the indexes are 10 and
-            ' 11, so Pus = 5, d = 4, and index 0 goes to columns 5 and 6.
-            d = Pus - 1
+            ' 11, so Sutun = 5, d = 4, and index 0 goes to columns 5 and 6.
+            d = Sutun - 1
             For j = 0 To YogusmaBitisAyi + 1
                 Try
                     dtCizelge3RPT6Ay.Rows(Yuzey).Item(d + 1) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))
@@ -234,10 +234,10 @@ Partial Public Class Yogusma
         Dim i As Integer
         Dim ua As Integer
         Dim S As String
-        Dim Pus As Integer
+        Dim Sutun As Integer
         YuzeySay = UBound(TdArrAylikHesaplananOcak)
         IlkNoktaX = IlkNoktayiDondur() 'Sıcaklık düşüren nokta ve yüzey
-        ikiNoktaX = IkiniciNoktayiDondur()
+        ikiNoktaX = IkinciNoktayiDondur()
         iSDNoIlk = SDIndisDegeriDondur(IlkNoktaX)
         iSDNOIki = SDIndisDegeriDondur(ikiNoktaX)
 
@@ -346,24 +346,24 @@ Partial Public Class Yogusma
         'Gizlenecek
         Kontrol = 1
         For Yuzey = 0 To YuzeySay
-            Pus = 1
+            Sutun = 1
             For j = YogusmaBaslangicAyi - 1 To 11
                 Try
                     ' The value is cut to one digit after the comma, with no rounding. Text
                     ' without a comma is kept whole.
-                    dtCizelge3RPT5Ay.Rows(Yuzey).Item(Pus) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))
-                    dtCizelge3RPT5Ay.Rows(Yuzey).Item(1 + Pus) = PsGetir(j, Yuzey)
+                    dtCizelge3RPT5Ay.Rows(Yuzey).Item(Sutun) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))
+                    dtCizelge3RPT5Ay.Rows(Yuzey).Item(1 + Sutun) = PsGetir(j, Yuzey)
                 Catch ex As Exception
                 End Try
 
-                Pus = Pus + 2
+                Sutun = Sutun + 2
             Next
         Next
 
         For Yuzey = 0 To YuzeySay
             ' Continues from the column after the last month before index 0, which is the same for
             ' every surface.
-            d = Pus - 1
+            d = Sutun - 1
             For j = 0 To YogusmaBitisAyi + 1
                 Try
                     dtCizelge3RPT5Ay.Rows(Yuzey).Item(d + 1) = IIf(InStr(TdGetir(j, Yuzey), ",") = 0, TdGetir(j, Yuzey), Strings.Left(TdGetir(j, Yuzey), InStr(TdGetir(j, Yuzey), ",") + 1))

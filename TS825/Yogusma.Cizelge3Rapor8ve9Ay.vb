@@ -17,8 +17,8 @@ Partial Public Class Yogusma
         Dim SDI As Integer
         Dim Sut As Integer
         Dim Index As Integer
-        Dim kks As Double
-        Dim c As Double
+        Dim IlkNokta As Double
+        Dim IkinciNokta As Double
         Dim rpt As New RptCizelge3
         Dim N As Integer
         Dim e As Integer
@@ -34,12 +34,12 @@ Partial Public Class Yogusma
         ' empty array gives -1 and no rows.
         Dim t As Integer = UBound(TdArrAylikHesaplananOcak)
 
-        kks = IlkNoktayiDondur()
-        c = IkiniciNoktayiDondur()
+        IlkNokta = IlkNoktayiDondur()
+        IkinciNokta = IkinciNoktayiDondur()
         ' SD and SDI are the surface rows for the two points returned above. They get the "(*)"
         ' mark only when condensation occurs.
-        SD = SDIndisDegeriDondur(kks)
-        SDI = SDIndisDegeriDondur(c)
+        SD = SDIndisDegeriDondur(IlkNokta)
+        SDI = SDIndisDegeriDondur(IkinciNokta)
         Kacinci = 1
         If YogusmaVarMi = True Then
             For Y = 0 To t
@@ -77,14 +77,14 @@ Partial Public Class Yogusma
             YogusmaBitisAyi = 2
         End If
 
-        Dim msj As String
+        Dim Tirnak As String
         ' Chr(34) is a double quote. Crystal formula text must be a quoted string literal, so
         ' every value is wrapped in it.
-        Msj = Chr(34)
+        Tirnak = Chr(34)
         If YogusmaVarMi = True Then
-            rpt.DataDefinition.FormulaFields("Msj").Text = Msj & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & Msj
+            rpt.DataDefinition.FormulaFields("Msj").Text = Tirnak & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & Tirnak
         Else
-            rpt.DataDefinition.FormulaFields("Msj").Text = Msj & "" & Msj
+            rpt.DataDefinition.FormulaFields("Msj").Text = Tirnak & "" & Tirnak
         End If
 
         'YogusmaBaslangicAyi kacinci olusunu bulacak. sonra o kacinci 1. oncesini 1.oncesine yazacak, sonra yıl sonuna kadar 1 artırarak yazacak
@@ -98,25 +98,25 @@ Partial Public Class Yogusma
             ' simply left unset.
             Try
                 If f = 1 Then
-                    rpt.DataDefinition.FormulaFields("Ay1").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay1").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 2 Then
-                    rpt.DataDefinition.FormulaFields("Ay2").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay2").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 3 Then
-                    rpt.DataDefinition.FormulaFields("Ay3").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay3").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 4 Then
-                    rpt.DataDefinition.FormulaFields("Ay4").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay4").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 5 Then
-                    rpt.DataDefinition.FormulaFields("Ay5").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay5").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 6 Then
-                    rpt.DataDefinition.FormulaFields("Ay6").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay6").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 7 Then
-                    rpt.DataDefinition.FormulaFields("Ay7").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay7").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 8 Then
-                    rpt.DataDefinition.FormulaFields("Ay8").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay8").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 9 Then
-                    rpt.DataDefinition.FormulaFields("Ay9").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay9").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 10 Then
-                    rpt.DataDefinition.FormulaFields("Ay10").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay10").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 End If
             Catch ex As Exception
             End Try
@@ -128,25 +128,25 @@ Partial Public Class Yogusma
         For e = 0 To YogusmaBitisAyi + 1
             Try
                 If f = 1 Then
-                    rpt.DataDefinition.FormulaFields("Ay1").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay1").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 2 Then
-                    rpt.DataDefinition.FormulaFields("Ay2").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay2").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 3 Then
-                    rpt.DataDefinition.FormulaFields("Ay3").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay3").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 4 Then
-                    rpt.DataDefinition.FormulaFields("Ay4").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay4").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 5 Then
-                    rpt.DataDefinition.FormulaFields("Ay5").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay5").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 6 Then
-                    rpt.DataDefinition.FormulaFields("Ay6").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay6").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 7 Then
-                    rpt.DataDefinition.FormulaFields("Ay7").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay7").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 8 Then
-                    rpt.DataDefinition.FormulaFields("Ay8").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay8").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 9 Then
-                    rpt.DataDefinition.FormulaFields("Ay9").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay9").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 10 Then
-                    rpt.DataDefinition.FormulaFields("Ay10").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay10").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 End If
             Catch ex As Exception
             End Try
@@ -194,9 +194,9 @@ Partial Public Class Yogusma
         For Sut = 0 To rpt.DataDefinition.FormulaFields.Count - 1
             If rpt.DataDefinition.FormulaFields(Sut).FormulaName = "{@Mesaj}" Then
                 If TiKontrol = "True" Then
-                    rpt.DataDefinition.FormulaFields(Sut).Text = Msj & RPTMesaji1 & Msj
+                    rpt.DataDefinition.FormulaFields(Sut).Text = Tirnak & RPTMesaji1 & Tirnak
                 Else
-                    rpt.DataDefinition.FormulaFields(Sut).Text = Msj & RPTMesaji2 & Msj
+                    rpt.DataDefinition.FormulaFields(Sut).Text = Tirnak & RPTMesaji2 & Tirnak
                 End If
             End If
 
@@ -230,8 +230,8 @@ Partial Public Class Yogusma
         Dim SDI As Integer
         Dim Sut As Integer
         Dim Index As Integer
-        Dim kks As Double
-        Dim c As Double
+        Dim IlkNokta As Double
+        Dim IkinciNokta As Double
         Dim rpt As New RptCizelge9Ay
         Dim N As Integer
         Dim e As Integer
@@ -245,10 +245,10 @@ Partial Public Class Yogusma
 
         Dim t As Integer = UBound(TdArrAylikHesaplananOcak)
 
-        kks = IlkNoktayiDondur()
-        c = IkiniciNoktayiDondur()
-        SD = SDIndisDegeriDondur(kks)
-        SDI = SDIndisDegeriDondur(c)
+        IlkNokta = IlkNoktayiDondur()
+        IkinciNokta = IkinciNoktayiDondur()
+        SD = SDIndisDegeriDondur(IlkNokta)
+        SDI = SDIndisDegeriDondur(IkinciNokta)
         Kacinci = 1
         If YogusmaVarMi = True Then
             For Y = 0 To t
@@ -284,12 +284,12 @@ Partial Public Class Yogusma
             YogusmaBitisAyi = 2
         End If
 
-        Dim msj As String
-        Msj = Chr(34)
+        Dim Tirnak As String
+        Tirnak = Chr(34)
         If YogusmaVarMi = True Then
-            rpt.DataDefinition.FormulaFields("Msj").Text = Msj & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & Msj
+            rpt.DataDefinition.FormulaFields("Msj").Text = Tirnak & "(*) Yoğuşmanın meydana geldiği yuzeyi göstermektedir." & Tirnak
         Else
-            rpt.DataDefinition.FormulaFields("Msj").Text = Msj & "" & Msj
+            rpt.DataDefinition.FormulaFields("Msj").Text = Tirnak & "" & Tirnak
         End If
 
         'YogusmaBaslangicAyi kacinci olusunu bulacak. sonra o kacinci 1. oncesini 1.oncesine yazacak, sonra yıl sonuna kadar 1 artırarak yazacak
@@ -298,25 +298,25 @@ Partial Public Class Yogusma
         For e = YogusmaBaslangicAyi - 1 To 11
             Try
                 If f = 1 Then
-                    rpt.DataDefinition.FormulaFields("Ay1").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay1").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 2 Then
-                    rpt.DataDefinition.FormulaFields("Ay2").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay2").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 3 Then
-                    rpt.DataDefinition.FormulaFields("Ay3").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay3").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 4 Then
-                    rpt.DataDefinition.FormulaFields("Ay4").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay4").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 5 Then
-                    rpt.DataDefinition.FormulaFields("Ay5").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay5").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 6 Then
-                    rpt.DataDefinition.FormulaFields("Ay6").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay6").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 7 Then
-                    rpt.DataDefinition.FormulaFields("Ay7").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay7").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 8 Then
-                    rpt.DataDefinition.FormulaFields("Ay8").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay8").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 9 Then
-                    rpt.DataDefinition.FormulaFields("Ay9").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay9").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 10 Then
-                    rpt.DataDefinition.FormulaFields("Ay10").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay10").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 End If
             Catch ex As Exception
             End Try
@@ -326,25 +326,25 @@ Partial Public Class Yogusma
         For e = 0 To YogusmaBitisAyi + 1
             Try
                 If f = 1 Then
-                    rpt.DataDefinition.FormulaFields("Ay1").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay1").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 2 Then
-                    rpt.DataDefinition.FormulaFields("Ay2").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay2").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 3 Then
-                    rpt.DataDefinition.FormulaFields("Ay3").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay3").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 4 Then
-                    rpt.DataDefinition.FormulaFields("Ay4").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay4").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 5 Then
-                    rpt.DataDefinition.FormulaFields("Ay5").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay5").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 6 Then
-                    rpt.DataDefinition.FormulaFields("Ay6").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay6").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 7 Then
-                    rpt.DataDefinition.FormulaFields("Ay7").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay7").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 8 Then
-                    rpt.DataDefinition.FormulaFields("Ay8").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay8").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 9 Then
-                    rpt.DataDefinition.FormulaFields("Ay9").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay9").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 ElseIf f = 10 Then
-                    rpt.DataDefinition.FormulaFields("Ay10").Text = Msj & AyAdiGetirTR(e) & Msj
+                    rpt.DataDefinition.FormulaFields("Ay10").Text = Tirnak & AyAdiGetirTR(e) & Tirnak
                 End If
             Catch ex As Exception
             End Try
@@ -385,9 +385,9 @@ Partial Public Class Yogusma
         For Sut = 0 To rpt.DataDefinition.FormulaFields.Count - 1
             If rpt.DataDefinition.FormulaFields(Sut).FormulaName = "{@Mesaj}" Then
                 If TiKontrol = "True" Then
-                    rpt.DataDefinition.FormulaFields(Sut).Text = Msj & RPTMesaji1 & Msj
+                    rpt.DataDefinition.FormulaFields(Sut).Text = Tirnak & RPTMesaji1 & Tirnak
                 Else
-                    rpt.DataDefinition.FormulaFields(Sut).Text = Msj & RPTMesaji2 & Msj
+                    rpt.DataDefinition.FormulaFields(Sut).Text = Tirnak & RPTMesaji2 & Tirnak
                 End If
             End If
 

@@ -51,7 +51,7 @@ Partial Public Class Yogusma
             ' surface.
             For i = dsDuvarDisHavayaAcikY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
                 ' z numbers the layer rows 1 to Rows.Count and is also the array row index.
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsDuvarDisHavayaAcikY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsDuvarDisHavayaAcikY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsDuvarDisHavayaAcikY.Tables(DugumIndeks).Rows(i).Item(4).ToString
@@ -61,7 +61,7 @@ Partial Public Class Yogusma
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
                 ' SDTDondur is called with the row index only after columns 2 to 4 of that row are
                 ' set.
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsDuvarDisHavayaAcikY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ' Column 7 is thickness divided by column 6, for example 0.2 / 0.5 = 0.4 before
                 ' rounding. A zero in column 6 does not throw, because Double division gives
@@ -69,13 +69,13 @@ Partial Public Class Yogusma
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
                 ' When RTDondur(z) runs, column 7 is already set for row z and every row above it,
                 ' including the outer surface row.
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
             ' After the loop z equals UBound, so this fills column 8 of the inner-surface row. It
             ' must stay after the loop, where column 7 of every layer row is already set. With an
             ' empty table z is still 1, which is the inner row.
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 1 Then
             ' Same layout as the KokIndeks 0 branch, read from dsDuvarTopragaTemasEdenY.
             ReDim ArrBilesenler(dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -98,18 +98,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsDuvarTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 2 Then
             ' Same layout as the KokIndeks 0 branch, read from dsTavanUzeriAcikY.
             ReDim ArrBilesenler(dsTavanUzeriAcikY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -132,18 +132,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTavanUzeriAcikY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTavanUzeriAcikY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTavanUzeriAcikY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTavanUzeriAcikY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTavanUzeriAcikY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 3 Then
             ' Same layout as the KokIndeks 0 branch, read from dsTavanCatiliKullanilanY.
             ReDim ArrBilesenler(dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -166,18 +166,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTavanCatiliKullanilanY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 4 Then
             ' Same layout as the KokIndeks 0 branch, read from dsTavanCatiliKullanilmayanY.
             ReDim ArrBilesenler(dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -200,18 +200,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTavanCatiliKullanilmayanY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 5 Then
             ' Same layout as the KokIndeks 0 branch, read from dsTabanTopragaTemasEdenY.
             ReDim ArrBilesenler(dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -234,18 +234,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTabanTopragaTemasEdenY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 6 Then
             ' Same layout as the KokIndeks 0 branch, read from
             ' dsTabanIsititilmayanIcOrtamaBitisikY.
@@ -269,18 +269,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTabanIsititilmayanIcOrtamaBitisikY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTabanIsititilmayanIcOrtamaBitisikY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTabanIsititilmayanIcOrtamaBitisikY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTabanIsititilmayanIcOrtamaBitisikY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTabanIsititilmayanIcOrtamaBitisikY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         ElseIf KokIndeks = 7 Then
             ' Same layout as the KokIndeks 0 branch, read from dsTabanAcikGecitUzeriY.
             ReDim ArrBilesenler(dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows.Count + 1, 8)
@@ -303,18 +303,18 @@ Partial Public Class Yogusma
             ArrBilesenler(UBound(ArrBilesenler), 7) = 0.25
             Dim z As Integer = 1
             For i = dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows.Count - 1 To 0 Step -1
-                ArrBilesenler(z, 0) = CInt(z)
+                ArrBilesenler(z, 0) = z
                 ArrBilesenler(z, 1) = dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows(i).Item(2).ToString
                 ArrBilesenler(z, 2) = dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows(i).Item(1).ToString
                 ArrBilesenler(z, 3) = dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows(i).Item(4).ToString
                 ArrBilesenler(z, 4) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) * CDbl(ArrBilesenler(z, 3)))
-                ArrBilesenler(z, 5) = CDbl(SDTDondur(z))
+                ArrBilesenler(z, 5) = SDTDondur(z)
                 ArrBilesenler(z, 6) = dsTabanAcikGecitUzeriY.Tables(DugumIndeks).Rows(i).Item(3).ToString
                 ArrBilesenler(z, 7) = TanimFonksiyonlari.RakamYuvarla(CDbl(ArrBilesenler(z, 2)) / CDbl(ArrBilesenler(z, 6)))
-                ArrBilesenler(z, 8) = CDbl(RTDondur(z))
+                ArrBilesenler(z, 8) = RTDondur(z)
                 z += 1
             Next
-            ArrBilesenler(UBound(ArrBilesenler), 8) = CDbl(RTDondur(z))
+            ArrBilesenler(UBound(ArrBilesenler), 8) = RTDondur(z)
         End If
 
         ' These run only after every row is filled, including column 8 of the inner-surface row.

@@ -33,7 +33,7 @@ Partial Public Class Yogusma
         If Not YogusmaBaslangicAyi = 100 Then
 
             _SD1 = IlkNoktayiDondur()
-            _SD2 = IkiniciNoktayiDondur()
+            _SD2 = IkinciNoktayiDondur()
 
             For i = 0 To 11
 
@@ -85,7 +85,6 @@ Partial Public Class Yogusma
 
     Private Function NoktaPsDondur(ByVal Sdx As Double, ByVal index As Integer) As Double
         'Noktanın en yakın doyma basıncı düsürülmektedir. (0,4,8,12,16)
-        Dim TObj As Object
         Dim _SDx As Integer
         Dim i As Integer
 
@@ -101,9 +100,7 @@ Partial Public Class Yogusma
         ' dtNoktalar keeps two columns per month. Column AyID*2+1 is read as PI/PD by
         ' HesaplananPI_PDGetir, and column AyID*2+2 is read here as saturation pressure. For
         ' example, index 3 gives column 8, so the table needs at least 25 columns for index 11.
-        TObj = dtNoktalar.Rows(_SDx).Item((index * 2) + 2)
-
-        Return CDbl(TObj)
+        Return CDbl(dtNoktalar.Rows(_SDx).Item((index * 2) + 2))
     End Function
 
 #Region "En Son Eklenen Arraylist"

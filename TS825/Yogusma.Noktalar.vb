@@ -94,41 +94,41 @@ Partial Public Class Yogusma
             ka(11) = PsArrAylikHesaplananAralik(0) * 0.9
             ma(11) = (PsArrAylikHesaplananAralik(Oi) * 0.9 - ka(11)) / KumalatifSD(N)
         Else
-            ' Index 0 is scaled by that month's value for BolgeNo and index Oi by yuz.
-            ka(0) = PsArrAylikHesaplananOcak(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Ocak")
+            ' Index 0 is scaled by that month's value for IlceID and index Oi by yuz.
+            ka(0) = PsArrAylikHesaplananOcak(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Ocak")
             ma(0) = (PsArrAylikHesaplananOcak(Oi) * yuz - ka(0)) / KumalatifSD(N)
 
-            ka(1) = PsArrAylikHesaplananSubat(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Subat")
+            ka(1) = PsArrAylikHesaplananSubat(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Subat")
             ma(1) = (PsArrAylikHesaplananSubat(Oi) * yuz - ka(1)) / KumalatifSD(N)
 
-            ka(2) = PsArrAylikHesaplananMart(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Mart")
+            ka(2) = PsArrAylikHesaplananMart(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Mart")
             ma(2) = (PsArrAylikHesaplananMart(Oi) * yuz - ka(2)) / KumalatifSD(N)
 
-            ka(3) = PsArrAylikHesaplananNisan(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Nisan")
+            ka(3) = PsArrAylikHesaplananNisan(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Nisan")
             ma(3) = (PsArrAylikHesaplananNisan(Oi) * yuz - ka(3)) / KumalatifSD(N)
 
-            ka(4) = PsArrAylikHesaplananMayis(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Mayis")
+            ka(4) = PsArrAylikHesaplananMayis(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Mayis")
             ma(4) = (PsArrAylikHesaplananMayis(Oi) * yuz - ka(4)) / KumalatifSD(N)
 
-            ka(5) = PsArrAylikHesaplananHaziran(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Haziran")
+            ka(5) = PsArrAylikHesaplananHaziran(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Haziran")
             ma(5) = (PsArrAylikHesaplananHaziran(Oi) * yuz - ka(5)) / KumalatifSD(N)
 
-            ka(6) = PsArrAylikHesaplananTemmuz(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Temmuz")
+            ka(6) = PsArrAylikHesaplananTemmuz(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Temmuz")
             ma(6) = (PsArrAylikHesaplananTemmuz(Oi) * yuz - ka(6)) / KumalatifSD(N)
 
-            ka(7) = PsArrAylikHesaplananAgustos(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Agustos")
+            ka(7) = PsArrAylikHesaplananAgustos(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Agustos")
             ma(7) = (PsArrAylikHesaplananAgustos(Oi) * yuz - ka(7)) / KumalatifSD(N)
 
-            ka(8) = PsArrAylikHesaplananEylul(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Eylul")
+            ka(8) = PsArrAylikHesaplananEylul(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Eylul")
             ma(8) = (PsArrAylikHesaplananEylul(Oi) * yuz - ka(8)) / KumalatifSD(N)
 
-            ka(9) = PsArrAylikHesaplananEkim(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Ekim")
+            ka(9) = PsArrAylikHesaplananEkim(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Ekim")
             ma(9) = (PsArrAylikHesaplananEkim(Oi) * yuz - ka(9)) / KumalatifSD(N)
 
-            ka(10) = PsArrAylikHesaplananKasim(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Kasim")
+            ka(10) = PsArrAylikHesaplananKasim(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Kasim")
             ma(10) = (PsArrAylikHesaplananKasim(Oi) * yuz - ka(10)) / KumalatifSD(N)
 
-            ka(11) = PsArrAylikHesaplananAralik(0) * TanimFonksiyonlari.NemOraniGetir(BolgeNo, "Aralik")
+            ka(11) = PsArrAylikHesaplananAralik(0) * TanimFonksiyonlari.NemOraniGetir(IlceID, "Aralik")
             ma(11) = (PsArrAylikHesaplananAralik(Oi) * yuz - ka(11)) / KumalatifSD(N)
         End If
 
@@ -294,7 +294,7 @@ Partial Public Class Yogusma
     ''' Reads dtNoktalar, so NoktalariDoldur must run first.
     ''' </summary>
     Public Sub YogusmaSuyuKutlesiDegerleriBul()
-        Dim M1, sd1, NB1 As Double
+        Dim Konum1, Deger1, Satir1 As Double
         ReDim SatirIndeks(11)
         ' Both arrays are recreated on each call, so points from an earlier run never carry over.
         ' There is one row per month: column 0 is the month index, columns 1-2 the position, 3-4
@@ -418,17 +418,17 @@ Partial Public Class Yogusma
             ' Puts the smaller position in slot 1. A slot-2 position of 0 is treated as no second
             ' point, so a month with a single point, or a real point at 0, is left as it is.
             If AylikSuKutlesiParametreleri(B, 1) > AylikSuKutlesiParametreleri(B, 2) And Not (AylikSuKutlesiParametreleri(B, 2) = 0) Then
-                M1 = AylikSuKutlesiParametreleri(B, 1)
-                sd1 = AylikSuKutlesiParametreleri(B, 3)
-                NB1 = AylikSuKutlesiParametreleri(B, 5)
+                Konum1 = AylikSuKutlesiParametreleri(B, 1)
+                Deger1 = AylikSuKutlesiParametreleri(B, 3)
+                Satir1 = AylikSuKutlesiParametreleri(B, 5)
 
                 AylikSuKutlesiParametreleri(B, 1) = AylikSuKutlesiParametreleri(B, 2)
                 AylikSuKutlesiParametreleri(B, 3) = AylikSuKutlesiParametreleri(B, 4)
                 AylikSuKutlesiParametreleri(B, 5) = AylikSuKutlesiParametreleri(B, 6)
 
-                AylikSuKutlesiParametreleri(B, 2) = M1
-                AylikSuKutlesiParametreleri(B, 4) = sd1
-                AylikSuKutlesiParametreleri(B, 6) = NB1
+                AylikSuKutlesiParametreleri(B, 2) = Konum1
+                AylikSuKutlesiParametreleri(B, 4) = Deger1
+                AylikSuKutlesiParametreleri(B, 6) = Satir1
             End If
         Next
     End Sub
@@ -437,13 +437,13 @@ Partial Public Class Yogusma
     ''' Returns the slot-2 position of the first month from January that has one, or -1000. Call
     ''' YogusmaSuyuKutlesiDegerleriBul first.
     ''' </summary>
-    Public Function IkiniciNoktayiDondur() As Double
+    Public Function IkinciNoktayiDondur() As Double
 
         Dim A As Int32 = 0
         For A = 0 To 11
             ' Testing the slot-2 value means a second point whose value is 0 is passed over too.
             If Not (AylikSuKutlesiParametreleri(A, 4) = 0) Then   '1 kaydinda 5. eleman 0 olacagi icin arama donuyor
-                Return CDbl(AylikSuKutlesiParametreleri(A, 2))
+                Return AylikSuKutlesiParametreleri(A, 2)
             End If
         Next
         Return -1000
@@ -459,7 +459,7 @@ Partial Public Class Yogusma
         Dim A As Int32 = 0
         For A = 0 To 11
             If Not (AylikSuKutlesiParametreleri(A, 3) = 0) Then
-                Return CDbl(AylikSuKutlesiParametreleri(A, 1))
+                Return AylikSuKutlesiParametreleri(A, 1)
             End If
         Next
 

@@ -369,9 +369,9 @@ Partial Public Class Yogusma
     Sub TdDegerleriYaz()
 
 
-        ' The region number is converted before the lookup. NemDegerleriYaz passes BolgeNo without
-        ' converting it.
-        Dim BolgeId As Integer = BolgeGetir(BolgeNo)
+        ' The district ID is converted to its region before the lookup. NemDegerleriYaz passes IlceID
+        ' as it is.
+        Dim BolgeId As Integer = BolgeGetir(IlceID)
 
         dtTdYogusma.Rows.Clear()
         dtTdYogusma = YogusmaTdGetir(BolgeId)
@@ -420,7 +420,7 @@ Partial Public Class Yogusma
         dtTdYogusma.Rows.Clear()
 
         Try
-            dtTdYogusma = AylikNemOraniGetir(BolgeNo)
+            dtTdYogusma = AylikNemOraniGetir(IlceID)
             For Each dr As DataRow In dtTdYogusma.Rows
                 ' The stored value is divided by 100 for display, so 65 is shown as 0.65.
                 lblNem1.Text = dr.Item("Ocak") / 100

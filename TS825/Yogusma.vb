@@ -5,26 +5,26 @@ Partial Public Class Yogusma
     ''' The default holds four values separated by "|". The property stores and returns any string
     ''' as given, without checking the field count or format.
     ''' </summary>
-    Dim _YogusmaSabiti As String = "20|10|100|100"
+    Dim _YogusmaDegerleri As String = "20|10|100|100"
     Public Property YogusmaDegerleri() As String
         Get
-            Return _YogusmaSabiti
+            Return _YogusmaDegerleri
         End Get
         Set(ByVal Value As String)
-            _YogusmaSabiti = Value
+            _YogusmaDegerleri = Value
         End Set
     End Property
 
     ''' <summary>
     ''' Unlike the index properties, this has no explicit default, so it reads 0 until set.
     ''' </summary>
-    Private _BolgeIDs As Integer
-    Public Property BolgeNo() As Integer
+    Private _IlceID As Integer
+    Public Property IlceID() As Integer
         Get
-            Return _BolgeIDs
+            Return _IlceID
         End Get
         Set(ByVal Value As Integer)
-            _BolgeIDs = Value
+            _IlceID = Value
         End Set
     End Property
 

@@ -53,7 +53,7 @@ Public Class YogusmaTests
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
         Try
             Using frm As New Yogusma
-                frm.BolgeNo = 13
+                frm.IlceID = 13
                 frm.YogusmaTi = 20
                 frm.YogusmaDegerleri = "20|65|2337|1519"
                 Dim dt As New DataTable("Duvar1")
