@@ -87,7 +87,7 @@ Public Class Amortisman
     Public Sub SETOPENFORM()
 
     End Sub
-    Public Sub Logon()
+    Public Sub YakitMiktariHesapla()
         ' Thousand-separator dots are removed and the decimal comma stays, so "1.234,5" is
         ' passed as "1234,5". A negative saving keeps its sign.
         txtmy.Text = Format(CDbl(Myhesapla(NKDegeri, HUDegeri, Replace(txtDQ.Text, ".", ""))), "+0.###;-0.###")
@@ -95,8 +95,8 @@ Public Class Amortisman
     End Sub
     Private Sub Amortisman_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
         IK_TNM.TanimFonksiyonlari.SetFormPosition(Me)
-        ' Setting these texts fires their TextChanged handlers, which refresh txtDQ. Logon must
-        ' run after both so it reads the updated difference.
+        ' Setting these texts fires their TextChanged handlers, which refresh txtDQ.
+        ' YakitMiktariHesapla must run after both so it reads the updated difference.
         txtQyalitimli.Text = Format(QYli, "#,###.##")
         ' A nonzero _QRDB2 replaces QYsiz as the uninsulated demand, and the note changes to cite
         ' the window U value.
@@ -107,7 +107,7 @@ Public Class Amortisman
             txtQyalitimsiz.Text = Format(_QRDB2, "#,###.##")
             lblNot.Text = "Yalıtımsız durumdaki pencerenin U değeri " & _UP & " W/m²K olarak alınmıştır."
         End If
-        Call Logon()
+        Call YakitMiktariHesapla()
         ' The report stays hidden until Raporla rebuilds it from the current values.
         CryRpViewer.Visible = False
     End Sub
@@ -143,7 +143,6 @@ Public Class Amortisman
     Public Shared Function fixDeger(ByVal d As Double) As Double
         Dim x As Integer
         Dim s As String
-        Dim t As String
         If d <> 0 Then
             s = CStr(d)
             x = InStr(s, ",")
@@ -153,11 +152,8 @@ Public Class Amortisman
                 If Len(s) - x > 3 Then
                     s = Mid(s, 1, x + 3)
                 End If
-            Else
-                s = s
             End If
-            t = s
-            Return CDbl(t)
+            Return CDbl(s)
         Else
             Return 0
         End If
@@ -201,7 +197,7 @@ Public Class Amortisman
         Dim Yalitim As Double
         Dim Enf As String
         ' Inflation is stored as a percent (12) and used as a rate (0.12). At zero inflation Enf
-        ' is zero and Net below becomes 0/0, giving NaN.
+        ' is zero and ToplamTasarruf below becomes 0/0, giving NaN.
         Enf = EnflasyonDegeri / 100
         ' Clearing first keeps repeated report clicks from appending a second ten-year block.
         dtGrafik.Rows.Clear()
@@ -212,15 +208,15 @@ Public Class Amortisman
         Yalitim = Val(Replace(txtMYalitim.Text, ".", ""))
 
         For I As Integer = 0 To 9
-            Dim Ciro As Double
-            Dim Net As Double
+            Dim YalitimMaliyeti As Double
+            Dim ToplamTasarruf As Double
             ' Insulation cost for year I, grown by inflation. With cost 1000 and 12%, year 1 is
             ' 1120.
-            Ciro = Yalitim * ((1 + Enf) ^ I)
+            YalitimMaliyeti = Yalitim * ((1 + Enf) ^ I)
             ' Cumulative savings: a geometric sum of yearly savings that each grow by inflation.
             ' With 12%, year 0 is 1× Tasarruf and year 1 is 2.12× Tasarruf.
-            Net = Tasarruf * (((1 + Enf) ^ (I + 1)) - 1) / Enf
-            GrafikVerileriKaydet(I, Ciro, Net)
+            ToplamTasarruf = Tasarruf * (((1 + Enf) ^ (I + 1)) - 1) / Enf
+            GrafikVerileriKaydet(I, YalitimMaliyeti, ToplamTasarruf)
         Next
     End Sub
     Private Sub txtMYalitim_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMYalitim.KeyPress
@@ -240,24 +236,24 @@ Public Class Amortisman
         End Select
     End Sub
     Public Function CheckBasamak(ByVal s As String)
-        Dim basamak As String
         Dim ondalik As String
+        Dim binlikler As String
         ' Existing dots are dropped first, so regrouping already-grouped text gives the same
         ' result: "1234567,5" becomes "1.234.567,5".
         s = Replace(s, ".", "")
         Dim b As Integer = InStr(s, ",")
         If b <> 0 Then
-            basamak = Microsoft.VisualBasic.Right(s, Len(s) - (b - 1))
+            ondalik = Microsoft.VisualBasic.Right(s, Len(s) - (b - 1))
             s = Microsoft.VisualBasic.Mid(s, 1, b - 1)
         Else
-            basamak = ""
+            ondalik = ""
         End If
-        ondalik = ""
+        binlikler = ""
         While Len(s) > 3
-            ondalik = "." & Microsoft.VisualBasic.Right(s, 3) & ondalik
+            binlikler = "." & Microsoft.VisualBasic.Right(s, 3) & binlikler
             s = Microsoft.VisualBasic.Mid(s, 1, Len(s) - 3)
         End While
-        Return s & ondalik & basamak
+        Return s & binlikler & ondalik
     End Function
     Private Sub txtMYalitim_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMYalitim.KeyUp
         txtMYalitim.Text = CheckBasamak(txtMYalitim.Text)

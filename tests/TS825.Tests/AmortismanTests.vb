@@ -36,12 +36,12 @@ Public Class AmortismanTests
     End Sub
 
     <Fact>
-    Public Sub Logon_TakesTheGroupedDifferenceUnderTurkishCulture_ALossStaysNegative()
+    Public Sub YakitMiktariHesapla_TakesTheGroupedDifferenceUnderTurkishCulture_ALossStaysNegative()
         ' "-1.234,5" kWh (a building worse than the uninsulated one) over 1 x 1 is -1234,5 of
         ' fuel, not 12345 or +1234,5, and at 1 YTL it costs 1.235 YTL a year.
         Dim frm As New Global.TS825.Amortisman With {.NKDegeri = 1, .HUDegeri = 1, .BirimFiyatDegeri = 1}
         Bul(frm, "txtDQ").Text = "-1.234,5"
-        frm.Logon()
+        frm.YakitMiktariHesapla()
         Assert.Equal("-1234,5", Bul(frm, "txtmy").Text)
         Assert.Equal("-1.235", Bul(frm, "txtToplamFiyat").Text)
     End Sub
