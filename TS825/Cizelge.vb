@@ -138,7 +138,7 @@ Public Class Cizelge
     Function EtiketKes(ByVal str As String) As String
         ' fonksiyonun yaptigi sey etiketi kesmek->son noktaya kadar olan kismi almak
         'örnek 4.2 4
-        Dim temp123 As String = ""
+        Dim KesilmisEtiket As String = ""
         Dim i As Integer
         Dim Tmp() As String
 
@@ -152,10 +152,10 @@ Public Class Cizelge
             Return Tmp(i)
         Else
             For i = 0 To UBound(Tmp) - 1
-                temp123 = temp123 & Tmp(i) & "."
+                KesilmisEtiket = KesilmisEtiket & Tmp(i) & "."
             Next
             ' Drops the trailing dot that the loop above appends after every kept segment.
-            EtiketKes = Mid(temp123, 1, Len(temp123) - 1)
+            EtiketKes = Mid(KesilmisEtiket, 1, Len(KesilmisEtiket) - 1)
 
         End If
 
@@ -233,7 +233,7 @@ Public Class Cizelge
     ''' </summary>
     Sub DosyalariDuzenle()
 
-        Dim i, j, MaxSay, BasY, Sayac, YukY, k As Integer
+        Dim i, j, ResimBoyu, BasY, Sayac, YukY, k As Integer
         Dim DikeyPath, YatayPath As String
         ' BasY is the Top of the next panel. Starting at 40 leaves room for Label1, which is
         ' docked at the top and 38 pixels high. Sayac counts panels placed so far, starting at 1,
@@ -242,7 +242,7 @@ Public Class Cizelge
         BasY = 40
         k = 0
         Sayac = 1
-        MaxSay = 0
+        ResimBoyu = 0
         YukY = 16
 
 
@@ -292,7 +292,7 @@ Public Class Cizelge
                 ' The image number comes from the text before the first space of column 2. For
                 ' example, "4.1 1" gives key "4.1", image number 3 and width 15. The same lookup
                 ' is done again below to build the file name.
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
 
                 'resim ve etiket yerleştirme işlemi
                 ' FirstData=1.1 1
@@ -304,12 +304,12 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl1.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Left = 16
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = ResimBoyu
 
                     ' Each next picture starts one pixel before the previous one ends, so
                     ' neighbours overlap by 1 pixel. With widths 15 then 50, Img1 covers 16 to 30,
                     ' Img2 starts at 30, and the next picture starts at 79.
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 1 Then
 
@@ -317,27 +317,27 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl2.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 2 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl3.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 3 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl4.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 4 Then
@@ -345,26 +345,26 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl5.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 5 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl6.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 6 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl7.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 7 Then
@@ -372,17 +372,17 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl8.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 8 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl9.Text = dsDuvarDisHavayaAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 End If
 
             Next
@@ -467,7 +467,7 @@ Public Class Cizelge
 
             For j = 0 To dsDuvarIstIcOrtamCiz.Tables(i).Rows.Count - 1  ' 0 dan başla her bir satır alanı gez her bir satır bir resim olacak
 
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
 
 
                 'resim ve etiket yerleştirme işlemi
@@ -480,9 +480,9 @@ Public Class Cizelge
                     ' YukY is 16 here after the reset, giving the same left edge as the fixed 16
                     ' in the first section.
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 1 Then
 
@@ -490,18 +490,18 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl2.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 2 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl3.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 3 Then
 
@@ -509,9 +509,9 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl4.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 4 Then
@@ -520,18 +520,18 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl5.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 5 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl6.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 6 Then
 
@@ -539,8 +539,8 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl7.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 7 Then
@@ -548,18 +548,18 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl8.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 8 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl9.Text = dsDuvarIstIcOrtamCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = ResimBoyu
 
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 End If
 
             Next
@@ -636,7 +636,7 @@ Public Class Cizelge
 
             For j = 0 To dsDuvarTopragaTemasEdenCiz.Tables(i).Rows.Count - 1  ' 0 dan başla her bir satır alanı gez her bir satır bir resim olacak
 
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 'resim ve etiket yerleştirme işlemi
                 ' FirstData=1.1 1
                 If j = 0 Then
@@ -644,29 +644,29 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl1.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img1.Width = ResimBoyu
 
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 1 Then
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl2.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img2.Width = ResimBoyu
 
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 2 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl3.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img3.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 3 Then
 
@@ -674,9 +674,9 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl4.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img4.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 4 Then
@@ -685,17 +685,17 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl5.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img5.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 5 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl6.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img6.Width = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 6 Then
 
@@ -703,9 +703,9 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl7.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img7.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
 
                 ElseIf j = 7 Then
@@ -713,18 +713,18 @@ Public Class Cizelge
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl8.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img8.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf j = 8 Then
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Image = Image.FromFile(DikeyPath & ResimIndeksGetir(Split(dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).lbl9.Text = dsDuvarTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Left = YukY
-                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = MaxSay
+                    DuvarUsrCnt(UBound(DuvarUsrCnt)).Img9.Width = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 End If
             Next
 
@@ -797,69 +797,69 @@ Public Class Cizelge
             ' the first row's text.
             k = 0
             For j = dsTavanUzeriAcikCiz.Tables(i).Rows.Count - 1 To 0 Step -1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
 
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
 
-                    YukY = YukY + MaxSay - 1
+                    YukY = YukY + ResimBoyu - 1
                 End If
                 k = k + 1
                 ' Stops after nine slots, since only Img1 to Img9 exist. A table with more rows
@@ -933,61 +933,61 @@ Public Class Cizelge
             k = 0
 
             For j = dsTavanCatiliKullanilanCiz.Tables(i).Rows.Count - 1 To 0 Step -1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 End If
 
                 k = k + 1
@@ -1058,61 +1058,61 @@ Public Class Cizelge
             k = 0
 
             For j = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows.Count - 1 To 0 Step -1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 End If
                 k = k + 1
                 If k > 8 Then
@@ -1182,70 +1182,70 @@ Public Class Cizelge
 
             ' Rows from the tenth on match no branch and are skipped. There is no k counter here.
             For j = 0 To dsTabanTopragaTemasEdenCiz.Tables(i).Rows.Count - 1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If j = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTabanTopragaTemasEdenCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 End If
             Next
             YukY = 230
@@ -1304,70 +1304,70 @@ Public Class Cizelge
                 Sayac = Sayac + 1
             End If
             For j = 0 To dsTabanIstIcOrtCiz.Tables(i).Rows.Count - 1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If j = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTabanIstIcOrtCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 End If
             Next
             YukY = 230
@@ -1428,70 +1428,70 @@ Public Class Cizelge
                 Sayac = Sayac + 1
             End If
             For j = 0 To dsTabanAcikGecitUzeriCiz.Tables(i).Rows.Count - 1
-                MaxSay = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
+                ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If j = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 ElseIf j = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
                     TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTabanAcikGecitUzeriCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
-                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = MaxSay
-                    YukY = YukY + MaxSay - 1
+                    TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
+                    YukY = YukY + ResimBoyu - 1
                 End If
             Next
             YukY = 230
@@ -1634,21 +1634,21 @@ Public Class Cizelge
 
         'calculate the amount of the form hidden by the borders and title bar
 
-        Dim borderWidth As Integer = Me.Width - Me.ClientRectangle.Width
+        Dim widthDiff As Integer = Me.Width - Me.ClientRectangle.Width
 
         ' This difference covers the title bar plus the top and bottom borders. borderX assumes
         ' both side borders are equal, and borderY assumes the bottom border equals a side border,
         ' which leaves the title bar plus the top border. For example, a 850×542 window with an
         ' 842×512 client area gives borderX 4 and borderY 26.
-        Dim titleBarHeight As Integer = Me.Height - Me.ClientRectangle.Height
-        Dim borderX As Integer = borderWidth \ 2
-        Dim borderY As Integer = titleBarHeight - borderX
+        Dim heightDiff As Integer = Me.Height - Me.ClientRectangle.Height
+        Dim borderX As Integer = widthDiff \ 2
+        Dim borderY As Integer = heightDiff - borderX
 
         ' Copies a window-sized block. The negative source offsets put the client area's origin at
         ' (borderX, borderY) in the bitmap, where it sits inside the window. &HCC0020 is SRCCOPY,
         ' a plain pixel copy.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + borderWidth, _
-          Me.ClientRectangle.Height + titleBarHeight, _
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + widthDiff, _
+          Me.ClientRectangle.Height + heightDiff, _
           dc1, _
           -borderX, -borderY, _
           &HCC0020)

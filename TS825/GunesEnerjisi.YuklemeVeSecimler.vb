@@ -142,7 +142,7 @@ Partial Public Class GunesEnerjisi
     ''' </summary>
     Public Function ConvertNumber(ByVal val As String) As String
         If Not (val.IndexOf(",")).Equals(-1) Then
-            ConvertNumber = Replace(val.ToString, ",", ".")
+            ConvertNumber = Replace(val, ",", ".")
         Else
             ConvertNumber = val
         End If
@@ -406,11 +406,7 @@ Partial Public Class GunesEnerjisi
     End Sub
 
 
-    ''' <summary>
-    ''' Despite the RAy in its name, this handles rdbKuzeyDoguG075 and writes the g value into
-    ''' txtGKuzeyDogu, not an R value.
-    ''' </summary>
-    Private Sub rdbKuzeyDoguRAy075_CheckedChanged_1(ByVal sender As System.Object, _
+    Private Sub rdbKuzeyDoguG075_CheckedChanged_1(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles rdbKuzeyDoguG075.CheckedChanged
         txtGKuzeyDogu.Text = 0.75
     End Sub

@@ -437,7 +437,7 @@ Public Class Kapi
 
         ' Only digits, Backspace, Enter and a single comma (code 44) get through.
         Select Case intKeyAscii
-            Case 48 To 57, 8, 13 'Sayılar, BackSpace ve Enter Tuşu
+            Case 48 To 57, Keys.Back, Keys.Enter 'Sayılar, BackSpace ve Enter Tuşu
                 e.Handled = False
             Case 44
                 ' InStr returns 0 when no comma is found, and False compares equal to 0, so only
@@ -471,7 +471,7 @@ Public Class Kapi
             intKeyAscii = Asc(e.KeyChar)
 
             Select Case intKeyAscii
-                Case 48 To 57, 8, 13 'Sayılar, BackSpace ve Enter Tuşu
+                Case 48 To 57, Keys.Back, Keys.Enter 'Sayılar, BackSpace ve Enter Tuşu
                     e.Handled = False
                 Case 44
                     If InStr(txtUDegeri.Text, ",") = False Then

@@ -82,7 +82,7 @@ Public Class OdaYuksekligi
     Private Sub txtSayi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVBrut.KeyPress, txtNh.KeyPress
         ' Digits, backspace and one comma as the decimal separator.
         Select Case Asc(e.KeyChar)
-            Case 48 To 57, 8
+            Case 48 To 57, Keys.Back
                 e.Handled = False
             Case 44
                 e.Handled = InStr(CType(sender, TextBox).Text, ",") > 0

@@ -48,7 +48,7 @@ Public Class Pencere
         Me.UpdateStyles()
     End Sub
     Private Sub PencereBilgileri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lwPencereDoldur()
+        PencereTablosuDoldur()
         DataTableOlustur(False)
         ' Navigation and delete buttons are enabled from the table count of the chosen set.
         Dim ds As DataSet = IIf(pncdugumIndex = 0, dsPencere, dsIstPencere)
@@ -135,7 +135,7 @@ Public Class Pencere
             dcU = Nothing
         End If
     End Sub
-    Sub lwPencereDoldur()
+    Sub PencereTablosuDoldur()
         Dim dtDatas As DataTable
         dtDatas = IK_TNM.TanimFonksiyonlari.PencereUDegerleri()
 
@@ -149,7 +149,7 @@ Public Class Pencere
         dg.DataSource = dtDatas.DefaultView
     End Sub
 
-    Sub lwDoubleClick(ByVal SatirNo As Integer, ByVal SutunNo As Integer)
+    Sub HucreSec(ByVal SatirNo As Integer, ByVal SutunNo As Integer)
         Dim tag As Integer
         ' The area must be typed before a cell is chosen, because the picked U value is stored
         ' together with the area at once.
@@ -510,15 +510,13 @@ Public Class Pencere
     ''' </summary>
     Private Sub txtAlan_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAlan.KeyPress
         Dim KeyAscii As Integer = Asc(e.KeyChar)
-        Dim Sonuc As Integer
 
         Select Case KeyAscii
-            Case 8, 13, 48 To 57
+            Case Keys.Back, Keys.Enter, 48 To 57
                 e.Handled = False
             Case 44
                 ' A second comma is rejected when the text already contains one.
-                Sonuc = InStr(txtAlan.Text, ",", CompareMethod.Binary)
-                If Sonuc = 0 Then e.Handled = False Else e.Handled = True
+                If InStr(txtAlan.Text, ",", CompareMethod.Binary) = 0 Then e.Handled = False Else e.Handled = True
 
                 Exit Sub
             Case Else
@@ -539,7 +537,7 @@ Public Class Pencere
     Private Sub dg_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg.CurrentCellChanged
         ' Column 0 holds the glazing type name, not a U value, so selecting it does nothing.
         If dg.CurrentCell.ColumnNumber > 0 Then
-            Call lwDoubleClick(dg.CurrentCell.RowNumber, dg.CurrentCell.ColumnNumber)
+            Call HucreSec(dg.CurrentCell.RowNumber, dg.CurrentCell.ColumnNumber)
         End If
     End Sub
 

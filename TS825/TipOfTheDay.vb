@@ -16,12 +16,10 @@ Public Class TipOfTheDay
 
     Dim offset As Integer
 
-    Private Function NextTip(ByVal FT As Boolean) As String
+    Private Function NextTip(ByVal IleriMi As Boolean) As String
         'returns the next tip
-        If FT = True Then
-            Dim intOffset As Integer
-            intOffset = CInt(GetSetting("TipOfTheDay", "Parameters", "NextOffset", "1"))
-            offset = intOffset
+        If IleriMi = True Then
+            offset = CInt(GetSetting("TipOfTheDay", "Parameters", "NextOffset", "1"))
             NextTip = TipAtOffset(offset)
             ' A blank line falls back to TipAtOffset(1), which is the second line when the file
             ' has more than one.

@@ -11,7 +11,7 @@ Public Class SaveFile
     ''' Grid contents are kept as a DataTable, while every other table-shaped value in this class is
     ''' a DataSet. Code that handles the DataSet properties generically will not cover this one.
     ''' </summary>
-    Private _dtCopyProduct As DataTable
+    Private _MlzGridCopy As DataTable
     ''' <summary>
     ''' Reading never returns Nothing: an empty DataTable is created on the first read, and a fresh
     ''' empty one is created on the next read after Nothing is assigned. The setter keeps the
@@ -20,16 +20,16 @@ Public Class SaveFile
     ''' </summary>
     Public Property MlzGridCopy() As DataTable
         Get
-            If _dtCopyProduct Is Nothing Then _dtCopyProduct = New DataTable
-            Return _dtCopyProduct
+            If _MlzGridCopy Is Nothing Then _MlzGridCopy = New DataTable
+            Return _MlzGridCopy
         End Get
         Set(ByVal Value As DataTable)
             Try
-                If _dtCopyProduct Is Nothing Then _dtCopyProduct = New DataTable
-                _dtCopyProduct = Value
+                If _MlzGridCopy Is Nothing Then _MlzGridCopy = New DataTable
+                _MlzGridCopy = Value
             Catch ex As Exception
-                _dtCopyProduct = New DataTable
-                _dtCopyProduct = Value
+                _MlzGridCopy = New DataTable
+                _MlzGridCopy = Value
             End Try
         End Set
     End Property

@@ -15,7 +15,7 @@ Public Class PencereKapiTests
         Dim frm As New Pencere
         Yukle(frm)
         Bul(frm, "txtAlan").Text = "2"
-        frm.lwDoubleClick(0, 3)
+        frm.HucreSec(0, 3)
         Return frm
     End Function
 
@@ -28,7 +28,7 @@ Public Class PencereKapiTests
         Dim p As Pencere = ana.MdiChildren.Last()
         Yukle(p)
         Bul(p, "txtAlan").Text = "2"
-        p.lwDoubleClick(0, 3)
+        p.HucreSec(0, 3)
         With p.dsPencere.Tables("Dış Pencere1").Rows(0)
             Assert.Equal(New Object() {2.0, CDbl(CType(Bul(p, "dg"), DataGrid)(0, 3)), 3}, New Object() {.Item("A"), .Item("U"), .Item("Sutun")})
         End With
@@ -80,7 +80,7 @@ Public Class PencereKapiTests
                     If Alan <> "3" Then Cagir(frm, "btnEkle_Click", Nothing, EventArgs.Empty)
                     Bul(frm, "txtAlan").Text = Alan
                     If Alan = "2" Then
-                        frm.lwDoubleClick(0, 3)
+                        frm.HucreSec(0, 3)
                     Else
                         Bul(frm, "txtUDegeri").Text = "1,8"
                         Cagir(frm, "txtUDegeri_Leave", Nothing, EventArgs.Empty)
@@ -101,7 +101,7 @@ Public Class PencereKapiTests
         Using frm As Pencere = PencereAc()
             Cagir(frm, "btnEkle_Click", Nothing, EventArgs.Empty)
             Bul(frm, "txtAlan").Text = "2"
-            frm.lwDoubleClick(1, 3)
+            frm.HucreSec(1, 3)
             Bul(frm, "txtAlan").Text = "2,5"
             Cagir(frm, "txtAlan_Leave", Nothing, EventArgs.Empty)
             Assert.Equal(New Object() {2.5, CDbl(CType(Bul(frm, "dg"), DataGrid)(1, 3)), 1, "Dış Pencere2", 1, 3}, frm.dsPencere.Tables(1).Rows(0).ItemArray)
