@@ -50,8 +50,6 @@ namespace Valtevan.DBI
 				objDataAdapter = new OleDbDataAdapter();
 				objDataAdapter.SelectCommand = objCmd;
 				objDataAdapter.Fill(objDataSet);
-
-				objConn.Close();
 			}
 			catch(Exception e)
 			{
@@ -86,7 +84,6 @@ namespace Valtevan.DBI
 				}
 
 				objCmd.ExecuteNonQuery();
-				objConn.Close();
 			}
 			catch(Exception e)
 			{
@@ -125,7 +122,6 @@ namespace Valtevan.DBI
 				}
 
 				objReturn = objCmd.ExecuteScalar();
-				objConn.Close();
 			}
 			catch(Exception e)
 			{
