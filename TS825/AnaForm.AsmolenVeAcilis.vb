@@ -373,9 +373,12 @@ Partial Public Class AnaForm
             Thread.Sleep(500)
         End While
         SplashScreen.SplashScreen.CloseForm()
-        Me.Opacity = 1
-        Me.Activate()
-        Me.WindowState = FormWindowState.Maximized
+        ' The main window belongs to the UI thread, so it is shown and maximized there.
+        Me.Invoke(New MethodInvoker(Sub()
+                                        Me.Opacity = 1
+                                        Me.Activate()
+                                        Me.WindowState = FormWindowState.Maximized
+                                    End Sub))
         Thread.Sleep(100)
 
         ' Reads the saved setting with a default of "1", so the tip dialog shows unless the
