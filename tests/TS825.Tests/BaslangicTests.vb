@@ -6,14 +6,21 @@ Imports TS825
 Public Class BaslangicTests
 
     ' Starts AnaForm as the program does, with the tip of the day switched off so that no modal
-    ' window stays open; waits for the splash thread, which polls every 500 ms. A project file given
-    ' is opened as the command line opens it.
+    ' window stays open. A project file given is opened as the command line opens it. Messages are
+    ' pumped until the splash thread has shown the window (Opacity 1) and, two seconds on, has read
+    ' the setting: that thread waits on this one, and on a slow start it would otherwise outlive
+    ' the test run.
     Friend Shared Function Baslat(Optional ByVal Proje As String = "") As AnaForm
         Dim Eski As String = GetSetting("SOLRAREX", "TipOfTheDay", "Deger", "1")
         SaveSetting("SOLRAREX", "TipOfTheDay", "Deger", "0")
         Dim frm As New AnaForm With {.OpenFileName = Proje}
         frm.Show()
-        For i As Integer = 1 To 15
+        Dim Bitis As Date = Date.Now.AddSeconds(60)
+        While frm.Opacity < 1 AndAlso Date.Now < Bitis
+            Application.DoEvents()
+            Thread.Sleep(100)
+        End While
+        For i As Integer = 1 To 20
             Application.DoEvents()
             Thread.Sleep(100)
         Next

@@ -206,6 +206,8 @@ Public Class MalzemeTests
                                                                             Tikla(frm, "PictureBox1")
                                                                             DipNot.PerformClick()
                                                                         End Sub)
+        ' The two viewers run side by side, so either may write first.
+        Array.Sort(Verilenler)
         Dim Klasor As String = IK_TNM.TanimFonksiyonlari.AppPath()
         Assert.Equal({Klasor & "Help/SolrarexAsm.pdf", Klasor & "TipOfDay/DIPNOTLAR.pdf"}, Verilenler)
     End Sub
