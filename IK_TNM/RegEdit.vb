@@ -50,8 +50,9 @@ Public Class RegEdit
             ' The assigned Value is ignored. The setter writes the open command only when
             ' HKCU\Software\Classes\Applications\TS825.exe already exists; otherwise nothing is
             ' written.
-            Dim Ts825 As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Classes", True).OpenSubKey("Applications", True).OpenSubKey("TS825.exe", True)
+            Dim Ts825 As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Classes\Applications\TS825.exe", True)
             If Not (Ts825 Is Nothing) Then
+                Ts825.Close()
                 'efendim burada ben classes deki applications klasörünün altını doldurmaya çalışacağım
                 'HKEY_CURRENT_USER\Software\Classes\Applications\TS825.exe
                 If regKey Is Nothing Then                                  'Does not exist:
@@ -63,31 +64,35 @@ Public Class RegEdit
 
                 ' Any exception is swallowed, so the caller cannot tell whether the command was
                 ' written. Subkeys created before the failure remain.
+                Dim appNameSubKey As RegistryKey = Nothing
+                Dim shellsubKey As RegistryKey = Nothing
+                Dim opensubKey As RegistryKey = Nothing
+                Dim commandsubKey As RegistryKey = Nothing
                 Try
-                    regKey.CreateSubKey("TS825.exe")
+                    regKey.CreateSubKey("TS825.exe").Close()
 
-                    Dim appNameSubKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Classes", True).OpenSubKey("Applications", True).OpenSubKey("TS825.exe", True)
-                    appNameSubKey.CreateSubKey("shell")
+                    appNameSubKey = Registry.CurrentUser.OpenSubKey("Software\Classes\Applications\TS825.exe", True)
+                    appNameSubKey.CreateSubKey("shell").Close()
 
-                    Dim shellsubKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Classes", True).OpenSubKey("Applications", True).OpenSubKey("TS825.exe", True).OpenSubKey("shell", True)
-                    shellsubKey.CreateSubKey("open")
+                    shellsubKey = Registry.CurrentUser.OpenSubKey("Software\Classes\Applications\TS825.exe\shell", True)
+                    shellsubKey.CreateSubKey("open").Close()
 
-                    Dim opensubKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Classes", True).OpenSubKey("Applications", True).OpenSubKey("TS825.exe", True).OpenSubKey("shell", True).OpenSubKey("open", True)
-                    opensubKey.CreateSubKey("command")
+                    opensubKey = Registry.CurrentUser.OpenSubKey("Software\Classes\Applications\TS825.exe\shell\open", True)
+                    opensubKey.CreateSubKey("command").Close()
 
-                    Dim commandsubKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Classes", True).OpenSubKey("Applications", True).OpenSubKey("TS825.exe", True).OpenSubKey("shell", True).OpenSubKey("open", True).OpenSubKey("command", True)
+                    commandsubKey = Registry.CurrentUser.OpenSubKey("Software\Classes\Applications\TS825.exe\shell\open\command", True)
                     ' The shell replaces %1 with the path of the opened file. No separator is
                     ' added, so this relies on AppPath() ending with one.
                     commandsubKey.SetValue("", TanimFonksiyonlari.AppPath() & "TS825.exe %1")
 
-                    appNameSubKey.Close()
-                    regKey.Close()
-                    shellsubKey.Close()
-                    opensubKey.Close()
-                    commandsubKey.Close()
-
                 Catch ex As Exception
 
+                Finally
+                    If appNameSubKey IsNot Nothing Then appNameSubKey.Close()
+                    If regKey IsNot Nothing Then regKey.Close()
+                    If shellsubKey IsNot Nothing Then shellsubKey.Close()
+                    If opensubKey IsNot Nothing Then opensubKey.Close()
+                    If commandsubKey IsNot Nothing Then commandsubKey.Close()
                 End Try
             End If
 
@@ -121,8 +126,11 @@ Public Class RegEdit
     Public Sub SetDefaultIcon(ByVal FileType As String, ByVal Icon As String)
         Dim RootKey As RegistryKey = Registry.ClassesRoot
         Dim subkey As RegistryKey
-        subkey = RootKey.OpenSubKey(FileType)
-        subkey.SetValue("DefaultIcon", Icon)
+        subkey = RootKey.OpenSubKey(FileType, True)
+        If subkey IsNot Nothing Then
+            subkey.SetValue("DefaultIcon", Icon)
+            subkey.Close()
+        End If
     End Sub
     Public Sub SetFileType(ByVal extension As String, ByVal FileType As String)
         Dim RegK As RegistryKey = Registry.ClassesRoot
@@ -131,6 +139,7 @@ Public Class RegEdit
             ' The default value of the extension key maps the extension to FileType. Errors are
             ' swallowed.
             RegKe.SetValue("", FileType)
+            RegKe.Close()
         Catch ex As Exception
         End Try
     End Sub
