@@ -427,7 +427,7 @@ Public Class TanimFonksiyonlari
                 ' dropped. So 5,128698 looks at the 6 and gives 5,129, while 5,12849 gives 5,128.
                 If CInt(virgulden_sonra_4_Basamak) >= 5 Then
                     ' A 9 carries left through the tens and hundreds digits. When all three are 9
-                    ' the integer part goes up by one, so 2,9996 becomes 3,000.
+                    ' the integer part moves one away from zero, so 2,9996 becomes 3,000.
                     If birler = "9" Then 'Eğer 9 sa
                         birler = "0"
                         If [on] = "9" Then
@@ -436,7 +436,11 @@ Public Class TanimFonksiyonlari
                                 yuz = 0
                                 ' tam is text here. Adding 1 makes VB convert it to a number and
                                 ' back to text, so "2" becomes "3".
-                                tam = tam + 1
+                                If Left(tam, 1) = "-" Then
+                                    tam = tam - 1
+                                Else
+                                    tam = tam + 1
+                                End If
                             Else
                                 yuz = yuz + 1
                             End If
@@ -480,7 +484,7 @@ Public Class TanimFonksiyonlari
                         birler = "0"
                         ' When the integer part is negative the carry moves away from zero, so
                         ' -3,96 becomes -4,0.
-                        If CDbl(tam) < 0 Then
+                        If Left(tam, 1) = "-" Then
                             tam = tam - 1
                         Else
                             tam = tam + 1
@@ -573,7 +577,7 @@ Public Class TanimFonksiyonlari
     Public Shared Function OzgulIsiGuncelle(ByVal projeId As Integer, ByVal BinaTipiID As Integer, ByVal Netoda As Integer, ByVal Havalandirmatipi As Integer, ByVal Atoplam As Integer, ByVal VBrut As Integer, ByVal AV As Integer, ByVal Ti As Integer, ByVal hi As Integer, ByVal nh As Integer, ByVal hn As Integer, ByVal h As Integer, ByVal q As Integer)
         Dim str As String = IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir()
 
-        OleDBHelper.ExecuteNonQuery(str, "update Ozgulform set BinaTipiID=" & BinaTipiID & ",NetodaB=" & Netoda & ",HavalandirmatipiD=" & Havalandirmatipi & ",Atoplam=" & Atoplam & ",VBrut=" & VBrut & ",AV=" & AV & ",Ti=" & Ti & ",hi=" & hi & ",nh=" & nh & ",hn=" & hn & ",h=" & h & ",q=" & q & " where projeId=" & projeId & " ) ")
+        OleDBHelper.ExecuteNonQuery(str, "update Ozgulform set BinaTipiID=" & BinaTipiID & ",NetodaB=" & Netoda & ",HavalandirmatipiD=" & Havalandirmatipi & ",Atoplam=" & Atoplam & ",VBrut=" & VBrut & ",AV=" & AV & ",Ti=" & Ti & ",hi=" & hi & ",nh=" & nh & ",hh=" & hn & ",h=" & h & ",q=" & q & " where projeId=" & projeId)
 
 
     End Function
@@ -587,18 +591,17 @@ Public Class TanimFonksiyonlari
     Public Shared Function ProjeBilgileriGuncelle(ByVal ProjeID As Integer, ByVal BinaSahibiAdi As String, ByVal BinaUseAmac As String, ByVal BinaKatAdedi As String, ByVal ProjeYapanAdi As String, ByVal ProjeYapanUnvanId As Integer, ByVal ProjeYapanSicilNo As String, ByVal ProjeYapanKurumId As Integer, ByVal ArsaIlId As Integer, ByVal ArsaIlceId As Integer, ByVal ArsaMah As String, ByVal ArsaSokak As String, ByVal ArsaPafta As String, ByVal ArsaAda As String, ByVal ArsaParsel As String, ByVal Imza As String)
 
 
-        OleDBHelper.ExecuteNonQuery(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "delete projeBilgileri where projeId=" & ProjeID)
         Dim str As String = IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir()
 
         OleDBHelper.ExecuteNonQuery(str, "update projeBilgileri  set BinaSahibiAdi='" & Replace(BinaSahibiAdi, "'", "''") & "',BinaUseAmac='" & Replace(BinaUseAmac, "'", "''") & _
                                     "',BinaKatAdedi='" & Replace(BinaKatAdedi, "'", "''") & "',ProjeYapanAdi='" & Replace(ProjeYapanAdi, "'", "''") & "',ProjeYapanUnvanId=" & ProjeYapanUnvanId & ",ProjeYapanSicilNo='" & Replace(ProjeYapanSicilNo, "'", "''") & "',ProjeYapanKurumId=" & ProjeYapanKurumId & "," & _
-                                        "ArsaIlId=" & ArsaIlId & ",ArsaIlceId= " & ArsaIlceId & ",ArsaMah='" & Replace(ArsaMah, "'", "''") & "',ArsaSokak='" & Replace(ArsaSokak, "'", "''") & "',ArsaPafta='" & Replace(ArsaPafta, "'", "''") & "',ArsaAda='" & Replace(ArsaAda, "'", "''") & "',ArsaParsel='" & Replace(ArsaParsel, "'", "''") & "' where ProjeID=" & ProjeID & ")")
+                                        "ArsaIlId=" & ArsaIlId & ",ArsaIlceId= " & ArsaIlceId & ",ArsaMah='" & Replace(ArsaMah, "'", "''") & "',ArsaSokak='" & Replace(ArsaSokak, "'", "''") & "',ArsaPafta='" & Replace(ArsaPafta, "'", "''") & "',ArsaAda='" & Replace(ArsaAda, "'", "''") & "',ArsaParsel='" & Replace(ArsaParsel, "'", "''") & "' where ProjeID=" & ProjeID)
     End Function
 
     Public Shared Function FormlariGuncelle(ByVal ProjeAdi As String, ByVal Isikoprumu As Integer, ByVal Asmolenmi As Integer, ByVal Numara As String, ByVal dm As String, ByVal MalzemeAdi As String, ByVal Lamda As String, ByVal mu As String, ByVal Alan As String, ByVal Udegeri As String, ByVal FormiD As Integer, ByVal ProjeiD As Integer)
         Try
 
-            OleDBHelper.ExecuteNonQuery(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "update FormTable  set FormTableAdi=?,isikoprumu= " & Isikoprumu & ",Asmolenmi=" & Asmolenmi & ",Numara=?,dm=?,MalzemeAdi=?,Lamda=?,mu=?,Alan=?,Udegeri=?,FormiD=" & FormiD & " where ProjeiD=" & ProjeiD & ")", ProjeAdi, Numara, dm, MalzemeAdi, Lamda, mu, Alan, Udegeri)
+            OleDBHelper.ExecuteNonQuery(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "update FormTable  set FormTableAdi=?,isikoprumu= " & Isikoprumu & ",Asmolenmi=" & Asmolenmi & ",Numara=?,dm=?,MalzemeAdi=?,Lamda=?,mu=?,Alan=?,Udegeri=?,FormiD=" & FormiD & " where ProjeiD=" & ProjeiD, ProjeAdi, Numara, dm, MalzemeAdi, Lamda, mu, Alan, Udegeri)
         Catch ex As Exception
         End Try
     End Function
