@@ -27,6 +27,7 @@ Partial Public Class AnaForm
         Dim rDegeri As String
         ' File.CreateText creates the file or overwrites an existing one, and writes UTF-8.
         Dim sw As System.IO.TextWriter = System.IO.File.CreateText(projeadi)
+        Try
         ' DosyadanOku splits on CR LF, so every line ends with it on any system.
         sw.NewLine = vbNewLine
 
@@ -702,8 +703,10 @@ Partial Public Class AnaForm
 
         ' Close the output stream.
         sw.Flush()
-        ' Closing releases the file. It is reached only when every earlier write succeeded.
+        Finally
+        ' Closing releases the file. It is reached whether or not every earlier write succeeded.
         sw.Close()
+        End Try
 
         ' The confirmation appears only after the file has been written and closed. Any exception
         ' above skips it.

@@ -82,6 +82,12 @@ Public Class AnaFormTests
         Assert.Equal(frm.ParametreleriGetir(), frm2.ParametreleriGetir())
         Assert.Equal(frm.HiGetir(), frm2.HiGetir())
         Assert.Equal(File.ReadAllLines(Kayit1).Skip(1), File.ReadAllLines(Kayit2).Skip(1))
+        ' A save that fails (a sun-gain table without rows) releases the file, so it saves again.
+        Dim Gunes As DataSet = CType(GetType(Global.TS825.AnaForm).GetField("_SaveFile", Gizli).GetValue(frm2), Global.TS825.SaveProjects.SaveFile).dsGunesIsiKazanci
+        Gunes.Tables.Add()
+        Assert.ThrowsAny(Of Exception)(Sub() frm2.DosyayaYaz(Kayit2))
+        Gunes.Tables.Clear()
+        frm2.DosyayaYaz(Kayit2)
     End Sub
 
 End Class
