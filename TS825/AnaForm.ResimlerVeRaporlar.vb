@@ -181,50 +181,50 @@ Partial Public Class AnaForm
             If raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldSahibi}" Then
                 ' The value is wrapped in double quotes so that the formula text is a Crystal
                 ' string literal rather than an expression.
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtSahibi & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtSahibi, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldKullanmaAmaci}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile.__OzgulDegerler_cmbBinalarText & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile.__OzgulDegerler_cmbBinalarText, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldKatAdedi}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtKatAdedi & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtKatAdedi, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldIli}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile.__Proje_ilIDText & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile.__Proje_ilIDText, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldIlcesi}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile.__Proje_ilceIDText & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile.__Proje_ilceIDText, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldMahallesi}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtMahalle & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtMahalle, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldSokagi}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtSokak & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtSokak, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldPafta}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtPafta & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtPafta, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldAda}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtAda & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtAda, Tirnak, Tirnak & Tirnak) & Tirnak
 
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldParsel}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtParsel & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtParsel, Tirnak, Tirnak & Tirnak) & Tirnak
 
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldAdiSoyadi}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtAdiSoyadi & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtAdiSoyadi, Tirnak, Tirnak & Tirnak) & Tirnak
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldUnvani}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtUnvani & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtUnvani, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldSicilNo}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtSicilNo & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtSicilNo, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldKurulusu}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtKurulusu & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtKurulusu, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporProjeBilgileri.DataDefinition.FormulaFields(i).FormulaName = "{@fldImza}" Then
-                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtImza & Tirnak
+                raporProjeBilgileri.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtImza, Tirnak, Tirnak & Tirnak) & Tirnak
 
 
             End If
@@ -253,7 +253,7 @@ Partial Public Class AnaForm
         altIsilDegeri = _SaveFile._AmortismanP_txtAltIsilDegeri
 
         'althata zorunluluğu eklendi.
-        If Not (IsNumeric(kazanVerimi) Or IsNumeric(altIsilDegeri)) Then
+        If Not (IsNumeric(kazanVerimi) And IsNumeric(altIsilDegeri)) Then
             MessageBox.Show("Lütfen Isıtma Sitemi Parametreleri'ni tamamlayınız!", "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             Exit Sub
         End If
@@ -290,17 +290,17 @@ Partial Public Class AnaForm
             ElseIf raporIsiBelgesi.DataDefinition.FormulaFields(i).FormulaName = "{@AdaParsel}" Then
                 ' Ada and parsel are joined with "/". An empty part still leaves the slash in
                 ' place.
-                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile._Proje_txtAda & "/" & _SaveFile._Proje_txtParsel & Tirnak
+                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile._Proje_txtAda & "/" & _SaveFile._Proje_txtParsel, Tirnak, Tirnak & Tirnak) & Tirnak
                 'İşi KArnesi Projesinin Tanımı 
             ElseIf raporIsiBelgesi.DataDefinition.FormulaFields(i).FormulaName = "{@BinaTanimi}" Then
-                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile.__OzgulDegerler_cmbBinalarText & Tirnak
+                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile.__OzgulDegerler_cmbBinalarText, Tirnak, Tirnak & Tirnak) & Tirnak
 
             ElseIf raporIsiBelgesi.DataDefinition.FormulaFields(i).FormulaName = "{@CaddeBinaNo}" Then
-                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & strMahalle & Tirnak
+                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(strMahalle, Tirnak, Tirnak & Tirnak) & Tirnak
 
                 'Semt ve ilçe
             ElseIf raporIsiBelgesi.DataDefinition.FormulaFields(i).FormulaName = "{@SemtIlceIl}" Then
-                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & _SaveFile.__Proje_ilIDText & "/" & _SaveFile.__Proje_ilceIDText & Tirnak
+                raporIsiBelgesi.DataDefinition.FormulaFields(i).Text = Tirnak & VB.Replace(_SaveFile.__Proje_ilIDText & "/" & _SaveFile.__Proje_ilceIDText, Tirnak, Tirnak & Tirnak) & Tirnak
 
                 'Yakıt Türü 
             ElseIf raporIsiBelgesi.DataDefinition.FormulaFields(i).FormulaName = "{@YakitTuru}" Then

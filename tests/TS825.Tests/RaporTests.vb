@@ -12,7 +12,7 @@ Public Class RaporTests
     ' Ankara/Çankaya (region 3): a 120 m² wall of two layers, a roof and a floor of 100 m², a door,
     ' windows of the given area and U (all facing south), V brüt 300 and A toplam 332.
     Private Shared Function ProjeDosyasi(ByVal PencereA As String, ByVal PencereU As String) As String
-        Dim Satirlar() As String = {"rapor.izo::valtevan", "ProjeBilgileri", "Ali Veli", "3", "Ayşe", "Mimar", "12", "Kurum", "5", "9", "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Çankaya", "2,8", "Normal", "Formlar",
+        Dim Satirlar() As String = {"rapor.izo::valtevan", "ProjeBilgileri", "Ali Veli", "3", "Ayşe", "Mimar", "12", "Kurum", "5", "9", "Mahalle", "Gül ""A"" Sokak", "P", "A", "Parsel", "Imza", "Ankara", "Çankaya", "2,8", "Normal", "Formlar",
             "dsDuvarDisHavayaAcik::1", "Duvar1::2", "120", "0,35", "1", "0::0::1::0,2::2.1 Gazbeton::0,23::8::?", "0::1::2::0,02::1.1 Kireç harcı::0,87::20::?",
             "dsTavanUzeriAcik::1", "Tavan1::1", "100", "0,2", "1", "0::0::1::0,2::2.1 Gazbeton::0,23::8::?",
             "dsTabanDisHavayaAcik::1", "Taban1::1", "100", "0,3", "1", "0::0::1::0,2::2.1 Gazbeton::0,23::8::?",
@@ -49,6 +49,8 @@ Public Class RaporTests
         Dim Proje As ReportDocument = Raporlar(frm).Single()
         Assert.Equal("Ali Veli", Formul(Proje, "fldSahibi"))
         Assert.Equal("Çankaya", Formul(Proje, "fldIlcesi"))
+        ' A quote in a field is doubled, so the formula stays one Crystal string literal.
+        Assert.Equal("Gül """"A"""" Sokak", Formul(Proje, "fldSokagi"))
 
         ' EK-10: the twelve months, An = 0,32 x V brüt.
         frm.SayfaAc(24)
@@ -61,6 +63,7 @@ Public Class RaporTests
         frm.SayfaAc(25)
         Dim Ek9 As ReportDocument = Raporlar(frm).Single()
         Assert.Equal("Ankara/Çankaya", Formul(Ek9, "SemtIlceIl"))
+        Assert.Equal("Mahalle - Gül """"A"""" Sokak", Formul(Ek9, "CaddeBinaNo"))
         Assert.Equal(CDbl(Formul(Ek9, "QM2")) * 96, CDbl(Formul(Ek9, "YakitMiktari")) * 0.85 * 9.595, 0)
 
         ' Heat gain: the wall with its inner, layer and outer rows beside the roof and the floor.
