@@ -107,8 +107,9 @@ Partial Public Class AnaForm
     End Property
 
     ''' <summary>
-    ''' Setup errors are caught and shown in a message box, so construction still finishes and the
-    ''' form is returned even if the toolbar was never attached.
+    ''' Setup errors are caught and shown in a message box. Cancel ends the program. If the user
+    ''' chooses to continue, construction still finishes and the form is returned even if the
+    ''' toolbar was never attached.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -129,7 +130,9 @@ Partial Public Class AnaForm
         Catch ex As Exception
             ' Chr(13) & Chr(10) puts the error text on its own line. DefaultDesktopOnly shows the
             ' box on the active desktop even though this form is not yet visible.
-            MessageBox.Show("Program yüklenirken bir hata oluştu. Devam etmek istiyor musunuz?" & Chr(13) & Chr(10) & "Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            If MessageBox.Show("Program yüklenirken bir hata oluştu. Devam etmek istiyor musunuz?" & Chr(13) & Chr(10) & "Hata : " & ex.Message, "Dikkat", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly) = DialogResult.Cancel Then
+                End
+            End If
         End Try
 
 
