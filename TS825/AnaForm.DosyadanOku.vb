@@ -81,18 +81,18 @@ Partial Public Class AnaForm
 
 
         Dim k, m As Short
-        ' The reader is closed only on the explicit exit paths. An exception while parsing leaves
+        ' The reader is closed as soon as the whole text has been read, so parsing does not hold
         ' it open.
         Dim dosya As IO.TextReader = IO.File.OpenText(projeadi)
         Dim strIcerik As String = dosya.ReadToEnd
+        dosya.Close()
 
         ' Lines must be separated by CR LF. Any other line break leaves the text unsplit, and
         ' every offset below is lost.
         Dim parcalanmis As Array = Split(strIcerik, vbNewLine)
 
-        ' The first line must contain "::". Without it, indexing (1) throws before the version
-        ' message can be shown.
-        If Split(parcalanmis(0), "::")(1) = "valtevan" Then
+        ' The first line must contain "::". Without it, the file is treated as an old version.
+        If UBound(Split(parcalanmis(0), "::")) >= 1 AndAlso Split(parcalanmis(0), "::")(1) = "valtevan" Then
             If parcalanmis(1) = "ProjeBilgileri" Then
                 _SaveFile._Proje_txtSahibi = parcalanmis(2)
                 _SaveFile._Proje_txtKatAdedi = parcalanmis(3)
@@ -114,7 +114,6 @@ Partial Public Class AnaForm
                 _SaveFile._Proje_EnerjiKazanciTipiP = parcalanmis(19)
             Else
                 MessageBox.Show("Dosya formatı hatalı! Proje Bilgilerine ulaşılamadı. ", "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
-                dosya.Close()
                 Return False
             End If
 
@@ -312,9 +311,9 @@ Partial Public Class AnaForm
                     If Split(parcalanmis(k + 1), "::")(1) > 0 Then
                         _SaveFile.dsIstKapi.Clear()
                         Try
-                            ' Only the first table is removed, and a missing table is ignored.
-                            ' Tables(i) below assumes the collection is empty afterwards.
-                            _SaveFile.dsIstKapi.Tables.RemoveAt(0)
+                            ' All tables are removed. Tables(i) below assumes the collection is
+                            ' empty afterwards.
+                            _SaveFile.dsIstKapi.Tables.Clear()
                         Catch EX As Exception
                         End Try
 
@@ -352,7 +351,7 @@ Partial Public Class AnaForm
                     If Split(parcalanmis(k + 1), "::")(1) > 0 Then
                         _SaveFile.dsKapi.Clear()
                         Try
-                            _SaveFile.dsKapi.Tables.RemoveAt(0)
+                            _SaveFile.dsKapi.Tables.Clear()
                         Catch EX As Exception
                         End Try
 
@@ -389,7 +388,7 @@ Partial Public Class AnaForm
                     If Split(parcalanmis(k + 1), "::")(1) > 0 Then
                         _SaveFile.dsIstPencere.Clear()
                         Try
-                            _SaveFile.dsIstPencere.Tables.RemoveAt(0)
+                            _SaveFile.dsIstPencere.Tables.Clear()
                         Catch EX As Exception
                         End Try
 
@@ -439,7 +438,7 @@ Partial Public Class AnaForm
                     If Split(parcalanmis(k + 1), "::")(1) > 0 Then
                         _SaveFile.dsPencere.Clear()
                         Try
-                            _SaveFile.dsPencere.Tables.RemoveAt(0)
+                            _SaveFile.dsPencere.Tables.Clear()
                         Catch EX As Exception
                         End Try
 
@@ -557,9 +556,7 @@ Partial Public Class AnaForm
 
             Next
 
-            dosya.Close()
         Else
-            dosya.Close()
             MessageBox.Show("Dosya Solrarex programının eski versiyonu ile oluşturulmuştur. İşlem iptal edildi.", "Dosya Okunamadı", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If

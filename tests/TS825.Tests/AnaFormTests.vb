@@ -47,13 +47,13 @@ Public Class AnaFormTests
         Assert.Equal(1, IK_TNM.TanimFonksiyonlari.ProjeListesiGetir().Select("fProjeAdi = '" & Yol & "'").Length)
     End Sub
 
-    ' Dosya > Aç and the start on a file that is not a project (another first line, or no project
-    ' header after it): after the message the project stays empty, without a file name or a recent
-    ' entry.
+    ' Dosya > Aç and the start on a file that is not a project (another first line, also one without
+    ' "::", or no project header after it): after the message the project stays empty, without a
+    ' file name or a recent entry.
     <Fact>
     Public Sub ProjeDosyasiniAc_AFileThatIsNotAProjectIsNotOpened()
         Dim t As Timer = MesajKutulariniKapat()
-        For Each Icerik As String In {"eski::surum" & vbCrLf & "ProjeBilgileri", "deneme.izo::valtevan" & vbCrLf & "Formlar"}
+        For Each Icerik As String In {"eski::surum" & vbCrLf & "ProjeBilgileri", "eski surum" & vbCrLf & "ProjeBilgileri", "deneme.izo::valtevan" & vbCrLf & "Formlar"}
             Dim Yol As String = Path.GetTempFileName()
             File.WriteAllText(Yol, Icerik)
             Dim frm As New Global.TS825.AnaForm With {.ProjeTuruNedir = 1}
