@@ -793,14 +793,13 @@ Public Class Cizelge
             End If
 
             ' k counts filled slots while j walks the rows from last to first, so Img1 shows the
-            ' last row's picture at the top of the stack. The labels read row k, so lblT1 holds
-            ' the first row's text.
+            ' last row's picture at the top of the stack, and lblT1 names that same row.
             k = 0
             For j = dsTavanUzeriAcikCiz.Tables(i).Rows.Count - 1 To 0 Step -1
                 ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
@@ -808,14 +807,14 @@ Public Class Cizelge
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
 
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
@@ -823,39 +822,39 @@ Public Class Cizelge
 
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
 
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
 
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanUzeriAcikCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
 
@@ -910,7 +909,7 @@ Public Class Cizelge
 
         YukY = 230
         ' Second ceiling section. It uses the same reverse row order and the same label indexing
-        ' by k.
+        ' by j.
         For i = 0 To dsTavanCatiliKullanilanCiz.Tables.Count - 1 'Sırası ile tüm tabloları uğraşadacaz
 
             If dsTavanCatiliKullanilanCiz.Tables(i).Rows.Count > 0 Then  ' Kayıt olup olmadığı kontrol ediliyor
@@ -936,55 +935,55 @@ Public Class Cizelge
                 ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
@@ -1037,7 +1036,7 @@ Public Class Cizelge
 
         YukY = 230
         ' Third ceiling section. It uses the same reverse row order and the same label indexing by
-        ' k.
+        ' j.
         For i = 0 To dsTavanCatiliKullanilmayanCiz.Tables.Count - 1 'Sırası ile tüm tabloları uğraşadacaz
             If dsTavanCatiliKullanilmayanCiz.Tables(i).Rows.Count > 0 Then  ' Kayıt olup olmadığı kontrol ediliyor
                 TavanUsrCnt(UBound(TavanUsrCnt)) = New UsCntTavan
@@ -1061,55 +1060,55 @@ Public Class Cizelge
                 ResimBoyu = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)))
                 If k = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1
                 ElseIf k = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(k).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilmayanCiz.Tables(i).Rows(j).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = YukY
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = ResimBoyu
                     YukY = YukY + ResimBoyu - 1

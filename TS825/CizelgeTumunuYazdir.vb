@@ -598,55 +598,55 @@ tamam:  Return str
                     ' Same stacking, but vertical. Heights 40 then 25 put Img1 at top 230 and Img2
                     ' at 269, and the next strip would start at 293.
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = z
                     x = x + z - 1
                 ElseIf say = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = z
                     x = x + z - 1
                 ElseIf say = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = z
                     x = x + z - 1
                 ElseIf say = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = z
                     x = x + z - 1
                 ElseIf say = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = z
                     x = x + z - 1
                 ElseIf say = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = z
                     x = x + z - 1
                 ElseIf say = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = z
                     x = x + z - 1
                 ElseIf say = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = z
                     x = x + z - 1
                 ElseIf say = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanUzeriAcikCiz.Tables(o).Rows(p).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = z
                     x = x + z - 1
@@ -833,55 +833,55 @@ tamam:  Return str
                 Dim z As Integer = GenislikGetirDikey(ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)))
                 If say = 0 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT1.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img1.Height = z
                     x = x + z - 1
                 ElseIf say = 1 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT2.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img2.Height = z
                     x = x + z - 1
                 ElseIf say = 2 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT3.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img3.Height = z
                     x = x + z - 1
                 ElseIf say = 3 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT4.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img4.Height = z
                     x = x + z - 1
                 ElseIf say = 4 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT5.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img5.Height = z
                     x = x + z - 1
                 ElseIf say = 5 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT6.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img6.Height = z
                     x = x + z - 1
                 ElseIf say = 6 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT7.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img7.Height = z
                     x = x + z - 1
                 ElseIf say = 7 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT8.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img8.Height = z
                     x = x + z - 1
                 ElseIf say = 8 Then
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Image = Image.FromFile(YatayPath & ResimIndeksGetir(Split(dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString, " ")(0)) & ".JPG")
-                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(say).Item(2).ToString
+                    TavanUsrCnt(UBound(TavanUsrCnt)).lblT9.Text = dsTavanCatiliKullanilmayanCiz.Tables(t).Rows(u).Item(2).ToString
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Top = x
                     TavanUsrCnt(UBound(TavanUsrCnt)).Img9.Height = z
                     x = x + z - 1
@@ -1344,6 +1344,7 @@ tamam:  Return str
         Dim s As Size = Me.Size
         ' The bitmap matches the full form size and takes its resolution from the form's Graphics,
         ' so pixels copy one to one.
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(s.Width, s.Height, g)
         Dim memG As Graphics = Graphics.FromImage(formImage)
         Dim dc1 As IntPtr = g.GetHdc()
@@ -1366,6 +1367,8 @@ tamam:  Return str
         ' locked and cannot be drawn on.
         g.ReleaseHdc(dc1)
         memG.ReleaseHdc(dc2)
+        memG.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -1376,6 +1379,22 @@ tamam:  Return str
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.DrawImage(formImage, 100, 100)
 
+    End Sub
+
+    Private Sub CizelgeTumunuYazdir_ControlRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Me.ControlRemoved
+        If TypeOf e.Control Is UsCntDuvar OrElse TypeOf e.Control Is UsCntTavan Then
+            ResimleriBirak(e.Control)
+            e.Control.Dispose()
+        End If
+    End Sub
+
+    Private Sub ResimleriBirak(ByVal c As System.Windows.Forms.Control)
+        For Each alt As System.Windows.Forms.Control In c.Controls
+            If TypeOf alt Is System.Windows.Forms.PictureBox AndAlso DirectCast(alt, System.Windows.Forms.PictureBox).Image IsNot Nothing Then
+                DirectCast(alt, System.Windows.Forms.PictureBox).Image.Dispose()
+            End If
+            ResimleriBirak(alt)
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
