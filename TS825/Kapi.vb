@@ -66,7 +66,7 @@ Public Class Kapi
         If kpdugumIndex = 0 Then
             If dsKapi.Tables.Count > 1 Then btnIleri.Enabled = True
         Else
-            If dsKapi.Tables.Count > 1 Then btnIleri.Enabled = True
+            If dsIstKapi.Tables.Count > 1 Then btnIleri.Enabled = True
         End If
         ' The view starts at the first entry, so there is nothing to go back to.
         btnSil.Enabled = True
@@ -269,7 +269,8 @@ Public Class Kapi
                     btnIleri.Enabled = False
 
                 Else
-                    If Count - 1 > 1 Then btnIleri.Enabled = True
+                    btnIleri.Enabled = False
+                    btnGeri.Enabled = True
                 End If
             Else
                 ' With no entries left the form hides itself instead of showing an empty entry.
@@ -301,7 +302,8 @@ Public Class Kapi
                     btnIleri.Enabled = False
 
                 Else
-                    If Count - 1 > 1 Then btnIleri.Enabled = True
+                    btnIleri.Enabled = False
+                    btnGeri.Enabled = True
                 End If
             Else
                 If CInt(lblCount.Text) = 0 Then

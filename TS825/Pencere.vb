@@ -348,9 +348,8 @@ Public Class Pencere
                     btnGeri.Enabled = False
                     btnIleri.Enabled = False
                 Else
-                    If DSCount - 1 > 1 Then
-                        btnIleri.Enabled = True
-                    End If
+                    btnIleri.Enabled = False
+                    btnGeri.Enabled = True
                 End If
             Else
                 If CInt(lblCount.Text) = 0 Then
@@ -378,9 +377,8 @@ Public Class Pencere
                     btnGeri.Enabled = False
                     btnIleri.Enabled = False
                 Else
-                    If DSCount - 1 > 1 Then
-                        btnIleri.Enabled = True
-                    End If
+                    btnIleri.Enabled = False
+                    btnGeri.Enabled = True
                 End If
             Else
                 If CInt(lblCount.Text) = 0 Then
