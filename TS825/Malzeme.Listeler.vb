@@ -55,7 +55,7 @@ Partial Public Class Malzeme
                             Exit Sub
                         Else
                             ' Seçili Satsırsa...
-                            If dgYapiGirdileri.IsSelected(Sayi) = True Then
+                            If dgYapiGirdileri.IsSelected(Sayi) = True AndAlso Not BosSatirVar(dsVeri.Tables(CInt(lblCount.Text) - 1)) Then
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(2) = pMalzemeAdi
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(3) = lamda
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(4) = u
@@ -96,7 +96,7 @@ Partial Public Class Malzeme
                             Exit Sub
                         Else
                             ' Seçili Satsırsa...
-                            If dgYapiGirdileri.IsSelected(Sayi) = True Then
+                            If dgYapiGirdileri.IsSelected(Sayi) = True AndAlso Not BosSatirVar(dsVeri.Tables(CInt(lblCount.Text) - 1)) Then
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(2) = pMalzemeAdi
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(3) = lamda
                                 dsVeri.Tables(CInt(lblCount.Text) - 1).Rows(Sayi).Item(4) = u
@@ -123,6 +123,15 @@ Partial Public Class Malzeme
             MsgBox("HATA --> TempTable Ekle Function, Message : " & ex.ToString)
         End Try
     End Sub
+
+    Private Function BosSatirVar(ByVal tablo As System.Data.DataTable) As Boolean
+        For Each satir As System.Data.DataRow In tablo.Rows
+            If satir(2) Is DBNull.Value OrElse CStr(satir(2)) = "" Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' The list name must already be in txtListeAdi, because the table and its grid style are both
@@ -477,7 +486,7 @@ Partial Public Class Malzeme
     ''' An empty name is refused and focus goes back to the box, so every list keeps a name.
     ''' </summary>
     Private Sub txtListeAdi_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtListeAdi.Leave
-        If Me.txtListeAdi.Text <> "" Then
+        If Trim(Me.txtListeAdi.Text) <> "" Then
             Me.txtListeAdi.Text = Trim(Me.txtListeAdi.Text)
             TableNameUpdate()
         Else
@@ -488,12 +497,16 @@ Partial Public Class Malzeme
 
     ''' <summary>
     ''' Renames the current list's table. A DataSet rejects a duplicate table name; that error is
-    ''' swallowed here and the old name stays, while the box still shows the new one.
+    ''' shown here and the box goes back to the table's current name.
     ''' </summary>
     Public Sub TableNameUpdate()
         Try
             dsVeri.Tables(CInt(Me.lblCount.Text) - 1).TableName = txtListeAdi.Text
+            dgYapiGirdileri.TableStyles(0).MappingName = txtListeAdi.Text
         Catch ex As Exception
+            MessageBox.Show("Hata Oluştu : Fonksiyon -> (TableNameUpdate) " & Chr(13) + Chr(10) & " Hata Mesajı : " & ex.Message, _
+        "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            Me.txtListeAdi.Text = TableNameDondur(True)
         End Try
     End Sub
 End Class

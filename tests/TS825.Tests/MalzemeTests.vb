@@ -101,6 +101,12 @@ Public Class MalzemeTests
         Assert.Equal("0,464", Bul(frm, "txtUDegeri").Text)
         Assert.True(0.464 < Sinir)
         Assert.Equal(1, CType(CType(Bul(frm, "imgDuvar"), PictureBox).Image, Bitmap).GetPixel(1, 1).R \ 8)
+
+        ' A material picked while a layer is selected goes into an empty row, not over the layer.
+        Katmanlar.Rows.Add(3)
+        CType(Bul(frm, "dgYapiGirdileri"), DataGrid).Select(0)
+        CiftTikla(frm, "1.2")
+        Assert.Equal({"1.1", "1.2"}, {Split(Katmanlar.Rows(0).Item(2).ToString(), " ")(0), Split(Katmanlar.Rows(2).Item(2).ToString(), " ")(0)})
     End Sub
 
     ' While a page is maximized, Mono's menu bar shows a copy of the main menu (CloneMenu): the
