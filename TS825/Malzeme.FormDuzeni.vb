@@ -281,6 +281,7 @@ Partial Public Class Malzeme
 
                         If VarsayilanUDegeriGetir(BolgeGetir(IlceID), "UTavan") > U Then
                             imgDuvar.Image = imgList.Images.Item(11)
+                            Zemin = True
                         Else
                             imgDuvar.Image = imgList.Images.Item(10)
 
