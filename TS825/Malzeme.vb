@@ -248,6 +248,7 @@ Partial Public Class Malzeme
                 TempTableEkle(malzeme, m, ADeger)
                 FormDuzenle()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
             lblMalzeme.Text = Trim(lwMalzemeler.SelectedItems(0).Text)
