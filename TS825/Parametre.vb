@@ -596,8 +596,8 @@ exitsub:
         ' Both boxes share this handler, so an edit in either one rechecks both.
         Dim arrYogusmaSabitleri() As String = Split(YogusmaSabitleri, "|")
 
-        ' An empty temperature is left empty. The code below then computes with 0 and stores the
-        ' pair with an empty first field.
+        ' An empty temperature is left empty. The code below then neither recalculates nor stores
+        ' the pair until the box holds a value again.
         If Me.txtTYic.Text = "" Then
             Me.txtTYic.Text = ""
         ElseIf IsNumeric(Me.txtTYic.Text) = True AndAlso (CDbl(Me.txtTYic.Text) >= 31 Or CDbl(Me.txtTYic.Text) <= -21) Then
@@ -620,9 +620,9 @@ exitsub:
             Me.txtNemYIc.Text = arrYogusmaSabitleri(1)
         End If
 
-        ' Recalculation and saving wait while the temperature is only "-", so the stored pair
-        ' never holds a bare minus.
-        If Me.txtTYic.Text <> "-" Then
+        ' Recalculation and saving wait while the temperature is only "-" or empty, so the stored
+        ' pair never holds a bare minus or an empty temperature.
+        If Me.txtTYic.Text <> "-" AndAlso Me.txtTYic.Text <> "" Then
             Call BasinclariBul()
             YogusmaSabitleri = Me.txtTYic.Text & "|" & Me.txtNemYIc.Text
         End If
