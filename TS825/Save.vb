@@ -84,6 +84,7 @@ Public Class Save
                 Call KayitliIsimleriGetir()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, , "Uyarı")
         End Try
     End Sub
 
