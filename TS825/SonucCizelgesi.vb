@@ -355,8 +355,8 @@ Partial Public Class SonucCizelgesi
 
         ' After the form has been printed, return to original form style.
         btnYazdir.Visible = True
-        ' The button and border are restored however printing ended, because SayfayiBastir catches
-        ' its own errors.
+        ' The button and border are restored however printing ended, because the Try above catches
+        ' printing errors.
         FormBorderStyle = FormBorderStyle.FixedDialog
 
         End Sub
@@ -365,6 +365,7 @@ Partial Public Class SonucCizelgesi
         Try
             PrintFormYapisi()
         Catch
+            Throw
         End Try
     End Sub
 
@@ -380,6 +381,7 @@ Partial Public Class SonucCizelgesi
         Dim g As Graphics = Me.CreateGraphics()
 
         ' Creates the bitmap.
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Size.Width, Me.Size.Height, g)
         Dim mg As Graphics = Graphics.FromImage(formImage)
 
@@ -403,6 +405,8 @@ Partial Public Class SonucCizelgesi
         0 - borderHeight, 13369376)
         g.ReleaseHdc(dc1)
         mg.ReleaseHdc(dc2)
+        mg.Dispose()
+        g.Dispose()
     End Sub
 
     ' Event handler for the PrintPage event. The Bitmap is 
