@@ -201,7 +201,7 @@ Partial Public Class SonucCizelgesiCift
 #Region "Sayfayı Yazdır"
 
     ''' <summary>
-    ''' Any printing error is caught and discarded, so a failed print gives the user no message.
+    ''' Any printing error is caught and passed on to the caller, so a failed print can be reported.
     ''' </summary>
     Sub SayfayiBastir()
 
@@ -209,6 +209,7 @@ Partial Public Class SonucCizelgesiCift
 
             Me.PrintFormYapisi()
         Catch ex As Exception
+            Throw
 
         End Try
     End Sub
@@ -230,6 +231,7 @@ Partial Public Class SonucCizelgesiCift
         Dim form_size As Size = Me.Size
         ' The bitmap is the full window size, including the borders and the title bar, not just
         ' the client area.
+        If Me.formImage IsNot Nothing Then Me.formImage.Dispose()
         Me.formImage = New Bitmap(form_size.Width, form_size.Height, form_graphics)
 
         ' Make a Graphics object for the result Bitmap.
@@ -256,6 +258,8 @@ Partial Public Class SonucCizelgesiCift
         form_graphics.ReleaseHdc(form_dc)
         ' Both device contexts must be released before their Graphics objects can be used again.
         bm_graphics.ReleaseHdc(bm_dc)
+        bm_graphics.Dispose()
+        form_graphics.Dispose()
     End Sub
 
     ''' <summary>
