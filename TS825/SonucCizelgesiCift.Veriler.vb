@@ -285,7 +285,7 @@ Partial Public Class SonucCizelgesiCift
                 Return CStr(value)
             End If
         Else
-            If CStr(value).Length > 5 Then
+            If CStr(value).Length > 5 AndAlso Not CStr(value).Contains("E") Then
                 Return CStr(value).Substring(0, 6)
             Else
                 Return CStr(value)

@@ -88,7 +88,7 @@ Public Class SonucCizelgesiTek
                 Return CStr(value)
             End If
         Else
-            If (CStr(value).Length > 5) Then
+            If (CStr(value).Length > 5) AndAlso Not CStr(value).Contains("E") Then
                 Return CStr(value).Substring(0, 6)
             Else
                 Return CStr(value)
@@ -362,6 +362,7 @@ Public Class SonucCizelgesiTek
         Try
             PrintFormYapisi() 'Fonksiyon çağırılıp çalıştırılıyor
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -373,6 +374,7 @@ Public Class SonucCizelgesiTek
 
     Private Sub GetFormImage() 'Burada da formun görüntüsü alınıyor ve resmetiriliyor
         Dim g As Graphics = Me.CreateGraphics
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Size.Width, Me.Size.Height, g)
         Dim mg As Graphics = Graphics.FromImage(formImage)
         Dim dc1, dc2 As IntPtr
@@ -395,6 +397,8 @@ Public Class SonucCizelgesiTek
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + var_left, Me.ClientRectangle.Height + var_top, dc1, -veri_left, -veri_top, 13369376)
         g.ReleaseHdc(dc1)
         mg.ReleaseHdc(dc2)
+        mg.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage 'Oluşturduğumuz Resim Print Document'tan çağırılarak sayfaya yerleştiriliyor.

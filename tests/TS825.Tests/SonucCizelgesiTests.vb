@@ -40,6 +40,25 @@ Public Class SonucCizelgesiTests
             frm.Show()
             Assert.Contains("Arayüzey 2'de  Aylarında", frm.lbl3.Text)
             frm.Dispose()
+
+            ' A mass so small that its text is in scientific notation keeps its exponent, also in
+            ' the running total read back from that text; the one-point sheet alike.
+            Dizi(0, 3) = "0,0000123456"
+            frm = New SonucCizelgesiCift
+            frm.p_YogusmaSuKutlesi = Dizi
+            frm.p_TicValue = "True"
+            frm.p_UserData1 = "0|0"
+            frm.p_UserData2 = "0|0"
+            frm.Show()
+            Assert.Equal("1,23456E-05", frm.lblmyT2.Text)
+            frm.Dispose()
+            Dim Tek As New SonucCizelgesiTek
+            Tek.p_YogusmaSuKutlesi = Dizi
+            Tek.p_TicValue = "True"
+            Tek.p_UserData = "0|0"
+            Tek.Show()
+            Assert.Equal("1,23456E-05", Tek.lblmyT2.Text)
+            Tek.Dispose()
         Finally
             Thread.CurrentThread.CurrentCulture = EskiKultur
         End Try
