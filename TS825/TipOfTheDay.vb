@@ -108,7 +108,7 @@ Public Class TipOfTheDay
     Public Sub TarihAl()
         Dim TarihString As String
 
-        TarihString = CStr(Date.Now)
+        TarihString = Date.Now.ToShortDateString()
 
         ' This takes the first 10 characters of the culture's date string.
         lblTarih.Text = "Tarih:" & Mid(TarihString, 1, 10)
