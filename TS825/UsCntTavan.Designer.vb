@@ -245,7 +245,7 @@ Partial Class UsCntTavan
         'Img5
         '
         Me.Img5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Img5.Location = New System.Drawing.Point(20, 314)
+        Me.Img5.Location = New System.Drawing.Point(20, 342)
         Me.Img5.Name = "Img5"
         Me.Img5.Size = New System.Drawing.Size(316, 30)
         Me.Img5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -255,7 +255,7 @@ Partial Class UsCntTavan
         'Img4
         '
         Me.Img4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Img4.Location = New System.Drawing.Point(20, 342)
+        Me.Img4.Location = New System.Drawing.Point(20, 314)
         Me.Img4.Name = "Img4"
         Me.Img4.Size = New System.Drawing.Size(316, 30)
         Me.Img4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
