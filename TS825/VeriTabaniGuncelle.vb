@@ -145,6 +145,7 @@ Public Class VeriTabaniGuncelle
         ' Overwrite is True, so any earlier backup.use is replaced. An exception here is not
         ' caught, and it ends the handler before any table is touched.
         System.IO.File.Copy(AppPath() & "DB\solrarex.use", AppPath() & "DB\backup.use", True)
+        Me.btnGuncelle.Enabled = False
         ' DoEvents lets queued paint messages run, so the form redraws while this handler keeps
         ' the UI thread busy.
         Application.DoEvents()
@@ -363,7 +364,7 @@ Public Class VeriTabaniGuncelle
             ' An empty result is taken to mean there is no local row with this ID, which picks
             ' INSERT; anything else picks UPDATE. The probed column serves only as a presence
             ' test; its value is not used.
-            Dim SQLCumlesi As String = "SELECT BaglantiIliskisi FROM AVQParametreleri WHERE ID=" & CInt(Strings.Split(AVQParametreleriArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT ID FROM AVQParametreleri WHERE ID=" & CInt(Strings.Split(AVQParametreleriArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -375,6 +376,8 @@ Public Class VeriTabaniGuncelle
                     SQLCumlesi = "INSERT INTO AVQParametreleri (BolgeNo,Parametre1,Parametre2,BaglantiIliskisi,FormulID) VALUES (" & SayiDegeri(Strings.Split(AVQParametreleriArr(i), "|")(1)) & "," & SayiDegeri(Strings.Split(AVQParametreleriArr(i), "|")(2)) & "," & SayiDegeri(Strings.Split(AVQParametreleriArr(i), "|")(3)) & ",'" & MetinDegeri(Strings.Split(AVQParametreleriArr(i), "|")(4)) & "'," & CInt(Strings.Split(AVQParametreleriArr(i), "|")(5)) & ")"
                 Catch ex As Exception
                     MessageBox.Show(ex.ToString, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+                    DatabaseGeriDondur()
+                    Exit Sub
                 End Try
                 Try
                     ' A failed write restores the whole file from backup, which also undoes the
@@ -470,7 +473,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(BinalarArr)  '' Binalar
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT BinaTipi FROM Binalar WHERE BinaTipID=" & CInt(Strings.Split(BinalarArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT BinaTipID FROM Binalar WHERE BinaTipID=" & CInt(Strings.Split(BinalarArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -545,7 +548,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(IlcelerArr)  '' Ilceler
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT IlceAdi FROM Ilceler WHERE IlceID=" & CInt(Strings.Split(IlcelerArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT IlceID FROM Ilceler WHERE IlceID=" & CInt(Strings.Split(IlcelerArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -582,7 +585,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(IllerArr)  '' Iller
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT Il FROM Iller WHERE IlID=" & CInt(Strings.Split(IllerArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT IlID FROM Iller WHERE IlID=" & CInt(Strings.Split(IllerArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -676,7 +679,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(IsiKoprusuYapilariArr)  '' IsiKoprusuYapilari
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT YapiAdi FROM IsiKoprusuYapilari WHERE IsiKoprusu_ID =" & CInt(Strings.Split(IsiKoprusuYapilariArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT IsiKoprusu_ID FROM IsiKoprusuYapilari WHERE IsiKoprusu_ID =" & CInt(Strings.Split(IsiKoprusuYapilariArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -712,7 +715,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(MalzemelerArr)  '' Malzemeler
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT Ad FROM Malzemeler WHERE MalzemeID=" & CInt(Strings.Split(MalzemelerArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT MalzemeID FROM Malzemeler WHERE MalzemeID=" & CInt(Strings.Split(MalzemelerArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -786,7 +789,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(UKapiArr)  '' UKapi
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT KapiAdi FROM UKapi WHERE KapiID=" & CInt(Strings.Split(UKapiArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT KapiID FROM UKapi WHERE KapiID=" & CInt(Strings.Split(UKapiArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -822,7 +825,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(UPencereArr)  '' UPencere
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT Ad FROM UPencere WHERE PencereID=" & CInt(Strings.Split(UPencereArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT PencereID FROM UPencere WHERE PencereID=" & CInt(Strings.Split(UPencereArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -859,7 +862,7 @@ Public Class VeriTabaniGuncelle
         For i = 0 To UBound(YakitTipleriArr)  '' YakitTipleri
 
             Dim Sonuc As String = ""
-            Dim SQLCumlesi As String = "SELECT YakitTipi FROM YakitTipleri WHERE YakitID=" & CInt(Strings.Split(YakitTipleriArr(i), "|")(0))
+            Dim SQLCumlesi As String = "SELECT YakitID FROM YakitTipleri WHERE YakitID=" & CInt(Strings.Split(YakitTipleriArr(i), "|")(0))
             Sonuc = ScalarDondurTxt(BaglantiCumlesiGetir, SQLCumlesi)
 
             If Sonuc = "" Then ' Veri yoksa insert atılacak
@@ -919,13 +922,15 @@ Public Class VeriTabaniGuncelle
         ' This line is reached only when every table loop completed without calling
         ' DatabaseGeriDondur.
         lblSonucYazisi.Text = "Güncellme işlemi tamamlandı. Formu kapatabilirsiniz."
+        Me.btnGuncelle.Enabled = True
 
     End Sub
 
     ''' <summary>
     ''' Restores the local database from the copy made at the start of btnGuncelle_Click. The steps
     ''' run in order: delete the main file, copy the backup over it, delete the backup. The first
-    ''' step that throws skips the rest, and nothing is reported to the user.
+    ''' step that throws skips the rest, and the user is told that the restore did not complete.
+    ''' Only a completed restore enables Güncelle again.
     ''' </summary>
     Public Sub DatabaseGeriDondur()
 
@@ -936,8 +941,9 @@ Public Class VeriTabaniGuncelle
             System.IO.File.Delete(AnaDosyaAdresi)
             System.IO.File.Copy(YedekDosyaAdresi, AnaDosyaAdresi, True)
             System.IO.File.Delete(YedekDosyaAdresi)
+            Me.btnGuncelle.Enabled = True
         Catch ex As Exception
-
+            MessageBox.Show("Veri tabanı geri yüklenemedi. Yedek dosya: " & YedekDosyaAdresi & vbCrLf & ex.Message, "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
 
     End Sub

@@ -37,7 +37,11 @@ Public Class VeriTabaniGuncelleTests
         File.Copy(VeriTabani, Yedek, True)
         Try
             Dim Yol As String = GuncelDosyasi("UPDATE BolgeUDegeri SET Ud = 0.55 WHERE BolgeID = 3; INSERT INTO Iller VALUES (99, 'Deneme'); UPDATE Malzemeler SET Iletkenlik = '0.031' WHERE Kod = '8.1'; INSERT INTO Malzemeler VALUES (999, 1, 1, 'Deneme sıvası', '1500', '0.7', '15', '1.9', 5);")
+            ' A local row with an empty BaglantiIliskisi is updated, not added a second time.
+            TanimFonksiyonlari.KayitEkle("UPDATE AVQParametreleri SET BaglantiIliskisi = '' WHERE ID = 1")
+            Dim Satir As Double = TanimFonksiyonlari.ScalarDondur("SELECT COUNT(*) FROM AVQParametreleri")
             Assert.Equal("Güncellme işlemi tamamlandı. Formu kapatabilirsiniz.", Guncelle(Yol))
+            Assert.Equal(Satir, TanimFonksiyonlari.ScalarDondur("SELECT COUNT(*) FROM AVQParametreleri"))
             ' The region's U read under the program's culture (0,55) is written back as the number.
             Assert.Equal(0.55, TanimFonksiyonlari.VarsayilanUDegeriGetir(3, "Ud"), 6)
             Assert.Single(TanimFonksiyonlari.IlleriGetir().Select("IlID = 99 AND Il = 'Deneme'"))
