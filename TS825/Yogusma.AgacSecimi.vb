@@ -19,8 +19,11 @@ Partial Public Class Yogusma
             'Raporlari temizle
             BosRaporlar()
             ' The root's index picks the dataset group (0 to 7 in TabloyuCiz), and the selected
-            ' node's index picks the table inside it.
-            VeriIndeksleri(TreeviewDugumGetir(trvYapiBilesenleri.SelectedNode, 0).Index, trvYapiBilesenleri.SelectedNode.Index)
+            ' node's name picks the table inside it, since empty tables get no node.
+            Dim dsY() As DataSet = {dsDuvarDisHavayaAcikY, dsDuvarTopragaTemasEdenY, dsTavanUzeriAcikY, dsTavanCatiliKullanilanY, _
+                                    dsTavanCatiliKullanilmayanY, dsTabanTopragaTemasEdenY, dsTabanIsititilmayanIcOrtamaBitisikY, dsTabanAcikGecitUzeriY}
+            Dim Kok As Integer = TreeviewDugumGetir(trvYapiBilesenleri.SelectedNode, 0).Index
+            VeriIndeksleri(Kok, dsY(Kok).Tables.IndexOf(trvYapiBilesenleri.SelectedNode.Text))
             'Datagridi kur
             TabloyuCiz()
             'Tablodaki alanlari doldur

@@ -223,7 +223,7 @@ Partial Public Class Yogusma
                     ' SonucIcinTabloOlustur. Each Getir method uses its own fixed index from 0 to
                     ' 7, matching ListeSil.
                     trvYapiBilesenleri.Nodes(0).Nodes.Add(dsDuvarDisHavayaAcikY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(0).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(0).Nodes(trvYapiBilesenleri.Nodes(0).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(0, dsDuvarDisHavayaAcikY.Tables(x).TableName)
                 End If
@@ -237,7 +237,7 @@ Partial Public Class Yogusma
             For x = 0 To dsDuvarTopragaTemasEdenY.Tables.Count - 1
                 If dsDuvarTopragaTemasEdenY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(1).Nodes.Add(dsDuvarTopragaTemasEdenY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(1).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(1).Nodes(trvYapiBilesenleri.Nodes(1).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(1, dsDuvarTopragaTemasEdenY.Tables(x).TableName)
                 End If
@@ -252,7 +252,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTavanUzeriAcikY.Tables.Count - 1
                 If dsTavanUzeriAcikY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(2).Nodes.Add(dsTavanUzeriAcikY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(2).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(2).Nodes(trvYapiBilesenleri.Nodes(2).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(2, dsTavanUzeriAcikY.Tables(x).TableName)
                 End If
@@ -266,7 +266,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTavanCatiliKullanilanY.Tables.Count - 1
                 If dsTavanCatiliKullanilanY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(3).Nodes.Add(dsTavanCatiliKullanilanY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(3).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(3).Nodes(trvYapiBilesenleri.Nodes(3).Nodes.Count - 1).ImageIndex = 1
                     SonucIcinTabloOlustur(3, dsTavanCatiliKullanilanY.Tables(x).TableName)
                 End If
             Next
@@ -280,7 +280,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTavanCatiliKullanilmayanY.Tables.Count - 1
                 If dsTavanCatiliKullanilmayanY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(4).Nodes.Add(dsTavanCatiliKullanilmayanY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(4).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(4).Nodes(trvYapiBilesenleri.Nodes(4).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(4, dsTavanCatiliKullanilmayanY.Tables(x).TableName)
                 End If
@@ -293,7 +293,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTabanTopragaTemasEdenY.Tables.Count - 1
                 If dsTabanTopragaTemasEdenY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(5).Nodes.Add(dsTabanTopragaTemasEdenY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(5).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(5).Nodes(trvYapiBilesenleri.Nodes(5).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(5, dsTabanTopragaTemasEdenY.Tables(x).TableName)
                 End If
@@ -307,7 +307,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTabanIsititilmayanIcOrtamaBitisikY.Tables.Count - 1
                 If dsTabanIsititilmayanIcOrtamaBitisikY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(6).Nodes.Add(dsTabanIsititilmayanIcOrtamaBitisikY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(6).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(6).Nodes(trvYapiBilesenleri.Nodes(6).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(6, dsTabanIsititilmayanIcOrtamaBitisikY.Tables(x).TableName)
                 End If
@@ -321,7 +321,7 @@ Partial Public Class Yogusma
             For x = 0 To dsTabanAcikGecitUzeriY.Tables.Count - 1
                 If dsTabanAcikGecitUzeriY.Tables(x).Rows.Count > 0 Then
                     trvYapiBilesenleri.Nodes(7).Nodes.Add(dsTabanAcikGecitUzeriY.Tables(x).TableName)
-                    trvYapiBilesenleri.Nodes(7).Nodes(x).ImageIndex = 1
+                    trvYapiBilesenleri.Nodes(7).Nodes(trvYapiBilesenleri.Nodes(7).Nodes.Count - 1).ImageIndex = 1
 
                     SonucIcinTabloOlustur(7, dsTabanAcikGecitUzeriY.Tables(x).TableName)
                 End If

@@ -101,9 +101,9 @@ Public Class YogusmaTests
     ' outside air, by default in a region-4 district (inner plaster, mineral wool, concrete
     ' outside), page 19 opened and the wall chosen in the component tree, which runs the
     ' calculation.
-    Private Shared Function DuvarSecili(Optional ByVal Il As String = "7", Optional ByVal Ilce As String = "13", Optional ByVal DisKatman As String = "0::0::3::0,2::Beton::2,5::100::?") As Yogusma
+    Private Shared Function DuvarSecili(Optional ByVal Il As String = "7", Optional ByVal Ilce As String = "13", Optional ByVal DisKatman As String = "0::0::3::0,2::Beton::2,5::100::?", Optional ByVal Listeler As String = "dsDuvarDisHavayaAcik::1") As Yogusma
         Dim Satirlar() As String = {"yogusma.izo::valtevan", "ProjeBilgileri", "Ali", "3", "Veli", "Mimar", "12", "Kurum", Il, Ilce, "Mahalle", "Sokak", "P", "A", "Parsel", "Imza", "Erzurum", "Yakutiye", "0", "Normal", "Formlar",
-            "dsDuvarDisHavayaAcik::1", "Duvar1::3", "10", "0,45", "1",
+            Listeler, "Duvar1::3", "10", "0,45", "1",
             "0::0::1::0,02::İç sıva::0,87::10::?", "0::0::2::0,08::Taş yünü::0,04::1::?", DisKatman,
             "YogusmaParametreleri", "2337::65::1519::20"}
         Dim Yol As String = IO.Path.GetTempFileName()
@@ -134,6 +134,11 @@ Public Class YogusmaTests
             For i As Integer = 0 To Noktalar.Rows.Count - 1
                 Assert.Equal(Noktalar.Rows(i).ItemArray, Rapor.Rows(i).ItemArray)
             Next
+            frm.MdiParent.Dispose()
+            ' The same wall listed after an empty list is the one chosen and charted.
+            frm = DuvarSecili(Listeler:="dsDuvarDisHavayaAcik::2" & vbCrLf & "Duvar0::0" & vbCrLf & "10" & vbCrLf & "0,45" & vbCrLf & "1")
+            Assert.Equal(1, frm.trvYapiBilesenleri.Nodes(0).Nodes(0).ImageIndex)
+            Assert.Equal(Noktalar.Rows.Count, CType(GetType(Yogusma).GetField("dtNoktalar2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), DataTable).Rows.Count)
             frm.MdiParent.Dispose()
         Finally
             Thread.CurrentThread.CurrentCulture = Onceki
