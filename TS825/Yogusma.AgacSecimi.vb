@@ -70,16 +70,17 @@ Partial Public Class Yogusma
         If YogusmaVarMi Then
             YogusmaBaslangicAyi = BaslangicAyiDondur()
             YogusmaBitisAyi = YogusmaBitisAyiGetir()
-            ' When the start and end months are the same, the three-month table is used and
+            ' A span that starts in Ocak runs on from Aralık, the month before it. Ocak alone is
+            ' left at 0, which the three-month table handles itself.
+            If YogusmaBaslangicAyi = 0 And YogusmaBitisAyi <> 0 Then YogusmaBaslangicAyi = 12
+            ' A span within one calendar year holds its months and the two around them, and
             ' AySayisiDondur is not called.
-            If YogusmaBaslangicAyi - YogusmaBitisAyi <> 0 Then
-                ' A span that starts in Ocak runs on from Aralık, the month before it.
-                If YogusmaBaslangicAyi = 0 Then YogusmaBaslangicAyi = 12
+            If YogusmaBaslangicAyi > YogusmaBitisAyi Then
                 BaslangicAySayisi = AySayisiDondur(YogusmaBaslangicAyi, True)
                 BitisAySayisi = AySayisiDondur(YogusmaBitisAyi, False)
                 Toplam = BaslangicAySayisi + BitisAySayisi
             Else
-                Toplam = 3
+                Toplam = YogusmaBitisAyi - YogusmaBaslangicAyi + 3
             End If
         Else
             ' Without condensation the months are fixed at 10 and 1. AySayisiDondur would also give 3 +

@@ -183,6 +183,16 @@ Public Class YogusmaTests
             Assert.Equal("""Mart""", Cizelge3.DataDefinition.FormulaFields("Ay4").Text)
             Assert.Equal("12,3", Cizelge3.DataSource.Rows(0).Item(1))
             Assert.Equal("13,1", Cizelge3.DataSource.Rows(0).Item(7))
+            ' Condensation in Şubat and Mart only: Ocak to Nisan. In Ocak to Mart: Aralık to Nisan.
+            Dim SatirIndeks As FieldInfo = GetType(Yogusma).GetField("SatirIndeks", BindingFlags.NonPublic Or BindingFlags.Instance)
+            SatirIndeks.SetValue(frm, New Integer() {0, 1, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0})
+            frm.Cizelge3RptHazirlik()
+            Assert.Equal("""Ocak""", Gosterici3.ReportSource.DataDefinition.FormulaFields("Ay1").Text)
+            Assert.Equal("""Nisan""", Gosterici3.ReportSource.DataDefinition.FormulaFields("Ay4").Text)
+            SatirIndeks.SetValue(frm, New Integer() {1, 1, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0})
+            frm.Cizelge3RptHazirlik()
+            Assert.Equal("""Aralık""", Gosterici3.ReportSource.DataDefinition.FormulaFields("Ay1").Text)
+            Assert.Equal("""Nisan""", Gosterici3.ReportSource.DataDefinition.FormulaFields("Ay5").Text)
             frm.MdiParent.Dispose()
         Finally
             Thread.CurrentThread.CurrentCulture = Onceki
