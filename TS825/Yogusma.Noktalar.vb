@@ -228,23 +228,23 @@ Partial Public Class Yogusma
         Dim yuzA() As String = Split(YogusmaDegerleri, "|")
         Dim yuzAsd As Double = CDbl(yuzA(1)) / 100
 
-        ' This closing row makes N + 1 rows in all. Every month's odd column takes the January
-        ' value PsArrAylikHesaplananOcak(Oi) * yuzAsd, and each even column takes that month's own
+        ' This closing row makes N + 1 rows in all. Every month's odd column takes that month's
+        ' own Ps at Oi times yuzAsd, and each even column takes that month's own
         ' Ps at Oi.
         drNoktalar = dtNoktalar.NewRow
         drNoktalar(0) = KumalatifSD(N - 1) + 0.01
         drNoktalar(1) = PsArrAylikHesaplananOcak(Oi) * yuzAsd : drNoktalar(2) = PsArrAylikHesaplananOcak(Oi)
-        drNoktalar(3) = drNoktalar(1) : drNoktalar(4) = PsArrAylikHesaplananSubat(Oi)
-        drNoktalar(5) = drNoktalar(1) : drNoktalar(6) = PsArrAylikHesaplananMart(Oi)
-        drNoktalar(7) = drNoktalar(1) : drNoktalar(8) = PsArrAylikHesaplananNisan(Oi)
-        drNoktalar(9) = drNoktalar(1) : drNoktalar(10) = PsArrAylikHesaplananMayis(Oi)
-        drNoktalar(11) = drNoktalar(1) : drNoktalar(12) = PsArrAylikHesaplananHaziran(Oi)
-        drNoktalar(13) = drNoktalar(1) : drNoktalar(14) = PsArrAylikHesaplananTemmuz(Oi)
-        drNoktalar(15) = drNoktalar(1) : drNoktalar(16) = PsArrAylikHesaplananAgustos(Oi)
-        drNoktalar(17) = drNoktalar(1) : drNoktalar(18) = PsArrAylikHesaplananEylul(Oi)
-        drNoktalar(19) = drNoktalar(1) : drNoktalar(20) = PsArrAylikHesaplananEkim(Oi)
-        drNoktalar(21) = drNoktalar(1) : drNoktalar(22) = PsArrAylikHesaplananKasim(Oi)
-        drNoktalar(23) = drNoktalar(1) : drNoktalar(24) = PsArrAylikHesaplananAralik(Oi)
+        drNoktalar(3) = PsArrAylikHesaplananSubat(Oi) * yuzAsd : drNoktalar(4) = PsArrAylikHesaplananSubat(Oi)
+        drNoktalar(5) = PsArrAylikHesaplananMart(Oi) * yuzAsd : drNoktalar(6) = PsArrAylikHesaplananMart(Oi)
+        drNoktalar(7) = PsArrAylikHesaplananNisan(Oi) * yuzAsd : drNoktalar(8) = PsArrAylikHesaplananNisan(Oi)
+        drNoktalar(9) = PsArrAylikHesaplananMayis(Oi) * yuzAsd : drNoktalar(10) = PsArrAylikHesaplananMayis(Oi)
+        drNoktalar(11) = PsArrAylikHesaplananHaziran(Oi) * yuzAsd : drNoktalar(12) = PsArrAylikHesaplananHaziran(Oi)
+        drNoktalar(13) = PsArrAylikHesaplananTemmuz(Oi) * yuzAsd : drNoktalar(14) = PsArrAylikHesaplananTemmuz(Oi)
+        drNoktalar(15) = PsArrAylikHesaplananAgustos(Oi) * yuzAsd : drNoktalar(16) = PsArrAylikHesaplananAgustos(Oi)
+        drNoktalar(17) = PsArrAylikHesaplananEylul(Oi) * yuzAsd : drNoktalar(18) = PsArrAylikHesaplananEylul(Oi)
+        drNoktalar(19) = PsArrAylikHesaplananEkim(Oi) * yuzAsd : drNoktalar(20) = PsArrAylikHesaplananEkim(Oi)
+        drNoktalar(21) = PsArrAylikHesaplananKasim(Oi) * yuzAsd : drNoktalar(22) = PsArrAylikHesaplananKasim(Oi)
+        drNoktalar(23) = PsArrAylikHesaplananAralik(Oi) * yuzAsd : drNoktalar(24) = PsArrAylikHesaplananAralik(Oi)
         dtNoktalar.Rows.Add(drNoktalar)
         drNoktalar = Nothing
 
