@@ -210,17 +210,17 @@ Partial Public Class Yogusma
 
         Select Case AyID
             Case 0 : Return TdArrAylikHesaplananOcak(index)
-            Case 1 : Return TdArrAylikHesaplananOcak(index)
-            Case 2 : Return TdArrAylikHesaplananOcak(index)
-            Case 3 : Return TdArrAylikHesaplananOcak(index)
-            Case 4 : Return TdArrAylikHesaplananOcak(index)
-            Case 5 : Return TdArrAylikHesaplananOcak(index)
-            Case 6 : Return TdArrAylikHesaplananOcak(index)
-            Case 7 : Return TdArrAylikHesaplananOcak(index)
-            Case 8 : Return TdArrAylikHesaplananOcak(index)
-            Case 9 : Return TdArrAylikHesaplananOcak(index)
-            Case 10 : Return TdArrAylikHesaplananOcak(index)
-            Case 11 : Return TdArrAylikHesaplananOcak(index)
+            Case 1 : Return TdArrAylikHesaplananSubat(index)
+            Case 2 : Return TdArrAylikHesaplananMart(index)
+            Case 3 : Return TdArrAylikHesaplananNisan(index)
+            Case 4 : Return TdArrAylikHesaplananMayis(index)
+            Case 5 : Return TdArrAylikHesaplananHaziran(index)
+            Case 6 : Return TdArrAylikHesaplananTemmuz(index)
+            Case 7 : Return TdArrAylikHesaplananAgustos(index)
+            Case 8 : Return TdArrAylikHesaplananEylul(index)
+            Case 9 : Return TdArrAylikHesaplananEkim(index)
+            Case 10 : Return TdArrAylikHesaplananKasim(index)
+            Case 11 : Return TdArrAylikHesaplananAralik(index)
 
         End Select
 
@@ -384,7 +384,7 @@ Partial Public Class Yogusma
         If HangiNokta Then
             Sonuc = SabitCarpan * (((_Psw2 - _Psw1) / (_SD2 - _SD1)) - ((_Psw1 - _PD) / _SD1))
         Else
-            Sonuc = SabitCarpan * (((_PI - _Psw2) / (_SDToplam - _SD2)) - ((_Psw1 - _PD) / (_SD2 - _SD1)))
+            Sonuc = SabitCarpan * (((_PI - _Psw2) / (_SDToplam - _SD2)) - ((_Psw2 - _Psw1) / (_SD2 - _SD1)))
         End If
 
         Return Sonuc
