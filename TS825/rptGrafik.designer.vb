@@ -412,7 +412,7 @@ Partial Public Class rptGrafik
         '
         'XrPictureBox1
         '
-        Me.XrPictureBox1.ImageUrl = "D:\PROJECTS\SOLRAREX\TS 825\TS825\images\solrarex-logo seffaf yazisiz.jpg"
+        Me.XrPictureBox1.ImageUrl = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "images/solrarex-logo seffaf yazisiz.jpg")
         Me.XrPictureBox1.Location = New System.Drawing.Point(0, 0)
         Me.XrPictureBox1.Name = "XrPictureBox1"
         Me.XrPictureBox1.Size = New System.Drawing.Size(158, 50)
