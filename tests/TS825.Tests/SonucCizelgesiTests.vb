@@ -30,19 +30,10 @@ Public Class SonucCizelgesiTests
             Assert.NotEqual(Drawing.Color.LightGray, frm.lblmyII1.BackColor)
             frm.Dispose()
 
-            ' No condensation at interface 2 at all: the sheet still opens.
+            ' No condensation at interface 2 at all: the sheet still opens. A mass so small that its
+            ' text is in scientific notation keeps its exponent, also in the running total read back
+            ' from that text; the one-point sheet alike.
             Dizi(1, 4) = "0"
-            frm = New SonucCizelgesiCift
-            frm.p_YogusmaSuKutlesi = Dizi
-            frm.p_TicValue = "True"
-            frm.p_UserData1 = "0|0"
-            frm.p_UserData2 = "0|0"
-            frm.Show()
-            Assert.Contains("Arayüzey 2'de  Aylarında", frm.lbl3.Text)
-            frm.Dispose()
-
-            ' A mass so small that its text is in scientific notation keeps its exponent, also in
-            ' the running total read back from that text; the one-point sheet alike.
             Dizi(0, 3) = "0,0000123456"
             frm = New SonucCizelgesiCift
             frm.p_YogusmaSuKutlesi = Dizi
@@ -50,6 +41,7 @@ Public Class SonucCizelgesiTests
             frm.p_UserData1 = "0|0"
             frm.p_UserData2 = "0|0"
             frm.Show()
+            Assert.Contains("Arayüzey 2'de  Aylarında", frm.lbl3.Text)
             Assert.Equal("1,23456E-05", frm.lblmyT2.Text)
             frm.Dispose()
             Dim Tek As New SonucCizelgesiTek
