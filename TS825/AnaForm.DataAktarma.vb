@@ -408,10 +408,14 @@ SonrakiSatir:
         "İşlemi iptal etmek istiyorsanız [İptal] tuşuna basınız.", "Dikkat", _
         MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
 
-        ' Yes: the project is saved and the form closes. Cancel: e.Cancel keeps the form
-        ' open. No matches neither branch, so the form closes without saving.
+        ' Yes: the project is saved and the form closes, unless the save fails. Cancel: e.Cancel
+        ' keeps the form open. No matches neither branch, so the form closes without saving.
         If TestMessageBox = DialogResult.Yes Then
-            mnDosyayaYazSub()
+            Try
+                mnDosyayaYazSub()
+            Catch hata As Exception
+                e.Cancel = True
+            End Try
         ElseIf TestMessageBox = DialogResult.Cancel Then
             e.Cancel = True
         End If

@@ -16,7 +16,12 @@ Partial Public Class AnaForm
             myemin = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             If myemin = DialogResult.Cancel Then
             ElseIf myemin = DialogResult.Yes Then
-                mnKaydetSub()
+                ' A save that fails has shown its message and keeps the project.
+                Try
+                    mnKaydetSub()
+                Catch hata As Exception
+                    Return
+                End Try
                 ProjeTuruNedir = 0
                 YeniProjeyeHazirlikYapII()
                 Return
@@ -67,7 +72,11 @@ Partial Public Class AnaForm
     End Sub
 
     Private Sub mnKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKaydet.Click
-        mnKaydetSub()
+        ' A save that fails has shown its message.
+        Try
+            mnKaydetSub()
+        Catch hata As Exception
+        End Try
     End Sub
 
     Public Sub mnFarkliKaydetSub()
@@ -91,7 +100,7 @@ Partial Public Class AnaForm
                     ProjeIDs = 0
                     AcilisFormuGoster()
                 Catch hata As Exception
-
+                    MessageBox.Show("Dosya kaydedilirken hata oluştu." & vbNewLine & "Hata : " & vbNewLine & hata.Message, "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                 End Try
             End If
         End If
@@ -104,15 +113,23 @@ Partial Public Class AnaForm
             If myEmin = DialogResult.Cancel Then
                 Exit Sub
             ElseIf myEmin = DialogResult.Yes Then
-                mnKaydetSub()
+                ' A save that fails has shown its message and keeps the project.
+                Try
+                    mnKaydetSub()
+                Catch hata As Exception
+                    Exit Sub
+                End Try
                 ProjeTuruNedir = 0
                 ' The flag is cleared first, so this second call skips the prompt and goes
-                ' straight to the open dialog. It recurses only once.
+                ' straight to the open dialog. It recurses only once. When that dialog is
+                ' cancelled, the project keeps its file name and is marked as open again.
                 mnDosyadanOkuSub()
+                If DosyaAdiGetir <> "" Then ProjeTuruNedir = 1
                 Exit Sub
             ElseIf myEmin = DialogResult.No Then
                 ProjeTuruNedir = 0
                 mnDosyadanOkuSub()
+                If DosyaAdiGetir <> "" Then ProjeTuruNedir = 1
                 Exit Sub
             End If
         End If
@@ -181,13 +198,23 @@ Partial Public Class AnaForm
                         ProjeTuruNedir = 1
                         ProjeIDs = 0
                     Catch hata As Exception
+                        ' As below, the error is shown, the page comes back and the caller is told.
+                        MessageBox.Show("Dosya kaydedilirken hata oluştu." & vbNewLine & "Hata : " & vbNewLine & hata.Message, "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+                        AcilisFormuGoster()
+                        Throw
                     End Try
                 End If
             End If
         Else
-            ' This branch has no Try. A write error reaches the caller, and mnKapatSub swallows it
-            ' before the reset steps run.
-            DosyayaYaz(DosyaAdiGetir)
+            ' A write error is shown and the page comes back, then it reaches the caller, so a
+            ' close, a new project or an open that asked for this save keeps the project.
+            Try
+                DosyayaYaz(DosyaAdiGetir)
+            Catch hata As Exception
+                MessageBox.Show("Dosya kaydedilirken hata oluştu." & vbNewLine & "Hata : " & vbNewLine & hata.Message, "HATA", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+                AcilisFormuGoster()
+                Throw
+            End Try
             ProjeListesineEkle(DosyaAdiGetir)
             SonAcilanProjeleriDuzenle()
             Text = "IXTENO TS 825  - " & DosyaAdiGetir
@@ -613,7 +640,14 @@ Partial Public Class AnaForm
         If ProjeTuruNedir <> 0 Then
             Dim myEmin As Integer = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             If myEmin = DialogResult.Cancel Then Exit Sub
-            If myEmin = DialogResult.Yes Then mnKaydetSub()
+            If myEmin = DialogResult.Yes Then
+                ' A save that fails has shown its message and keeps the project.
+                Try
+                    mnKaydetSub()
+                Catch hata As Exception
+                    Exit Sub
+                End Try
+            End If
         End If
         ProjeDosyasiniAc(CType(sender, MenuItem).Text)
     End Sub

@@ -90,4 +90,72 @@ Public Class AnaFormTests
         frm2.DosyayaYaz(Kayit2)
     End Sub
 
+    ' Dialogs of the Dosya menu, answered as soon as they are up: a message box is noted and gets
+    ' the next of Yanitlar (or is closed); the file dialog saves as KayitYolu, or is cancelled.
+    Private ReadOnly Mesajlar As New List(Of String)
+    Private ReadOnly Yanitlar As New Queue(Of DialogResult)
+    Private KayitYolu As String
+    Private Ana As Global.TS825.AnaForm
+
+    Private Sub DiyaloglariYanitla(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not frm.Modal OrElse Not frm.Visible Then Continue For
+            If frm.GetType().Name = "MessageBoxForm" Then
+                Mesajlar.Add(frm.GetType().GetField("msgbox_text", Gizli).GetValue(frm))
+                frm.DialogResult = If(Yanitlar.Count > 0, Yanitlar.Dequeue(), DialogResult.Cancel)
+            ElseIf frm.GetType().Name = "DialogForm" AndAlso KayitYolu IsNot Nothing Then
+                Dim Diyalog As FileDialog = GetType(Global.TS825.AnaForm).GetProperty("SaveFileDialog1", Gizli).GetValue(Ana)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", Gizli).GetValue(Diyalog), ComboBox).Text = KayitYolu
+                KayitYolu = Nothing
+                CType(GetType(FileDialog).GetField("openSaveButton", Gizli).GetValue(Diyalog), Button).PerformClick()
+            ElseIf frm.GetType().Name = "DialogForm" Then
+                frm.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    ' A save that fails (a sun-gain table without rows) is shown, and the project stays open with
+    ' its file; so does a project whose open dialog is cancelled after the save prompt.
+    <Fact>
+    Public Sub DosyaMenusu_AFailedSaveIsShownAndTheProjectStays()
+        MesajKapaticilariniDurdur()
+        AddHandler Application.Idle, AddressOf DiyaloglariYanitla
+        Try
+            Ana = ProjeAc(ProjeDosyasi())
+            Dim Yol As String = Path.GetTempFileName()
+            Ana.DosyaAdiGetir = Yol
+            Ana.ProjeTuruNedir = 1
+            CType(GetType(Global.TS825.AnaForm).GetField("_SaveFile", Gizli).GetValue(Ana), Global.TS825.SaveProjects.SaveFile).dsGunesIsiKazanci.Tables.Add()
+            Cagir(Ana, "mnKaydet_Click", Nothing, EventArgs.Empty)
+            Assert.StartsWith("Dosya kaydedilirken hata oluştu.", Mesajlar.Last())
+            Assert.NotEmpty(Ana.MdiChildren)
+            Yanitlar.Enqueue(DialogResult.Yes)
+            Ana.mnYeniprojeOlusturSub()
+            Assert.Equal(New Object() {Yol, 1S}, New Object() {Ana.DosyaAdiGetir, Ana.ProjeTuruNedir})
+
+            Yanitlar.Enqueue(DialogResult.No)
+            Ana.mnDosyadanOkuSub()
+            Assert.Equal(New Object() {Yol, 1S}, New Object() {Ana.DosyaAdiGetir, Ana.ProjeTuruNedir})
+
+            ' Without a file name, Kaydet and Farklı Kaydet ask for one.
+            Ana.ProjeTuruNedir = 0
+            Mesajlar.Clear()
+            KayitYolu = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".izo")
+            Cagir(Ana, "mnKaydet_Click", Nothing, EventArgs.Empty)
+            Assert.StartsWith("Dosya kaydedilirken hata oluştu.", Mesajlar.Single())
+            ' Asked for on the way out, it keeps the program open.
+            Dim Kapanis As New ComponentModel.CancelEventArgs()
+            Yanitlar.Enqueue(DialogResult.Yes)
+            KayitYolu = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".izo")
+            Cagir(Ana, "AnaForm_Closing", Nothing, Kapanis)
+            Assert.True(Kapanis.Cancel)
+            Mesajlar.Clear()
+            KayitYolu = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".izo")
+            Ana.mnFarkliKaydetSub()
+            Assert.StartsWith("Dosya kaydedilirken hata oluştu.", Mesajlar.Single())
+        Finally
+            RemoveHandler Application.Idle, AddressOf DiyaloglariYanitla
+        End Try
+    End Sub
+
 End Class

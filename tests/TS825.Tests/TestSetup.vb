@@ -50,10 +50,13 @@ Friend Module TestYardimcilari
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bul(frm, Ad), New Object() {EventArgs.Empty})
     End Sub
 
+    Private ReadOnly Kapaticilar As New List(Of Timer)
+
     ' DosyayaYaz ends with a message box: this closes every message box once it is up, until the
     ' returned timer is stopped.
     Friend Function MesajKutulariniKapat() As Timer
         Dim t As New Timer With {.Interval = 200}
+        Kapaticilar.Add(t)
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                    If frm.Modal AndAlso frm.GetType().Name = "MessageBoxForm" Then frm.Close()
@@ -62,6 +65,11 @@ Friend Module TestYardimcilari
         t.Start()
         Return t
     End Function
+
+    ' Stops the closers that earlier tests left running, for a test that answers its own boxes.
+    Friend Sub MesajKapaticilariniDurdur()
+        Kapaticilar.ForEach(Sub(t) t.Stop())
+    End Sub
 
     ' The program runs under tr-TR (AnaForm); the thread's culture comes back on Dispose.
     Friend Function TurkceKultur() As IDisposable
