@@ -379,13 +379,13 @@ Public Class TanimFonksiyonlari
             MsgBox(ex.ToString)
         End Try
     End Function
-    Public Shared Function AmortismanVerileriKaydet(ByVal Yil_2 As Integer, ByVal BirimFiyat_3 As Double, ByVal YillikTasarruf_4 As Double, ByVal TopTasarruf_5 As Double, ByVal MYalitim_6 As Double, ByVal Enflasyon_7 As Double)
+    Public Shared Function AmortismanVerileriKaydet(ByVal ProjeID_1 As Integer, ByVal Yil_2 As Integer, ByVal BirimFiyat_3 As Double, ByVal YillikTasarruf_4 As Double, ByVal TopTasarruf_5 As Double, ByVal MYalitim_6 As Double, ByVal Enflasyon_7 As Double)
         Try
             ' Doubles are turned into text with the current culture, which may use a comma as the
             ' separator. Swapping it for a point keeps each number a single SQL literal, so 12,5
             ' becomes 12.5.
             Return OleDBHelper.ExecuteScalar(IK_GNL.VeriTabaniFonksiyonlari.BaglantiCumlesiGetir(), "INSERT INTO Amortisman (ProjeID,Yil,BirimFiyat,YillikTasarruf,TopTasarruf,MYalitim,Enflasyon) " & _
-                      "Values(" & Yil_2 & "," & Replace(BirimFiyat_3, ",", ".") & "," & Replace(YillikTasarruf_4, ",", ".") & "," & Replace(TopTasarruf_5, ",", ".") & "," & Replace(MYalitim_6, ",", ".") & "," & Replace(Enflasyon_7, ",", ".") & ")")
+                      "Values(" & ProjeID_1 & "," & Yil_2 & "," & Replace(BirimFiyat_3, ",", ".") & "," & Replace(YillikTasarruf_4, ",", ".") & "," & Replace(TopTasarruf_5, ",", ".") & "," & Replace(MYalitim_6, ",", ".") & "," & Replace(Enflasyon_7, ",", ".") & ")")
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

@@ -108,8 +108,13 @@ Partial Public Class AnaForm
                     malzemeKodu = Split(dtKatmanlar.Rows(satir).Item(2).ToString, " ")(0)
 
                     'UserValue of denk material
-                    kullaniciLamda = dtKatmanlar.Rows(satir).Item(3).ToString
-                    kullaniciMu = dtKatmanlar.Rows(satir).Item(4).ToString
+                    ' An empty or non-numeric value is not the stored one, so the row is marked.
+                    Try
+                        kullaniciLamda = dtKatmanlar.Rows(satir).Item(3).ToString
+                        kullaniciMu = dtKatmanlar.Rows(satir).Item(4).ToString
+                    Catch ex As Exception
+                        degisti = True
+                    End Try
 
 
                     'Get system denk material values

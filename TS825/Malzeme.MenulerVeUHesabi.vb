@@ -196,15 +196,14 @@ Partial Public Class Malzeme
             newdr.Item("Lamda(W/mK)") = 0
             newdr.Item("µ") = 0
 
-            ' Shift each row below hitRow down one place, taking values from the row above and
-            ' renumbering. The CDbl and CInt conversions need numeric d, Lamda and µ in those
-            ' rows, or the insert stops.
+            ' Shift each row below hitRow down one place, taking values from the row above as they
+            ' stand, empty cells included, and renumbering.
             For i = dtSource.Rows.Count - 1 To hitRow + 1 Step -1
                 dtSource.Rows.Item(i).Item("No") = i + 1
-                dtSource.Rows.Item(i).Item("d(m)") = CDbl(dtSource.Rows.Item(i - 1).Item("d(m)").ToString)
+                dtSource.Rows.Item(i).Item("d(m)") = dtSource.Rows.Item(i - 1).Item("d(m)")
                 dtSource.Rows.Item(i).Item("Malzeme Adı") = dtSource.Rows.Item(i - 1).Item("Malzeme Adı").ToString
-                dtSource.Rows.Item(i).Item("Lamda(W/mK)") = CDbl(dtSource.Rows.Item(i - 1).Item("Lamda(W/mK)").ToString)
-                dtSource.Rows.Item(i).Item("µ") = CInt(dtSource.Rows.Item(i - 1).Item("µ").ToString)
+                dtSource.Rows.Item(i).Item("Lamda(W/mK)") = dtSource.Rows.Item(i - 1).Item("Lamda(W/mK)")
+                dtSource.Rows.Item(i).Item("µ") = dtSource.Rows.Item(i - 1).Item("µ")
             Next
 
             i = hitRow + 1

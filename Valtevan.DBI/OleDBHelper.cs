@@ -87,8 +87,10 @@ namespace Valtevan.DBI
 			}
 			catch(Exception e)
 			{
-				// The command text is logged with the message, unlike the other two methods.
+				// The command text is logged with the message, unlike the other two methods, and the
+				// caller is told that the write failed.
 				System.Diagnostics.EventLog.WriteEntry("ExecuteNonQuery", e.Message + "--" + commandString);
+				throw;
 			}
 			finally
 			{

@@ -81,10 +81,25 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub Amortisman_RowsAreSavedUnderTheirProject()
+        Dim ProjeID As Integer = New Random().Next(100000, 999999)
+        Using TurkceKultur()
+            TanimFonksiyonlari.AmortismanVerileriKaydet(ProjeID, 3, 12.5, 100, 300, 50, 0.1)
+        End Using
+        Try
+            Dim Satir As DataRow = TanimFonksiyonlari.AmortismanVerileriGetir(ProjeID).Rows(0)
+            Assert.Equal(New Object() {3L, 12.5, 0.1}, New Object() {CLng(Satir("Yil")), CDbl(Satir("BirimFiyat")), CDbl(Satir("Enflasyon"))})
+        Finally
+            OleDBHelper.ExecuteNonQuery(Baglanti, "DELETE FROM Amortisman WHERE ProjeID=?", ProjeID)
+        End Try
+    End Sub
+
+    ' A read that fails gives the empty result; a write that fails reaches its caller.
+    <Fact>
     Public Sub Failures_AreLoggedAndGiveTheEmptyResult()
         Assert.Empty(OleDBHelper.ExecuteDataSet(Baglanti, "SELECT * FROM YokBoyleTablo").Tables)
         Assert.Equal("", OleDBHelper.ExecuteScalar(Baglanti, "SELEC 1"))
-        OleDBHelper.ExecuteNonQuery(Baglanti, "UPDATE YokBoyleTablo SET a=1")
+        Assert.ThrowsAny(Of Exception)(Sub() OleDBHelper.ExecuteNonQuery(Baglanti, "UPDATE YokBoyleTablo SET a=1"))
         ' An update file that isn't there is not made: it reads as empty.
         Dim yok As String = IO.Path.Combine(IO.Path.GetTempPath(), "yok.use")
         Assert.Equal("", TanimFonksiyonlari.ScalarDondurTxt("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & yok, "SELECT Ack FROM UpdateTime"))

@@ -107,6 +107,18 @@ Public Class MalzemeTests
         CType(Bul(frm, "dgYapiGirdileri"), DataGrid).Select(0)
         CiftTikla(frm, "1.2")
         Assert.Equal({"1.1", "1.2"}, {Split(Katmanlar.Rows(0).Item(2).ToString(), " ")(0), Split(Katmanlar.Rows(2).Item(2).ToString(), " ")(0)})
+
+        ' A row inserted above an empty row moves every row below it down, the empty one too.
+        Katmanlar.Rows.Add(4)
+        frm.hitRow = 0
+        frm.mnItemYeniEkleSub()
+        Assert.Equal({"", "1.1", "1.3", "1.2", ""}, Katmanlar.Rows.Cast(Of DataRow)().Select(Function(r) Split(r.Item(2).ToString(), " ")(0)).ToArray())
+
+        ' Leaving the page stores the layers; a material whose λ was cleared is marked as changed.
+        Katmanlar.Rows(1).Item("Lamda(W/mK)") = DBNull.Value
+        CType(frm.MdiParent, AnaForm).FormGizle()
+        Dim Saklanan As SaveProjects.SaveFile = GetType(AnaForm).GetField("_SaveFile", Gizli).GetValue(frm.MdiParent)
+        Assert.StartsWith("1.1 (*) ", Saklanan.Malzeme_DuvarDisHavayaAcik.Tables(0).Rows(1).Item(2).ToString())
     End Sub
 
     ' While a page is maximized, Mono's menu bar shows a copy of the main menu (CloneMenu): the
