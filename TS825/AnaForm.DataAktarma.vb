@@ -416,11 +416,7 @@ SonrakiSatir:
         ' Yes: the project is saved and the form closes, unless the save fails. Cancel: e.Cancel
         ' keeps the form open. No matches neither branch, so the form closes without saving.
         If TestMessageBox = DialogResult.Yes Then
-            Try
-                mnDosyayaYazSub()
-            Catch hata As Exception
-                e.Cancel = True
-            End Try
+            If Not ProjeKaydedildiMi() Then e.Cancel = True
         ElseIf TestMessageBox = DialogResult.Cancel Then
             e.Cancel = True
         End If

@@ -16,12 +16,7 @@ Partial Public Class AnaForm
             myemin = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             If myemin = DialogResult.Cancel Then
             ElseIf myemin = DialogResult.Yes Then
-                ' A save that fails has shown its message and keeps the project.
-                Try
-                    mnKaydetSub()
-                Catch hata As Exception
-                    Return
-                End Try
+                If Not ProjeKaydedildiMi() Then Return
                 ProjeTuruNedir = 0
                 YeniProjeyeHazirlikYapII()
                 Return
@@ -71,12 +66,21 @@ Partial Public Class AnaForm
         mnDosyayaYazSub()
     End Sub
 
-    Private Sub mnKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKaydet.Click
-        ' A save that fails has shown its message.
+    ''' <summary>
+    ''' Saves as Kaydet does. False when the save failed: its message has been shown, and the
+    ''' caller keeps the project.
+    ''' </summary>
+    Private Function ProjeKaydedildiMi() As Boolean
         Try
             mnKaydetSub()
+            Return True
         Catch hata As Exception
+            Return False
         End Try
+    End Function
+
+    Private Sub mnKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnKaydet.Click
+        ProjeKaydedildiMi()
     End Sub
 
     Public Sub mnFarkliKaydetSub()
@@ -113,12 +117,7 @@ Partial Public Class AnaForm
             If myEmin = DialogResult.Cancel Then
                 Exit Sub
             ElseIf myEmin = DialogResult.Yes Then
-                ' A save that fails has shown its message and keeps the project.
-                Try
-                    mnKaydetSub()
-                Catch hata As Exception
-                    Exit Sub
-                End Try
+                If Not ProjeKaydedildiMi() Then Exit Sub
                 ProjeTuruNedir = 0
                 ' The flag is cleared first, so this second call skips the prompt and goes
                 ' straight to the open dialog. It recurses only once. When that dialog is
@@ -640,14 +639,7 @@ Partial Public Class AnaForm
         If ProjeTuruNedir <> 0 Then
             Dim myEmin As Integer = MessageBox.Show("Değişiklikleri kaydetmek istiyor musunuz?", "Dikkat", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             If myEmin = DialogResult.Cancel Then Exit Sub
-            If myEmin = DialogResult.Yes Then
-                ' A save that fails has shown its message and keeps the project.
-                Try
-                    mnKaydetSub()
-                Catch hata As Exception
-                    Exit Sub
-                End Try
-            End If
+            If myEmin = DialogResult.Yes AndAlso Not ProjeKaydedildiMi() Then Exit Sub
         End If
         ProjeDosyasiniAc(CType(sender, MenuItem).Text)
     End Sub
